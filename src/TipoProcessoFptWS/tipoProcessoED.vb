@@ -1,0 +1,679 @@
+Imports System.ComponentModel
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+Namespace TipoProcessoFptWS
+    
+    ''' <summary>
+    ''' XmlSerializer record used with the ASMX service. It has the same name as
+    ''' TELLEREN.TipoProcessoCdvWS.tipoProcessoED but is a different type, so values for one service
+    ''' must be copied field by field before being sent to the other.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/")>  _
+    Public Class tipoProcessoED
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        ''' <summary>
+        ''' Reference-type members need no Specified flag. A Nothing string or array is simply not
+        ''' written.
+        ''' </summary>
+        Private ajudaField As String
+        
+        Private autorizacoesField() As autorizacaoED
+        
+        Private dadosSessaoField As sessionED
+        
+        ''' <summary>
+        ''' Each value-type field has a paired ...FieldSpecified flag. The field cannot be Nothing,
+        ''' so the flag is the only way to tell an absent element from a real 0.
+        ''' </summary>
+        Private k83ChvChassiField As SByte
+        
+        Private k83ChvChassiFieldSpecified As Boolean
+        
+        Private k83ChvPlacaField As SByte
+        
+        Private k83ChvPlacaFieldSpecified As Boolean
+        
+        Private k83DescricaoField As String
+        
+        Private k83EstarCadField As SByte
+        
+        Private k83EstarCadFieldSpecified As Boolean
+        
+        Private k83HmsAtuField As Integer
+        
+        Private k83HmsAtuFieldSpecified As Boolean
+        
+        Private k83InativoField As SByte
+        
+        Private k83InativoFieldSpecified As Boolean
+        
+        Private k83NaoEstarCadField As SByte
+        
+        Private k83NaoEstarCadFieldSpecified As Boolean
+        
+        Private k83OrdConfNokField As Short
+        
+        Private k83OrdConfNokFieldSpecified As Boolean
+        
+        Private k83OrdSrvConcField As Short
+        
+        Private k83OrdSrvConcFieldSpecified As Boolean
+        
+        Private k83QtdItemField As Short
+        
+        Private k83QtdItemFieldSpecified As Boolean
+        
+        Private k83QtdItemFptField As Short
+        
+        Private k83QtdItemFptFieldSpecified As Boolean
+        
+        Private k83SamdAtuField As Integer
+        
+        Private k83SamdAtuFieldSpecified As Boolean
+        
+        Private k83SamdInativoField As Integer
+        
+        Private k83SamdInativoFieldSpecified As Boolean
+        
+        Private k83SemDebIpvaField As SByte
+        
+        Private k83SemDebIpvaFieldSpecified As Boolean
+        
+        Private k83SemDebSegField As SByte
+        
+        Private k83SemDebSegFieldSpecified As Boolean
+        
+        Private k83SemMultasField As SByte
+        
+        Private k83SemMultasFieldSpecified As Boolean
+        
+        Private k83SubTipoProaField As SByte
+        
+        Private k83SubTipoProaFieldSpecified As Boolean
+        
+        Private k83TipoProcessoField As Integer
+        
+        Private k83TipoProcessoFieldSpecified As Boolean
+        
+        Private k83UsoDetranField As SByte
+        
+        Private k83UsoDetranFieldSpecified As Boolean
+        
+        Private k83UsoTpCredenField As Short
+        
+        Private k83UsoTpCredenFieldSpecified As Boolean
+        
+        Private processosField() As processoED
+        
+        Private tipoProcessoCriteriosField() As tipoProcessoCriterioED
+        
+        Private tipoProcessoCriteriosFptField() As tipoProcessoCriterioFptED
+        
+        ''' <summary>
+        ''' Every serialized member carries Order. XmlSerializer rejects a type where only some
+        ''' members have it, so a new element needs its own number. The numbers also fix the element
+        ''' sequence the service reads. Each setter raises PropertyChanged even when the value is
+        ''' unchanged. XmlSerializer fills the object through these setters, so reading a record
+        ''' raises one event per element.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property ajuda() As String
+            Get
+                Return Me.ajudaField
+            End Get
+            Set
+                Me.ajudaField = value
+                Me.RaisePropertyChanged("ajuda")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The items appear inline, each as an autorizacoes element, with no enclosing list
+        ''' element. IsNullable writes a Nothing item as a nil element. When no such elements
+        ''' arrive, expect Nothing rather than an empty array.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("autorizacoes", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=1)>  _
+        Public Property autorizacoes() As autorizacaoED()
+            Get
+                Return Me.autorizacoesField
+            End Get
+            Set
+                Me.autorizacoesField = value
+                Me.RaisePropertyChanged("autorizacoes")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property dadosSessao() As sessionED
+            Get
+                Return Me.dadosSessaoField
+            End Get
+            Set
+                Me.dadosSessaoField = value
+                Me.RaisePropertyChanged("dadosSessao")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' SByte is xs:byte, limited to -128 through 127. For example, CSByte(200) throws
+        ''' OverflowException before anything is sent.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property k83ChvChassi() As SByte
+            Get
+                Return Me.k83ChvChassiField
+            End Get
+            Set
+                Me.k83ChvChassiField = value
+                Me.RaisePropertyChanged("k83ChvChassi")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' XmlIgnore keeps this flag out of the XML. The serializer writes k83ChvChassi only while
+        ''' the flag is True, and sets it True when the element is read. Assigning k83ChvChassi does
+        ''' not set the flag: a value of 1 with the flag False is sent as no element. Every
+        ''' ...Specified property below follows the same rule.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83ChvChassiSpecified() As Boolean
+            Get
+                Return Me.k83ChvChassiFieldSpecified
+            End Get
+            Set
+                Me.k83ChvChassiFieldSpecified = value
+                Me.RaisePropertyChanged("k83ChvChassiSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property k83ChvPlaca() As SByte
+            Get
+                Return Me.k83ChvPlacaField
+            End Get
+            Set
+                Me.k83ChvPlacaField = value
+                Me.RaisePropertyChanged("k83ChvPlaca")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83ChvPlacaSpecified() As Boolean
+            Get
+                Return Me.k83ChvPlacaFieldSpecified
+            End Get
+            Set
+                Me.k83ChvPlacaFieldSpecified = value
+                Me.RaisePropertyChanged("k83ChvPlacaSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property k83Descricao() As String
+            Get
+                Return Me.k83DescricaoField
+            End Get
+            Set
+                Me.k83DescricaoField = value
+                Me.RaisePropertyChanged("k83Descricao")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property k83EstarCad() As SByte
+            Get
+                Return Me.k83EstarCadField
+            End Get
+            Set
+                Me.k83EstarCadField = value
+                Me.RaisePropertyChanged("k83EstarCad")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83EstarCadSpecified() As Boolean
+            Get
+                Return Me.k83EstarCadFieldSpecified
+            End Get
+            Set
+                Me.k83EstarCadFieldSpecified = value
+                Me.RaisePropertyChanged("k83EstarCadSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer element with the same flag rule. Without k83HmsAtuSpecified, a received value
+        ''' cannot be told apart from 0.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property k83HmsAtu() As Integer
+            Get
+                Return Me.k83HmsAtuField
+            End Get
+            Set
+                Me.k83HmsAtuField = value
+                Me.RaisePropertyChanged("k83HmsAtu")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83HmsAtuSpecified() As Boolean
+            Get
+                Return Me.k83HmsAtuFieldSpecified
+            End Get
+            Set
+                Me.k83HmsAtuFieldSpecified = value
+                Me.RaisePropertyChanged("k83HmsAtuSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property k83Inativo() As SByte
+            Get
+                Return Me.k83InativoField
+            End Get
+            Set
+                Me.k83InativoField = value
+                Me.RaisePropertyChanged("k83Inativo")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83InativoSpecified() As Boolean
+            Get
+                Return Me.k83InativoFieldSpecified
+            End Get
+            Set
+                Me.k83InativoFieldSpecified = value
+                Me.RaisePropertyChanged("k83InativoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=9)>  _
+        Public Property k83NaoEstarCad() As SByte
+            Get
+                Return Me.k83NaoEstarCadField
+            End Get
+            Set
+                Me.k83NaoEstarCadField = value
+                Me.RaisePropertyChanged("k83NaoEstarCad")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83NaoEstarCadSpecified() As Boolean
+            Get
+                Return Me.k83NaoEstarCadFieldSpecified
+            End Get
+            Set
+                Me.k83NaoEstarCadFieldSpecified = value
+                Me.RaisePropertyChanged("k83NaoEstarCadSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Short is xs:short, limited to -32768 through 32767.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=10)>  _
+        Public Property k83OrdConfNok() As Short
+            Get
+                Return Me.k83OrdConfNokField
+            End Get
+            Set
+                Me.k83OrdConfNokField = value
+                Me.RaisePropertyChanged("k83OrdConfNok")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83OrdConfNokSpecified() As Boolean
+            Get
+                Return Me.k83OrdConfNokFieldSpecified
+            End Get
+            Set
+                Me.k83OrdConfNokFieldSpecified = value
+                Me.RaisePropertyChanged("k83OrdConfNokSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _
+        Public Property k83OrdSrvConc() As Short
+            Get
+                Return Me.k83OrdSrvConcField
+            End Get
+            Set
+                Me.k83OrdSrvConcField = value
+                Me.RaisePropertyChanged("k83OrdSrvConc")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83OrdSrvConcSpecified() As Boolean
+            Get
+                Return Me.k83OrdSrvConcFieldSpecified
+            End Get
+            Set
+                Me.k83OrdSrvConcFieldSpecified = value
+                Me.RaisePropertyChanged("k83OrdSrvConcSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Quantity as Short. An Integer of 40000 cannot be stored, and CShort(40000) throws
+        ''' OverflowException. Setting k83QtdItem to 5 without k83QtdItemSpecified = True sends no
+        ''' k83QtdItem element.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=12)>  _
+        Public Property k83QtdItem() As Short
+            Get
+                Return Me.k83QtdItemField
+            End Get
+            Set
+                Me.k83QtdItemField = value
+                Me.RaisePropertyChanged("k83QtdItem")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83QtdItemSpecified() As Boolean
+            Get
+                Return Me.k83QtdItemFieldSpecified
+            End Get
+            Set
+                Me.k83QtdItemFieldSpecified = value
+                Me.RaisePropertyChanged("k83QtdItemSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Kept separate from k83QtdItem. Each has its own flag, so sending one does not send the
+        ''' other.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=13)>  _
+        Public Property k83QtdItemFpt() As Short
+            Get
+                Return Me.k83QtdItemFptField
+            End Get
+            Set
+                Me.k83QtdItemFptField = value
+                Me.RaisePropertyChanged("k83QtdItemFpt")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83QtdItemFptSpecified() As Boolean
+            Get
+                Return Me.k83QtdItemFptFieldSpecified
+            End Get
+            Set
+                Me.k83QtdItemFptFieldSpecified = value
+                Me.RaisePropertyChanged("k83QtdItemFptSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=14)>  _
+        Public Property k83SamdAtu() As Integer
+            Get
+                Return Me.k83SamdAtuField
+            End Get
+            Set
+                Me.k83SamdAtuField = value
+                Me.RaisePropertyChanged("k83SamdAtu")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83SamdAtuSpecified() As Boolean
+            Get
+                Return Me.k83SamdAtuFieldSpecified
+            End Get
+            Set
+                Me.k83SamdAtuFieldSpecified = value
+                Me.RaisePropertyChanged("k83SamdAtuSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=15)>  _
+        Public Property k83SamdInativo() As Integer
+            Get
+                Return Me.k83SamdInativoField
+            End Get
+            Set
+                Me.k83SamdInativoField = value
+                Me.RaisePropertyChanged("k83SamdInativo")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83SamdInativoSpecified() As Boolean
+            Get
+                Return Me.k83SamdInativoFieldSpecified
+            End Get
+            Set
+                Me.k83SamdInativoFieldSpecified = value
+                Me.RaisePropertyChanged("k83SamdInativoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=16)>  _
+        Public Property k83SemDebIpva() As SByte
+            Get
+                Return Me.k83SemDebIpvaField
+            End Get
+            Set
+                Me.k83SemDebIpvaField = value
+                Me.RaisePropertyChanged("k83SemDebIpva")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83SemDebIpvaSpecified() As Boolean
+            Get
+                Return Me.k83SemDebIpvaFieldSpecified
+            End Get
+            Set
+                Me.k83SemDebIpvaFieldSpecified = value
+                Me.RaisePropertyChanged("k83SemDebIpvaSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=17)>  _
+        Public Property k83SemDebSeg() As SByte
+            Get
+                Return Me.k83SemDebSegField
+            End Get
+            Set
+                Me.k83SemDebSegField = value
+                Me.RaisePropertyChanged("k83SemDebSeg")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83SemDebSegSpecified() As Boolean
+            Get
+                Return Me.k83SemDebSegFieldSpecified
+            End Get
+            Set
+                Me.k83SemDebSegFieldSpecified = value
+                Me.RaisePropertyChanged("k83SemDebSegSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=18)>  _
+        Public Property k83SemMultas() As SByte
+            Get
+                Return Me.k83SemMultasField
+            End Get
+            Set
+                Me.k83SemMultasField = value
+                Me.RaisePropertyChanged("k83SemMultas")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83SemMultasSpecified() As Boolean
+            Get
+                Return Me.k83SemMultasFieldSpecified
+            End Get
+            Set
+                Me.k83SemMultasFieldSpecified = value
+                Me.RaisePropertyChanged("k83SemMultasSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=19)>  _
+        Public Property k83SubTipoProa() As SByte
+            Get
+                Return Me.k83SubTipoProaField
+            End Get
+            Set
+                Me.k83SubTipoProaField = value
+                Me.RaisePropertyChanged("k83SubTipoProa")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83SubTipoProaSpecified() As Boolean
+            Get
+                Return Me.k83SubTipoProaFieldSpecified
+            End Get
+            Set
+                Me.k83SubTipoProaFieldSpecified = value
+                Me.RaisePropertyChanged("k83SubTipoProaSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Integer with the same flag rule. A value assigned here is dropped from the XML until
+        ''' k83TipoProcessoSpecified is True.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=20)>  _
+        Public Property k83TipoProcesso() As Integer
+            Get
+                Return Me.k83TipoProcessoField
+            End Get
+            Set
+                Me.k83TipoProcessoField = value
+                Me.RaisePropertyChanged("k83TipoProcesso")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83TipoProcessoSpecified() As Boolean
+            Get
+                Return Me.k83TipoProcessoFieldSpecified
+            End Get
+            Set
+                Me.k83TipoProcessoFieldSpecified = value
+                Me.RaisePropertyChanged("k83TipoProcessoSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=21)>  _
+        Public Property k83UsoDetran() As SByte
+            Get
+                Return Me.k83UsoDetranField
+            End Get
+            Set
+                Me.k83UsoDetranField = value
+                Me.RaisePropertyChanged("k83UsoDetran")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83UsoDetranSpecified() As Boolean
+            Get
+                Return Me.k83UsoDetranFieldSpecified
+            End Get
+            Set
+                Me.k83UsoDetranFieldSpecified = value
+                Me.RaisePropertyChanged("k83UsoDetranSpecified")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=22)>  _
+        Public Property k83UsoTpCreden() As Short
+            Get
+                Return Me.k83UsoTpCredenField
+            End Get
+            Set
+                Me.k83UsoTpCredenField = value
+                Me.RaisePropertyChanged("k83UsoTpCreden")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property k83UsoTpCredenSpecified() As Boolean
+            Get
+                Return Me.k83UsoTpCredenFieldSpecified
+            End Get
+            Set
+                Me.k83UsoTpCredenFieldSpecified = value
+                Me.RaisePropertyChanged("k83UsoTpCredenSpecified")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Inline repeated elements with nil items allowed, as for autorizacoes. Nothing and an
+        ''' empty array both produce no processos elements.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("processos", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=23)>  _
+        Public Property processos() As processoED()
+            Get
+                Return Me.processosField
+            End Get
+            Set
+                Me.processosField = value
+                Me.RaisePropertyChanged("processos")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Same inline, nil-allowed layout. Reads with no elements leave the property Nothing.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("tipoProcessoCriterios", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=24)>  _
+        Public Property tipoProcessoCriterios() As tipoProcessoCriterioED()
+            Get
+                Return Me.tipoProcessoCriteriosField
+            End Get
+            Set
+                Me.tipoProcessoCriteriosField = value
+                Me.RaisePropertyChanged("tipoProcessoCriterios")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("tipoProcessoCriteriosFpt", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=true, Order:=25)>  _
+        Public Property tipoProcessoCriteriosFpt() As tipoProcessoCriterioFptED()
+            Get
+                Return Me.tipoProcessoCriteriosFptField
+            End Get
+            Set
+                Me.tipoProcessoCriteriosFptField = value
+                Me.RaisePropertyChanged("tipoProcessoCriteriosFpt")
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Also raised for every ...Specified flag. Setting a value and then its flag gives bound
+        ''' controls two notifications.
+        ''' </summary>
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        ''' <summary>
+        ''' RaiseEvent does nothing when no handler is attached. Handlers run synchronously on the
+        ''' thread that called the setter. The name passed in must match the property name exactly,
+        ''' or bound controls do not refresh.
+        ''' </summary>
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,49 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class prTipoAvaliacaoPesquisa
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.cmbTipoAvaliacao = New System.Windows.Forms.ComboBox()
+        Me.SuspendLayout()
+        '
+        'cmbTipoAvaliacao
+        '
+        Me.cmbTipoAvaliacao.FormattingEnabled = True
+        Me.cmbTipoAvaliacao.Location = New System.Drawing.Point(0, 0)
+        Me.cmbTipoAvaliacao.Name = "cmbTipoAvaliacao"
+        Me.cmbTipoAvaliacao.Size = New System.Drawing.Size(121, 21)
+        Me.cmbTipoAvaliacao.TabIndex = 0
+        '
+        'prTipoAvaliacaoPesquisa
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Transparent
+        Me.Controls.Add(Me.cmbTipoAvaliacao)
+        Me.Name = "prTipoAvaliacaoPesquisa"
+        Me.Size = New System.Drawing.Size(121, 21)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents cmbTipoAvaliacao As System.Windows.Forms.ComboBox
+
+End Class

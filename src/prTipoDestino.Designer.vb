@@ -1,0 +1,49 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class prTipoDestino
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.cmbTipoDestino = New System.Windows.Forms.ComboBox()
+        Me.SuspendLayout()
+        '
+        'cmbTipoDestino
+        '
+        Me.cmbTipoDestino.FormattingEnabled = True
+        Me.cmbTipoDestino.Location = New System.Drawing.Point(0, 0)
+        Me.cmbTipoDestino.Name = "cmbTipoDestino"
+        Me.cmbTipoDestino.Size = New System.Drawing.Size(121, 21)
+        Me.cmbTipoDestino.TabIndex = 1
+        '
+        'prTipoDestino
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Transparent
+        Me.Controls.Add(Me.cmbTipoDestino)
+        Me.Name = "prTipoDestino"
+        Me.Size = New System.Drawing.Size(123, 23)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents cmbTipoDestino As System.Windows.Forms.ComboBox
+
+End Class
