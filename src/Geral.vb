@@ -208,7 +208,7 @@ Public Class Geral
                     HabilitarItemMenu = PossuiPerm("CAF", "CRIT-FISC-HAB", "L")
                 Case "mnuFiscais"
                     HabilitarItemMenu = PossuiPerm("CAF", "FISCAL", "L")
-                Case "mnuListaEquipes"
+                Case "mnuListaEquipes", "mnuNovaEquipe"
                     HabilitarItemMenu = PossuiPerm("CAF", "EQUIPE", "L")
                 Case "mnuMotivoCancelFisc"
                     HabilitarItemMenu = PossuiPerm("CAF", "MOT-CAN-FISC", "L")
@@ -383,6 +383,15 @@ Public Class Geral
         eDespachante = 14
         eCDV = 24
         eTodos = 99 'Nesse caso os tipos de processos de todos os credenciamentos serao listados
+        ' Names the criterion screens (frmCriterioFiscalizacaoLista, TrataCriterios) read for the same values.
+        eLDA = eCFC
+        eVEI = eCRVA
+        eDSM = eCDV
+        HABITUALIDADE = eCFC
+        VEICULO = eCRVA
+        CREDENCIADO = eCRD
+        FPT = eFPT
+        CDV = eCDV
     End Enum
 
 End Class

@@ -40,18 +40,18 @@ Partial Module Modulo
             ' repeats this.
             gSubSetaDadosSessao(oFiscalizacaoWS)
 
-            Dim oFiscalizacaoED As New fiscalizacaoED()
+            Dim oFiscalizacaoED As New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED()
             Dim sTextoRessalva As String = ""
 
             Dim oDestinoWS = New DestinoRNImplClient(GetBind, GetEndpointAddress("Destino"))
             gSubSetaDadosSessao(oDestinoWS)
             'Instanciando lista de propriedades
-            Dim oPropListaDestino As New propriedadesLista()
+            Dim oPropListaDestino As New DestinoWS.propriedadesLista()
 
             ' Destinos are ordered by ascending nroIntDestino, so the records of one evaluation,
             ' and their sequence numbers, follow that id order.
-            oPropListaDestino.ordenacao = New ordem(0) {}
-            oPropListaDestino.ordenacao(0) = New ordem()
+            oPropListaDestino.ordenacao = New DestinoWS.ordem(0) {}
+            oPropListaDestino.ordenacao(0) = New DestinoWS.ordem()
             oPropListaDestino.ordenacao(0).propriedade = "nroIntDestino"
             oPropListaDestino.ordenacao(0).crescente = True
 
@@ -67,7 +67,7 @@ Partial Module Modulo
 
             Dim bExisteDestino As Boolean = False
 
-            Dim oExpediente As expedienteED = Nothing
+            Dim oExpediente As PRCAFLIB.FiscalizacaoWS.expedienteED = Nothing
             Dim oDistribuicao As distribuicaoExpedienteED = Nothing
 
             Dim lSfiEquipe As New List(Of PRCAFLIB.FiscalizacaoWS.fiscalED)
@@ -115,11 +115,11 @@ Partial Module Modulo
 
                 Try
                     If oFiscalizacaoED.gruposFiscalizados IsNot Nothing Then
-                        For Each oGrupoFiscalizado As grupoFiscalizadoED In oFiscalizacaoED.gruposFiscalizados
+                        For Each oGrupoFiscalizado As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In oFiscalizacaoED.gruposFiscalizados
                             If oGrupoFiscalizado.itensFiscalizados IsNot Nothing Then
-                                For Each oItemFiscalizado As itemFiscalizadoED In oGrupoFiscalizado.itensFiscalizados
+                                For Each oItemFiscalizado As PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED In oGrupoFiscalizado.itensFiscalizados
                                     If oItemFiscalizado.avaliacoes IsNot Nothing Then
-                                        For Each oAvaliacao As avaliacaoED In oItemFiscalizado.avaliacoes
+                                        For Each oAvaliacao As PRCAFLIB.FiscalizacaoWS.avaliacaoED In oItemFiscalizado.avaliacoes
                                             ' An evaluation counts as a finding when it has a
                                             ' result type, a grade, or a denúncia criterion. All
                                             ' others are skipped and cost no service calls. Each
@@ -141,8 +141,8 @@ Partial Module Modulo
                                                     If oAvaliacao.criterioFiscDenunciaED IsNot Nothing Then
                                                         If oAvaliacao.criterioFiscDenunciaED.indRelatorioFiscalizacao = "S" Then
                                                             'Verificando se na avaliação possui destino Ressalva
-                                                            Dim oDestinoRessalva As destinoED = New destinoED()
-                                                            Dim lstDestinoRessalva As destinoED() = Nothing
+                                                            Dim oDestinoRessalva As DestinoWS.destinoED = New DestinoWS.destinoED()
+                                                            Dim lstDestinoRessalva As DestinoWS.destinoED() = Nothing
 
                                                             oDestinoRessalva.codGddTipoDestino = enumGddTipoDestino.ressalva
                                                             oDestinoRessalva.codGddTipoDestinoSpecified = True
@@ -190,8 +190,8 @@ Partial Module Modulo
                                                 iNumAvaliacoes = 0
 
                                                 'Verificando se na avaliação possui destino Pendência
-                                                Dim oDestino As destinoED = New destinoED()
-                                                Dim lstDestino As destinoED() = Nothing
+                                                Dim oDestino As DestinoWS.destinoED = New DestinoWS.destinoED()
+                                                Dim lstDestino As DestinoWS.destinoED() = Nothing
 
                                                 oDestino.codGddTipoDestino = enumGddTipoDestino.pendencia
                                                 oDestino.codGddTipoDestinoSpecified = True
@@ -235,7 +235,7 @@ Partial Module Modulo
                                                 End If
 
                                                 'Verificando se na avaliação possui destinos Apontamento
-                                                oDestino = New destinoED()
+                                                oDestino = New DestinoWS.destinoED()
                                                 lstDestino = Nothing
 
                                                 oDestino.codGddTipoDestino = enumGddTipoDestino.apontamento
@@ -270,7 +270,7 @@ Partial Module Modulo
 
                                                 'Caso ainda não tenha sido marcado, verifica se a avaliação possui destino 'Aprovação'
                                                 If bGerarRelatorio = False Then
-                                                    oDestino = New destinoED()
+                                                    oDestino = New DestinoWS.destinoED()
                                                     lstDestino = Nothing
 
                                                     oDestino.codGddTipoDestino = enumGddTipoDestino.aprovacao
@@ -335,7 +335,7 @@ Partial Module Modulo
                     Dim oCredenciadoWS As New CredenciadoRNImplClient(GetBind, GetEndpointAddress("Credenciado"))
                     gSubSetaDadosSessao(oCredenciadoWS)
 
-                    Dim oCredenciadoED As New credenciadoED()
+                    Dim oCredenciadoED As New PRCAFLIB.CredenciadoWS.credenciadoED()
                     oCredenciadoED.k200CodCliente = oFiscalizacaoED.codClienteKgid200
                     oCredenciadoED = oCredenciadoWS.consultaSimples(oCredenciadoED)
 
@@ -569,7 +569,7 @@ Partial Module Modulo
                         ' origin fiscalização.
                         Dim oFiscalizacaoOrigemWS As New FiscalizacaoRNImplClient(PRCAFLIB.CCafGen.GetBind(), PRCAFLIB.CCafGen.GetEndpointAddress("Fiscalizacao"))
                         PRCAFLIB.CCafGen.gSubSetaDadosSessao(oFiscalizacaoOrigemWS)
-                        Dim oFiscOrigem As New fiscalizacaoED()
+                        Dim oFiscOrigem As New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED()
 
                         If oExpediente.codGddTipoExpediente = enumGddTipoDistribuicao.denuncia Then
                             sTextoConclusao1 = "Esta fiscalização examinou denúncias sobre supostas irregularidades que, em tese, " &

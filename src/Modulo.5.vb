@@ -1733,13 +1733,13 @@ Partial Module Modulo
                                     w.WriteEndElement() 'destino_midia_processo
 
                                     'obtem as midias dos subCriterios
-                                    Dim midED As New midiaED
+                                    Dim midED As New PRCAFLIB.MidiaWS.midiaED
                                     midED.nroIntAvaliacao = subCriterioED.NroIntAvaliacao
                                     midED.nroIntAvaliacaoSpecified = True
                                     ' Only media flagged for the report are listed, for both
                                     ' subcriteria and evaluations.
                                     midED.indRelatorio = "S" 'CARD 2553
-                                    Dim midiasSC As midiaED()
+                                    Dim midiasSC As PRCAFLIB.MidiaWS.midiaED()
                                     ' The list gives only identifiers. Each media item is loaded
                                     ' again by nroIntMidia to get its file name and base64
                                     ' content.
@@ -1747,7 +1747,7 @@ Partial Module Modulo
 
                                     If Not midiasSC Is Nothing Then
 
-                                        For Each midiaSC As midiaED In midiasSC
+                                        For Each midiaSC As PRCAFLIB.MidiaWS.midiaED In midiasSC
 
                                             w.WriteStartElement("destino_midia_processo")
 
@@ -1768,7 +1768,7 @@ Partial Module Modulo
 
                                             w.WriteStartElement("imagem")
 
-                                            Dim midWS1 As New midiaED
+                                            Dim midWS1 As New PRCAFLIB.MidiaWS.midiaED
                                             midWS1.nroIntMidia = midiaSC.nroIntMidia
                                             midWS1.nroIntMidiaSpecified = True
 
@@ -1980,18 +1980,18 @@ Partial Module Modulo
 
                             'Midia da avaliacao
 
-                            Dim midedAval As New midiaED
+                            Dim midedAval As New PRCAFLIB.MidiaWS.midiaED
                             ' This second media lookup uses the criterion's own evaluation, while
                             ' the one above uses each subcriterion's evaluation.
                             midedAval.nroIntAvaliacao = itemV.Avaliacao.NroIntAvaliacao
                             midedAval.nroIntAvaliacaoSpecified = True
                             midedAval.indRelatorio = "S" 'CARD 2553
-                            Dim midiasAval As midiaED()
+                            Dim midiasAval As PRCAFLIB.MidiaWS.midiaED()
                             midiasAval = midiaRN.lista(midedAval, New PRCAFLIB.MidiaWS.propriedadesLista)
 
                             If Not midiasAval Is Nothing Then
 
-                                For Each midiaItem As midiaED In midiasAval
+                                For Each midiaItem As PRCAFLIB.MidiaWS.midiaED In midiasAval
 
                                     w.WriteStartElement("destino_midia_processo")
 
@@ -2012,7 +2012,7 @@ Partial Module Modulo
 
                                     w.WriteStartElement("imagem")
 
-                                    Dim midWS As New midiaED
+                                    Dim midWS As New PRCAFLIB.MidiaWS.midiaED
                                     midWS.nroIntMidia = midiaItem.nroIntMidia
                                     midWS.nroIntMidiaSpecified = True
 

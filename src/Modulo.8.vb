@@ -19,7 +19,7 @@ Partial Module Modulo
         Dim vOrdServEDAux As PRCAFLIB.FiscalizacaoWS.distribuicaoExpedienteED
         Dim vOrdServED As PRCAFLIB.FiscalizacaoWS.expedienteED
         Dim vTxEquipe As String
-        Dim vProps As PRCAFLIB.MidiaWS.propriedadesLista
+        Dim vProps As New PRCAFLIB.MidiaWS.propriedadesLista
         Dim vFiscalizacaoED As New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim vMaximoHeight As Integer = 16
         Dim vTipoGrauRN As New TipoGrauRN

@@ -47,6 +47,8 @@ Public Class ProfisVincDesvincBD
                     ' tpCateg4R is appended after a space to the value left by tpCateg2R, so
                     ' categories "B" and "D" give "B D".
                     If (vRs.Fields("tpCateg4R").Value IsNot DBNull.Value) Then profisVincDesvinc.Categoria = profisVincDesvinc.Categoria & " " & vRs.Fields("tpCateg4R").Value
+                    profisVincDesvinc.TpCateg2R = vRs.Fields("tpCateg2R").Value.ToString()
+                    profisVincDesvinc.TpCateg4R = vRs.Fields("tpCateg4R").Value.ToString()
                     If (vRs.Fields("dthVenctoGad").Value IsNot DBNull.Value) Then profisVincDesvinc.DthVenctoGad = vRs.Fields("dthVenctoGad").Value
                     If (vRs.Fields("tpProfisKgid206").Value IsNot DBNull.Value) Then profisVincDesvinc.TpProfisKgid206 = vRs.Fields("tpProfisKgid206").Value
                     If (vRs.Fields("indResponsavel").Value IsNot DBNull.Value) Then profisVincDesvinc.indResponsavel = vRs.Fields("indResponsavel").Value
@@ -93,6 +95,8 @@ Public Class ProfisVincDesvincBD
                     ' Both category columns are joined here in one step, again separated by a
                     ' space.
                     profisVincDesvinc.Categoria = reader("tpCateg2R") & " " & reader("tpCateg4R")
+                    profisVincDesvinc.TpCateg2R = reader("tpCateg2R").ToString()
+                    profisVincDesvinc.TpCateg4R = reader("tpCateg4R").ToString()
                     profisVincDesvinc.DthVenctoGad = reader("dthVenctoGad")
                     profisVincDesvinc.TpProfisKgid206 = reader("tpProfisKgid206")
 
@@ -234,6 +238,8 @@ Public Class ProfisVincDesvincBD
                     If (vRs.Fields("dthValidade").Value IsNot DBNull.Value) Then profisVincDesvinc.DthValidadeCnh = vRs.Fields("dthValidade").Value
                     If (vRs.Fields("tpCateg2R").Value IsNot DBNull.Value) Then profisVincDesvinc.Categoria = vRs.Fields("tpCateg2R").Value
                     If (vRs.Fields("tpCateg4R").Value IsNot DBNull.Value) Then profisVincDesvinc.Categoria = profisVincDesvinc.Categoria & " " & vRs.Fields("tpCateg4R").Value
+                    profisVincDesvinc.TpCateg2R = vRs.Fields("tpCateg2R").Value.ToString()
+                    profisVincDesvinc.TpCateg4R = vRs.Fields("tpCateg4R").Value.ToString()
                     If (vRs.Fields("dthVenctoGad").Value IsNot DBNull.Value) Then profisVincDesvinc.DthVenctoGad = vRs.Fields("dthVenctoGad").Value
                     If (vRs.Fields("tpProfisKgid206").Value IsNot DBNull.Value) Then profisVincDesvinc.TpProfisKgid206 = vRs.Fields("tpProfisKgid206").Value
                     If (vRs.Fields("indResponsavel").Value IsNot DBNull.Value) Then profisVincDesvinc.indResponsavel = vRs.Fields("indResponsavel").Value
@@ -276,6 +282,8 @@ Public Class ProfisVincDesvincBD
                     If (reader("nroCnh") IsNot DBNull.Value) Then profisVincDesvinc.NroCnh = reader("nroCnh")
                     If (reader("dthValidade") IsNot DBNull.Value) Then profisVincDesvinc.DthValidadeCnh = reader("dthValidade")
                     profisVincDesvinc.Categoria = reader("tpCateg2R") & " " & reader("tpCateg4R")
+                    profisVincDesvinc.TpCateg2R = reader("tpCateg2R").ToString()
+                    profisVincDesvinc.TpCateg4R = reader("tpCateg4R").ToString()
                     If (reader("dthVenctoGad") IsNot DBNull.Value) Then profisVincDesvinc.DthVenctoGad = reader("dthVenctoGad")
                     If (reader("tpProfisKgid206") IsNot DBNull.Value) Then profisVincDesvinc.TpProfisKgid206 = reader("tpProfisKgid206")
 

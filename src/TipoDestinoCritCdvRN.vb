@@ -40,7 +40,7 @@ Public Class TipoDestinoCritCdvRN
         End Try
     End Function
 
-    Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS() As tipoDestinoCritCdvED, ByVal conexao As OleDbConnection, ByVal transacao As OleDbTransaction) As Boolean
+    Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS() As CriterioFiscCdvWS.tipoDestinoCritCdvED, ByVal conexao As OleDbConnection, ByVal transacao As OleDbTransaction) As Boolean
         AtualizaBaseTipoDestino = False
         Try
             Dim tipoDestinoCritCdvBD As New TipoDestinoCritCdvBD

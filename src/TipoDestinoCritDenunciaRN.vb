@@ -47,7 +47,7 @@ Public Class TipoDestinoCritDenunciaRN
         End Try
     End Function
 
-    Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS() As tipoDestinoCritDenunciaED, ByVal conexao As OleDbConnection, ByVal transacao As OleDbTransaction) As Boolean
+    Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS() As PRCAFLIB.CriterioFiscDenunciaWS.tipoDestinoCritDenunciaED, ByVal conexao As OleDbConnection, ByVal transacao As OleDbTransaction) As Boolean
         AtualizaBaseTipoDestino = False
         Try
             Dim tpDestinoCritDeunBD As New TipoDestinoCritDenunciaBD

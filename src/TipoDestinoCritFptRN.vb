@@ -37,7 +37,7 @@ Public Class TipoDestinoCritFptRN
         End Try
     End Function
 
-    Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS() As tipoDestinoCritFptED, ByVal conexao As OleDbConnection, ByVal transacao As OleDbTransaction) As Boolean
+    Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS() As CriterioFiscFptWS.tipoDestinoCritFptED, ByVal conexao As OleDbConnection, ByVal transacao As OleDbTransaction) As Boolean
         AtualizaBaseTipoDestino = False
         Try
             Dim tipoDestinoCritFptBD As New TipoDestinoCritFptBD

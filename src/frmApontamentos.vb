@@ -52,7 +52,7 @@ Public Class frmApontamentos
         Dim TxtItemfiscalizado As TextBox
         Dim lblAvaliacao As Label
         Dim oTipoResultadoED As TipoRESULTADOED
-        Dim oTipoGrauED As PRCAFLIB.TipoGrauED
+        Dim oTipoGrauED As TipoGrauED
         Dim lblDataLimite As Label
 
         Try
@@ -165,7 +165,7 @@ Public Class frmApontamentos
                             oTipoResultadoED = oTipoResultadoRN.Consulta(oDestino.avaliacaoED.nroIntTipoResultado)
                             lblAvaliacao.Text = oTipoResultadoED.Descricao
                         ElseIf Not oDestino.avaliacaoED.nroIntTipoGrau.Equals(0) Then
-                            oTipoGrauED = New PRCAFLIB.TipoGrauED
+                            oTipoGrauED = New TipoGrauED
                             oTipoGrauED = oTipoGrauRN.Consulta(oDestino.avaliacaoED.nroIntTipoGrau)
                             lblAvaliacao.Text = oTipoGrauED.Descricao
                         End If
@@ -296,7 +296,7 @@ Public Class frmApontamentos
         Dim TxtItem As TextBox
         Dim lblAvaliacao As Label
         Dim oTipoResultadoED As TipoRESULTADOED
-        Dim oTipoGrauED As PRCAFLIB.TipoGrauED
+        Dim oTipoGrauED As TipoGrauED
         Dim sDataLimite As String
 
 
@@ -376,7 +376,7 @@ Public Class frmApontamentos
                                         oTipoResultadoED = oTipoResultadoRN.Consulta(myAvaliacao.NroIntTipoResultado)
                                         lblAvaliacao.Text = oTipoResultadoED.Descricao
                                     ElseIf myAvaliacao.NroIntTipoGrau.HasValue And Not myAvaliacao.NroIntTipoGrau.Equals(0) Then
-                                        oTipoGrauED = New PRCAFLIB.TipoGrauED
+                                        oTipoGrauED = New TipoGrauED
                                         oTipoGrauED = oTipoGrauRN.Consulta(myAvaliacao.NroIntTipoGrau)
                                         lblAvaliacao.Text = oTipoGrauED.Descricao
                                     End If
@@ -520,7 +520,7 @@ Public Class frmApontamentos
                                         oTipoResultadoED = oTipoResultadoRN.Consulta(myAvaliacao.NroIntTipoResultado)
                                         lblAvaliacao.Text = oTipoResultadoED.Descricao
                                     ElseIf myAvaliacao.NroIntTipoGrau.HasValue And Not myAvaliacao.NroIntTipoGrau.Equals(0) Then
-                                        oTipoGrauED = New PRCAFLIB.TipoGrauED
+                                        oTipoGrauED = New TipoGrauED
                                         oTipoGrauED = oTipoGrauRN.Consulta(myAvaliacao.NroIntTipoGrau)
                                         lblAvaliacao.Text = oTipoGrauED.Descricao
                                     End If
@@ -618,3 +618,13 @@ Public Class frmApontamentos
     End Sub
 
 End Class
+
+''' <summary>
+''' Destination type each frmApontamentos instance lists; the values are the codGddTipoDestino codes.
+''' </summary>
+Public Enum ApontamentoEnum
+    Pendencia = 1
+    Apontamento = 2
+    Infracao = 3
+    Relatorio = 4
+End Enum

@@ -210,3 +210,10 @@ Public Class frmComplementacaoFiscalizacaoLista
         End Try
     End Sub
 End Class
+
+''' <summary>
+''' Report types of the stored inspection PDFs (tpRelatorio) this list reads.
+''' </summary>
+Public Enum enTipoRelatorio
+    Complementacao = 7
+End Enum

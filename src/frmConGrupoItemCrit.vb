@@ -72,7 +72,7 @@ Public Class frmConGrupoItemCrit
 
       ' A null group list shows the notice. An empty list builds nothing and shows no notice.
       If fiscalizacao.gruposFiscalizados IsNot Nothing Then
-        For Each grupo As grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
+        For Each grupo As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
 
           If grupo.itensFiscalizados IsNot Nothing Then
             ' Exit For ends the whole first pass, not just this group, so groups after the first
@@ -86,7 +86,7 @@ Public Class frmConGrupoItemCrit
             End If
 
             Me.treeEstrutura.Nodes.Add(grupo.nomeGrupoFiscalizado, grupo.nomeGrupoFiscalizado)
-            For Each item As itemFiscalizadoED In grupo.itensFiscalizados
+            For Each item As PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED In grupo.itensFiscalizados
               ' Nodes are found again by key, and a key lookup returns the first match. Items of
               ' two groups with the same name therefore all land under the first of them, and the
               ' same applies to item descriptions.
@@ -133,10 +133,10 @@ Public Class frmConGrupoItemCrit
 
         treeNo = Me.treeEstrutura.Nodes(sNoInicial)
 
-        For Each grupo As grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
+        For Each grupo As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
 
           If grupo.itensFiscalizados IsNot Nothing Then
-            For Each item As itemFiscalizadoED In grupo.itensFiscalizados
+            For Each item As PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED In grupo.itensFiscalizados
               If item.descricao.ToUpper = "PROCESSO - CRVA" Or _
                  item.descricao.ToUpper = "PROCESSO - CRD" Or _
                  item.descricao.ToUpper = "AUTORIZAÇÕES - FPT" Or _
@@ -153,7 +153,7 @@ Public Class frmConGrupoItemCrit
                 sTpCredenciado = item.descricao.ToUpper
                 Select Case sTpCredenciado
                   Case "PROCESSO - CRVA"
-                    For Each criterio As criterioFiscalizacaoVeiED In item.veiCriterioFiscalizacao
+                    For Each criterio As PRCAFLIB.FiscalizacaoWS.criterioFiscalizacaoVeiED In item.veiCriterioFiscalizacao
                       treeNo.Nodes.Add(criterio.descricao)
                       If Trim(criterio.ajuda).Equals("") = False Then
                         treeNo.Nodes(treeNo.Nodes.Count - 1).Nodes.Add("Help_" & criterio.descricao, criterio.ajuda)
@@ -161,7 +161,7 @@ Public Class frmConGrupoItemCrit
                       End If
                     Next
                   Case "PROCESSO - CRD"
-                    For Each criterio As criterioFiscalizacaoCrdED In item.crdCriterioFiscalizacao
+                    For Each criterio As PRCAFLIB.FiscalizacaoWS.criterioFiscalizacaoCrdED In item.crdCriterioFiscalizacao
                       treeNo.Nodes.Add(criterio.descricao)
                       If Trim(criterio.ajuda).Equals("") = False Then
                         treeNo.Nodes(treeNo.Nodes.Count - 1).Nodes.Add("Help_" & criterio.descricao, criterio.ajuda)
@@ -169,7 +169,7 @@ Public Class frmConGrupoItemCrit
                       End If
                     Next
                   Case "RENACH - CFC"
-                    For Each criterio As criterioFiscalizacaoHabED In item.habCriterioFiscalizacao
+                    For Each criterio As PRCAFLIB.FiscalizacaoWS.criterioFiscalizacaoHabED In item.habCriterioFiscalizacao
                       treeNo.Nodes.Add(criterio.descricao)
                       If Trim(criterio.ajuda).Equals("") = False Then
                         treeNo.Nodes(treeNo.Nodes.Count - 1).Nodes.Add("Help_" & criterio.descricao, criterio.ajuda)
@@ -177,7 +177,7 @@ Public Class frmConGrupoItemCrit
                       End If
                     Next
                   Case "AUTORIZAÇÕES - FPT"
-                    For Each criterio As criterioFiscFptED In item.fptCriterioFiscalizacao
+                    For Each criterio As PRCAFLIB.FiscalizacaoWS.criterioFiscFptED In item.fptCriterioFiscalizacao
                       treeNo.Nodes.Add(criterio.descricao)
                       If Trim(criterio.ajuda).Equals("") = False Then
                         treeNo.Nodes(treeNo.Nodes.Count - 1).Nodes.Add("Help_" & criterio.descricao, criterio.ajuda)

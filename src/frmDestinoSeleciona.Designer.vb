@@ -60,20 +60,20 @@ Partial Class frmDestinoSeleciona
         '
         'txtTexto
         '
-        Me.txtTexto.AccessibleRole = vbNullString
+        Me.txtTexto.AccessibleRole = Nothing
         Me.txtTexto.AceitaAcentos = True
         Me.txtTexto.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtTexto.AutoScrollMargin = vbNullString
-        Me.txtTexto.AutoScrollMinSize = vbNullString
+        Me.txtTexto.AutoScrollMargin = Nothing
+        Me.txtTexto.AutoScrollMinSize = Nothing
         Me.txtTexto.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.txtTexto.BackColor = System.Drawing.Color.Transparent
-        Me.txtTexto.BackgroundImage = vbNullString
-        Me.txtTexto.BackgroundImageLayout = vbNullString
+        Me.txtTexto.BackgroundImage = Nothing
+        Me.txtTexto.BackgroundImageLayout = Nothing
         Me.txtTexto.Borda = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtTexto.BorderStyle = vbNullString
-        Me.txtTexto.CausesValidation = vbNullString
+        Me.txtTexto.BorderStyle = Nothing
+        Me.txtTexto.CausesValidation = Nothing
         Me.txtTexto.ComMascara = False
         Me.txtTexto.LabelText = "Descrição:"
         Me.txtTexto.LeftControl = 75
@@ -97,7 +97,7 @@ Partial Class frmDestinoSeleciona
         Me.txtTexto.TabIndex = 3
         Me.txtTexto.Tipo = PRD1LibNET.prTextBase.enTipo.CARACTER
         Me.txtTexto.UsarAceitosNaoAceitos = True
-        Me.txtTexto.UseWaitCursor = vbNullString
+        Me.txtTexto.UseWaitCursor = Nothing
         '
         'GroupBox1
         '
@@ -142,19 +142,19 @@ Partial Class frmDestinoSeleciona
         '
         'txtCriterio
         '
-        Me.txtCriterio.AccessibleRole = vbNullString
+        Me.txtCriterio.AccessibleRole = Nothing
         Me.txtCriterio.AceitaAcentos = True
         Me.txtCriterio.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtCriterio.AutoScrollMargin = vbNullString
-        Me.txtCriterio.AutoScrollMinSize = vbNullString
+        Me.txtCriterio.AutoScrollMargin = Nothing
+        Me.txtCriterio.AutoScrollMinSize = Nothing
         Me.txtCriterio.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.txtCriterio.BackColor = System.Drawing.Color.Transparent
-        Me.txtCriterio.BackgroundImage = vbNullString
-        Me.txtCriterio.BackgroundImageLayout = vbNullString
+        Me.txtCriterio.BackgroundImage = Nothing
+        Me.txtCriterio.BackgroundImageLayout = Nothing
         Me.txtCriterio.Borda = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.txtCriterio.BorderStyle = vbNullString
-        Me.txtCriterio.CausesValidation = vbNullString
+        Me.txtCriterio.BorderStyle = Nothing
+        Me.txtCriterio.CausesValidation = Nothing
         Me.txtCriterio.ComMascara = False
         Me.txtCriterio.LabelText = "Critério:"
         Me.txtCriterio.LeftControl = 75
@@ -178,7 +178,7 @@ Partial Class frmDestinoSeleciona
         Me.txtCriterio.TabIndex = 12
         Me.txtCriterio.Tipo = PRD1LibNET.prTextBase.enTipo.CARACTER
         Me.txtCriterio.UsarAceitosNaoAceitos = True
-        Me.txtCriterio.UseWaitCursor = vbNullString
+        Me.txtCriterio.UseWaitCursor = Nothing
         '
         'btnIrregularidade
         '

@@ -752,8 +752,8 @@ Public Class frmFiscalizacao
 
                 'Equipe
                 Dim oEquipeRN As New EquipeRN
-                Dim lista2 As New List(Of EquipeED)
-                Dim oEq As New EquipeED
+                Dim lista2 As New List(Of PRCAFLIB.EquipeED)
+                Dim oEq As New PRCAFLIB.EquipeED
 
                 lista2 = oEquipeRN.ListaEquipes()
                 ' The empty team goes last, unlike the blank entries inserted at index 0 in the

@@ -23,7 +23,7 @@ Public Class frmGerarRegioes
 
             Dim regiaoRN As New RegiaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Regiao"))
             CCafGen.gSubSetaDadosSessao(regiaoRN)
-            Dim regiaoED As New regiaoED
+            Dim regiaoED As New RegiaoWS.regiaoED
 
             Dim arrregiaoED() As Integer
 
@@ -55,11 +55,11 @@ Public Class frmGerarRegioes
         Try
             Dim regiaoRN As New RegiaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Regiao"))
             CCafGen.gSubSetaDadosSessao(regiaoRN)
-            Dim regiaoED As New regiaoED
+            Dim regiaoED As New RegiaoWS.regiaoED
             Dim propriedadesLista As New propriedadesLista
 
             ' Verifica se já não possui região para o ano informado.
-            Dim arrregiaoED() As regiaoED
+            Dim arrregiaoED() As RegiaoWS.regiaoED
 
             ' Existing regions are looked up for next year, not for the chosen reference year.
             regiaoED.anoRegiao = Date.Now.Year + 1

@@ -14,7 +14,7 @@ Public Class frmInclusaoFiscalAuxiliar
     ''' Set only by the single-inspection constructor. In batch mode it is also the loop variable,
     ''' so after the loop it holds the last item processed.
     ''' </summary>
-    Private m_fiscalizacaoEDWS As fiscalizacaoED
+    Private m_fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
         Try
@@ -200,7 +200,7 @@ Public Class frmInclusaoFiscalAuxiliar
     ''' <summary>
     ''' mostrarFiscAux decides whether an assistant inspector must be chosen before OK is accepted.
     ''' </summary>
-    Public Sub New(ByVal fiscalizacaoEDWS As fiscalizacaoED, ByVal mostrarFiscAux As Boolean)
+    Public Sub New(ByVal fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED, ByVal mostrarFiscAux As Boolean)
 
         ' Esta chamada é exigida pelo Windows Form Designer.
         InitializeComponent()
@@ -222,8 +222,8 @@ Public Class frmInclusaoFiscalAuxiliar
     ''' <summary>
     ''' Starts as an empty list, so single mode never holds Nothing here.
     ''' </summary>
-    Private m_listaFiscalizacoes As List(Of fiscalizacaoED) = New List(Of fiscalizacaoED)
-    Public Sub New(ByVal listaFiscalizacoes As List(Of fiscalizacaoED), ByVal listaFiscalizacoesPersonalizada As List(Of fiscalizacaoED))
+    Private m_listaFiscalizacoes As List(Of PRCAFLIB.FiscalizacaoWS.fiscalizacaoED) = New List(Of PRCAFLIB.FiscalizacaoWS.fiscalizacaoED)
+    Public Sub New(ByVal listaFiscalizacoes As List(Of PRCAFLIB.FiscalizacaoWS.fiscalizacaoED), ByVal listaFiscalizacoesPersonalizada As List(Of PRCAFLIB.FiscalizacaoWS.fiscalizacaoED))
         ' Esta chamada é exigida pelo Windows Form Designer.
         InitializeComponent()
 

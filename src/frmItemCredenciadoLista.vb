@@ -261,7 +261,7 @@ Public Class frmItemCredenciadoLista
                 itemEDReferencia.indHomologacaoCaf = "N"
             End If
 
-            If Me.PrLista.Item("Situação", Me.PrLista.LinhaSelecionada()).Equals("Ativo") Then
+            If Me.PrLista.Item("Situacao", Me.PrLista.LinhaSelecionada()).Equals("Ativo") Then
                 itemEDReferencia.tpSituacao = 1
             Else
                 itemEDReferencia.tpSituacao = 2

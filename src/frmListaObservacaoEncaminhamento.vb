@@ -9,9 +9,9 @@ Public Class frmListaObservacaoEncaminhamento
         Try
             Using objWS As New ObsEncaminhamentoRNImplClient(GetBind, GetEndpointAddress("ObsEncaminhamento"))
                 gSubSetaDadosSessao(objWS)
-                Dim objObsEncaminhamentoED As New obsEncaminhamentoED
+                Dim objObsEncaminhamentoED As New ObsEncaminhamentoWS.obsEncaminhamentoED
                 Dim objListas As New propriedadesLista
-                Dim obsEncaminhamentoColls As obsEncaminhamentoED() = objWS.lista(objObsEncaminhamentoED, objListas)
+                Dim obsEncaminhamentoColls As ObsEncaminhamentoWS.obsEncaminhamentoED() = objWS.lista(objObsEncaminhamentoED, objListas)
 
                 ' A Nothing or empty result leaves the list as it is, but the columns are still
                 ' adjusted.
@@ -55,7 +55,7 @@ Public Class frmListaObservacaoEncaminhamento
     Private Sub PrListaObsEncaminhamento_MenuClick(ByRef texto As String) Handles PrListaObsEncaminhamento.MenuClick
         Try
 
-            Dim objObs As New obsEncaminhamentoED
+            Dim objObs As New ObsEncaminhamentoWS.obsEncaminhamentoED
             Dim formObs As New frmObservacaoEncaminhamento
 
             ' With no row selected, objObs stays a new empty object.

@@ -157,7 +157,7 @@ Public Class frmRegiaoNova
                     Dim ws = New MunicipioRegiaoEquipeWS.MunicipioRegiaoEquipeRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("MunicipioRegiaoEquipe"))
                     gSubSetaDadosSessao(ws)
                     valida = New municipioRegiaoEquipeED
-                    Dim regiao = New regiaoED
+                    Dim regiao = New MunicipioRegiaoEquipeWS.regiaoED
                     Dim tempnumint As Integer
                     ' This needs a selected seat. With none, SelectedItem is Nothing, the
                     ' late-bound call throws, and the catch reports the move error.
@@ -238,7 +238,7 @@ Public Class frmRegiaoNova
                     Dim ws = New MunicipioRegiaoEquipeWS.MunicipioRegiaoEquipeRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("MunicipioRegiaoEquipe"))
                     gSubSetaDadosSessao(ws)
                     municipioRegiaoEDWS = New municipioRegiaoEquipeED
-                    Dim regiao = New regiaoED
+                    Dim regiao = New MunicipioRegiaoEquipeWS.regiaoED
                     Dim tempnumint As Integer
                     tempnumint = cmbMunicipioSede.SelectedItem.k32CodMunic
                     ' cont is the grid index of the next row to look at. A moved row is removed,

@@ -13,7 +13,7 @@ Public Class frmSelGrupoItemCrit
     ''' <summary>
     ''' Result for the caller; btnOK_Click fills only gruposFiscalizados.
     ''' </summary>
-    Public fiscalizacaoRetorno As New fiscalizacaoED
+    Public fiscalizacaoRetorno As New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
 
 #End Region
 
@@ -49,14 +49,14 @@ Public Class frmSelGrupoItemCrit
         Dim GRUPO_PROCESSOS As String
         Dim msgErr As String = ""
         Try
-            Dim fiscalizacao As fiscalizacaoED
+            Dim fiscalizacao As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
             Dim fiscalizacaoRN As FiscalizacaoRNImplClient
 
             msgErr = "Erro ao localizar as informações."
             fiscalizacaoRN = New FiscalizacaoRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("Fiscalizacao"))
             gSubSetaDadosSessao(fiscalizacaoRN)
 
-            fiscalizacao = New fiscalizacaoED
+            fiscalizacao = New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
 
 
             If prTpCreden.cmbTipoCredenciado.SelectedItem Is Nothing Or Trim(prTpCreden.cmbTipoCredenciado.Text).Equals("") Then
@@ -80,7 +80,7 @@ Public Class frmSelGrupoItemCrit
                 treeEstrutura.Nodes.Clear()
 
                 If fiscalizacao.gruposFiscalizados IsNot Nothing Then
-                    For Each grupo As grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
+                    For Each grupo As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
                         If Not grupo.itensFiscalizados Is Nothing Then
                             ' Exit For ends the whole group loop, so this group and every group
                             ' returned after it are left out of the tree.
@@ -90,7 +90,7 @@ Public Class frmSelGrupoItemCrit
 
                             treeEstrutura.Nodes.Add(grupo.nomeGrupoFiscalizado, grupo.nomeGrupoFiscalizado)
 
-                            For Each item As itemFiscalizadoED In grupo.itensFiscalizados
+                            For Each item As PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED In grupo.itensFiscalizados
                                 ' Lookup by key returns the first node with that name, so a group
                                 ' whose name repeats an earlier one gets its items under the
                                 ' earlier node.
@@ -113,9 +113,9 @@ Public Class frmSelGrupoItemCrit
                     Dim tpCreden As Object = prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado
 
                     Dim nodo As TreeNode = treeEstrutura.Nodes.Item(GRUPO_PROCESSOS)
-                    For Each grupo As grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
+                    For Each grupo As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
                         If Not grupo.itensFiscalizados Is Nothing Then
-                            For Each itemFisc As itemFiscalizadoED In grupo.itensFiscalizados
+                            For Each itemFisc As PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED In grupo.itensFiscalizados
                                 If (itemFisc.descricao.ToUpper = "PROCESSO - CRVA") Or (itemFisc.descricao.ToUpper = "PROCESSO - CRD") Or (itemFisc.descricao.ToUpper = "AUTORIZAÇÕES - FPT") Or (itemFisc.descricao.ToUpper = "RENACH - CFC") Then
                                     Exit For
                                 End If
@@ -252,12 +252,12 @@ Public Class frmSelGrupoItemCrit
     ''' under an unchecked parent is never reached.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim grupo As grupoFiscalizadoED
-        Dim item As itemFiscalizadoED
+        Dim grupo As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED
+        Dim item As PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED
         Dim criterio As criterioFiscalizacaoCredenciadoED
         Try
-            Dim listaGrupos As New List(Of grupoFiscalizadoED)
-            Dim listaItens As New List(Of itemFiscalizadoED)
+            Dim listaGrupos As New List(Of PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED)
+            Dim listaItens As New List(Of PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED)
             Dim listaCriterios As New List(Of criterioFiscalizacaoCredenciadoED)
 
             For Each node As TreeNode In treeEstrutura.Nodes
@@ -268,7 +268,7 @@ Public Class frmSelGrupoItemCrit
 
                 If node.Checked Then
                     If node.Text <> "Processos" And node.Text <> "RENACHs" And node.Text <> "Autorizações" Then
-                        grupo = New grupoFiscalizadoED
+                        grupo = New PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED
                         grupo.nomeGrupoFiscalizado = node.Text
                         listaGrupos.Add(grupo)
                     End If
@@ -276,12 +276,12 @@ Public Class frmSelGrupoItemCrit
                     For Each itemTemp As TreeNode In node.Nodes
                         If itemTemp.Checked Then
                             If node.Text = "Processos" Or node.Text = "RENACHs" Or node.Text = "Autorizações" Then
-                                grupo = New grupoFiscalizadoED
+                                grupo = New PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED
                                 grupo.nomeGrupoFiscalizado = itemTemp.Text
                                 listaGrupos.Add(grupo)
 
                             Else
-                                item = New itemFiscalizadoED
+                                item = New PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED
                                 item.descricao = itemTemp.Text
                                 listaItens.Add(item)
                                 ' This keeps each ordinary item limited to its own criteria.
@@ -291,7 +291,7 @@ Public Class frmSelGrupoItemCrit
                             For Each criterioTemp As TreeNode In itemTemp.Nodes
                                 If criterioTemp.Checked Then
                                     If node.Text = "Processos" Or node.Text = "RENACHs" Or node.Text = "Autorizações" Then
-                                        item = New itemFiscalizadoED
+                                        item = New PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED
                                         item.descricao = criterioTemp.Text
                                         listaItens.Add(item)
 

@@ -185,6 +185,15 @@ Public Class frmSelecionaImagem
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Returns the message for the first required field left empty, or "" when the media can be saved.
+    ''' </summary>
+    Private Function ValidaCampos() As String
+        If cmbTipoMidia.SelectedItem Is Nothing Then Return "Informe o tipo da mídia."
+        If txtMidia.Text.Trim.Equals("") Then Return "Selecione a(s) mídia(s)."
+        Return ""
+    End Function
+
     Private Sub AtualizarLista()
         Try
             dgvMidia.Rows.Clear()
@@ -364,7 +373,7 @@ Public Class frmSelecionaImagem
         btnAbrirMidia_Click(sender, e)
     End Sub
 
-    Private Sub dgvMidia_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvMidia_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvMidia.MouseDown
         Try
             ' A right click on a cell selects only that row, so the context menu acts on the row
             ' under the pointer.
@@ -509,7 +518,7 @@ Public Class frmSelecionaImagem
     End Sub
 
 
-    Private Sub dgvMidia_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs)
+    Private Sub dgvMidia_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles dgvMidia.RowsAdded
         Try
             ' Keeps the status label equal to the row count of the grid.
             Me.ToolStripStatusLabel1.Text = dgvMidia.Rows.Count & " registros na lista"
@@ -518,7 +527,7 @@ Public Class frmSelecionaImagem
         End Try
     End Sub
 
-    Private Sub dgvMidia_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs)
+    Private Sub dgvMidia_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles dgvMidia.RowsRemoved
         Try
             Me.ToolStripStatusLabel1.Text = dgvMidia.Rows.Count & " registros na lista"
         Catch ex As Exception

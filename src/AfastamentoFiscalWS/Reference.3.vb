@@ -15,7 +15,7 @@ Namespace AfastamentoFiscalWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://afastamentofiscal.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/"),  _
      System.SerializableAttribute()>  _
     Public Class fiscalED
         Inherits Object
@@ -426,7 +426,7 @@ Namespace AfastamentoFiscalWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://afastamentofiscal.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/"),  _
      System.SerializableAttribute()>  _
     Public Class motivoAfastamentoFiscalED
         Inherits Object
@@ -532,7 +532,7 @@ Namespace AfastamentoFiscalWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://afastamentofiscal.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/"),  _
      System.SerializableAttribute()>  _
     Public Class verificaFiscalAfastado
         Inherits Object
@@ -565,14 +565,14 @@ Namespace AfastamentoFiscalWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class alteraRequest
         
         ''' <summary>
         ''' Unqualified means the arg0 element is written with no namespace, even though its wrapper
         ''' is in the service namespace.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As afastamentoFiscalED
         
@@ -592,7 +592,7 @@ Namespace AfastamentoFiscalWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class alteraResponse1
         
         Public Sub New()
@@ -602,10 +602,10 @@ Namespace AfastamentoFiscalWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As afastamentoFiscalED
         
@@ -624,10 +624,10 @@ Namespace AfastamentoFiscalWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As afastamentoFiscalED
         
@@ -643,10 +643,10 @@ Namespace AfastamentoFiscalWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As afastamentoFiscalED
         
@@ -654,7 +654,7 @@ Namespace AfastamentoFiscalWS
         ''' Order 1 places arg1 after arg0 inside the lista element. Swapping the orders changes the
         ''' message the service receives.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=1),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=1),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg1 As propriedadesLista
         
@@ -671,14 +671,14 @@ Namespace AfastamentoFiscalWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaResponse
         
         ''' <summary>
         ''' One return element per leave, with no wrapping element, mirroring afastamentoFiscalList
         ''' in fiscalED.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return]() As afastamentoFiscalED
         
@@ -694,10 +694,10 @@ Namespace AfastamentoFiscalWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="verificaFiscalAfastado", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="verificaFiscalAfastado", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class verificaFiscalAfastadoRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As fiscalED
         
@@ -713,10 +713,10 @@ Namespace AfastamentoFiscalWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="verificaFiscalAfastadoResponse", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="verificaFiscalAfastadoResponse", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class verificaFiscalAfastadoResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As fiscalED
         
@@ -732,10 +732,10 @@ Namespace AfastamentoFiscalWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelaAfastamento", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelaAfastamento", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class cancelaAfastamentoRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://afastamentofiscal.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As afastamentoFiscalED
         
@@ -751,7 +751,7 @@ Namespace AfastamentoFiscalWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelaAfastamentoResponse", WrapperNamespace:="http://afastamentofiscal.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelaAfastamentoResponse", WrapperNamespace:="http://afastamentofiscal.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class cancelaAfastamentoResponse1
         
         Public Sub New()

@@ -13,7 +13,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class consultaSimples
         Inherits Object
@@ -59,7 +59,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class incluiCoordenadorResponse
         Inherits Object
@@ -98,7 +98,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class incluiCoordenador
         Inherits Object
@@ -135,7 +135,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class excluiResponse
         Inherits Object
@@ -159,7 +159,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class exclui
         Inherits Object
@@ -196,7 +196,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class incluiResponse
         Inherits Object
@@ -234,7 +234,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class inclui
         Inherits Object
@@ -271,7 +271,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class excluiListaResponse
         Inherits Object
@@ -294,7 +294,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class tipoResultadoED
         Inherits Object

@@ -19,7 +19,7 @@ Namespace ComplementacaoFiscalizacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://complementacaofisc.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Public Class processoED
         Implements System.ComponentModel.INotifyPropertyChanged

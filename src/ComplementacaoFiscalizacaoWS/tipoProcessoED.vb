@@ -22,7 +22,7 @@ Namespace ComplementacaoFiscalizacaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://complementacaofisc.caf.orgao.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://complementacaofisc.caf.teltalix.com/")>  _
     Public Class tipoProcessoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

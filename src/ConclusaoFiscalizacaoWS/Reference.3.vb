@@ -8,7 +8,7 @@ Namespace ConclusaoFiscalizacaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/")>  _
     Public Class salva
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -54,7 +54,7 @@ Namespace ConclusaoFiscalizacaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/")>  _
     Public Class sessionED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -438,13 +438,13 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class alteraRequest
         
         ''' <summary>
         ''' Order 0 is this part's position inside the altera wrapper.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -467,14 +467,14 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class alteraResponse1
         
         ''' <summary>
         ''' The brackets are needed because return is a Visual Basic keyword. After Me. the member
         ''' can be named without them.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As conclusaoFiscalizacaoED
         
@@ -494,10 +494,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimplesRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -513,10 +513,10 @@ Namespace ConclusaoFiscalizacaoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimplesResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As conclusaoFiscalizacaoED
         
@@ -536,10 +536,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -555,10 +555,10 @@ Namespace ConclusaoFiscalizacaoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As conclusaoFiscalizacaoED
         
@@ -577,14 +577,14 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiListaRequest
         
         ''' <summary>
         ''' XmlElement on an array writes each item as a repeated arg0 element straight inside the
         ''' wrapper, with no list element around them. A Nothing array sends an empty wrapper.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0() As conclusaoFiscalizacaoED
         
@@ -603,7 +603,7 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiListaResponse1
         
         Public Sub New()
@@ -616,10 +616,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -638,7 +638,7 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiResponse1
         
         Public Sub New()
@@ -652,10 +652,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -671,10 +671,10 @@ Namespace ConclusaoFiscalizacaoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As conclusaoFiscalizacaoED
         
@@ -693,10 +693,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -704,7 +704,7 @@ Namespace ConclusaoFiscalizacaoWS
         ''' Order 1 places arg1 after arg0. Swapping the Order values changes the message the
         ''' service receives.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=1),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=1),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg1 As propriedadesLista
         
@@ -724,14 +724,14 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaResponse
         
         ''' <summary>
         ''' Each result is written as its own return element. The items are not grouped under a list
         ''' element.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return]() As conclusaoFiscalizacaoED
         
@@ -751,10 +751,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="conta", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="conta", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class contaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -770,14 +770,14 @@ Namespace ConclusaoFiscalizacaoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="contaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="contaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class contaResponse1
         
         ''' <summary>
         ''' The count comes back as Long. Storing it in an Integer overflows once it passes
         ''' 2,147,483,647.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As Long
         
@@ -797,10 +797,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="salva", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="salva", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class salvaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -816,10 +816,10 @@ Namespace ConclusaoFiscalizacaoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="salvaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="salvaResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class salvaResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As conclusaoFiscalizacaoED
         
@@ -839,10 +839,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaPorNroIntFiscalizacao", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaPorNroIntFiscalizacao", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaPorNroIntFiscalizacaoRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As conclusaoFiscalizacaoED
         
@@ -862,10 +862,10 @@ Namespace ConclusaoFiscalizacaoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaPorNroIntFiscalizacaoResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.service.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaPorNroIntFiscalizacaoResponse", WrapperNamespace:="http://conclusaofiscalizacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaPorNroIntFiscalizacaoResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.service.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://conclusaofiscalizacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As conclusaoFiscalizacaoED
         

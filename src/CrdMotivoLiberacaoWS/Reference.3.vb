@@ -13,7 +13,7 @@ Namespace CrdMotivoLiberacaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class alteraQuantidade
         Inherits Object
@@ -53,11 +53,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraQuantidade", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraQuantidade", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class alteraQuantidadeRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As crdMotivoLiberacaoED
         
@@ -76,11 +76,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraQuantidadeResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="alteraQuantidadeResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class alteraQuantidadeResponse1
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As crdMotivoLiberacaoED
         
@@ -99,11 +99,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class excluiListaRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0() As crdMotivoLiberacaoED
         
@@ -122,7 +122,7 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class excluiListaResponse1
         
         '''<remarks/>
@@ -134,11 +134,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class excluiRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As crdMotivoLiberacaoED
         
@@ -157,7 +157,7 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class excluiResponse1
         
         '''<remarks/>
@@ -169,11 +169,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class incluiRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As crdMotivoLiberacaoED
         
@@ -192,11 +192,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class incluiResponse1
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As crdMotivoLiberacaoED
         
@@ -215,16 +215,16 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class listaRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As crdMotivoLiberacaoED
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=1),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=1),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg1 As propriedadesLista
         
@@ -244,11 +244,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class listaResponse
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return]() As crdMotivoLiberacaoED
         
@@ -267,11 +267,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaGddMotivosLiberacao", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaGddMotivosLiberacao", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class listaGddMotivosLiberacaoRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As crdMotivoLiberacaoED
         
@@ -290,11 +290,11 @@ Namespace CrdMotivoLiberacaoWS
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaGddMotivosLiberacaoResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaGddMotivosLiberacaoResponse", WrapperNamespace:="http://crdmotivoliberacao.caf.teltalix.com/", IsWrapped:=true)>  _
     Partial Public Class listaGddMotivosLiberacaoResponse
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://crdmotivoliberacao.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return]() As crdMotivoLiberacaoED
         

@@ -11,7 +11,7 @@ Namespace CrdMotivoRetencaoWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://crdmotivoretencao.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://crdmotivoretencao.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class crdMotivoRetencaoED
         Inherits Object

@@ -20,7 +20,7 @@ Namespace CriterioFiscalizacaoCredenciadoWS
     ''' unresponsive for that time.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.ServiceContractAttribute([Namespace]:="http://criteriofiscalizacaocredenciado.caf.example/", ConfigurationName:="CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImpl")>  _
+     System.ServiceModel.ServiceContractAttribute([Namespace]:="http://criteriofiscalizacaocredenciado.caf.teltalix.com/", ConfigurationName:="CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImpl")>  _
     Public Interface CriterioFiscalizacaoCredenciadoRNImpl
 
         ''' <summary>
@@ -344,7 +344,7 @@ Namespace CriterioFiscalizacaoCredenciadoWS
     ''' </summary>
     <System.Serializable(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://criteriofiscalizacaocredenciado.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://criteriofiscalizacaocredenciado.caf.teltalix.com/")>  _
     Public Enum codGddTipoDestinoEnum
 
         ''' <summary>

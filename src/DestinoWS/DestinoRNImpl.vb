@@ -14,7 +14,7 @@ Namespace DestinoWS
     ''' criteria service.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.ServiceContractAttribute([Namespace]:="http://destino.caf.example/", ConfigurationName:="DestinoWS.DestinoRNImpl")>  _
+     System.ServiceModel.ServiceContractAttribute([Namespace]:="http://destino.caf.teltalix.com/", ConfigurationName:="DestinoWS.DestinoRNImpl")>  _
     Public Interface DestinoRNImpl
 
         ''' <summary>

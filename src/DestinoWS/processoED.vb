@@ -15,7 +15,7 @@ Namespace DestinoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://destino.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://destino.caf.teltalix.com/")>  _
     Public Class processoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

@@ -17,7 +17,7 @@ Namespace EquipeWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.teltalix.com/")>  _
     Public Class inclui
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -72,7 +72,7 @@ Namespace EquipeWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.teltalix.com/")>  _
     Public Class excluiListaResponse
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -92,7 +92,7 @@ Namespace EquipeWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.teltalix.com/")>  _
     Public Class municipioED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -618,7 +618,7 @@ Namespace EquipeWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.teltalix.com/")>  _
     Public Class municipioRegionalEquipeED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -787,7 +787,7 @@ Namespace EquipeWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://equipe.caf.teltalix.com/")>  _
     Public Class regionalED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

@@ -19,7 +19,7 @@ Namespace FiscalizacaoOnlineWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.procergs.com/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class crdMotivoLiberacaoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -284,7 +284,7 @@ Namespace FiscalizacaoOnlineWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.procergs.com/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class crdMotivoLiberacaoCriterioED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -472,7 +472,7 @@ Namespace FiscalizacaoOnlineWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.procergs.com/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class subCritAssocCritED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -881,7 +881,7 @@ Namespace FiscalizacaoOnlineWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(IsWrapped:=true, WrapperName:="alteraListaTipoGrauTipoResultadoCoordenador", WrapperNamespace:="http://fiscalizacao.caf.procergs.com/")>  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=true, WrapperName:="alteraListaTipoGrauTipoResultadoCoordenador", WrapperNamespace:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class alteraListaTipoGrauTipoResultadoCoordenadorRequest
 
         ''' <summary>
@@ -890,7 +890,7 @@ Namespace FiscalizacaoOnlineWS
         ''' while the body member carries the service namespace.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://fiscalizacao.caf.procergs.com/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/", Order:=0)>  _
         Public arg0() As avaliacaoED
 
         ''' <summary>
@@ -915,7 +915,7 @@ Namespace FiscalizacaoOnlineWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(IsWrapped:=true, WrapperName:="alteraListaTipoGrauTipoResultadoCoordenadorResponse", WrapperNamespace:="http://fiscalizacao.caf.procergs.com/")>  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=true, WrapperName:="alteraListaTipoGrauTipoResultadoCoordenadorResponse", WrapperNamespace:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class alteraListaTipoGrauTipoResultadoCoordenadorResponse1
 
         Public Sub New()
@@ -929,11 +929,11 @@ Namespace FiscalizacaoOnlineWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(IsWrapped:=true, WrapperName:="alteraListaTipoGrauTipoResultadoFiscal", WrapperNamespace:="http://fiscalizacao.caf.procergs.com/")>  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=true, WrapperName:="alteraListaTipoGrauTipoResultadoFiscal", WrapperNamespace:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class alteraListaTipoGrauTipoResultadoFiscalRequest
 
         <System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://fiscalizacao.caf.procergs.com/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/", Order:=0)>  _
         Public arg0() As avaliacaoED
 
         Public Sub New()

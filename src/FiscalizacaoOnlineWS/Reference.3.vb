@@ -15,7 +15,7 @@ Namespace FiscalizacaoOnlineWS
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4260"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Public Class criterioFiscalizacaoCrdED
         Inherits Object
@@ -291,7 +291,7 @@ Namespace FiscalizacaoOnlineWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class crdTipoDestinoCriterioED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -424,7 +424,7 @@ Namespace FiscalizacaoOnlineWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/")>  _
     Public Class criterioFiscalizacaoCredenciadoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

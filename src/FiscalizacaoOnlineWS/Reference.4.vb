@@ -19,7 +19,7 @@ Namespace FiscalizacaoOnlineWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4260"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/"),  _
      Serializable()>  _
     Public Class itemCredenciadoED
         Inherits Object
@@ -315,7 +315,7 @@ Namespace FiscalizacaoOnlineWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4260"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/"),  _
      Serializable()>  _
     Public Class tipoDestinoCriterioCredenciadoED
         Inherits Object
@@ -430,7 +430,7 @@ Namespace FiscalizacaoOnlineWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4260"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/"),  _
      Serializable()>  _
     Public Class criterioFiscDenunciaED
         Inherits Object
@@ -654,7 +654,7 @@ Namespace FiscalizacaoOnlineWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4260"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://fiscalizacao.caf.teltalix.com/"),  _
      Serializable()>  _
     Public Class tipoDestinoCritDenunciaED
         Inherits Object

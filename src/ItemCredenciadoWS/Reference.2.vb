@@ -11,7 +11,7 @@ Namespace ItemCredenciadoWS
     ''' </summary>
     <System.SerializableAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009")>  _
     Public Class ordem
@@ -68,7 +68,7 @@ Namespace ItemCredenciadoWS
     ''' Paging and sort settings sent with a list request.
     ''' </summary>
     <System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009")>  _
@@ -137,7 +137,7 @@ Namespace ItemCredenciadoWS
     ''' </summary>
     <System.SerializableAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009")>  _
     Public Class lista
@@ -183,7 +183,7 @@ Namespace ItemCredenciadoWS
     ''' </summary>
     <System.SerializableAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
     Public Class alteraResponse
@@ -201,7 +201,7 @@ Namespace ItemCredenciadoWS
     End Class
 
     <System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -232,7 +232,7 @@ Namespace ItemCredenciadoWS
     <System.SerializableAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Public Class consultaSimplesResponse
         Inherits Object
@@ -265,7 +265,7 @@ Namespace ItemCredenciadoWS
 
     <System.SerializableAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
     Public Class consultaSimples
@@ -296,7 +296,7 @@ Namespace ItemCredenciadoWS
     ''' Reply type with no members. It only confirms that the call came back.
     ''' </summary>
     <System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
@@ -312,7 +312,7 @@ Namespace ItemCredenciadoWS
     End Class
 
     <System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009")>  _
@@ -346,7 +346,7 @@ Namespace ItemCredenciadoWS
     ''' service will not recognize the body.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class alteraRequest
 
@@ -355,7 +355,7 @@ Namespace ItemCredenciadoWS
         ''' objects. Unqualified Form writes "arg0" without a namespace, even though the wrapper has
         ''' one.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As itemCredenciadoED
 
@@ -377,12 +377,12 @@ Namespace ItemCredenciadoWS
         End Sub
     End Class
 
-    <System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
     Public Class consultaSimplesRequest
 
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As itemCredenciadoED
 
@@ -402,13 +402,13 @@ Namespace ItemCredenciadoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimplesResponse1
 
         ''' <summary>
         ''' Nothing here means the reply had no "return" element.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As itemCredenciadoED
 
@@ -427,12 +427,12 @@ Namespace ItemCredenciadoWS
     ''' only the wrapper name routes it to a different operation.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class consultaRequest
 
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0)>  _
         Public arg0 As itemCredenciadoED
 
         Public Sub New()
@@ -446,12 +446,12 @@ Namespace ItemCredenciadoWS
     End Class
 
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class consultaResponse1
 
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0)>  _
         Public [return] As itemCredenciadoED
 
         Public Sub New()
@@ -469,7 +469,7 @@ Namespace ItemCredenciadoWS
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiListaRequest
 
         ''' <summary>
@@ -477,7 +477,7 @@ Namespace ItemCredenciadoWS
         ''' empty array both send a body with no items.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0)>  _
         Public arg0() As itemCredenciadoED
 
         Public Sub New()
@@ -495,7 +495,7 @@ Namespace ItemCredenciadoWS
     ''' fault.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class excluiListaResponse1
 
@@ -504,12 +504,12 @@ Namespace ItemCredenciadoWS
         End Sub
     End Class
 
-    <System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
     Public Class excluiRequest
 
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As itemCredenciadoED
 
@@ -527,13 +527,13 @@ Namespace ItemCredenciadoWS
     ''' Request for the "inclui" operation. Its reply, incluiResponse1, carries the item the service
     ''' returns.
     ''' </summary>
-    <System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
     Public Class incluiRequest
 
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0)>  _
         Public arg0 As itemCredenciadoED
 
         Public Sub New()
@@ -546,13 +546,13 @@ Namespace ItemCredenciadoWS
         End Sub
     End Class
 
-    <System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true),  _
+    <System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute()>  _
     Public Class incluiResponse1
 
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0)>  _
         Public [return] As itemCredenciadoED
 
         Public Sub New()
@@ -567,7 +567,7 @@ Namespace ItemCredenciadoWS
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://itemcredenciado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaResponse
 
         ''' <summary>
@@ -575,7 +575,7 @@ Namespace ItemCredenciadoWS
         ''' order they appear in the reply.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
-         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.example/", Order:=0)>  _
+         System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://itemcredenciado.caf.teltalix.com/", Order:=0)>  _
         Public [return]() As itemCredenciadoED
 
         Public Sub New()

@@ -15,7 +15,7 @@ Namespace MunicipioCompartilhadoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/")>  _
     Public Class propriedadesLista
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -102,7 +102,7 @@ Namespace MunicipioCompartilhadoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/")>  _
     Public Class lista
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -156,7 +156,7 @@ Namespace MunicipioCompartilhadoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/")>  _
     Public Class consultaResponse
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -194,7 +194,7 @@ Namespace MunicipioCompartilhadoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/")>  _
     Public Class municipioED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -728,7 +728,7 @@ Namespace MunicipioCompartilhadoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/")>  _
     Public Class consulta
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -761,11 +761,11 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimplesRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.example/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As municipioCompartilhadoED
         
         '''<remarks/>
@@ -787,11 +787,11 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.example/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As municipioCompartilhadoED
         
         '''<remarks/>
@@ -811,11 +811,11 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaResponse1
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.example/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As municipioCompartilhadoED
         
         '''<remarks/>
@@ -836,11 +836,11 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiListaRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.example/", Order:=0), System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/", Order:=0), System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0() As municipioCompartilhadoED
         
         '''<remarks/>
@@ -861,7 +861,7 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiListaResponse1
         
         '''<remarks/>
@@ -875,11 +875,11 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.example/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As municipioCompartilhadoED
         
         '''<remarks/>
@@ -899,7 +899,7 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiResponse1
         
         '''<remarks/>
@@ -913,11 +913,11 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="inclui", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiRequest
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.example/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As municipioCompartilhadoED
         
         '''<remarks/>
@@ -937,11 +937,11 @@ Namespace MunicipioCompartilhadoWS
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://municipiocompartilhado.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://municipiocompartilhado.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiResponse1
         
         '''<remarks/>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.example/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://municipiocompartilhado.caf.teltalix.com/", Order:=0), System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As municipioCompartilhadoED
         
         '''<remarks/>

@@ -12,7 +12,7 @@ Namespace ObsEncaminhamentoWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/"),  _
      System.Serializable()>  _
     Public Class excluiResponse
         Inherits Object
@@ -34,7 +34,7 @@ Namespace ObsEncaminhamentoWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/"),  _
      System.Serializable()>  _
     Public Class exclui
         Inherits Object
@@ -78,7 +78,7 @@ Namespace ObsEncaminhamentoWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/"),  _
      System.Serializable()>  _
     Public Class alteraResponse
         Inherits Object
@@ -97,7 +97,7 @@ Namespace ObsEncaminhamentoWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/"),  _
      System.Serializable()>  _
     Public Class altera
         Inherits Object
@@ -133,7 +133,7 @@ Namespace ObsEncaminhamentoWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/"),  _
      System.Serializable()>  _
     Public Class consultaSimplesResponse
         Inherits Object
@@ -165,7 +165,7 @@ Namespace ObsEncaminhamentoWS
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.8009"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.example/"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/"),  _
      System.Serializable()>  _
     Public Class consultaSimples
         Inherits Object
@@ -196,10 +196,10 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="altera", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class alteraRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As obsEncaminhamentoED
         
@@ -219,10 +219,10 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimples", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimplesRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As obsEncaminhamentoED
         
@@ -243,10 +243,10 @@ Namespace ObsEncaminhamentoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaSimplesResponse", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaSimplesResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As obsEncaminhamentoED
         
@@ -262,10 +262,10 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consulta", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As obsEncaminhamentoED
         
@@ -284,10 +284,10 @@ Namespace ObsEncaminhamentoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="consultaResponse", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class consultaResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As obsEncaminhamentoED
         
@@ -303,7 +303,7 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiLista", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiListaRequest
         
         ''' <summary>
@@ -311,7 +311,7 @@ Namespace ObsEncaminhamentoWS
         ''' arg0 element with no enclosing array element. An empty or Nothing array sends no arg0
         ''' element at all.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("arg0", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0() As obsEncaminhamentoED
         
@@ -330,7 +330,7 @@ Namespace ObsEncaminhamentoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiListaResponse", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiListaResponse1
         
         Public Sub New()
@@ -340,10 +340,10 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="exclui", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As obsEncaminhamentoED
         
@@ -362,7 +362,7 @@ Namespace ObsEncaminhamentoWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="excluiResponse", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class excluiResponse1
         
         Public Sub New()
@@ -372,10 +372,10 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="incluiResponse", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class incluiResponse1
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As obsEncaminhamentoED
         
@@ -391,10 +391,10 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="lista", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As obsEncaminhamentoED
         
@@ -402,7 +402,7 @@ Namespace ObsEncaminhamentoWS
         ''' Order puts arg0 before arg1 inside the lista wrapper; swapping the numbers changes the
         ''' body the service receives.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=1),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=1),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg1 As propriedadesLista
         
@@ -419,14 +419,14 @@ Namespace ObsEncaminhamentoWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://obsencaminhamento.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaResponse", WrapperNamespace:="http://obsencaminhamento.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaResponse
         
         ''' <summary>
         ''' Each note in the reply arrives as a repeated return element, and all of them are
         ''' gathered into this one array.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://obsencaminhamento.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return]() As obsEncaminhamentoED
         

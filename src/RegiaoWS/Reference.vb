@@ -15,7 +15,7 @@ Namespace RegiaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.teltalix.com/")>  _
     Public Class fiscalED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -440,7 +440,7 @@ Namespace RegiaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.teltalix.com/")>  _
     Public Class afastamentoFiscalED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -680,7 +680,7 @@ Namespace RegiaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.teltalix.com/")>  _
     Public Class motivoAfastamentoFiscalED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -787,7 +787,7 @@ Namespace RegiaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.teltalix.com/")>  _
     Public Class validaExclusaoResponse
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -826,7 +826,7 @@ Namespace RegiaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.teltalix.com/")>  _
     Public Class validaExclusao
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -859,7 +859,7 @@ Namespace RegiaoWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://regiao.caf.teltalix.com/")>  _
     Public Class listarRegiaoAnoAtualeAnoAnterior
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

@@ -19,7 +19,7 @@ Namespace SubCriterioFiscWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.teltalix.com/")>  _
     Public Class habServicoCriterioED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -241,7 +241,7 @@ Namespace SubCriterioFiscWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.teltalix.com/")>  _
     Public Class tipoDestinoCriterioCredenciadoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -365,7 +365,7 @@ Namespace SubCriterioFiscWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.teltalix.com/")>  _
     Public Class itemCredenciadoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -636,7 +636,7 @@ Namespace SubCriterioFiscWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.teltalix.com/")>  _
     Public Class criterioFiscalizacaoHabED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

@@ -17,7 +17,7 @@ Namespace SubCriterioFiscWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.teltalix.com/")>  _
     Public Class criterioFiscalizacaoCrdED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -292,7 +292,7 @@ Namespace SubCriterioFiscWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.teltalix.com/")>  _
     Public Class crdTipoDestinoCriterioED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
@@ -414,7 +414,7 @@ Namespace SubCriterioFiscWS
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://subcriteriofisc.caf.teltalix.com/")>  _
     Public Class crdMotivoLiberacaoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

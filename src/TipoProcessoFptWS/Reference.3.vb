@@ -16,7 +16,7 @@ Namespace TipoProcessoFptWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaTipoProcessoQtdItemFptResponse", WrapperNamespace:="http://tipoprocesso.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaTipoProcessoQtdItemFptResponse", WrapperNamespace:="http://tipoprocesso.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaTipoProcessoQtdItemFptResponse
         
         ''' <summary>
@@ -24,7 +24,7 @@ Namespace TipoProcessoFptWS
         ''' Basic keyword. Each returned item arrives as its own return element, with no enclosing
         ''' list element.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As tipoProcessoED()
         
@@ -44,14 +44,14 @@ Namespace TipoProcessoFptWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaTipoProcessoDisponiveisFpt", WrapperNamespace:="http://tipoprocesso.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaTipoProcessoDisponiveisFpt", WrapperNamespace:="http://tipoprocesso.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaTipoProcessoDisponiveisFptRequest
         
         ''' <summary>
         ''' No element name is given, so the field name arg0 becomes the element name. Renaming the
         ''' field changes the message the service receives.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As tipoProcessoCriterioFptED
         
@@ -67,10 +67,10 @@ Namespace TipoProcessoFptWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaTipoProcessoDisponiveisFptResponse", WrapperNamespace:="http://tipoprocesso.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaTipoProcessoDisponiveisFptResponse", WrapperNamespace:="http://tipoprocesso.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaTipoProcessoDisponiveisFptResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As tipoProcessoED()
         
@@ -86,10 +86,10 @@ Namespace TipoProcessoFptWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaAssociadosFpt", WrapperNamespace:="http://tipoprocesso.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaAssociadosFpt", WrapperNamespace:="http://tipoprocesso.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaAssociadosFptRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As tipoProcessoCriterioFptED
         
@@ -105,10 +105,10 @@ Namespace TipoProcessoFptWS
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="listaAssociadosFptResponse", WrapperNamespace:="http://tipoprocesso.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="listaAssociadosFptResponse", WrapperNamespace:="http://tipoprocesso.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class listaAssociadosFptResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute("return", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public [return] As tipoProcessoED()
         
@@ -128,10 +128,10 @@ Namespace TipoProcessoFptWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="associaTipoCriterioFpt", WrapperNamespace:="http://tipoprocesso.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="associaTipoCriterioFpt", WrapperNamespace:="http://tipoprocesso.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class associaTipoCriterioFptRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.example/", Order:=0),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/", Order:=0),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg0 As criterioFiscFptED
         
@@ -139,7 +139,7 @@ Namespace TipoProcessoFptWS
         ''' Each array entry is written as a separate arg1 element with no wrapper. An empty array
         ''' or Nothing sends no arg1 element at all.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.example/", Order:=1),  _
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/", Order:=1),  _
          System.Xml.Serialization.XmlElementAttribute("arg1", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public arg1() As tipoProcessoED
         
@@ -160,7 +160,7 @@ Namespace TipoProcessoFptWS
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="associaTipoCriterioFptResponse", WrapperNamespace:="http://tipoprocesso.caf.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="associaTipoCriterioFptResponse", WrapperNamespace:="http://tipoprocesso.caf.teltalix.com/", IsWrapped:=true)>  _
     Public Class associaTipoCriterioFptResponse1
         
         Public Sub New()

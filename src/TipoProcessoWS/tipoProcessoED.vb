@@ -17,7 +17,7 @@ Namespace TipoProcessoWS
      System.SerializableAttribute(), _
      System.Diagnostics.DebuggerStepThroughAttribute(), _
      System.ComponentModel.DesignerCategoryAttribute("code"), _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tipoprocesso.caf.example/")> _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tipoprocesso.caf.teltalix.com/")> _
     Public Class tipoProcessoED
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged

@@ -1,0 +1,50 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class prAjuda
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnAjuda = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'btnAjuda
+        '
+        Me.btnAjuda.Location = New System.Drawing.Point(0, 0)
+        Me.btnAjuda.Name = "btnAjuda"
+        Me.btnAjuda.Size = New System.Drawing.Size(25, 23)
+        Me.btnAjuda.TabIndex = 0
+        Me.btnAjuda.Text = "?"
+        Me.btnAjuda.UseVisualStyleBackColor = True
+        '
+        'prAjuda
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Transparent
+        Me.Controls.Add(Me.btnAjuda)
+        Me.Name = "prAjuda"
+        Me.Size = New System.Drawing.Size(25, 23)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents btnAjuda As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,190 @@
+' Stand-in for the CAF web services: an inspection's structure (groups, items, criteria and their
+' evaluations), its validation before closing, its closing and the history it leaves, as the callers
+' in src/ (frmSelGrupoItemCrit, frmGeral, frmIdentificacao, frmListarResponsavel, Modulo.9) use them.
+
+Public Module Fiscalizacoes
+
+    Private Const FISC As String = "nroIntFiscalizacao"
+    Private Const AVAL As String = "nroIntAvaliacao"
+    Private Const ITEMCRED As String = "nroIntItemCreden"
+    Private Const CRIT As String = "nroIntCritFiscCreden"
+
+    ''' <summary>Groups, items and criteria offered for a provider type (tpCredenKgid213, or
+    ''' tpProfisKgid206 for professionals), from the provider items and their criteria; the selection
+    ''' (groups/items/criteria named by descricao, as frmSelGrupoItemCrit sends it) narrows it down.</summary>
+    Public Function Catalogo(ByVal tpCreden As Long, ByVal tpProfis As Long, ByVal selecao As XElement) As List(Of XElement)
+        Dim grupos As New List(Of XElement)
+        Dim itens = Tabela(ITEMCRED).Where(Function(i) Numero(i, "tpSituacao") <> 2 AndAlso
+                        ((tpCreden <> 0 AndAlso (Numero(i, "tpCredenKgid213") = tpCreden OrElse Numero(i, "codTipoCredenciado") = tpCreden)) OrElse
+                         (tpProfis <> 0 AndAlso Numero(i, "tpProfisKgid206") = tpProfis)))
+        For Each item In itens
+            Dim nomeGrupo As String = If(Vazio(Valor(item, "grupo")), "Verificações", Valor(item, "grupo"))
+            Dim selItem As XElement = Nothing
+            If selecao IsNot Nothing AndAlso selecao.Elements("gruposFiscalizados").Any() Then
+                selItem = selecao.Elements("gruposFiscalizados").Where(Function(g) Valor(g, "nomeGrupoFiscalizado") = nomeGrupo).
+                    SelectMany(Function(g) g.Elements("itensFiscalizados")).FirstOrDefault(Function(x) Valor(x, "descricao") = Valor(item, "descricao"))
+                If selItem Is Nothing Then Continue For
+            End If
+            Dim nItem As Long = Numero(item, ITEMCRED)
+            Dim ligados = Especiais.Associacoes(CRIT).Where(Function(l) Numero(l, ITEMCRED) = nItem).Select(Function(l) Numero(l, CRIT)).ToList()
+            Dim criterios = Tabela(CRIT).Where(Function(c) Numero(c, "tpSituacao") <> 2 AndAlso (Numero(c, ITEMCRED) = nItem OrElse ligados.Contains(Numero(c, CRIT)))).ToList()
+            If selItem IsNot Nothing AndAlso selItem.Elements("criterioFiscalizacaoCredenciado").Any() Then
+                Dim nomes = selItem.Elements("criterioFiscalizacaoCredenciado").Select(Function(c) Valor(c, "descricao")).ToList()
+                criterios = criterios.Where(Function(c) nomes.Contains(Valor(c, "descricao"))).ToList()
+            End If
+            Dim grupo As XElement = grupos.FirstOrDefault(Function(g) Valor(g, "nomeGrupoFiscalizado") = nomeGrupo)
+            If grupo Is Nothing Then
+                grupo = New XElement("gruposFiscalizados", New XElement("nomeGrupoFiscalizado", nomeGrupo))
+                grupos.Add(grupo)
+            End If
+            Dim it As New XElement("itensFiscalizados", New XElement("descricao", Valor(item, "descricao")), New XElement(ITEMCRED, nItem))
+            For Each c In criterios
+                it.Add(New XElement("criterioFiscalizacaoCredenciado", c.Nodes()))
+            Next
+            grupo.Add(it)
+        Next
+        Return grupos
+    End Function
+
+    ''' <summary>On opening: the inspection gets its groups and items (numbered) and one evaluation per criterion.</summary>
+    Public Sub MontaEstrutura(ByVal f As XElement, ByVal selecao As XElement)
+        Dim tpCreden As Long = Numero(f, "tpCredenKgid213"), tpProfis As Long = Numero(f, "tpProfisKgid206")
+        If tpCreden = 0 AndAlso tpProfis = 0 Then
+            Dim cred As XElement = Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = Valor(f, "codClienteKgid200"))
+            tpCreden = Numero(cred, "k200TpCreden")
+            If tpCreden <> 0 Then Define(f, "tpCredenKgid213", tpCreden)
+        End If
+        Dim n As Long = Numero(f, FISC)
+        f.Elements("gruposFiscalizados").Remove()
+        For Each g In Catalogo(tpCreden, tpProfis, selecao)
+            Dim ng As Long = ProximoNumero("nroIntGrupoFiscalizado")
+            Define(g, "nroIntGrupoFiscalizado", ng)
+            Define(g, FISC, n)
+            For Each it In g.Elements("itensFiscalizados")
+                Dim ni As Long = ProximoNumero("nroIntItemFiscalizado")
+                Define(it, "nroIntItemFiscalizado", ni)
+                Define(it, "nroIntGrupoFiscalizado", ng)
+                Define(it, FISC, n)
+                For Each c In it.Elements("criterioFiscalizacaoCredenciado")
+                    Dim a As New XElement("r")
+                    Define(a, FISC, n)
+                    Define(a, "nroIntItemFiscalizado", ni)
+                    Define(a, CRIT, Valor(c, CRIT))
+                    Define(a, "codGddTipoAvaliacao", Valor(c, "codGddTipoAvaliacao"))
+                    Define(a, "ajuda", Valor(c, "ajuda"))
+                    Define(a, AVAL, ProximoNumero(AVAL))
+                    Tabela(AVAL).Add(a)
+                Next
+            Next
+            f.Add(g)
+        Next
+    End Sub
+
+    ''' <summary>On opening: the provider's data as the inspection found it (DadosCredenciado), with
+    ''' the vehicles and professionals bound to the provider.</summary>
+    Public Sub DadosCredenciado(ByVal f As XElement)
+        Dim cod As String = Valor(f, "codClienteKgid200")
+        Dim cred As XElement = Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod)
+        If cred Is Nothing Then Exit Sub
+        Dim d As New XElement("r")
+        Define(d, FISC, Valor(f, FISC))
+        Define(d, "nome", Valor(cred, "k200RzSocial"))
+        Define(d, "nomeFantasia", Valor(cred, "k200NomeAbrev"))
+        Define(d, "cep", Valor(cred, "k200Cep"))
+        Define(d, "codMunicipio", Valor(cred, "k200CodMunic"))
+        Define(d, "nomeMunicipio", Valor(Busca("k32CodMunic", Numero(cred, "k200CodMunic")), "k32NomeMunic"))
+        Define(d, "codRegional", Valor(cred, "k200Regional"))
+        Define(d, "nomeRegional", Valor(Busca("nroIntRegional", Numero(cred, "k200Regional")), "descRegional"))
+        For Each v In Tabela("nroPlaca").Where(Function(x) Valor(x, "codCliente") = cod)
+            d.Add(New XElement("listaVeiculosVinculados", v.Elements().Where(Function(e) e.Name.LocalName <> "codCliente")))
+        Next
+        For Each p In Tabela("k205CodIndiv").Where(Function(x) Valor(x, "k205CodCliente") = cod)
+            d.Add(New XElement("listaProfissionaisVinculados",
+                               New XElement("docIdentProfis", Valor(p, "k205DocIdent")), New XElement("nomeProfis", Valor(p, "k205Nome")),
+                               New XElement("txtFuncao", Valor(p.Element("tipoProfissionalED"), "k206Descricao")), New XElement("ufDocIdentProfis", Valor(p, "k205UfDocIdent"))))
+        Next
+        Define(d, "nroIntDadosCredenciado", ProximoNumero("nroIntDadosCredenciado"))
+        Tabela("nroIntDadosCredenciado").Add(d)
+    End Sub
+
+    ''' <summary>On the way out: each item of an inspection lists its current evaluations.</summary>
+    Public Sub PreencheAvaliacoes(ByVal f As XElement)
+        For Each it In f.Elements("gruposFiscalizados").Elements("itensFiscalizados")
+            Dim ni As Long = Numero(it, "nroIntItemFiscalizado")
+            it.Elements("avaliacoes").Remove()
+            For Each a In Tabela(AVAL).Where(Function(x) Numero(x, "nroIntItemFiscalizado") = ni)
+                it.Add(New XElement("avaliacoes", Servicos.Completa(a).Nodes()))
+            Next
+        Next
+    End Sub
+
+    Public Function Avaliacoes(ByVal n As Long) As List(Of XElement)
+        Return Tabela(AVAL).Where(Function(a) Numero(a, FISC) = n).ToList()
+    End Function
+
+    Private Function Destinos(ByVal a As XElement) As List(Of XElement)
+        Dim na As Long = Numero(a, AVAL)
+        Return Tabela("nroIntDestino").Where(Function(d) Numero(d, AVAL) = na).ToList()
+    End Function
+
+    ''' <summary>The checks before closing (start date filled and not in the future, every evaluation
+    ''' graded or with a result, a suspended one without pending/pointing/infraction destinations);
+    ''' a fault with the message when one fails. Returns the situation the closing gives: 6 (partial)
+    ''' when an evaluation is suspended (result 5), else 3.</summary>
+    Public Function Valida(ByVal f As XElement) As Integer
+        Dim inicio As Date
+        If Not Date.TryParse(Valor(f, "dthInicio"), inicio) OrElse inicio.Year < 1900 Then Throw New ApplicationException("A data de início da fiscalização deve ser preenchida.")
+        If inicio.Date > Today Then Throw New ApplicationException("A data de início da fiscalização deve ser menor ou igual a data do sistema.")
+        Dim parcial As Boolean = False
+        For Each a In Avaliacoes(Numero(f, FISC))
+            If Numero(a, "nroIntTipoGrau") = 0 AndAlso Numero(a, "nroIntTipoResultado") = 0 Then Throw New ApplicationException("Todos critérios devem ter avaliação.")
+            If Numero(a, "nroIntTipoResultado") = 5 Then
+                parcial = True
+                If Destinos(a).Any(Function(d) Numero(d, "codGddTipoDestino") >= 1 AndAlso Numero(d, "codGddTipoDestino") <= 3) Then
+                    Throw New ApplicationException("Critério suspenso não pode ter destino do tipo pendência, apontamento e/ou infração")
+                End If
+            End If
+        Next
+        Return If(parcial, 6, 3)
+    End Function
+
+    ''' <summary>Whether an evaluation holds an infraction together with a pending item or a pointing.</summary>
+    Public Function InfracaoComPendencia(ByVal f As XElement) As Boolean
+        For Each a In Avaliacoes(Numero(f, FISC))
+            Dim tipos = Destinos(a).Select(Function(d) Numero(d, "codGddTipoDestino")).ToList()
+            If tipos.Contains(3) AndAlso (tipos.Contains(1) OrElse tipos.Contains(2)) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Closes an inspection (situation 3, or 6 when partial) and writes its history: one
+    ''' record for the inspection and one for each of its destinations.</summary>
+    Public Sub Encerra(ByVal f As XElement, ByVal responsavel As XElement)
+        Dim sit As Integer = Valida(f)
+        Define(f, "codGddSituacaoFiscaliz", sit)
+        Define(f, "dthEncerramento", Now)
+        If responsavel IsNot Nothing Then Define(f, "credenciadoProfissionalResponsavel", Limpa(responsavel))
+        Dim n As Long = Numero(f, FISC)
+        Dim chave As String = Servicos.Chaves("HistoricoFiscalizacao")
+        Tabela(chave).RemoveAll(Function(h) Numero(h, FISC) = n)
+        Dim linhas As New List(Of XElement) From {Nothing}
+        For Each a In Avaliacoes(n)
+            linhas.AddRange(Destinos(a))
+        Next
+        For Each d In linhas
+            Dim h As New XElement("r")
+            For Each campo In {FISC, "codClienteKgid200", "docIdentKgid205", "ufDocIdentKgid205", "codAnoSeq", "anoCodFisc", "seqCodFisc",
+                               "dthAbertura", "dthEncerramento", "codGddTipoFiscalizacao"}
+                If Not Vazio(Valor(f, campo)) Then Define(h, campo, Valor(f, campo))
+            Next
+            If d IsNot Nothing Then
+                For Each campo In {AVAL, "codGddTipoDestino", "descricao", "dthLimitePendencia", "descricaoCriterio", "descricaoItemFiscalizado"}
+                    If Not Vazio(Valor(d, campo)) Then Define(h, campo, Valor(d, campo))
+                Next
+            End If
+            Define(h, chave, ProximoNumero(chave))
+            Tabela(chave).Add(h)
+        Next
+    End Sub
+
+End Module

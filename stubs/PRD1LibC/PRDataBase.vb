@@ -1,0 +1,189 @@
+' Stand-in for the framework's PRD1LibC access to the module's local Access database (PRDataBase,
+' PRRecordSet). There is no Access engine here and Mono has no OleDb, and this stand-in has no SQL
+' engine of its own: every query or command says clearly that the local database is not available.
+
+Public Enum prTipoPRRecordset
+    prForwardOnly = 0
+    pr_FORWARD_ONLY = 0
+    prdbOpenForwardOnly = 0
+    prPRRSetTipoForwardOnly = 0
+    prSqlForward = 0
+    prOpenDynaset = 1
+    prdbOpenDynaset = 1
+    prDynaset = 1
+    prTipoPRRecordDynaset = 1
+    prPRRSetTipoDynaset = 1
+    pr_RSet_Dynaset = 1
+    prConjuntoDeRegistrosDinamico = 1
+    prRecordsetExtended = 1
+    prOpenDynamic = 2
+    prOpenSnapshot = 3
+    prTipoSnapshoot = 3
+    prOpenStatic = 3
+    prTipoStaticRO = 4
+    prTipoPRRecordset_Somente_Leitura = 4
+    prRSReadOnly = 4
+    prPesquisa = 5
+End Enum
+
+''' <summary>Raised by every operation that needs the local Access database.</summary>
+Public Class PRBaseLocalIndisponivelException
+    Inherits NotSupportedException
+
+    Public Sub New(ByVal sOperacao As String)
+        MyBase.New("A base de dados local (Access) não está disponível neste ambiente: não há motor Access/OleDb. Operação não executada: " & sOperacao)
+    End Sub
+End Class
+
+Public Class PRDataBase
+
+    Private meTipo As enTipoMDB
+
+    Public Sub New(Optional ByVal eTipo As enTipoMDB = enTipoMDB.pPRD_MDB)
+        meTipo = eTipo
+    End Sub
+
+    Public ReadOnly Property Tipo As enTipoMDB
+        Get
+            Return meTipo
+        End Get
+    End Property
+
+    Public Function OpenPRRecordSet(ByVal sSQL As String, Optional ByVal oTipo As Object = Nothing, Optional ByVal oOpcoes As Object = Nothing, Optional ByVal oTrava As Object = Nothing) As PRRecordSet
+        Throw New PRBaseLocalIndisponivelException(sSQL)
+    End Function
+
+    Public Sub Execute(ByVal sSQL As String, Optional ByVal oOpcoes As Object = Nothing)
+        Throw New PRBaseLocalIndisponivelException(sSQL)
+    End Sub
+End Class
+
+''' <summary>One field of the current record.</summary>
+Public Class PRField
+    Private moRS As PRRecordSet
+    Private msNome As String
+
+    Friend Sub New(ByVal oRS As PRRecordSet, ByVal sNome As String)
+        moRS = oRS
+        msNome = sNome
+    End Sub
+
+    Public ReadOnly Property Name As String
+        Get
+            Return msNome
+        End Get
+    End Property
+
+    Public Property Value As Object
+        Get
+            Return moRS.LerCampo(msNome)
+        End Get
+        Set(ByVal value As Object)
+            moRS.GravarCampo(msNome, value)
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' A record set over rows held in memory (a DataTable), with the DAO-style cursor the callers use.
+''' PRDataBase never hands one out here, since there is no local base to read from.
+''' </summary>
+Public Class PRRecordSet
+
+    Private moTabela As DataTable
+    Private miPos As Integer
+    Private moNova As DataRow
+    Private mbEditando As Boolean
+
+    Public Sub New(ByVal oTabela As DataTable)
+        moTabela = oTabela
+        miPos = 0
+    End Sub
+
+    Public ReadOnly Property Fields(ByVal sNome As String) As PRField
+        Get
+            Return New PRField(Me, sNome)
+        End Get
+    End Property
+
+    Default Public ReadOnly Property Item(ByVal sNome As String) As PRField
+        Get
+            Return New PRField(Me, sNome)
+        End Get
+    End Property
+
+    Public ReadOnly Property RecordCount As Integer
+        Get
+            Return moTabela.Rows.Count
+        End Get
+    End Property
+
+    Public ReadOnly Property EOF As Boolean
+        Get
+            Return miPos >= moTabela.Rows.Count
+        End Get
+    End Property
+
+    Public ReadOnly Property BOF As Boolean
+        Get
+            Return miPos < 0 OrElse moTabela.Rows.Count = 0
+        End Get
+    End Property
+
+    Public Sub MoveNext()
+        miPos += 1
+    End Sub
+
+    Public Sub MoveFirst()
+        miPos = 0
+    End Sub
+
+    Public Sub AddNew()
+        moNova = moTabela.NewRow
+        mbEditando = False
+    End Sub
+
+    Public Sub Edit()
+        If EOF Then Throw New InvalidOperationException("Não há registro atual para editar.")
+        mbEditando = True
+    End Sub
+
+    Public Sub Update()
+        If moNova IsNot Nothing Then
+            moTabela.Rows.Add(moNova)
+            miPos = moTabela.Rows.Count - 1
+            moNova = Nothing
+        End If
+        mbEditando = False
+    End Sub
+
+    Public Sub Delete()
+        If EOF Then Throw New InvalidOperationException("Não há registro atual para excluir.")
+        moTabela.Rows.RemoveAt(miPos)
+    End Sub
+
+    Public Sub CloseRSet()
+        moNova = Nothing
+        mbEditando = False
+    End Sub
+
+    Public Sub Close()
+        CloseRSet()
+    End Sub
+
+    Friend Function LerCampo(ByVal sNome As String) As Object
+        Dim oLinha As DataRow = If(moNova, If(EOF, Nothing, moTabela.Rows(miPos)))
+        If oLinha Is Nothing Then Throw New InvalidOperationException("Não há registro atual.")
+        Return oLinha(sNome)
+    End Function
+
+    Friend Sub GravarCampo(ByVal sNome As String, ByVal oValor As Object)
+        Dim oLinha As DataRow = moNova
+        If oLinha Is Nothing Then
+            If Not mbEditando Then Throw New InvalidOperationException("Chame AddNew ou Edit antes de gravar um campo.")
+            oLinha = moTabela.Rows(miPos)
+        End If
+        If Not moTabela.Columns.Contains(sNome) Then moTabela.Columns.Add(sNome, GetType(Object))
+        oLinha(sNome) = If(oValor, DBNull.Value)
+    End Sub
+End Class

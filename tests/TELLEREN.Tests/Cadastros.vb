@@ -1,0 +1,209 @@
+Imports PRD1LibNET
+Imports TELLEREN
+
+''' <summary>Job 1 (start, logon, menu) and the plain registers: jobs 2, 12, 13, 14.</summary>
+Public Class Cadastros
+
+    Public Shared ReadOnly MenusComTela() As String = {"mnuFiscais", "mnuFiscalizacao", "mnuListaEquipes", "mnuNovaEquipe",
+        "mnuItemCredenciado", "mnuCriterioFiscalizacaoCred", "mnuProcedimentoInternoFiscalizacao", "mnuRelatorioFiscalizacao",
+        "mnuPossiveisInfracoes", "mnuRelatorioNotificacao", "mnuRelEncaminhamentoCorrege", "mnuRelatorioComplementacao",
+        "mnuMotivoCancelFisc", "mnuAtualizacaoOnline", "mnuMotivoAfastFiscal", "mnuMunicipioCompartilhado",
+        "mnuCriterioFiscalizacaoVeiculo", "mnuCriterioFiscalizacaoDeposito", "mnuCriterioFiscalizacaoHab", "mnuSubcriterio",
+        "mnuRelResumoGeralFisc", "mnuRelResumoFiscRegional", "mnuRelDetFiscCreden", "mnuRelDetFiscCredenTri",
+        "mnuRelDetFiscCredenTriRegiao", "mnuRelPorItemCriterio", "mnuRelTotalFiscTri", "mnuRelTotalFiscTriRegiao",
+        "mnuMotivoLiberacao", "mnuMotivoRetencao", "mnuTiposProcessos", "mnuTiposServicos", "mnuConGrupoItemCriterio",
+        "mnuTipoProcessoFPT", "mnuCriterioFiscalizacaoFPT", "mnuTipoProcessoCDV", "mnuCriterioFiscalizacaoCDV", "mnuRegiao",
+        "mnuProcessosExaminados", "mnuProcNaoLocalizados", "mnuProcessosNaoLocalizados", "mnuParametros",
+        "mnuObsEncaminhamento", "mnuRelConclusaoFiscalizacao"}
+
+    <Fact>
+    Public Sub J01_SemLogon_HabilitaSoOsItensDaListaOffline()
+        Dim g As Geral = Sessao(False)
+        Dim esperados() As String = {"mnuFiscais", "mnuListaEquipes", "mnuMotivoCancelFisc", "mnuProcedimentoInternoFiscalizacao",
+                                     "mnuRelatorioFiscalizacao", "mnuPossiveisInfracoes", "mnuRelConclusaoFiscalizacao"}
+        Dim todos As New List(Of String)(MenusComTela)
+        todos.AddRange({"mnuAtualizacaoBaseOffline", "mnuDominios", "mnuLimparBaseOff", "mnuAtualizarTiposDestino", "mnuCarga"})
+        Dim habilitados = todos.Where(Function(s) g.HabilitarItemMenu(s)).ToArray
+        Assert.Equal(esperados.OrderBy(Function(s) s), habilitados.OrderBy(Function(s) s))
+        Assert.Equal("CAF", g.GDDModuloID)
+    End Sub
+
+    <Fact>
+    Public Sub J01_Logon_HabilitaTudoEMenuClicadoDaUmaTelaPorItem()
+        Dim g As Geral = Sessao(True)
+        Assert.True(PRCAFLIB.CCafGen.Logado())
+        Using c As New Console2
+            For Each s As String In MenusComTela
+                Assert.True(g.HabilitarItemMenu(s), s)
+                Dim f As Form = TryCast(g.MenuClicado(s), Form)
+                Assert.True(f IsNot Nothing, s & " não deu tela")
+                f.Dispose()
+            Next
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Null(g.MenuClicado("mnuInexistente"))
+    End Sub
+
+    <Fact>
+    Public Sub J01_PermissaoNegadaDesabilita()
+        ' HabilitarItemMenu after logon asks PossuiPerm with the module's own triples.
+        Dim g As Geral = Sessao(True)
+        Assert.True(g.HabilitarItemMenu("mnuRelPorItemCriterio"))
+        Assert.False(g.HabilitarItemMenu("mnuCarga"))
+    End Sub
+
+    <Fact>
+    Public Sub J02_Fiscais_IncluiPelaTelaEAchaNaPesquisa()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuFiscais")
+        Dim sNome As String = "Teste Fiscal " & Chr(65 + CInt(Sufixo()) Mod 26) & "novo"
+        Dim sId As String = Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtID").Text = sId
+                    Ctl(dlg, "txtNome").Text = sNome
+                    Ctl(dlg, "txtCodOperSCA").Text = "777"
+                    Ctl(dlg, "txtSiglaClienteSCA").Text = "CAF"
+                    Ctl(dlg, "txtCPF").Text = "52998224725"
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Dim lista As prLista = CType(Ctl(f, "prLista"), prLista)
+            Clica(lista, "btnNovo")
+            Assert.Empty(d.Inesperados)
+            Assert.Contains("Fiscal incluído com sucesso!", c.Texto)
+            Ctl(f, "txtNome").Text = sNome
+            Localiza(lista)
+            Assert.Equal(1, lista.ContaItens)
+            Assert.Equal(CLng(sId), CLng(lista.ItemED(0).nroMatriculaId))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J02_FiscalNovo_CamposObrigatoriosAvisamENaoGravam()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuFiscais")
+        Dim avisos As New List(Of String)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
+                    OK(botoes)
+                    Ctl(dlg, "txtID").Text = "123"
+                    Ctl(dlg, "txtNome").Text = "Nome Qualquer"
+                    Ctl(dlg, "txtCodOperSCA").Text = "1"
+                    Ctl(dlg, "txtSiglaClienteSCA").Text = "CAF"
+                    Ctl(dlg, "txtCPF").Text = "12345678900"
+                    OK(botoes)
+                    avisos.Add(CStr(dlg.Visible))
+                    dlg.Close()
+                End Sub)
+            Clica(CType(Ctl(f, "prLista"), prLista), "btnNovo")
+            Assert.Contains("O campo ID deve ser informado", c.Texto)
+            Assert.Contains("CPF inválido", c.Texto)
+            Assert.DoesNotContain("Fiscal incluído", c.Texto)
+            Assert.Equal({"True"}, avisos)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J12_MotivoCancelamento_IncluiPelaLista()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuMotivoCancelFisc")
+        Dim sDesc As String = "Motivo cancelamento " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Empty(d.Inesperados)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim lista() As MotivoCancFiscalizacaoED = New MotivoCancFiscalizacaoRN().ListaMotivosCancFiscalizacao
+        Assert.Contains(lista, Function(m) m.Descricao = sDesc)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J12_MotivoCancelamento_EditaPelaLista()
+        Dim oRN As New MotivoCancFiscalizacaoRN
+        Dim g As Geral = Sessao(True)
+        Dim oNovo = oRN.inclui(New MotivoCancelamentoFiscalizacaoWS.motivoCancelamentoFiscalizacaoED With {.descricao = "Antes " & Sufixo()})
+        Dim f As Form = Abre(g, "mnuMotivoCancelFisc")
+        Dim lista As prLista = CType(Ctl(f, "PrLista"), prLista)
+        Dim iLinha As Integer = -1
+        For i As Integer = 0 To lista.ContaItens - 1
+            If CLng(lista.Item("NroIntMotCancFiscaliz", i)) = oNovo.nroIntMotCancFiscaliz Then iLinha = i
+        Next
+        Assert.True(iLinha >= 0)
+        lista.SelecionarLinha(iLinha)
+        Dim sDesc As String = "Depois " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(lista, "btnEditar")
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Equal(sDesc, oRN.ListaMotivosCancFiscalizacao.Single(Function(m) m.NroIntMotCancFiscaliz = oNovo.nroIntMotCancFiscaliz).Descricao)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J13_MotivoAfastamento_IncluiComDataFinalObrigatoria()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuMotivoAfastFiscal")
+        Dim sDesc As String = "Motivo afastamento " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                    CType(Ctl(dlg, "optSim"), RadioButton).Checked = True
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Contains("Data Final Obrigatória deve ser informada!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim ws As New MotivoAfastamentoFiscalWS.MotivoAfastamentoFiscalRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("MotivoAfastamentoFiscal"))
+        Dim todos = ws.lista(New MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED, New MotivoAfastamentoFiscalWS.propriedadesLista)
+        Dim oGravado = todos.Single(Function(m) m.descricao = sDesc)
+        Assert.Equal("S", oGravado.indObrigaDthFim)
+        f.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("mnuMotivoLiberacao", "L")>
+    <InlineData("mnuMotivoRetencao", "R")>
+    Public Sub J14_MotivoLiberacaoRetencao_IncluiComQuantidade(ByVal sMenu As String, ByVal sTipo As String)
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, sMenu)
+        Dim iQtd As Integer = 100 + CInt(Sufixo()) Mod 800
+        Dim sMotivo As String = Nothing
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtQTD").Text = CStr(iQtd)
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                    Dim cmb = CType(Ctl(dlg, "cmbMotivo"), ComboBox)
+                    cmb.SelectedIndex = cmb.Items.Count - 1
+                    sMotivo = cmb.Text
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Contains("Informe um motivo.", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim oGravados() As Object
+        If sTipo = "L" Then
+            oGravados = New CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("CrdMotivoLiberacao")).lista(New CrdMotivoLiberacaoWS.crdMotivoLiberacaoED, New CrdMotivoLiberacaoWS.propriedadesLista)
+        Else
+            oGravados = New CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("CrdMotivoRetencao")).lista(New CrdMotivoRetencaoWS.crdMotivoRetencaoED, New CrdMotivoRetencaoWS.propriedadesLista)
+        End If
+        Assert.Contains(oGravados, Function(o) CInt(o.qtdItem) = iQtd AndAlso CStr(o.descricao) = sMotivo)
+        f.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,140 @@
+Imports PRD1LibNET
+Imports TELLEREN
+Imports OWS = TELLEREN.FiscalizacaoOnlineWS
+
+Public Module DadosEncerrados
+    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated), as the reports need.</summary>
+    Public Function FiscalizacaoEncerrada() As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
+        Dim oFisc = NovaFiscalizacao()
+        Dim ws As New OWS.FiscalizacaoOnlineRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("FiscalizacaoOnline"))
+        ws.encerraFiscalizacaoCoordenador(New OWS.encerraFiscalizacaoCoordenadorRequest(
+            New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True},
+            New OWS.credenciadoProfissionalED With {.k205Nome = "RESPONSAVEL TESTE"}))
+        Return Consulta(oFisc.nroIntFiscalizacao)
+    End Function
+End Module
+
+''' <summary>Reports (jobs 19-22) and the actions behind menu items (23, 24).</summary>
+Public Class Relatorios
+
+    <Fact>
+    Public Sub J19_RelatorioDeUmaFiscalizacao_PeloCodigo()
+        Dim g As Geral = Sessao(True)
+        Dim oFisc = NovaFiscalizacao()
+        Dim f As Form = Abre(g, "mnuRelatorioFiscalizacao")
+        Dim botoes = CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
+        Using c As New Console2, d As New Dialogos()
+            OK(botoes)
+            Assert.Contains("Informe o código da fiscalização.", c.Texto)
+            Ctl(f, "txtCodFiscalizacao").Text = "999999999"
+            OK(botoes)
+            Assert.Contains("Fiscalização 999999999 não encontrada.", c.Texto)
+            Ctl(f, "txtCodFiscalizacao").Text = CStr(oFisc.codAnoSeq)
+            OK(botoes)
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Dim sRel As String = Assert.Single(d.Relatorios)
+            Assert.Contains(CStr(oFisc.codAnoSeq), sRel)
+            Assert.Contains("CRVA001 - CRVA CENTRO", sRel)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J20_ResumoGeral_ContaAsEncerradasDoAno()
+        Dim g As Geral = Sessao(True)
+        FiscalizacaoEncerrada()
+        Dim f As Form = Abre(g, "mnuRelResumoGeralFisc")
+        Using c As New Console2, d As New Dialogos()
+            Clica(Ctl(f, "btnImprimir"))
+            Assert.Contains("Ano deve ser informado.", c.Texto)
+            Ctl(f, "txtAno").Text = CStr(Date.Now.Year)
+            Combo(Ctl(f, "prTpFisc")).SelectedIndex = 0
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
+            Clica(Ctl(f, "btnImprimir"))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Dim sRel As String = Assert.Single(d.Relatorios)
+            Assert.Contains("total=", sRel)
+            Assert.Contains("EQUIPE METROPOLITANA", sRel)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J21_RelatorioPorItemCriterio_DoCriterioEscolhido()
+        Dim g As Geral = Sessao(True)
+        FiscalizacaoEncerrada()
+        Dim f As Form = Abre(g, "mnuRelPorItemCriterio")
+        Using c As New Console2, d As New Dialogos()
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
+            Clica(Ctl(f, "btnLocalizar"))
+            Dim tree As TreeView = CType(Ctl(f, "treeEstrutura"), TreeView)
+            Dim nos As New List(Of TreeNode)
+            Dim visita As Action(Of TreeNodeCollection) = Nothing
+            visita = Sub(col)
+                         For Each n As TreeNode In col
+                             nos.Add(n)
+                             visita(n.Nodes)
+                         Next
+                     End Sub
+            visita(tree.Nodes)
+            tree.SelectedNode = nos.First(Function(n) n.Text = CriterioCRVA)
+            Clica(Ctl(f, "btnImprimir"))
+            Assert.Contains("Período inicial deve ser informado", c.Texto)
+            Ctl(f, "txtPeriodoInicial").Text = "01/01/" & Date.Now.Year
+            Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
+            Clica(Ctl(f, "btnImprimir"))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Dim sRel As String = Assert.Single(d.Relatorios)
+            Assert.Contains(CriterioCRVA, sRel)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J22_ProcessosExaminados_ValidaPeriodoEConsulta()
+        Dim g As Geral = Sessao(True)
+        FiscalizacaoEncerrada()
+        Dim f As Form = Abre(g, "mnuProcessosExaminados")
+        Using c As New Console2, d As New Dialogos()
+            Ctl(f, "txtPeriodoInicial").Text = "01/01/" & (Date.Now.Year - 1)
+            Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
+            Clica(Ctl(f, "btnImprimir"))
+            Assert.Contains("A diferença de dias entre as datas deve ser menor ou igual a 180 dias.", c.Texto)
+            Ctl(f, "txtPeriodoInicial").Text = Date.Now.AddDays(-30).ToString("dd/MM/yyyy")
+            Clica(Ctl(f, "btnImprimir"))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            ' The closed inspection has no process items: the service answers and the form says so.
+            Assert.True(d.Relatorios.Count = 1 OrElse c.Texto.Contains("Não foram encontrados dados para a geração do relatório."), c.Texto)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J23_AtualizarTiposDestino_ChegaNaBaseLocal()
+        Dim g As Geral = Sessao(True)
+        Using c As New Console2, d As New Dialogos()
+            Assert.Null(g.MenuClicado("mnuAtualizarTiposDestino"))
+            ParouNoOleDb(c)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J24_Dominios_MostraAsTabelas()
+        Dim g As Geral = Sessao(True)
+        Dim iDominios As Integer = -1
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    iDominios = CType(Campo(dlg, "lstDominios"), ListBox).Items.Count
+                    dlg.Close()
+                End Sub)
+            Assert.Null(g.MenuClicado("mnuDominios"))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.True(iDominios > 0)
+    End Sub
+
+End Class

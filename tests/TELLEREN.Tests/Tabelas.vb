@@ -1,0 +1,287 @@
+Imports PRD1LibNET
+Imports TELLEREN
+
+''' <summary>Teams, items, criteria, sub-criteria, process types, query, municipalities, regions, parameters, remarks: jobs 5-11, 15-18.</summary>
+Public Class Tabelas
+
+    Private Shared Function Botoes(ByVal f As Object, Optional ByVal sNome As String = "PrOkCancelarAjuda1") As prOkCancelarAjuda
+        Return CType(Ctl(f, sNome), prOkCancelarAjuda)
+    End Function
+
+    <Fact>
+    Public Sub J05_NovaEquipe_ComDoisFiscais()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuNovaEquipe")
+        Dim sNome As String = "EQUIPE TESTE " & Sufixo()
+        Using c As New Console2
+            Ctl(f, "txtNome").Text = sNome
+            Escolhe(Combo(Ctl(f, "PrSelecionaFiscal")), "Carla")
+            Escolhe(Combo(Ctl(f, "PrSelecionaFiscal2")), "Carla")
+            OK(Botoes(f))
+            Assert.Contains("Não é permitido escolher dois fiscais iguais", c.Texto)
+            Escolhe(Combo(Ctl(f, "PrSelecionaFiscal2")), "Diego")
+            OK(Botoes(f))
+            Assert.Contains("Equipe incluída com sucesso!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        ' Read back through the team list the menu opens.
+        Dim lista As Form = Abre(g, "mnuListaEquipes")
+        Dim pr As prLista = CType(Ctl(lista, "prLista"), prLista)
+        Dim i As Integer = Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).descricao) = sNome)
+        Assert.Equal({"Carla Dias", "Diego Reis"}, {CStr(pr.Item("fiscal1", i)), CStr(pr.Item("fiscal2", i))}.OrderBy(Function(s) s).ToArray)
+        lista.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J06_ItemCredenciado_Inclui()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuItemCredenciado")
+        Dim sDesc As String = "Item teste " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    OK(Botoes(dlg))
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    Preenche(dlg)
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Contains("O campo Tipo Credenciado deve ser informado", c.Texto)
+            Assert.Empty(d.Inesperados)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim ws As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
+        Dim itens = ws.lista(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = sDesc}, New ItemCredenciadoWS.propriedadesLista)
+        Assert.Single(itens)
+        Assert.Equal("S", itens(0).indHomologacaoCaf)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J07_CriterioFiscalizacaoCredenciado_Inclui()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoCred")
+        Dim sDesc As String = "Criterio credenciado " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    OK(Botoes(dlg))
+                    Preenche(dlg)
+                    Preenche(dlg)
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Contains("Tipo Credenciado deve ser informado", c.Texto)
+            Assert.Contains("Critério Fiscalização Credenciado incluído com sucesso", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim ws As New CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("CriterioFiscalizacaoCredenciado"))
+        Dim crits = ws.lista(New CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED With {.descricao = sDesc}, New CriterioFiscalizacaoCredenciadoWS.propriedadesLista)
+        Assert.NotNull(crits)
+        Assert.NotEmpty(crits)
+        f.Close()
+    End Sub
+
+    <Theory>
+    <InlineData("mnuCriterioFiscalizacaoVeiculo")>
+    <InlineData("mnuCriterioFiscalizacaoDeposito")>
+    <InlineData("mnuCriterioFiscalizacaoHab")>
+    <InlineData("mnuCriterioFiscalizacaoFPT")>
+    <InlineData("mnuCriterioFiscalizacaoCDV")>
+    Public Sub J08_CriterioPorTipo_IncluiEApareceNaLista(ByVal sMenu As String)
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, sMenu)
+        Dim sDesc As String = "Criterio " & sMenu.Substring(22) & " " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    Preenche(dlg)
+                    Preenche(dlg)
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(Ctl(f, "btnNovo"))
+            Assert.Empty(d.Inesperados)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim dgv As DataGridView = CType(Ctl(f, "dgvCriterioFisc"), DataGridView)
+        Assert.Contains(dgv.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("criterio").Value) = sDesc)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J09_SubCriterio_Inclui()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuSubcriterio")
+        Dim sDesc As String = "Subcriterio " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    OK(Botoes(dlg))
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(CType(Ctl(f, "prListaSubCrit"), prLista), "btnNovo")
+            Assert.Contains("Informe uma descrição.", c.Texto)
+            Assert.Contains("Registro incluído com sucesso!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim ws As New SubCriterioFiscWS.SubCriterioFiscRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("SubCriterioFisc"))
+        Dim subs = ws.lista(New SubCriterioFiscWS.subCriterioFiscED With {.descricao = sDesc}, New SubCriterioFiscWS.propriedadesLista)
+        Assert.Single(subs)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J10_TipoProcesso_AlteraQuantidadeNaGrade()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuTiposProcessos")
+        Dim pr As prLista = CType(Ctl(f, "prLista"), prLista)
+        Assert.True(pr.ContaItens > 0)
+        Dim iQtd As Integer = 1 + CInt(Sufixo()) Mod 90
+        Using c As New Console2, d As New Dialogos()
+            pr.Item("quantidade", 0) = -1
+            OK(Botoes(f))
+            Assert.Contains("Não são permitidos valores negativos.", c.Texto)
+            pr.Item("quantidade", 0) = iQtd
+            OK(Botoes(f))
+            Assert.Equal(1, d.Mensagens.Count)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim f2 As Form = Abre(g, "mnuTiposProcessos")
+        Assert.Equal(iQtd, CInt(CType(Ctl(f2, "prLista"), prLista).Item("quantidade", 0)))
+        f2.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J11_ConsultaGrupoItemCriterio_MostraOItemDoTipo()
+        Dim g As Geral = Sessao(True)
+        Dim sItem As String = "Item consulta " & Sufixo()
+        Dim ws As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
+        ws.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = sItem, .tpCredenKgid213 = 10, .tpCredenKgid213Specified = True, .indHomologacaoCaf = "S"})
+        Dim f As Form = Abre(g, "mnuConGrupoItemCriterio")
+        Using c As New Console2
+            Clica(Ctl(f, "btnLocalizar"))
+            Assert.Contains("Selecione um tipo de credenciado.", c.Texto)
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "D")
+            Clica(Ctl(f, "btnLocalizar"))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim tree As TreeView = CType(Ctl(f, "treeEstrutura"), TreeView)
+        Dim nomes As New List(Of String)
+        Dim visita As Action(Of TreeNodeCollection) = Sub(nos)
+                                                          For Each n As TreeNode In nos
+                                                              nomes.Add(n.Text)
+                                                              visita(n.Nodes)
+                                                          Next
+                                                      End Sub
+        visita(tree.Nodes)
+        Assert.Contains(sItem, nomes)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J15_MunicipioCompartilhado_Inclui()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuMunicipioCompartilhado")
+        Dim iCodMunic As Integer = 0
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    OK(Botoes(dlg))
+                    Combo(Ctl(dlg, "cmbAno")).SelectedIndex = 0
+                    Application.DoEvents()
+                    Dim cmb As ComboBox = CType(Ctl(dlg, "cmbMunicipio"), ComboBox)
+                    cmb.SelectedIndex = cmb.Items.Count - 1
+                    iCodMunic = CInt(cmb.SelectedItem.k32CodMunic)
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Contains("O Ano deve ser informado", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim ws As New MunicipioCompartilhadoWS.MunicipioCompartilhadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("MunicipioCompartilhado"))
+        Dim todos = ws.lista(New MunicipioCompartilhadoWS.municipioCompartilhadoED, New MunicipioCompartilhadoWS.propriedadesLista)
+        Assert.Contains(todos, Function(m) m.codMunicKgid32 = iCodMunic AndAlso m.anoMunicCompartilhado = Date.Now.Year)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J16_Regiao_NovaComMunicipioSede()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuRegiao")
+        Dim iCodigo As Integer = 100 + CInt(Sufixo()) Mod 800
+        Dim sSede As String = Nothing
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Combo(Ctl(dlg, "cmbAno")).SelectedIndex = 1
+                    Application.DoEvents()
+                    Ctl(dlg, "txtCodigo").Text = CStr(iCodigo)
+                    Ctl(dlg, "txtDescricao").Text = "REGIAO " & iCodigo
+                    OK(Botoes(dlg))
+                    Dim dgv As DataGridView = CType(Ctl(dlg, "dgvMunicipios"), DataGridView)
+                    sSede = CStr(dgv.Rows(0).Cells("nomeMunicipio").Value)
+                    Escolhe(Combo(Ctl(dlg, "cmbMunicipioSede")), sSede)
+                    OK(Botoes(dlg))
+                    dgv.ClearSelection()
+                    dgv.Rows(0).Selected = True
+                    Clica(Ctl(dlg, "Button1"))
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Contains("É obrigatório associar no mínimo o Município Sede", c.Texto)
+            Assert.Contains("Registro incluído com sucesso!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim ws As New RegiaoWS.RegiaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Regiao"))
+        Dim regs = ws.lista(New RegiaoWS.regiaoED With {.codRegiao = iCodigo, .codRegiaoSpecified = True, .anoRegiao = Date.Now.Year + 1, .anoRegiaoSpecified = True}, New RegiaoWS.propriedadesLista)
+        Assert.Single(regs)
+        Assert.Equal(1, regs(0).regiaoMunicipioList.Length)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J17_Parametro_EditaValor()
+        Dim g As Geral = Sessao(True)
+        Dim ws As New ParametroWS.ParametroRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Parametro"))
+        Dim oPar = ws.inclui(New ParametroWS.parametroED With {.descricao = "Parametro teste " & Sufixo(), .valor = 10, .valorSpecified = True})
+        Dim f As Form = Abre(g, "mnuParametros")
+        Dim pr As prLista = CType(Ctl(f, "PrListaParametro"), prLista)
+        pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Single(Function(n) CLng(pr.ItemED(n).nroIntParametro) = oPar.nroIntParametro))
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtValor").Text = ""
+                    OK(Botoes(dlg, "btnOk"))
+                    Ctl(dlg, "txtValor").Text = "25"
+                    OK(Botoes(dlg, "btnOk"))
+                End Sub)
+            Clica(pr, "btnEditar")
+            Assert.Contains("Campo Valor é obrigatório.", c.Texto)
+            Assert.Contains("Parâmetro alterada com sucesso.", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim lido = ws.lista(New ParametroWS.parametroED With {.nroIntParametro = oPar.nroIntParametro, .nroIntParametroSpecified = True}, New ParametroWS.propriedadesLista)
+        Assert.Equal(25, CInt(lido(0).valor))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J18_ObservacaoEncaminhamento_Inclui()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuObsEncaminhamento")
+        Dim sDesc As String = "Observacao " & Sufixo()
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    OK(Botoes(dlg, "btnOk"))
+                    Preenche(dlg)
+                    OK(Botoes(dlg, "btnOk"))
+                End Sub)
+            Clica(CType(Ctl(f, "PrListaObsEncaminhamento"), prLista), "btnNovo")
+            Assert.Contains("Campo Situação é obrigatório.", c.Texto)
+            Assert.Contains("Observação incluída com sucesso.", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim ws As New ObsEncaminhamentoWS.ObsEncaminhamentoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ObsEncaminhamento"))
+        Dim obs = ws.lista(New ObsEncaminhamentoWS.obsEncaminhamentoED With {.descricao = sDesc}, New ObsEncaminhamentoWS.propriedadesLista)
+        Assert.Single(obs)
+        f.Close()
+    End Sub
+
+End Class
