@@ -22,7 +22,7 @@ Partial Module Modulo
             If Not infofolder.Exists Then infofolder.Create()
 
             Dim b As Bitmap = Nothing
-            FuncaoDeResize(b, System.Drawing.Image.FromFile(path & name), bGirarImagem)
+            FuncaoDeResize(b, System.Drawing.Image.FromStream(File.OpenRead(path & name)), bGirarImagem)
 
             ' Get an ImageCodecInfo object that represents the JPEG codec.
             Dim imageEncoderInfo As ImageCodecInfo()
@@ -41,7 +41,9 @@ Partial Module Modulo
             Dim myEncoderParameter As New EncoderParameter(myEncoder, 100L)
             imageEncoderInfo = ImageCodecInfo.GetImageEncoders()
             myEncoderParameters.Param(0) = myEncoderParameter
-            b.Save(folder & name, imageEncoderInfo(1), myEncoderParameters)
+            Using fs As FileStream = File.Create(folder & name)
+                b.Save(fs, imageEncoderInfo(1), myEncoderParameters)
+            End Using
 
             outstr = folder & name
         Catch ex As Exception

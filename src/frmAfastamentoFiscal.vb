@@ -84,6 +84,8 @@ Public Class frmAfastamentoFiscal
             txtInicio.ReadOnly = True
             With moAfastEDWS
                 miNroIntAfast = .nroIntAfastFiscal
+                ' OKClick sends miNroIntFiscal with the change; it is the record's inspector here.
+                miNroIntFiscal = .nroIntFiscal
                 txtInicio.Text = .dthInicio.ToString("dd/MM/yyyy")
                 If .dthFimSpecified Then
                     txtFim.Text = .dthFim.ToString("dd/MM/yyyy")

@@ -332,6 +332,7 @@ Public Class frmCriterioFiscalizacaoCredenciado
                             Me.m_critFiscCredenED.tpSituacao = 1
                             Me.m_critFiscCredenED.indIncNaoProgramada = Me.prIncAutomatica.Value
                             Me.m_critFiscCredenED.codGddNaturezaInfr = Me.prNaturezaInfr.Value
+                            Me.m_critFiscCredenED.codGddNaturezaInfrSpecified = True
 
                             PopulaDestinos()
 
@@ -377,6 +378,7 @@ Public Class frmCriterioFiscalizacaoCredenciado
                         Me.m_critFiscCredenED.indHomologacaoCaf = Me.cmbHomologado.SelectedItem.CodHomologacao
                         Me.m_critFiscCredenED.indIncNaoProgramada = Me.prIncAutomatica.Value
                         Me.m_critFiscCredenED.codGddNaturezaInfr = Me.prNaturezaInfr.Value
+                        Me.m_critFiscCredenED.codGddNaturezaInfrSpecified = True
 
                         ' Replaces the saved destinations with the items checked now.
                         PopulaDestinos()

@@ -1001,7 +1001,7 @@ Public Class frmDestinoSeleciona
 
             Next
 
-            txtDataLimite.Text = dgvDestinos.Item("dataLimite", dgvDestinos.SelectedRows(0).Index).Value
+            txtDataLimite.Text = dgvDestinos.Item("dataLimite", dgvDestinos.SelectedRows(0).Index).Value & ""
             txtTexto.Text = dgvDestinos.Item("descricao", dgvDestinos.SelectedRows(0).Index).Value
             ' The offline save reads the destino id back from this hidden label.
             lblNroIntDestino.Text = dgvDestinos.Item("nroIntDestino", dgvDestinos.SelectedRows(0).Index).Value

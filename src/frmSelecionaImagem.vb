@@ -322,8 +322,8 @@ Public Class frmSelecionaImagem
                     'deleta a fotos
                     If PossuiPerm("CAF", "FISCALIZACAO", "PFC") Then
                         oFiscOnline.excluiListaMidiaCoordenador(ArrayMidiaEDWS)
-                    ElseIf PossuiPerm("CAF", "FISCALIZACAO", "PFC") Then
-                        oFiscOnline.excluiListaMidiaCoordenador(ArrayMidiaEDWS)
+                    ElseIf PossuiPerm("CAF", "FISCALIZACAO", "PFF") Then
+                        oFiscOnline.excluiListaMidiaFiscal(ArrayMidiaEDWS)
                     End If
                 Else
                     ' Each local delete is separate, so a failure midway leaves the earlier rows

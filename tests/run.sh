@@ -4,7 +4,8 @@
 set -u
 cd "$(dirname "$0")/.."
 dotnet build TELLEREN.sln -nologo -v q -clp:ErrorsOnly || exit 1
-export MONO_IOMAP=all TELLEREN_SEM_MSGBOX=1
+# The module is a pt-BR program: dates are typed dd/MM/yyyy.
+export MONO_IOMAP=all TELLEREN_SEM_MSGBOX=1 LANG=pt_BR.UTF-8
 SERVER=stubs/CafServer/bin/Debug/net48/CafServer.exe
 PID=
 if [ -f "$SERVER" ]; then

@@ -1505,6 +1505,12 @@ Namespace FiscalizacaoOnlineWS
         Function excluiListaMidiaFiscal(ByVal request As TELLEREN.FiscalizacaoOnlineWS.excluiListaMidiaFiscalRequest) As TELLEREN.FiscalizacaoOnlineWS.excluiListaMidiaFiscalResponse1 Implements TELLEREN.FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImpl.excluiListaMidiaFiscal
             Return MyBase.Channel.excluiListaMidiaFiscal(request)
         End Function
+
+        Public Sub excluiListaMidiaFiscal(ByVal arg0() As TELLEREN.FiscalizacaoOnlineWS.midiaED)
+            Dim inValue As TELLEREN.FiscalizacaoOnlineWS.excluiListaMidiaFiscalRequest = New TELLEREN.FiscalizacaoOnlineWS.excluiListaMidiaFiscalRequest()
+            inValue.arg0 = arg0
+            Dim retVal As TELLEREN.FiscalizacaoOnlineWS.excluiListaMidiaFiscalResponse1 = CType(Me,TELLEREN.FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImpl).excluiListaMidiaFiscal(inValue)
+        End Sub
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Function alteraDataInicioDaFiscalizacaoCoordenador(ByVal request As TELLEREN.FiscalizacaoOnlineWS.alteraDataInicioDaFiscalizacaoCoordenadorRequest) As TELLEREN.FiscalizacaoOnlineWS.alteraDataInicioDaFiscalizacaoCoordenadorResponse1 Implements TELLEREN.FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImpl.alteraDataInicioDaFiscalizacaoCoordenador

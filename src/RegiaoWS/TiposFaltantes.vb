@@ -305,6 +305,13 @@ Public Class regiaoED
         End Set
     End Property
         
+    ''' <summary>The region's regional office, as frmRelResumoFiscalizacoes lists (codEDesc) and filters (nroIntRegional) it.</summary>
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=14)>  _
+    Public Property codEDesc() As String
+        
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=15)>  _
+    Public Property nroIntRegional() As Integer
+        
     Protected Sub RaisePropertyChanged(ByVal propertyName As String)
         RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
     End Sub

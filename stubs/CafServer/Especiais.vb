@@ -35,6 +35,18 @@ Public Module Especiais
                 If Numero(r, REGIAO) <> 0 Then Define(r, "anoRegiao", Valor(Busca(REGIAO, Numero(r, REGIAO)), "anoRegiao"))
                 Fiscalizacoes.MontaEstrutura(r, a0)
                 Fiscalizacoes.DadosCredenciado(r)
+                ' an unprogrammed inspection takes its expedients: each is linked (fiscalizacaoExpedienteED),
+                ' leaves the distributed ones (situation 2 -> 3) and the first one's distribution is its origin
+                For Each ex In r.Elements("expedientes").Select(Function(x) Busca("nroIntExpediente", Numero(x, "nroIntExpediente"))).Where(Function(x) x IsNot Nothing).ToList()
+                    r.Add(New XElement("fiscalizacaoExpedienteED", New XElement(FISC, n), New XElement("nroIntExpediente", Valor(ex, "nroIntExpediente")),
+                                       New XElement("nroIntFiscalizExpediente", ProximoNumero("nroIntFiscalizExpediente")), New XElement("expedienteED", ex.Nodes())))
+                    Define(ex, "codGddSituacaoExpediente", 3)
+                    If r.Element("distribuicaoExpedienteEDOrigemFiscalizacao") Is Nothing AndAlso ex.Element("distribuicaoExpedienteDevolNull") IsNot Nothing Then
+                        Dim d As New XElement("distribuicaoExpedienteEDOrigemFiscalizacao", ex.Element("distribuicaoExpedienteDevolNull").Nodes())
+                        Define(d, "expedienteAux", New XElement("e", ex.Elements().Where(Function(x) Not x.HasElements)))
+                        r.Add(d)
+                    End If
+                Next
                 res.Add(r)
             Case "consultaEstruturaFiscalizacao"
                 Dim n As Long = Numero(a0, FISC)
@@ -121,6 +133,7 @@ Public Module Especiais
                 Define(canc, "dthCancelamento", Now)
                 Define(canc, "nomeUsuarioCancelamento", Servicos.Usuario)
                 Define(f, "cancelamentoFiscalizacao", canc)
+                Define(f, "dthCancelamento", Now)
                 Define(f, "codGddSituacaoFiscaliz", 4)
             Case "alteraDataInicioDaFiscalizacaoFiscal", "alteraDataInicioDaFiscalizacaoCoordenador"
                 Dim f As XElement = Fiscalizacao(a0)
@@ -128,7 +141,7 @@ Public Module Especiais
                 If Numero(f, "codGddSituacaoFiscaliz") = 1 Then Define(f, "codGddSituacaoFiscaliz", 2)
             Case "pesquisaFiscalizacao", "pesquisaFiscalizacaoComAviso"
                 ' the filled fields, and the opening / closing periods (dthAbertura..dthAberturaFinal, dthEncerramento..dthEncerramentoFinal)
-                res.AddRange(Armazem.Pagina(Tabela(FISC).Where(Function(f) Confere(f, a0) AndAlso NoPeriodo(f, a0, "dthAbertura") AndAlso NoPeriodo(f, a0, "dthEncerramento")), a1))
+                res.AddRange(Armazem.Pagina(Tabela(FISC).Where(Function(f) ConferePesquisa(f, a0) AndAlso NoPeriodo(f, a0, "dthAbertura") AndAlso NoPeriodo(f, a0, "dthEncerramento")), a1))
             Case "verificaComplementacao"
                 Dim cod As String = Valor(a0, "codClienteKgid200"), doc As String = Valor(a0, "docIdentKgid205")
                 Dim fiscs = Tabela(FISC).Where(Function(f) (Not Vazio(cod) AndAlso Valor(f, "codClienteKgid200") = cod) OrElse (Not Vazio(doc) AndAlso Valor(f, "docIdentKgid205") = doc)).Select(Function(f) Numero(f, FISC)).ToList()
@@ -167,14 +180,28 @@ Public Module Especiais
             Case "consultaDadosCredenciado"
                 Dim cod As String = Cliente(args)
                 If cod Is Nothing AndAlso Numero(a0, FISC) <> 0 Then cod = Valor(Fiscalizacao(a0), "codClienteKgid200")
-                res.AddRange(Tabela("k200CodCliente").Where(Function(c) Valor(c, "k200CodCliente") = cod).Take(1))
+                For Each c In Tabela("k200CodCliente").Where(Function(x) Valor(x, "k200CodCliente") = cod).Take(1)
+                    ' the provider with the professionals and vehicles bound to it
+                    Dim r As New XElement(c)
+                    For Each p In Tabela("k205CodIndiv").Where(Function(x) Valor(x, "k205CodCliente") = cod)
+                        Dim tp As XElement = p.Element("tipoProfissionalED")
+                        r.Add(New XElement("profissionaisVinculados", New XElement("credenciadoProfissionalED", p.Elements().Where(Function(e) e.Name.LocalName <> "tipoProfissionalED")),
+                            New XElement("k228DocIdent", Valor(p, "k205DocIdent")), New XElement("k228SamdTrans", Valor(p, "k228SamdTrans")), New XElement("k228UfDocIdent", Valor(p, "k205UfDocIdent")),
+                            New XElement("tipoProfissionalED", New XElement("atividadeProfissionalED", New XElement("k208Nome", Valor(tp, "k206Descricao"))), New XElement("k206TpProfis", Valor(tp, "k206TpProfis")))))
+                    Next
+                    For Each v In Tabela("nroPlaca").Where(Function(x) Valor(x, "codCliente") = cod)
+                        r.Add(New XElement("veiculosVinculados", New XElement("ensinaCNH", Valor(v, "txtEnsinaCnh")), New XElement("k230AnoFab", Valor(v, "ano")), New XElement("k230KmAtual", Valor(v, "kmAtual")),
+                            New XElement("k230Marca", Valor(v, "txtMarca")), New XElement("k230Placa", Valor(v, "nroPlaca")), New XElement("txtCategoria", Valor(v, "txtCategoria")), New XElement("vinculacao", Valor(v, "txtVinculacao"))))
+                    Next
+                    res.Add(r)
+                Next
             Case "listaPenalidadesCredenciado"
                 Dim cod As String = Cliente(args)
                 res.AddRange(Tabela("k228SeqTexto").Where(Function(p) Valor(p, "k228CodCliente") = cod))
             Case "listaPenalidadesCredenciadoProfissional"
                 res.AddRange(Tabela("k228SeqTexto").Where(Function(p) Not Vazio(Valor(a0, "k205DocIdent")) AndAlso Valor(p, "k228DocIdent") = Valor(a0, "k205DocIdent") AndAlso Valor(p, "k228UfDocIdent") = Valor(a0, "k205UfDocIdent")))
             Case "listaExpedientesCredenciadoPorTipo"
-                Dim situacoes = args.Skip(1).Select(Function(s) s.Value).Where(Function(s) IsNumeric(s)).ToList()
+                Dim situacoes = args.Skip(1).Select(Function(s) s.Value).Where(Function(s) s <> "").ToList()
                 res.AddRange(Tabela("nroIntExpediente").Where(Function(e) Confere(e, a0) AndAlso (situacoes.Count = 0 OrElse situacoes.Contains(Valor(e, "codGddSituacaoExpediente")))))
             Case "pesquisaExpedienteDistribuidos"
                 res.AddRange(Armazem.Pagina(Tabela("nroIntExpediente").Where(Function(e) Confere(e, a0) AndAlso
@@ -192,6 +219,12 @@ Public Module Especiais
                     Dim r As XElement = Servicos.Inclui(Servicos.Chaves(servico), a0)
                     Dim g As XElement = Tabela(gdd).FirstOrDefault(Function(x) Numero(x, gdd) = Numero(r, gdd))
                     If Vazio(Valor(r, "descricao")) AndAlso g IsNot Nothing Then Define(r, "descricao", Valor(g, "descricao"))
+                    res.Add(r)
+                ElseIf servico.Equals("MunicipioCompartilhado", StringComparison.OrdinalIgnoreCase) Then
+                    ' the shared municipality keeps its municipality with the region of that year
+                    Dim r As XElement = Servicos.Inclui(Servicos.Chaves(servico), a0)
+                    Dim m As XElement = Busca("k32CodMunic", Numero(r, "codMunicKgid32"))
+                    If m IsNot Nothing Then Define(r, "municipioED", ComRegiao(m, Numero(r, "anoMunicCompartilhado")))
                     res.Add(r)
                 ElseIf servico.Equals("ComplementacaoFisc", StringComparison.OrdinalIgnoreCase) Then
                     Fiscalizacao(a0)
@@ -250,6 +283,8 @@ Public Module Especiais
                 Next
             Case "getEquipeED"
                 Dim n As Long = Numero(a0, FISCAL)
+                ' frmCarga asks by the operator (codOperSCA, siglaClienteSCA), not by the inspector's number
+                If n = 0 AndAlso TemPreenchido(a0) Then n = Numero(Tabela(FISCAL).FirstOrDefault(Function(x) Confere(x, a0)), FISCAL)
                 Dim ef As XElement = Tabela(EQFISCAL).FirstOrDefault(Function(x) Numero(x, FISCAL) = n AndAlso Vazio(Valor(x, "dthFinalVigencia")))
                 If ef IsNot Nothing Then res.Add(Busca(EQUIPE, Numero(ef, EQUIPE)))
             Case "listaFiscaisDisponiveisParaEquipe"
@@ -259,7 +294,8 @@ Public Module Especiais
             ' ---- inspectors' absences ----
             Case "verificaFiscalAfastado"
                 Dim n As Long = Numero(a0, FISCAL)
-                If Tabela("nroIntAfastFiscal").Any(Function(x) Numero(x, FISCAL) = n AndAlso Numero(x, "tpSituacao") <> 2 AndAlso Vigente(x, "dthInicio", "dthFim")) Then res.Add(Busca(FISCAL, n))
+                ' frmFiscais shows "Sim" (on leave) when nothing comes back: the inspector comes back only when not on leave
+                If Not Tabela("nroIntAfastFiscal").Any(Function(x) Numero(x, FISCAL) = n AndAlso Numero(x, "tpSituacao") <> 2 AndAlso Vigente(x, "dthInicio", "dthFim")) AndAlso Busca(FISCAL, n) IsNot Nothing Then res.Add(Busca(FISCAL, n))
             Case "cancelaAfastamento"
                 Dim r As XElement = Registro("nroIntAfastFiscal", a0)
                 Define(r, "tpSituacao", 2)
@@ -391,7 +427,7 @@ Public Module Especiais
             Case "listaMunicipiosNaoCompartilhadosPorAno"
                 Dim ano As Long = CLng(Val(a1.Value))
                 Dim usados = Tabela(Servicos.Chaves("MunicipioCompartilhado")).Where(Function(x) Numero(x, "anoMunicCompartilhado") = ano).Select(Function(x) Numero(x, "codMunicKgid32")).ToList()
-                res.AddRange(Tabela("k32CodMunic").Where(Function(m) Not usados.Contains(Numero(m, "k32CodMunic"))))
+                res.AddRange(Tabela("k32CodMunic").Where(Function(m) Not usados.Contains(Numero(m, "k32CodMunic"))).Select(Function(m) ComRegiao(m, ano)))
 
             Case Else
                 If Associa(servico, op, args, res) Then Return True
@@ -467,6 +503,20 @@ Public Module Especiais
         Return If(e Is Nothing, Nothing, e.Name.LocalName)
     End Function
 
+    ''' <summary>A copy of a municipality with the region of the year that holds it.</summary>
+    Private Function ComRegiao(ByVal m As XElement, ByVal ano As Long) As XElement
+        Dim c As New XElement(m)
+        Dim cod As Long = Numero(m, "k32CodMunic")
+        Dim r As XElement = Tabela(REGIAO).FirstOrDefault(Function(x) Numero(x, "anoRegiao") = ano AndAlso x.Elements("regiaoMunicipioList").Any(Function(rm) Numero(rm, "codMunicKgid32") = cod))
+        If r IsNot Nothing Then
+            Define(c, REGIAO, Valor(r, REGIAO))
+            Define(c, "codigoRegiao", Valor(r, "codRegiao"))
+            Define(c, "descricaoRegiao", Valor(r, "descricao"))
+            Define(c, "codMunSedeRegiao", Valor(r, "codMunicSede"))
+        End If
+        Return c
+    End Function
+
     ''' <summary>The stored record with the key the argument carries; a fault when there is none.</summary>
     Public Function Registro(ByVal chave As String, ByVal a As XElement) As XElement
         Dim r As XElement = Busca(chave, Numero(a, chave))
@@ -493,6 +543,29 @@ Public Module Especiais
         Dim ini, fim, v As Date
         If Not (Date.TryParse(Valor(filtro, campo), ini) AndAlso Date.TryParse(Valor(filtro, campo & "Final"), fim)) Then Return True
         Return Date.TryParse(Valor(r, campo), v) AndAlso v.Date >= ini.Date AndAlso v.Date <= fim.Date
+    End Function
+
+    ''' <summary>The search fields of pesquisaFiscalizacao that are not stored as such: the municipality
+    ''' (the inspection's, else its provider's), the region holding it, the inspector and the team (the
+    ''' inspection's own or those of its expedients' distribution); the other filled fields as Confere.</summary>
+    Private Function ConferePesquisa(ByVal f As XElement, ByVal filtro As XElement) As Boolean
+        If filtro Is Nothing Then Return True
+        Dim fl As New XElement(filtro)
+        For Each campo In {"codMunicipioPesquisa", REGIAO, "anoRegiao", "nroIntFiscalAuxiliar", EQUIPE}
+            fl.Elements(campo).Remove()
+        Next
+        If Not Confere(f, fl) Then Return False
+        Dim mun As Long = MunicipioDe(f)
+        If Numero(filtro, "codMunicipioPesquisa") <> 0 AndAlso Numero(filtro, "codMunicipioPesquisa") <> mun Then Return False
+        If Numero(filtro, REGIAO) <> 0 Then
+            Dim reg As XElement = Busca(REGIAO, Numero(filtro, REGIAO))
+            If reg Is Nothing OrElse Not reg.Elements("regiaoMunicipioList").Any(Function(l) Numero(l, "codMunicKgid32") = mun) Then Return False
+        End If
+        Dim dist As XElement = f.Element("distribuicaoExpedienteEDOrigemFiscalizacao")
+        Dim fis As Long = Numero(filtro, "nroIntFiscalAuxiliar"), eq As Long = Numero(filtro, EQUIPE)
+        If fis <> 0 AndAlso Numero(f, "nroIntFiscalAuxiliar") <> fis AndAlso Numero(dist, FISCAL) <> fis Then Return False
+        If eq <> 0 AndAlso Numero(f, EQUIPE) <> eq AndAlso Numero(dist, EQUIPE) <> eq Then Return False
+        Return True
     End Function
 
     ''' <summary>An inspection's municipality: its own, else its provider's.</summary>

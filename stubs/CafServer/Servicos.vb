@@ -69,7 +69,7 @@ Public Module Servicos
         {"itemCredenciadoED", "nroIntItemCreden", "nroIntItemCreden"}, {"avaliacaoED", "nroIntAvaliacao", "nroIntAvaliacao"},
         {"midiaED", "nroIntMidia", "nroIntMidia"}, {"criterioFiscalizacaoCredenciadoED", "nroIntCritFiscCreden", "nroIntCritFiscCreden"},
         {"subCriterioFiscED", "nroIntSubCriterioFisc", "nroIntSubCriterioFisc"}, {"credenciadoED", "k200CodCliente", "k200CodCliente"}, {"credenciadoED", "codClienteKgid200", "k200CodCliente"},
-        {"municipioED", "codMunicKgid32", "k32CodMunic"}, {"regionalED", "nroIntRegional", "nroIntRegional"},
+        {"municipioED", "codMunicKgid32", "k32CodMunic"}, {"municipioED", "k200CodMunic", "k32CodMunic"}, {"regionalED", "nroIntRegional", "nroIntRegional"},
         {"tipoProcessoED", "k83TipoProcesso", "k83TipoProcesso"}, {"habServicoED", "codServKgid154", "k154CodServ"},
         {"crdMotivoRetencaoED", "nroIntMotRetencaoCrd", "nroIntMotRetencaoCrd"}, {"crdMotivoLiberacaoED", "nroIntMotLiberacaoCrd", "nroIntMotLiberacaoCrd"}}
 
@@ -94,6 +94,8 @@ Public Module Servicos
     ''' <summary>A copy of a record whose nested records (fiscalED, equipeED …) are filled from
     ''' the store by their key, found inside the nested element or beside it.</summary>
     Public Function Completa(ByVal original As XElement) As XElement
+        ' a record carries its last-change stamp (controlePropriedades.ctrDthAtu), sent back on change
+        If original.Element("controlePropriedades") Is Nothing AndAlso original.Name.LocalName = "r" Then original.Add(New XElement("controlePropriedades", New XElement("ctrDthAtu", Armazem.Texto(Now))))
         Dim r As New XElement(original)
         For i As Integer = 0 To Aninhados.GetUpperBound(0)
             Dim nome As String = Aninhados(i, 0), fk As String = Aninhados(i, 1), chave As String = Aninhados(i, 2)
@@ -103,14 +105,32 @@ Public Module Servicos
             Dim guardado As XElement = Armazem.Tabela(chave).FirstOrDefault(Function(x) Armazem.Valor(x, chave) = v)
             If guardado Is Nothing OrElse guardado Is original OrElse guardado.Elements().All(Function(e) Armazem.Valor(r, e.Name.LocalName) = e.Value) Then Continue For
             If aninhado Is Nothing Then
-                r.Add(New XElement(nome, guardado.Nodes()))
+                r.Add(New XElement(nome, If(nome = "credenciadoED", Completa(guardado), guardado).Nodes()))
             Else
                 For Each campo In guardado.Elements()
                     If aninhado.Element(campo.Name) Is Nothing Then aninhado.Add(New XElement(campo))
                 Next
             End If
         Next
+        ' a criterion or item names its provider type (descricaoTipoCredenciado) from the type's code
+        If Not Armazem.Vazio(Armazem.Valor(r, "codTipoCredenciado")) AndAlso Armazem.Vazio(Armazem.Valor(r, "descricaoTipoCredenciado")) Then Armazem.Define(r, "descricaoTipoCredenciado", Armazem.Valor(Armazem.Busca("codTipoCredenciado", Armazem.Numero(r, "codTipoCredenciado")), "descricao"))
         If r.Element("gruposFiscalizados") IsNot Nothing Then Fiscalizacoes.PreencheAvaliacoes(r)
+        ' a region is shown as "seat municipality - region code"
+        If r.Element("codRegiao") IsNot Nothing AndAlso r.Element("codMunicSede") IsNot Nothing Then Armazem.Define(r, "nomeMunicSedeECodRegiao", Armazem.Valor(Armazem.Busca("k32CodMunic", Armazem.Numero(r, "codMunicSede")), "k32NomeMunic") & " - " & Armazem.Valor(r, "codRegiao"))
+        ' and its regional office is that of its seat municipality (the summary reports' filter)
+        Dim regional As XElement = If(r.Element("codRegiao") Is Nothing, Nothing, Armazem.Busca("nroIntRegional", Armazem.Numero(Armazem.Busca("k32CodMunic", Armazem.Numero(r, "codMunicSede")), "k32RegionalAdm")))
+        If regional IsNot Nothing Then Armazem.Define(r, "nroIntRegional", Armazem.Valor(regional, "nroIntRegional")) : Armazem.Define(r, "codEDesc", Armazem.Valor(regional, "codEDesc"))
+        ' a municipality carries its region of the current year (the region's code, its seat)
+        For Each m In r.DescendantsAndSelf("municipioED").Where(Function(x) Not Armazem.Vazio(Armazem.Valor(x, "k32CodMunic"))).ToList()
+            Dim cod As String = Armazem.Valor(m, "k32CodMunic")
+            Dim reg As XElement = Armazem.Tabela("nroIntRegiao").FirstOrDefault(Function(x) Armazem.Numero(x, "anoRegiao") = Now.Year AndAlso x.Elements("regiaoMunicipioList").Any(Function(l) Armazem.Valor(l, "codMunicKgid32") = cod))
+            If reg Is Nothing Then Continue For
+            Armazem.Define(m, "nroIntRegiao", Armazem.Valor(reg, "nroIntRegiao"))
+            Armazem.Define(m, "codigoRegiao", Armazem.Valor(reg, "codRegiao"))
+            Armazem.Define(m, "descricaoRegiao", Armazem.Valor(reg, "descricao"))
+            Armazem.Define(m, "codMunSedeRegiao", Armazem.Valor(reg, "codMunicSede"))
+            Armazem.Define(m, "nomeMunicipioSede", Armazem.Valor(Armazem.Busca("k32CodMunic", Armazem.Numero(reg, "codMunicSede")), "k32NomeMunic"))
+        Next
         If Armazem.Tabela("nroIntComplementacaoFisc").Contains(original) Then
             ' a complementation lists the media attached to it
             Dim n As Long = Armazem.Numero(original, "nroIntComplementacaoFisc")
@@ -185,6 +205,9 @@ Public Module Servicos
         ' a destination or medium sent with its evaluation only also gets the evaluation's inspection
         Dim aval As XElement = Armazem.Busca("nroIntAvaliacao", Armazem.Numero(r, "nroIntAvaliacao"))
         If aval IsNot Nothing AndAlso chave <> "nroIntAvaliacao" AndAlso Armazem.Numero(r, "nroIntFiscalizacao") = 0 Then Armazem.Define(r, "nroIntFiscalizacao", Armazem.Valor(aval, "nroIntFiscalizacao"))
+        ' a medium sent with its complementation only also gets the complementation's inspection
+        Dim compl As XElement = Armazem.Busca("nroIntComplementacaoFisc", Armazem.Numero(r, "nroIntComplementacaoFisc"))
+        If compl IsNot Nothing AndAlso chave <> "nroIntComplementacaoFisc" AndAlso Armazem.Numero(r, "nroIntFiscalizacao") = 0 Then Armazem.Define(r, "nroIntFiscalizacao", Armazem.Valor(compl, "nroIntFiscalizacao"))
         Armazem.Define(r, chave, Armazem.ProximoNumero(chave))
         Armazem.Tabela(chave).Add(r)
         Return r

@@ -5,6 +5,8 @@
 Public Module Programa
 
     Public Sub Main(ByVal args As String())
+        ' The framework runs in Portuguese (Brazil): the module reads typed dates as dd/MM/yyyy.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Application.EnableVisualStyles()
         Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
         AddHandler Application.ThreadException, AddressOf ErroNaoTratado

@@ -94,6 +94,10 @@ Public Class frmPrincipal
             AddHandler oItem.Click, AddressOf ItemClicado
             oPai.DropDownItems.Add(oItem)
         Next
+        ' The framework's own entry to an inspection's forms (Geral.AbrirFormBase), e.g. one loaded offline.
+        Dim mnuFormBase As New ToolStripMenuItem("Abrir formulários de uma fiscalização...")
+        AddHandler mnuFormBase.Click, AddressOf AbreFormBase
+        Acha(mnuPrincipal.Items, "&Off-line").DropDownItems.Add(mnuFormBase)
         Dim mnuJanela As New ToolStripMenuItem("&Janela")
         Dim mnuSair As New ToolStripMenuItem("Sair")
         AddHandler mnuSair.Click, Sub() Me.Close()
@@ -101,6 +105,13 @@ Public Class frmPrincipal
         mnuJanela.DropDownItems.Add(New ToolStripSeparator)
         mnuPrincipal.Items.Add(mnuJanela)
         mnuPrincipal.MdiWindowListItem = mnuJanela
+    End Sub
+
+    Private Sub AbreFormBase(ByVal sender As Object, ByVal e As EventArgs)
+        Dim sNumero As String = InputBox("Número interno da fiscalização:", "Abrir formulários")
+        If sNumero.Trim() = "" Then Exit Sub
+        Console.WriteLine("[Host] AbrirFormBase " & sNumero)
+        If IsNumeric(sNumero) Then moGeral.AbrirFormBase(CLng(sNumero)) Else PRD1LibNET.CFunGen.TrataErro("Informe o número interno da fiscalização.")
     End Sub
 
     ''' <summary>The menu entry with this caption in the given list, added when missing.</summary>

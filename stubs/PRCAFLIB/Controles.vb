@@ -127,6 +127,8 @@ Public Class prTipoCredenciado
         Controls.Add(Label1)
         Controls.Add(cmbTipoCredenciado)
         If LicenseManager.UsageMode = LicenseUsageMode.Designtime Then Exit Sub
+        ' index 0 is the empty choice: the callers select the types by position from 1
+        cmbTipoCredenciado.Items.Add(New ItemTipoCredenciado With {.Descricao = ""})
         For Each i In DominioGDD.Itens("TIPO_CREDENCIADO")
             cmbTipoCredenciado.Items.Add(New ItemTipoCredenciado With {.CodigoTpCredenciado = i.Key, .Descricao = i.Value})
         Next

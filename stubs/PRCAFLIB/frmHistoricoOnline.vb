@@ -18,6 +18,7 @@ Public Class frmHistoricoOnline
         Next
         Controls.Add(dgvPenalidades)
         AutoScroll = True
+        Size = New Size(630, 400)
     End Sub
 
     Public Sub New(ByVal fiscalizacaoED As FiscalizacaoWS.fiscalizacaoED)

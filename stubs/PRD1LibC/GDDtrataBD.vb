@@ -215,9 +215,24 @@ Public Class _GDDtrataBD
         End Get
     End Property
 
-    ''' <summary>Transactions of the local base: not available here.</summary>
+    Private moConexaoTrans As OleDb.OleDbConnection
+    Private moTransacao As OleDb.OleDbTransaction
+
+    ''' <summary>
+    ''' Transactions of the local Access base, opened through OleDb with the program's StringConexao
+    ''' setting. Mono has no OleDb: BeginTrans stops there (NotImplementedException); Commit/Rollback
+    ''' without an open transaction do nothing.
+    ''' </summary>
     Public Sub ExecTrans(ByVal eTrans As enDAOTransaction)
-        Throw New PRBaseLocalIndisponivelException("transação (" & eTrans.ToString & ")")
+        If eTrans = enDAOTransaction.BeginTrans Then
+            moConexaoTrans = New OleDb.OleDbConnection(Configuration.ConfigurationManager.AppSettings("StringConexao"))
+            moConexaoTrans.Open()
+            moTransacao = moConexaoTrans.BeginTransaction()
+        ElseIf moTransacao IsNot Nothing Then
+            If eTrans = enDAOTransaction.CommitTrans Then moTransacao.Commit() Else moTransacao.Rollback()
+            moTransacao = Nothing
+            moConexaoTrans.Close()
+        End If
     End Sub
 
     ''' <summary>The local Access base of the module; every operation on it says it is not available.</summary>

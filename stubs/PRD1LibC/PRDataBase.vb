@@ -1,6 +1,7 @@
 ' Stand-in for the framework's PRD1LibC access to the module's local Access database (PRDataBase,
 ' PRRecordSet). There is no Access engine here and Mono has no OleDb, and this stand-in has no SQL
-' engine of its own: every query or command says clearly that the local database is not available.
+' engine of its own: every query or command says clearly that the local database is not available,
+' except plain reads of the central base's reference tables kept in Dominios.xml (<Tabela>).
 
 Public Enum prTipoPRRecordset
     prForwardOnly = 0
@@ -50,7 +51,25 @@ Public Class PRDataBase
     End Property
 
     Public Function OpenPRRecordSet(ByVal sSQL As String, Optional ByVal oTipo As Object = Nothing, Optional ByVal oOpcoes As Object = Nothing, Optional ByVal oTrava As Object = Nothing) As PRRecordSet
-        Throw New PRBaseLocalIndisponivelException(sSQL)
+        ' Only the central base's reference tables listed in Dominios.xml (<Tabela>) can be read.
+        Dim m = System.Text.RegularExpressions.Regex.Match(sSQL, "^\s*SELECT\s+\*\s+FROM\s+(\w+)(?:\s+WHERE\s+(\w+)\s*=\s*'?([^'\s]*)'?)?(?:\s+ORDER\s+BY\s+(\w+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        Dim oNo As System.Xml.XmlElement = If(m.Success, DadosDominio.Documento.SelectSingleNode("/Dominios/Tabela[@nome='" & m.Groups(1).Value.ToUpperInvariant() & "']"), Nothing)
+        If oNo Is Nothing Then Throw New PRBaseLocalIndisponivelException(sSQL)
+        Dim oTabela As New DataTable(m.Groups(1).Value)
+        Dim lsLinhas As List(Of System.Xml.XmlElement) = oNo.SelectNodes("Linha").Cast(Of System.Xml.XmlElement)().ToList()
+        If m.Groups(4).Success Then lsLinhas = lsLinhas.OrderBy(Function(l) Val(l.GetAttribute(m.Groups(4).Value))).ToList()
+        For Each oAtr As System.Xml.XmlAttribute In lsLinhas.SelectMany(Function(l) l.Attributes.Cast(Of System.Xml.XmlAttribute)())
+            If Not oTabela.Columns.Contains(oAtr.Name) Then oTabela.Columns.Add(oAtr.Name, GetType(String))
+        Next
+        For Each oLinha As System.Xml.XmlElement In lsLinhas
+            If m.Groups(2).Success AndAlso oLinha.GetAttribute(m.Groups(2).Value) <> m.Groups(3).Value Then Continue For
+            Dim oRow As DataRow = oTabela.NewRow()
+            For Each oAtr As System.Xml.XmlAttribute In oLinha.Attributes
+                oRow(oAtr.Name) = oAtr.Value
+            Next
+            oTabela.Rows.Add(oRow)
+        Next
+        Return New PRRecordSet(oTabela)
     End Function
 
     Public Sub Execute(ByVal sSQL As String, Optional ByVal oOpcoes As Object = Nothing)
@@ -86,7 +105,7 @@ End Class
 
 ''' <summary>
 ''' A record set over rows held in memory (a DataTable), with the DAO-style cursor the callers use.
-''' PRDataBase never hands one out here, since there is no local base to read from.
+''' PRDataBase hands one out only for the reference tables of Dominios.xml.
 ''' </summary>
 Public Class PRRecordSet
 

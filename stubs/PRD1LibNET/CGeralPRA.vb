@@ -295,8 +295,9 @@ Public Class CGeralPRA
         End If
     End Sub
 
-    ''' <summary>The automation object of another framework module; only this module is loaded here, so Nothing.</summary>
+    ''' <summary>The automation object of another framework module: the user-administration stand-in for "PRASCA"; no other module is loaded here, so Nothing.</summary>
     Public Overridable Function PegaAutoModulo(ByVal sModulo As String) As Object
+        If String.Equals(Trim(sModulo), "PRASCA", StringComparison.OrdinalIgnoreCase) Then Return New CAutoModuloSCA
         Return Nothing
     End Function
 End Class

@@ -215,9 +215,17 @@ Public Class prCombo
         Arruma()
     End Sub
 
+    ''' <summary>Places the parts again after a layout (scaling moves them after ScaleControl runs).</summary>
+    Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+        MyBase.OnLayout(e)
+        Arruma()
+    End Sub
+
     Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+        ' Mono may call this more than once for one scaling: follow the width actually applied.
+        Dim iLarguraAntes As Integer = Width
         MyBase.ScaleControl(factor, specified)
-        miLeftControl = CInt(miLeftControl * factor.Width)
+        If iLarguraAntes > 0 Then miLeftControl = CInt(miLeftControl * Width / iLarguraAntes)
         Arruma()
     End Sub
 

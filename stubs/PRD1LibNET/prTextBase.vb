@@ -123,9 +123,17 @@ Public Class prTextBase
         Arruma()
     End Sub
 
+    ''' <summary>Places the parts again after a layout (scaling moves them after ScaleControl runs).</summary>
+    Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+        MyBase.OnLayout(e)
+        Arruma()
+    End Sub
+
     Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+        ' Mono may call this more than once for one scaling: follow the width actually applied.
+        Dim iLarguraAntes As Integer = Width
         MyBase.ScaleControl(factor, specified)
-        miLeftControl = CInt(miLeftControl * factor.Width)
+        If iLarguraAntes > 0 Then miLeftControl = CInt(miLeftControl * Width / iLarguraAntes)
         Arruma()
     End Sub
 
@@ -347,7 +355,8 @@ Public Class prTextBase
             Case enTipo.Numerico
                 If Not Char.IsDigit(e.KeyChar) AndAlso Not (VlrMaxDecimais > 0 AndAlso (e.KeyChar = ","c OrElse e.KeyChar = "."c)) Then e.Handled = True
             Case enTipo.Alfanumerico
-                If Not Char.IsLetterOrDigit(e.KeyChar) Then e.Handled = True
+                ' free text (frmConclusao's description): letters, digits, spaces and punctuation
+                If Not (Char.IsLetterOrDigit(e.KeyChar) OrElse Char.IsWhiteSpace(e.KeyChar) OrElse Char.IsPunctuation(e.KeyChar)) Then e.Handled = True
             Case enTipo.DataHoraBox
                 If Not Char.IsDigit(e.KeyChar) AndAlso "/: ".IndexOf(e.KeyChar) < 0 Then e.Handled = True
         End Select

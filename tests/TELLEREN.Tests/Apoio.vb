@@ -58,14 +58,13 @@ Public Module Apoio
 
     ''' <summary>A click on a button (or any control), through its own OnClick.</summary>
     Public Sub Clica(ByVal c As Control)
+        ' No DoEvents here: inside a modal dialog it would take the message that ends the dialog.
         Chama(c, "OnClick", EventArgs.Empty)
-        Application.DoEvents()
     End Sub
 
     ''' <summary>A click on an item of a prLista side menu (honours Enabled, as the button does).</summary>
     Public Sub Clica(ByVal lista As prLista, ByVal sItem As String)
         Chama(lista, "ExecutaItem", lista.ItemMenu(sItem))
-        Application.DoEvents()
     End Sub
 
     ''' <summary>The Localizar button of a prLista's criteria area.</summary>
@@ -96,6 +95,7 @@ Public Class Dialogos
     Public ReadOnly Vistos As New List(Of String)
     Public ReadOnly Mensagens As New List(Of String)
     Public ReadOnly Relatorios As New List(Of String)
+    Public ReadOnly Falhas As New List(Of String)
 
     Public Sub New(ByVal ParamArray acoes() As Action(Of Form))
         moFila = New Queue(Of Action(Of Form))(acoes)
@@ -130,7 +130,19 @@ Public Class Dialogos
             Exit Sub
         End If
         Dim a As Action(Of Form) = moFila.Dequeue
-        oModal.BeginInvoke(Sub() a(oModal))
+        oModal.BeginInvoke(Sub()
+                               Try
+                                   a(oModal)
+                                   If Not oModal.IsDisposed AndAlso oModal.Visible AndAlso oModal.DialogResult = DialogResult.None Then
+                                       Falhas.Add(oModal.GetType.Name & " ficou aberto depois do passo do teste")
+                                       oModal.DialogResult = DialogResult.Cancel
+                                   End If
+                               Catch ex As Exception
+                                   ' A failed step (or assertion) closes the dialog, so the test ends and reports it.
+                                   Falhas.Add(oModal.GetType.Name & ": " & ex.ToString)
+                                   If Not oModal.IsDisposed Then oModal.DialogResult = DialogResult.Cancel
+                               End Try
+                           End Sub)
     End Sub
 
     ''' <summary>The plain listing of a report preview.</summary>
@@ -157,6 +169,9 @@ Public Class Dialogos
     Public Sub Dispose() Implements IDisposable.Dispose
         moTimer.Stop()
         moTimer.Dispose()
+        ' What the user would have seen go wrong at the dialogs fails the test.
+        Assert.True(Falhas.Count = 0, String.Join(vbLf, Falhas))
+        Assert.True(Inesperados.Count = 0, "Diálogo inesperado: " & String.Join(vbLf, Inesperados))
     End Sub
 End Class
 
@@ -208,7 +223,15 @@ Public Module Apoio3
     Public Sub Preenche(ByVal c As Control)
         For Each filho As Control In c.Controls
             If Not filho.Visible OrElse Not filho.Enabled Then Continue For
-            If TypeOf filho Is ComboBox Then
+            If TypeOf filho Is prCombo Then
+                Dim pc As prCombo = CType(filho, prCombo)
+                If pc.SelectedIndex < 0 OrElse Trim(pc.Text) = "" Then
+                    For i As Integer = 0 To pc.ListCount - 1
+                        pc.SelectedIndex = i
+                        If Trim(pc.Text) <> "" Then Exit For
+                    Next
+                End If
+            ElseIf TypeOf filho Is ComboBox Then
                 Dim cmb As ComboBox = CType(filho, ComboBox)
                 If cmb.SelectedIndex < 0 Then
                     For i As Integer = 0 To cmb.Items.Count - 1
@@ -230,11 +253,11 @@ Public Module Apoio3
         For i As Integer = 0 To cmb.Items.Count - 1
             If cmb.GetItemText(cmb.Items(i)).StartsWith(sTexto, StringComparison.OrdinalIgnoreCase) Then
                 cmb.SelectedIndex = i
-                Application.DoEvents()
                 Exit Sub
             End If
         Next
-        Throw New ArgumentException("'" & sTexto & "' não está na lista " & cmb.Name)
+        Throw New ArgumentException("'" & sTexto & "' não está na lista " & cmb.Name & ": " &
+                                    String.Join(" | ", cmb.Items.Cast(Of Object).Select(Function(o) cmb.GetItemText(o))))
     End Sub
 
     ''' <summary>The inner ComboBox of a prCombo or a CAF selection control.</summary>

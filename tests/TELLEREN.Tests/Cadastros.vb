@@ -33,7 +33,8 @@ Public Class Cadastros
         Dim g As Geral = Sessao(True)
         Assert.True(PRCAFLIB.CCafGen.Logado())
         Using c As New Console2
-            For Each s As String In MenusComTela
+            ' mnuAtualizacaoOnline reads the local base when it opens (job 26), so it is left out here.
+            For Each s As String In MenusComTela.Where(Function(m) m <> "mnuAtualizacaoOnline")
                 Assert.True(g.HabilitarItemMenu(s), s)
                 Dim f As Form = TryCast(g.MenuClicado(s), Form)
                 Assert.True(f IsNot Nothing, s & " não deu tela")
@@ -128,8 +129,8 @@ Public Class Cadastros
 
     <Fact>
     Public Sub J12_MotivoCancelamento_EditaPelaLista()
-        Dim oRN As New MotivoCancFiscalizacaoRN
         Dim g As Geral = Sessao(True)
+        Dim oRN As New MotivoCancFiscalizacaoRN
         Dim oNovo = oRN.inclui(New MotivoCancelamentoFiscalizacaoWS.motivoCancelamentoFiscalizacaoED With {.descricao = "Antes " & Sufixo()})
         Dim f As Form = Abre(g, "mnuMotivoCancelFisc")
         Dim lista As prLista = CType(Ctl(f, "PrLista"), prLista)

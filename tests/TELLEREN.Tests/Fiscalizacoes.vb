@@ -61,7 +61,6 @@ Public Class Fiscalizacoes
                     ' frmAberturaFiscalizacaoNova: team, region, municipality, search, one provider, OK.
                     Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
                     CType(Ctl(dlg, "cmbRegiao"), ComboBox).SelectedIndex = 0
-                    Application.DoEvents()
                     Dim cmbMun As ComboBox = CType(Ctl(dlg, "cmbMunicipio"), ComboBox)
                     cmbMun.SelectedIndex = Enumerable.Range(0, cmbMun.Items.Count).First(Function(i) cmbMun.GetItemText(cmbMun.Items(i)).Contains("PORTO ALEGRE"))
                     Clica(Ctl(dlg, "btnLocalizar"))
@@ -134,6 +133,7 @@ Public Class Fiscalizacoes
         Dim oFisc = NovaFiscalizacao()
         Using c As New Console2
             g.AbrirFormBase(oFisc.nroIntFiscalizacao)
+            Assert.False(c.Erros, c.Texto)
             Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
             Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
             Dim nos As New List(Of TreeNode)

@@ -7,6 +7,12 @@ Public Module DadosEncerrados
     Public Function FiscalizacaoEncerrada() As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim oFisc = NovaFiscalizacao()
         Dim ws As New OWS.FiscalizacaoOnlineRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("FiscalizacaoOnline"))
+        ' Started today, every criterion evaluated (result 1), as the inspector's forms leave it.
+        ws.alteraDataInicioDaFiscalizacaoCoordenador(New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True,
+            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
+            .dthInicio = Date.Today, .dthInicioSpecified = True})
+        Dim avals = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})
+        ws.alteraListaTipoGrauTipoResultadoCoordenador(avals.Select(Function(a) New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 1, .nroIntTipoResultadoSpecified = True}).ToArray)
         ws.encerraFiscalizacaoCoordenador(New OWS.encerraFiscalizacaoCoordenadorRequest(
             New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True},
             New OWS.credenciadoProfissionalED With {.k205Nome = "RESPONSAVEL TESTE"}))
@@ -47,9 +53,9 @@ Public Class Relatorios
         Dim f As Form = Abre(g, "mnuRelResumoGeralFisc")
         Using c As New Console2, d As New Dialogos()
             Clica(Ctl(f, "btnImprimir"))
-            Assert.Contains("Ano deve ser informado.", c.Texto)
+            Assert.Contains("Tipo de Fiscalização deve ser informada.", c.Texto)
             Ctl(f, "txtAno").Text = CStr(Date.Now.Year)
-            Combo(Ctl(f, "prTpFisc")).SelectedIndex = 0
+            Preenche(Ctl(f, "prTpFisc"))
             Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
             Clica(Ctl(f, "btnImprimir"))
             d.ColheRelatoriosAbertos()
@@ -69,6 +75,10 @@ Public Class Relatorios
         Using c As New Console2, d As New Dialogos()
             Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
             Clica(Ctl(f, "btnLocalizar"))
+            Assert.Contains("Período inicial deve ser informado", c.Texto)
+            Ctl(f, "txtPeriodoInicial").Text = "01/01/" & Date.Now.Year
+            Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
+            Clica(Ctl(f, "btnLocalizar"))
             Dim tree As TreeView = CType(Ctl(f, "treeEstrutura"), TreeView)
             Dim nos As New List(Of TreeNode)
             Dim visita As Action(Of TreeNodeCollection) = Nothing
@@ -80,10 +90,6 @@ Public Class Relatorios
                      End Sub
             visita(tree.Nodes)
             tree.SelectedNode = nos.First(Function(n) n.Text = CriterioCRVA)
-            Clica(Ctl(f, "btnImprimir"))
-            Assert.Contains("Período inicial deve ser informado", c.Texto)
-            Ctl(f, "txtPeriodoInicial").Text = "01/01/" & Date.Now.Year
-            Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
             Clica(Ctl(f, "btnImprimir"))
             d.ColheRelatoriosAbertos()
             Assert.False(c.Erros, c.Texto)

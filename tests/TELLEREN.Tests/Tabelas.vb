@@ -160,7 +160,7 @@ Public Class Tabelas
         Using c As New Console2
             Clica(Ctl(f, "btnLocalizar"))
             Assert.Contains("Selecione um tipo de credenciado.", c.Texto)
-            Escolhe(Combo(Ctl(f, "prTpCreden")), "D")
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "CRD")
             Clica(Ctl(f, "btnLocalizar"))
             Assert.False(c.Erros, c.Texto)
         End Using
@@ -186,7 +186,6 @@ Public Class Tabelas
                 Sub(dlg)
                     OK(Botoes(dlg))
                     Combo(Ctl(dlg, "cmbAno")).SelectedIndex = 0
-                    Application.DoEvents()
                     Dim cmb As ComboBox = CType(Ctl(dlg, "cmbMunicipio"), ComboBox)
                     cmb.SelectedIndex = cmb.Items.Count - 1
                     iCodMunic = CInt(cmb.SelectedItem.k32CodMunic)
@@ -211,12 +210,12 @@ Public Class Tabelas
         Using c As New Console2, d As New Dialogos(
                 Sub(dlg)
                     Combo(Ctl(dlg, "cmbAno")).SelectedIndex = 1
-                    Application.DoEvents()
                     Ctl(dlg, "txtCodigo").Text = CStr(iCodigo)
                     Ctl(dlg, "txtDescricao").Text = "REGIAO " & iCodigo
                     OK(Botoes(dlg))
                     Dim dgv As DataGridView = CType(Ctl(dlg, "dgvMunicipios"), DataGridView)
                     sSede = CStr(dgv.Rows(0).Cells("nomeMunicipio").Value)
+                    Assert.False(String.IsNullOrEmpty(sSede), "os municípios disponíveis para a região vieram sem nome")
                     Escolhe(Combo(Ctl(dlg, "cmbMunicipioSede")), sSede)
                     OK(Botoes(dlg))
                     dgv.ClearSelection()
