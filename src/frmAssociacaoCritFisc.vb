@@ -425,10 +425,10 @@ Public Class frmAssociacaoCritFisc
                 If Me.dgvAssociados.SelectedRows.Count > 0 Then
                     If Not Me.dgvAssociados("ajudaAssociado", Me.dgvAssociados.SelectedRows(0).Index) Is Nothing Then
                         Me.txtAjuda.Text = Me.dgvAssociados.Item("ajudaAssociado", Me.dgvAssociados.SelectedRows(0).Index).Value()
-                        ' Column lookup by name ignores case, so "DescricaoAssociado" finds
-                        ' descricaoAssociado. With several rows selected, only the first one's
+                        ' Column lookup by name is case-sensitive on Mono, so the name is spelt as the
+                        ' column is (descricaoAssociado). With several rows selected, only the first one's
                         ' help is shown.
-                        Me.txtTituloAjuda.Text = "Ajuda de " & Me.dgvAssociados.Item("DescricaoAssociado", Me.dgvAssociados.SelectedRows(0).Index).Value & " em " & Me.lblCriterioFisc.Text
+                        Me.txtTituloAjuda.Text = "Ajuda de " & Me.dgvAssociados.Item("descricaoAssociado", Me.dgvAssociados.SelectedRows(0).Index).Value & " em " & Me.lblCriterioFisc.Text
                     End If
                     If Not Me.dgvDisponiveis.SelectedRows Is Nothing Then
                         Dim row As DataGridViewRow

@@ -129,6 +129,8 @@ Public Class frmMotivoCancelamentoLista
             ' A row is added only when the insert form reports success.
             If form.CarregaForm(obj, "I") Then
                 Me.PrLista.AddElemento(obj, False)
+                ' The new row may be the first: Edit and Delete follow the row count.
+                habilitaBotoes()
             End If
 
         Catch ex As Exception

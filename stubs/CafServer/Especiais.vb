@@ -149,7 +149,17 @@ Public Module Especiais
                 res.Add(If(pend Is Nothing, "", "O credenciado possui complementação pendente na fiscalização " & Valor(Busca(FISC, Numero(pend, FISC)), "codAnoSeq") & ". Deseja continuar?"))
             Case "listaPorFiscalizacao"
                 Dim n As Long = Numero(a1, FISC)
-                res.AddRange(Tabela(DESTINO).Where(Function(d) DaFiscalizacao(d, n) AndAlso Confere(d, a0)))
+                Dim f As XElement = Busca(FISC, n)
+                For Each d In Tabela(DESTINO).Where(Function(x) DaFiscalizacao(x, n) AndAlso Confere(x, a0))
+                    ' each with the group, item and criterion of its evaluation, as the lists show them
+                    Dim r As New XElement(d)
+                    Dim av As XElement = Busca(AVALIACAO, Numero(d, AVALIACAO))
+                    Dim it As XElement = If(f Is Nothing, Nothing, f.Elements("gruposFiscalizados").Elements("itensFiscalizados").FirstOrDefault(Function(i) Numero(i, "nroIntItemFiscalizado") = Numero(av, "nroIntItemFiscalizado")))
+                    Define(r, "descricaoGrupoFiscalizado", If(it Is Nothing, "", Valor(it.Parent, "nomeGrupoFiscalizado")))
+                    Define(r, "descricaoItemFiscalizado", If(Valor(it, "descricao"), ""))
+                    Define(r, "descricaoCriterio", If(Valor(Busca("nroIntCritFiscCreden", Numero(av, "nroIntCritFiscCreden")), "descricao"), ""))
+                    res.Add(r)
+                Next
             Case "consultaDestinoPorTipo"
                 ' the destination of the given type (enum PENDENCIA, APONTAMENTO, INFRACAO, RELATORIO = types 1 to 4)
                 ' on the inspection's evaluation of the criterion
@@ -219,6 +229,11 @@ Public Module Especiais
                     Dim r As XElement = Servicos.Inclui(Servicos.Chaves(servico), a0)
                     Dim g As XElement = Tabela(gdd).FirstOrDefault(Function(x) Numero(x, gdd) = Numero(r, gdd))
                     If Vazio(Valor(r, "descricao")) AndAlso g IsNot Nothing Then Define(r, "descricao", Valor(g, "descricao"))
+                    res.Add(r)
+                ElseIf servico.Equals("ItemCredenciado", StringComparison.OrdinalIgnoreCase) Then
+                    ' a new item starts active (its screen sends no situation)
+                    Dim r As XElement = Servicos.Inclui(Servicos.Chaves(servico), a0)
+                    If Vazio(Valor(r, "tpSituacao")) Then Define(r, "tpSituacao", 1)
                     res.Add(r)
                 ElseIf servico.Equals("MunicipioCompartilhado", StringComparison.OrdinalIgnoreCase) Then
                     ' the shared municipality keeps its municipality with the region of that year
@@ -462,7 +477,10 @@ Public Module Especiais
         Dim a0 As XElement = args.ElementAtOrDefault(0)
         If op = "listaCriteriosSemItem" Then
             Dim ligados = links.Select(Function(x) Numero(x, campoItem)).ToList()
-            res.AddRange(Armazem.Pagina(Tabela(campoItem).Where(Function(c) Not ligados.Contains(Numero(c, campoItem)) AndAlso Confere(c, a0)), args.ElementAtOrDefault(1)))
+            ' the item sent along (itemCredenciadoED) is the one asking, not a filter
+            Dim filtro As New XElement(a0)
+            filtro.Elements("itemCredenciadoED").Remove()
+            res.AddRange(Armazem.Pagina(Tabela(campoItem).Where(Function(c) Not ligados.Contains(Numero(c, campoItem)) AndAlso Confere(c, filtro)), args.ElementAtOrDefault(1)))
             Return True
         End If
         Dim campoDono As String = DonoDe(a0, campoItem)
@@ -475,6 +493,13 @@ Public Module Especiais
                 Define(link, campoDono, dono)
                 links.Add(link)
             Next
+            ' a criterion associated with an item belongs to it (nroIntItemCreden, shown as itemCredenciadoED)
+            If campoItem = "nroIntCritFiscCreden" AndAlso campoDono = "nroIntItemCreden" Then
+                For Each c In Tabela(campoItem)
+                    If Valor(c, campoDono) = dono Then Define(c, campoDono, Nothing)
+                    If links.Any(Function(x) Valor(x, campoDono) = dono AndAlso Valor(x, campoItem) = Valor(c, campoItem)) Then Define(c, campoDono, dono)
+                Next
+            End If
             Return True
         End If
         Dim meus = links.Where(Function(x) Valor(x, campoDono) = dono).ToList()

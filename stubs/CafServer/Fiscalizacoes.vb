@@ -18,7 +18,9 @@ Public Module Fiscalizacoes
                         ((tpCreden <> 0 AndAlso (Numero(i, "tpCredenKgid213") = tpCreden OrElse Numero(i, "codTipoCredenciado") = tpCreden)) OrElse
                          (tpProfis <> 0 AndAlso Numero(i, "tpProfisKgid206") = tpProfis)))
         For Each item In itens
-            Dim nomeGrupo As String = If(Vazio(Valor(item, "grupo")), "Verificações", Valor(item, "grupo"))
+            ' provider items are inspected in the group "Verificações" (the item's own generic group is a
+            ' category; the reports take any other group for a process group, Modulo.5/6/7/8)
+            Dim nomeGrupo As String = "Verificações"
             Dim selItem As XElement = Nothing
             If selecao IsNot Nothing AndAlso selecao.Elements("gruposFiscalizados").Any() Then
                 selItem = selecao.Elements("gruposFiscalizados").Where(Function(g) Valor(g, "nomeGrupoFiscalizado") = nomeGrupo).

@@ -112,8 +112,12 @@ Public Module Servicos
                 Next
             End If
         Next
-        ' a criterion or item names its provider type (descricaoTipoCredenciado) from the type's code
-        If Not Armazem.Vazio(Armazem.Valor(r, "codTipoCredenciado")) AndAlso Armazem.Vazio(Armazem.Valor(r, "descricaoTipoCredenciado")) Then Armazem.Define(r, "descricaoTipoCredenciado", Armazem.Valor(Armazem.Busca("codTipoCredenciado", Armazem.Numero(r, "codTipoCredenciado")), "descricao"))
+        ' a criterion or item names its provider type (descricaoTipoCredenciado) from the type's code (or tpCreden/tpProfis)
+        Dim tipo As String = {"codTipoCredenciado", "tpCredenKgid213", "tpProfisKgid206"}.FirstOrDefault(Function(c) Not Armazem.Vazio(Armazem.Valor(r, c)))
+        If tipo IsNot Nothing AndAlso Armazem.Vazio(Armazem.Valor(r, "codTipoCredenciado")) Then Armazem.Define(r, "codTipoCredenciado", Armazem.Valor(r, tipo))
+        If tipo IsNot Nothing AndAlso Armazem.Vazio(Armazem.Valor(r, "descricaoTipoCredenciado")) Then Armazem.Define(r, "descricaoTipoCredenciado", Armazem.Valor(Armazem.Busca("codTipoCredenciado", Armazem.Numero(r, tipo)), "descricao"))
+        ' and an item its generic group (grupo) from the group's code
+        If Not Armazem.Vazio(Armazem.Valor(r, "codGddGrupoGenerico")) AndAlso Armazem.Vazio(Armazem.Valor(r, "grupo")) Then Armazem.Define(r, "grupo", Armazem.Valor(Armazem.Busca("codGddGrupoGenerico", Armazem.Numero(r, "codGddGrupoGenerico")), "descricao"))
         If r.Element("gruposFiscalizados") IsNot Nothing Then Fiscalizacoes.PreencheAvaliacoes(r)
         ' a region is shown as "seat municipality - region code"
         If r.Element("codRegiao") IsNot Nothing AndAlso r.Element("codMunicSede") IsNot Nothing Then Armazem.Define(r, "nomeMunicSedeECodRegiao", Armazem.Valor(Armazem.Busca("k32CodMunic", Armazem.Numero(r, "codMunicSede")), "k32NomeMunic") & " - " & Armazem.Valor(r, "codRegiao"))

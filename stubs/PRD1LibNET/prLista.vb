@@ -800,7 +800,13 @@ Public Class prLista
     End Sub
 
     Private Sub btnLimpar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLimpar.Click
-        For Each ctl As Control In Controls
+        LimpaCriterios(If(Parent, CType(Me, Control)))
+        LimpaLista()
+    End Sub
+
+    ''' <summary>Clears the criteria: the list's own and those the form placed beside it, inside user controls too.</summary>
+    Private Sub LimpaCriterios(ByVal pai As Control)
+        For Each ctl As Control In pai.Controls
             If ctl Is dgv OrElse ctl Is pnlLateral OrElse ctl Is pnlStatus Then Continue For
             If TypeOf ctl Is prTextBase OrElse TypeOf ctl Is TextBoxBase Then
                 If Not (TypeOf ctl Is prTextBase AndAlso CType(ctl, prTextBase).ReadOnly) Then ctl.Text = ""
@@ -808,9 +814,10 @@ Public Class prLista
                 CType(ctl, prCombo).SelectedIndex = -1
             ElseIf TypeOf ctl Is ComboBox Then
                 CType(ctl, ComboBox).SelectedIndex = -1
+            ElseIf ctl.HasChildren Then
+                LimpaCriterios(ctl)
             End If
         Next
-        LimpaLista()
     End Sub
 
     Private Sub btnFechar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFechar.Click

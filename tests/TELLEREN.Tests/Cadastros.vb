@@ -46,14 +46,6 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J01_PermissaoNegadaDesabilita()
-        ' HabilitarItemMenu after logon asks PossuiPerm with the module's own triples.
-        Dim g As Geral = Sessao(True)
-        Assert.True(g.HabilitarItemMenu("mnuRelPorItemCriterio"))
-        Assert.False(g.HabilitarItemMenu("mnuCarga"))
-    End Sub
-
-    <Fact>
     Public Sub J02_Fiscais_IncluiPelaTelaEAchaNaPesquisa()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuFiscais")

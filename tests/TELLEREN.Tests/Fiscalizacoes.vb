@@ -12,7 +12,7 @@ Public Module Dados
         Return New FWS.FiscalizacaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Fiscalizacao"))
     End Function
 
-    ''' <summary>One item of CRVA with one criterion (evaluated by result), so an opened CRVA inspection has forms to fill.</summary>
+    ''' <summary>One item of CRVA with one criterion (evaluated by result; destinations apontamento and relatório), so an opened CRVA inspection has forms to fill.</summary>
     Public Sub GaranteCatalogo()
         If mbCatalogo Then Exit Sub
         Dim wsItem As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
@@ -22,6 +22,7 @@ Public Module Dados
             .descricao = CriterioCRVA, .codTipoCredenciado = 5, .codTipoCredenciadoSpecified = True,
             .nroIntItemCreden = oItem.nroIntItemCreden, .nroIntItemCredenSpecified = True,
             .codGddTipoAvaliacao = 1, .codGddTipoAvaliacaoSpecified = True, .indHomologacaoCaf = "S",
+            .tipoDestinoCriterioCredenciado = {2, 4}.Select(Function(t) New CriterioFiscalizacaoCredenciadoWS.tipoDestinoCriterioCredenciadoED With {.codGddTipoDestino = CShort(t), .codGddTipoDestinoSpecified = True}).ToArray,
             .tpSituacao = 1, .tpSituacaoSpecified = True}})
         mbCatalogo = True
     End Sub
@@ -159,6 +160,84 @@ Public Class Fiscalizacoes
             Dim avals = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})
             Assert.Contains(avals, Function(a) CInt(a.nroIntTipoResultado) = iResultado)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub J04_Identificacao_EncerraComResponsavel()
+        Dim g As Geral = Sessao(True)
+        Dim oFisc = NovaFiscalizacao()
+        AvaliaTudo(oFisc.nroIntFiscalizacao)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmListarResponsavel: name and function are required.
+                    Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
+                    OK(botoes)
+                    Ctl(dlg, "txtNome").Text = "RESPONSAVEL PRESENTE"
+                    OK(botoes)
+                    Ctl(dlg, "txtFuncao").Text = "GERENTE"
+                    OK(botoes)
+                End Sub)
+            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
+            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+            Dim ident As frmIdentificacao = Ctl(fb, "pnlControl").Controls.OfType(Of frmIdentificacao).Single
+            Ctl(ident, "txtInicioFiscalizacao").Text = Date.Today.ToString("dd/MM/yyyy")
+            Clica(Ctl(ident, "btnEncerrarFiscalizacao"))
+            Assert.Contains("Informe o nome do responsável.", c.Texto)
+            Assert.Contains("Informe a função do responsável.", c.Texto)
+            Assert.Contains("Fiscalização encerrada com sucesso!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim oFim = Consulta(oFisc.nroIntFiscalizacao)
+        Assert.Contains(CInt(oFim.codGddSituacaoFiscaliz), {3, 6})
+        Assert.Equal(Date.Today, oFim.dthInicio.Date)
+    End Sub
+
+    <Fact>
+    Public Sub J04_Destino_ApontamentoDoCriterio()
+        Dim g As Geral = Sessao(True)
+        Dim oFisc = NovaFiscalizacao()
+        Dim sTexto As String = "Apontamento " & Sufixo()
+        Dim lidos As New List(Of String)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmDestinoSeleciona: a description and a destination type are required.
+                    Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
+                    OK(botoes)
+                    Dim cmb As ComboBox = CType(Ctl(dlg, "cmbTipoDestino"), ComboBox)
+                    cmb.SelectedIndex = Enumerable.Range(0, cmb.Items.Count).First(Function(i) CInt(cmb.Items(i).CodGddTipoDestino) <> 1)
+                    Ctl(dlg, "txtTexto").Text = sTexto
+                    OK(botoes)
+                    dlg.Close()
+                End Sub,
+                Sub(dlg)
+                    For Each r As DataGridViewRow In CType(Ctl(dlg, "dgvDestinos"), DataGridView).Rows
+                        lidos.Add(CStr(r.Cells("descricao").Value))
+                    Next
+                    dlg.Close()
+                End Sub)
+            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
+            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+            Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
+            Dim nos As New List(Of TreeNode)
+            Dim visita As Action(Of TreeNodeCollection) = Nothing
+            visita = Sub(col)
+                         For Each n As TreeNode In col
+                             nos.Add(n)
+                             visita(n.Nodes)
+                         Next
+                     End Sub
+            visita(tree.Nodes)
+            Dim noItem As TreeNode = nos.First(Function(n) n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
+            Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(noItem, TreeViewAction.ByMouse))
+            Dim verif As frmVerificacoes = Ctl(fb, "pnlControl").Controls.OfType(Of frmVerificacoes).Single
+            Dim destino As prDestino = Ctl(verif, "gbxVerificacoes").Controls.OfType(Of prDestino).First
+            Clica(Ctl(destino, "btnDestino"))
+            Assert.Contains("Informe Descrição", c.Texto)
+            ' Opened again, the list comes back from the service.
+            Clica(Ctl(destino, "btnDestino"))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Contains(sTexto, lidos)
     End Sub
 
 End Class

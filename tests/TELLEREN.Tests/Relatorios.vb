@@ -3,16 +3,24 @@ Imports TELLEREN
 Imports OWS = TELLEREN.FiscalizacaoOnlineWS
 
 Public Module DadosEncerrados
+    Public Function ServicoOnline() As OWS.FiscalizacaoOnlineRNImplClient
+        Return New OWS.FiscalizacaoOnlineRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("FiscalizacaoOnline"))
+    End Function
+
+    ''' <summary>Every criterion of the inspection evaluated (result 1), as the inspector's forms leave it.</summary>
+    Public Sub AvaliaTudo(ByVal nroInt As Integer)
+        Dim avals = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = nroInt, .nroIntFiscalizacaoSpecified = True})
+        ServicoOnline().alteraListaTipoGrauTipoResultadoCoordenador(avals.Select(Function(a) New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 1, .nroIntTipoResultadoSpecified = True}).ToArray)
+    End Sub
+
     ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated), as the reports need.</summary>
     Public Function FiscalizacaoEncerrada() As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim oFisc = NovaFiscalizacao()
-        Dim ws As New OWS.FiscalizacaoOnlineRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("FiscalizacaoOnline"))
-        ' Started today, every criterion evaluated (result 1), as the inspector's forms leave it.
+        Dim ws = ServicoOnline()
         ws.alteraDataInicioDaFiscalizacaoCoordenador(New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True,
             .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
             .dthInicio = Date.Today, .dthInicioSpecified = True})
-        Dim avals = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})
-        ws.alteraListaTipoGrauTipoResultadoCoordenador(avals.Select(Function(a) New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 1, .nroIntTipoResultadoSpecified = True}).ToArray)
+        AvaliaTudo(oFisc.nroIntFiscalizacao)
         ws.encerraFiscalizacaoCoordenador(New OWS.encerraFiscalizacaoCoordenadorRequest(
             New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True},
             New OWS.credenciadoProfissionalED With {.k205Nome = "RESPONSAVEL TESTE"}))
