@@ -119,6 +119,10 @@ Public Module Servicos
         ' and an item its generic group (grupo) from the group's code
         If Not Armazem.Vazio(Armazem.Valor(r, "codGddGrupoGenerico")) AndAlso Armazem.Vazio(Armazem.Valor(r, "grupo")) Then Armazem.Define(r, "grupo", Armazem.Valor(Armazem.Busca("codGddGrupoGenerico", Armazem.Numero(r, "codGddGrupoGenerico")), "descricao"))
         If r.Element("gruposFiscalizados") IsNot Nothing Then Fiscalizacoes.PreencheAvaliacoes(r)
+        ' an absence reason says in words whether it requires an end date (frmAfastamentoFiscalLista's column)
+        For Each m In r.DescendantsAndSelf().Where(Function(x) x.Element("indObrigaDthFim") IsNot Nothing AndAlso x.Element("descricaoObrigaDthFim") Is Nothing).ToList()
+            Armazem.Define(m, "descricaoObrigaDthFim", If(Armazem.Valor(m, "indObrigaDthFim") = "S", "Sim", "Não"))
+        Next
         ' a region is shown as "seat municipality - region code"
         If r.Element("codRegiao") IsNot Nothing AndAlso r.Element("codMunicSede") IsNot Nothing Then Armazem.Define(r, "nomeMunicSedeECodRegiao", Armazem.Valor(Armazem.Busca("k32CodMunic", Armazem.Numero(r, "codMunicSede")), "k32NomeMunic") & " - " & Armazem.Valor(r, "codRegiao"))
         ' and its regional office is that of its seat municipality (the summary reports' filter)

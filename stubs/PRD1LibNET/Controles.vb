@@ -327,7 +327,20 @@ Public Class prCombo
     Public Property Tipo As CFunGen.enTipo = CFunGen.enTipo.T
     Public Property ColDelim As String = "|"
     Public Property ValueCol As Integer
-    Public Property DisplayMember As String = ""
+    Private msDisplayMember As String = ""
+    ''' <summary>May be set after the entries (frmRegiaoNova): object entries then take their text from it.</summary>
+    Public Property DisplayMember As String
+        Get
+            Return msDisplayMember
+        End Get
+        Set(ByVal value As String)
+            msDisplayMember = value
+            For Each oEntrada As CItemCombo In cbo.Items.OfType(Of CItemCombo)()
+                If oEntrada.Objeto IsNot Nothing Then oEntrada.Texto = CStr(If(LeMembro(oEntrada.Objeto, value), oEntrada.Objeto.ToString))
+            Next
+            cbo.Refresh()
+        End Set
+    End Property
     Public Property ValueMember As String = ""
 #End Region
 
@@ -470,6 +483,8 @@ Public Class prCombo
 
     Private Function ValorDe(ByVal oEntrada As CItemCombo) As Object
         If oEntrada.Colunas IsNot Nothing Then Return oEntrada.Colunas(Math.Min(Math.Max(ValueCol, 0), oEntrada.Colunas.Length - 1))
+        ' ValueMember may be set after the entries (frmSubCritAssocCritFisc): an object entry is valued by it then
+        If oEntrada.Objeto IsNot Nothing AndAlso ValueMember <> "" Then Return LeMembro(oEntrada.Objeto, ValueMember)
         Return oEntrada.Valor
     End Function
 
