@@ -336,7 +336,7 @@ Public Class prCombo
         Set(ByVal value As String)
             msDisplayMember = value
             For Each oEntrada As CItemCombo In cbo.Items.OfType(Of CItemCombo)()
-                If oEntrada.Objeto IsNot Nothing Then oEntrada.Texto = CStr(If(LeMembro(oEntrada.Objeto, value), oEntrada.Objeto.ToString))
+                If oEntrada.Objeto IsNot Nothing AndAlso Not TypeOf oEntrada.Objeto Is IConvertible Then oEntrada.Texto = CStr(If(LeMembro(oEntrada.Objeto, value), oEntrada.Objeto.ToString))
             Next
             cbo.Refresh()
         End Set
@@ -387,6 +387,8 @@ Public Class prCombo
                 oEntrada.Texto = sTexto
                 oEntrada.Valor = sTexto
             End If
+            ' a number added as itself is chosen as itself (frmFiscalizacao: CType(cmbAnoRegiao.SelectedItem, Short))
+            If oItem IsNot Nothing AndAlso Not TypeOf oItem Is String Then oEntrada.Objeto = oItem
         Else
             oEntrada.Objeto = oItem
             oEntrada.Texto = CStr(If(LeMembro(oItem, DisplayMember), oItem.ToString))
@@ -484,7 +486,7 @@ Public Class prCombo
     Private Function ValorDe(ByVal oEntrada As CItemCombo) As Object
         If oEntrada.Colunas IsNot Nothing Then Return oEntrada.Colunas(Math.Min(Math.Max(ValueCol, 0), oEntrada.Colunas.Length - 1))
         ' ValueMember may be set after the entries (frmSubCritAssocCritFisc): an object entry is valued by it then
-        If oEntrada.Objeto IsNot Nothing AndAlso ValueMember <> "" Then Return LeMembro(oEntrada.Objeto, ValueMember)
+        If oEntrada.Objeto IsNot Nothing AndAlso oEntrada.Valor Is oEntrada.Objeto AndAlso ValueMember <> "" Then Return LeMembro(oEntrada.Objeto, ValueMember)
         Return oEntrada.Valor
     End Function
 
