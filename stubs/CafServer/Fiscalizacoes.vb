@@ -80,7 +80,97 @@ Public Module Fiscalizacoes
             Next
             f.Add(g)
         Next
+        For Each g In GruposProcessos(f, tpCreden, selecao)
+            Dim ng As Long = ProximoNumero("nroIntGrupoFiscalizado")
+            Define(g, "nroIntGrupoFiscalizado", ng)
+            Define(g, FISC, n)
+            For Each it In g.Elements("itensFiscalizados")
+                Dim ni As Long = ProximoNumero("nroIntItemFiscalizado")
+                Define(it, "nroIntItemFiscalizado", ni)
+                Define(it, "nroIntGrupoFiscalizado", ng)
+                Define(it, FISC, n)
+                For Each a In it.Elements("avaliacoes").ToList()
+                    Dim r As New XElement("r", a.Nodes())
+                    Define(r, FISC, n)
+                    Define(r, "nroIntItemFiscalizado", ni)
+                    Define(r, AVAL, ProximoNumero(AVAL))
+                    Tabela(AVAL).Add(r)
+                    a.Remove()
+                Next
+            Next
+            f.Add(g)
+        Next
     End Sub
+
+    ''' <summary>Process groups by provider type (frmGeral): the criterion kind (its key, the element
+    ''' that shows it in an evaluation), what its criteria are associated with (process types,
+    ''' services, deposit release/retention reasons), the field that ties the provider's processes to
+    ''' that, the group's name and quantity of processes, and the sub-criteria association type
+    ''' (frmAssociacaoCritFisc). CDV is left out: frmGeral shows no CDV criterion.</summary>
+    Private ReadOnly TiposProcesso As String(,) = {
+        {"5", "nroIntCritFiscVei", "veiCriterioFiscalizacaoED", "k83TipoProcesso", "k83TipoProcesso", "k83Descricao", "k83QtdItem", "1"},
+        {"20", "nroIntCritFiscFpt", "criterioFiscFptED", "k83TipoProcesso", "k83TipoProcesso", "k83Descricao", "k83QtdItemFpt", "5"},
+        {"1", "nroIntCritFiscHab", "habCriterioFiscalizacaoED", "k154CodServ", "k154CodServ", "k154Desc", "k154QtdItem", "2"},
+        {"10", "nroIntCritFiscCrd", "crdCriterioFiscalizacaoED", "nroIntMotLiberacaoCrd", "codGddMotLiberacao", "descricao", "", "4"},
+        {"10", "nroIntCritFiscCrd", "crdCriterioFiscalizacaoED", "nroIntMotRetencaoCrd", "codGddMotRetencao", "descricao", "", "3"}}
+
+    ''' <summary>On opening: one group per process type (service, deposit reason) that has active
+    ''' criteria of the provider's type associated, named by it, holding the provider's latest processes
+    ''' of it (as many as the type says; seed kind nroIntProcessoCreden) as items, each with one evaluation
+    ''' per criterion and one per active sub-criterion associated with that criterion and type. The
+    ''' opening dialog does not list processes: a selection naming process groups keeps only those.</summary>
+    Private Function GruposProcessos(ByVal f As XElement, ByVal tpCreden As Long, ByVal selecao As XElement) As List(Of XElement)
+        Dim grupos As New List(Of XElement)
+        Dim cod As String = Valor(f, "codClienteKgid200")
+        For i As Integer = 0 To TiposProcesso.GetUpperBound(0)
+            If CLng(TiposProcesso(i, 0)) <> tpCreden Then Continue For
+            Dim chaveCrit As String = TiposProcesso(i, 1), assoc As String = TiposProcesso(i, 3), liga As String = TiposProcesso(i, 4)
+            Dim tpAssoc As String = TiposProcesso(i, 7), campoQtd As String = TiposProcesso(i, 6), elemento As String = TiposProcesso(i, 2)
+            Dim links = Especiais.Associacoes(assoc).Where(Function(l) Numero(l, chaveCrit) <> 0).ToList()
+            For Each tipo In Tabela(assoc).Where(Function(t) links.Any(Function(l) Valor(l, assoc) = Valor(t, assoc))).ToList()
+                Dim nome As String = Valor(tipo, TiposProcesso(i, 5))
+                If Vazio(nome) Then nome = Valor(Busca(liga, Numero(tipo, liga)), "descricao")
+                Dim meus = links.Where(Function(l) Valor(l, assoc) = Valor(tipo, assoc)).ToList()
+                Dim criterios = Tabela(chaveCrit).Where(Function(c) Numero(c, "tpSituacao") <> 2 AndAlso meus.Any(Function(l) Valor(l, chaveCrit) = Valor(c, chaveCrit))).ToList()
+                Dim qtd As Integer = If(campoQtd = "", Integer.MaxValue, CInt(Numero(tipo, campoQtd)))
+                Dim processos = Tabela("nroIntProcessoCreden").Where(Function(p) Valor(p, "codCliente") = cod AndAlso Valor(p, liga) = Valor(tipo, liga)).
+                    OrderByDescending(Function(p) Numero(p, "nroIntProcessoCreden")).Take(qtd).ToList()
+                If criterios.Count = 0 OrElse processos.Count = 0 Then Continue For
+                Dim g As New XElement("gruposFiscalizados", New XElement("nomeGrupoFiscalizado", nome))
+                If liga = "k154CodServ" Then Define(g, "codServico", Valor(tipo, liga))
+                For Each p In processos
+                    Dim it As New XElement("itensFiscalizados", p.Elements().Where(Function(e) e.Name.LocalName <> "nroIntProcessoCreden" AndAlso e.Name.LocalName <> "codCliente" AndAlso e.Name.LocalName <> liga))
+                    For Each c In criterios
+                        Dim nc As Long = Numero(c, chaveCrit)
+                        Dim link As XElement = meus.First(Function(l) Numero(l, chaveCrit) = nc)
+                        Dim a As New XElement("avaliacoes")
+                        Define(a, chaveCrit, nc)
+                        Define(a, "codGddTipoAvaliacao", Valor(c, "codGddTipoAvaliacao"))
+                        Define(a, "ajuda", If(Vazio(Valor(link, "ajuda")), Valor(c, "ajuda"), Valor(link, "ajuda")))
+                        a.Add(New XElement(elemento, c.Elements().Where(Function(e) Not e.HasElements)))
+                        it.Add(a)
+                        For Each sc In Tabela("nroIntSubCritAssocCrit").Where(Function(x) Numero(x, "nroIntCriterio") = nc AndAlso Valor(x, "tipoProcesso") = Valor(tipo, assoc) AndAlso Valor(x, "tipoAssociacao") = tpAssoc).ToList()
+                            Dim subc As XElement = Busca("nroIntSubCriterioFisc", Numero(sc, "nroIntSubCriterioFisc"))
+                            If subc Is Nothing OrElse Numero(sc, "tpSituacao") = 2 OrElse Numero(subc, "tpSituacao") = 2 Then Continue For
+                            Dim s As New XElement("avaliacoes")
+                            Define(s, chaveCrit, nc)
+                            Define(s, "codGddTipoAvaliacao", 1)
+                            Define(s, "nroIntSubCritAssocCrit", Valor(sc, "nroIntSubCritAssocCrit"))
+                            s.Add(New XElement("subCritAssocCritED", New XElement("nroIntSubCritAssocCrit", Valor(sc, "nroIntSubCritAssocCrit")),
+                                               New XElement("nroIntSubCriterioFisc", Valor(subc, "nroIntSubCriterioFisc")), New XElement("nroIntCritFiscCreden", Numero(sc, "nroIntCriterioFixo")),
+                                               New XElement("subCriterioFiscED", subc.Elements().Where(Function(e) Not e.HasElements))))
+                            it.Add(s)
+                        Next
+                    Next
+                    g.Add(it)
+                Next
+                grupos.Add(g)
+            Next
+        Next
+        Dim nomes = If(selecao Is Nothing, New List(Of String), selecao.Elements("gruposFiscalizados").Select(Function(x) Valor(x, "nomeGrupoFiscalizado")).ToList())
+        If grupos.Any(Function(x) nomes.Contains(Valor(x, "nomeGrupoFiscalizado"))) Then grupos.RemoveAll(Function(x) Not nomes.Contains(Valor(x, "nomeGrupoFiscalizado")))
+        Return grupos
+    End Function
 
     ''' <summary>On opening: the provider's data as the inspection found it (DadosCredenciado), with
     ''' the vehicles and professionals bound to the provider.</summary>

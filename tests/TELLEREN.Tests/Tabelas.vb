@@ -216,15 +216,12 @@ Public Class Tabelas
                     Dim dgv As DataGridView = CType(Ctl(dlg, "dgvMunicipios"), DataGridView)
                     sSede = CStr(dgv.Rows(0).Cells("nomeMunicipio").Value)
                     Assert.False(String.IsNullOrEmpty(sSede), "os municípios disponíveis para a região vieram sem nome")
+                    ' Choosing the seat moves it to the associated grid, as the form's code does.
                     Escolhe(Combo(Ctl(dlg, "cmbMunicipioSede")), sSede)
-                    OK(Botoes(dlg))
-                    dgv.ClearSelection()
-                    dgv.Rows(0).Selected = True
-                    Clica(Ctl(dlg, "Button1"))
                     OK(Botoes(dlg))
                 End Sub)
             Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
-            Assert.Contains("É obrigatório associar no mínimo o Município Sede", c.Texto)
+            Assert.Contains("O campo Município Sede deve ser informado", c.Texto)
             Assert.Contains("Registro incluído com sucesso!", c.Texto)
             Assert.False(c.Erros, c.Texto)
         End Using
