@@ -74,6 +74,9 @@ Public Module Programa
         Dim bytes As Byte() = New UTF8Encoding(False).GetBytes(resposta.Declaration.ToString() & resposta.Root.ToString(SaveOptions.DisableFormatting))
         ctx.Response.StatusCode = status
         ctx.Response.ContentType = "text/xml; charset=utf-8"
+        ' One call a connection: the module never closes its clients, and a kept-alive connection
+        ' they leave behind must not hold one of the client's few connections to this host.
+        ctx.Response.KeepAlive = False
         ctx.Response.ContentLength64 = bytes.Length
         ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
         ctx.Response.OutputStream.Close()
