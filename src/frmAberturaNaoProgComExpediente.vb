@@ -308,10 +308,11 @@ Public Class frmAberturaNaoProgComExpediente
                                 LimpaExpedientesSelecionados()
                             End If
                         End If
-                    End If
+                    Else
                     Dim oFrm As New frmInclusaoFiscalAuxiliar(ED_SALVAR, False)
                     If oFrm.DialogResult = Windows.Forms.DialogResult.OK Then
                         LimpaExpedientesSelecionados()
+                    End If
                     End If
                 End If
             Else

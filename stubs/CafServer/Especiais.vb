@@ -166,7 +166,10 @@ Public Module Especiais
                 Dim tipo As Integer = Array.IndexOf({"PENDENCIA", "APONTAMENTO", "INFRACAO", "RELATORIO"}, a1.Value.Trim()) + 1
                 Dim n As Long = Numero(a0, FISC), crit As Long = Numero(a0, "nroIntCritFiscCreden")
                 Dim avs = Tabela(AVALIACAO).Where(Function(a) Numero(a, FISC) = n AndAlso Numero(a, "nroIntCritFiscCreden") = crit).Select(Function(a) Numero(a, AVALIACAO)).ToList()
-                res.AddRange(Tabela(DESTINO).Where(Function(d) avs.Contains(Numero(d, AVALIACAO)) AndAlso Numero(d, "codGddTipoDestino") = tipo).Take(1))
+                Dim dest As XElement = Tabela(DESTINO).FirstOrDefault(Function(d) avs.Contains(Numero(d, AVALIACAO)) AndAlso Numero(d, "codGddTipoDestino") = tipo)
+                ' none yet: an unsaved one (nroIntDestino 0) on that evaluation, which the caller then includes
+                If dest Is Nothing AndAlso avs.Count > 0 Then dest = New XElement("d", New XElement(AVALIACAO, avs(0)), New XElement(FISC, n), New XElement("codGddTipoDestino", tipo))
+                If dest IsNot Nothing Then res.Add(dest)
             Case "listaMidiasIndRelatorioS"
                 Dim n As Long = Numero(a0, FISC)
                 res.AddRange(Tabela(MIDIA).Where(Function(m) DaFiscalizacao(m, n) AndAlso Valor(m, "indRelatorio") = "S"))

@@ -147,7 +147,10 @@ Public Module Fiscalizacoes
                         Define(a, chaveCrit, nc)
                         Define(a, "codGddTipoAvaliacao", Valor(c, "codGddTipoAvaliacao"))
                         Define(a, "ajuda", If(Vazio(Valor(link, "ajuda")), Valor(c, "ajuda"), Valor(link, "ajuda")))
-                        a.Add(New XElement(elemento, c.Elements().Where(Function(e) Not e.HasElements)))
+                        ' the criterion as the evaluation shows it carries the help of its association with the type
+                        Dim ce As New XElement(elemento, c.Elements().Where(Function(e) Not e.HasElements))
+                        Define(ce, "ajuda", Valor(a, "ajuda"))
+                        a.Add(ce)
                         it.Add(a)
                         For Each sc In Tabela("nroIntSubCritAssocCrit").Where(Function(x) Numero(x, "nroIntCriterio") = nc AndAlso Valor(x, "tipoProcesso") = Valor(tipo, assoc) AndAlso Valor(x, "tipoAssociacao") = tpAssoc).ToList()
                             Dim subc As XElement = Busca("nroIntSubCriterioFisc", Numero(sc, "nroIntSubCriterioFisc"))
