@@ -199,4 +199,63 @@ Public Class Cadastros
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub J12_MotivoCancelamento_PrimeiroNovoHabilitaEditarEExcluir()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuMotivoCancelFisc")
+        Dim lista As prLista = CType(Ctl(f, "PrLista"), prLista)
+        ' The list as on a base with no reason yet.
+        lista.LimpaLista()
+        Chama(f, "habilitaBotoes")
+        Assert.False(lista.ItemMenu("btnEditar").Enabled)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = "Primeiro motivo " & Sufixo()
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(lista, "btnNovo")
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Equal(1, lista.ContaItens)
+        Assert.True(lista.ItemMenu("btnEditar").Enabled, "Editar desabilitado depois do primeiro Novo")
+        Assert.True(lista.ItemMenu("btnExcluir").Enabled, "Excluir desabilitado depois do primeiro Novo")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J13_Afastamento_EditaMantemOFiscal()
+        Dim g As Geral = Sessao(True)
+        Dim wsMot As New MotivoAfastamentoFiscalWS.MotivoAfastamentoFiscalRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("MotivoAfastamentoFiscal"))
+        Dim oMot = wsMot.inclui(New MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED With {.descricao = "Licenca " & Sufixo(), .indObrigaDthFim = "S"})
+        Dim ws As New AfastamentoFiscalWS.AfastamentoFiscalRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("AfastamentoFiscal"))
+        Dim oAfast = ws.inclui(New AfastamentoFiscalWS.afastamentoFiscalED With {.nroIntFiscal = 3, .nroIntFiscalSpecified = True,
+            .nroIntMotAfastFiscal = oMot.nroIntMotAfastFiscal, .nroIntMotAfastFiscalSpecified = True, .tpSituacao = 1, .tpSituacaoSpecified = True,
+            .dthInicio = Date.Today, .dthInicioSpecified = True, .dthFim = Date.Today.AddDays(5), .dthFimSpecified = True})
+        Dim f As Form = Abre(g, "mnuFiscais")
+        Dim lista As prLista = CType(Ctl(f, "prLista"), prLista)
+        Ctl(f, "txtNome").Text = "Carla Dias"
+        Localiza(lista)
+        lista.SelecionarLinha(0)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmAfastamentoFiscalLista: the inspector's absence, Editar.
+                    Dim pr As prLista = CType(Ctl(dlg, "prLista"), prLista)
+                    pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Single(Function(n) CLng(pr.ItemED(n).nroIntAfastFiscal) = oAfast.nroIntAfastFiscal))
+                    Clica(pr, "btnEditar")
+                    dlg.Close()
+                End Sub,
+                Sub(dlg)
+                    Ctl(dlg, "txtFim").Text = Date.Today.AddDays(9).ToString("dd/MM/yyyy")
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(lista, "btnAfastamento")
+            Assert.Contains("Afastamento alterado com sucesso!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim lido = ws.lista(New AfastamentoFiscalWS.afastamentoFiscalED, New AfastamentoFiscalWS.propriedadesLista).Single(Function(a) a.nroIntAfastFiscal = oAfast.nroIntAfastFiscal)
+        Assert.Equal(3, CInt(lido.nroIntFiscal))
+        Assert.Equal(Date.Today.AddDays(9), lido.dthFim.Date)
+        f.Close()
+    End Sub
+
 End Class

@@ -4,7 +4,7 @@ Imports FWS = PRCAFLIB.FiscalizacaoWS
 
 ''' <summary>Records the inspection tests start from, written through the services the module itself calls.</summary>
 Public Module Dados
-    Private mbCatalogo As Boolean
+    Private ReadOnly moCatalogos As New List(Of Integer)
     Public Const CRVA As String = "CRVA001"
     Public ReadOnly CriterioCRVA As String = "Criterio CRVA base " & Sufixo()
 
@@ -12,19 +12,19 @@ Public Module Dados
         Return New FWS.FiscalizacaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Fiscalizacao"))
     End Function
 
-    ''' <summary>One item of CRVA with one criterion (evaluated by result; destinations apontamento and relatório), so an opened CRVA inspection has forms to fill.</summary>
-    Public Sub GaranteCatalogo()
-        If mbCatalogo Then Exit Sub
+    ''' <summary>One item of the provider type (CRVA unless told) with one criterion (evaluated by result; destinations apontamento and relatório), so an opened inspection of that type has forms to fill.</summary>
+    Public Sub GaranteCatalogo(Optional ByVal iTpCreden As Integer = 5)
+        If moCatalogos.Contains(iTpCreden) Then Exit Sub
         Dim wsItem As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
-        Dim oItem = wsItem.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = "Item CRVA base", .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .indHomologacaoCaf = "S", .tpSituacao = 1, .tpSituacaoSpecified = True})
+        Dim oItem = wsItem.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = "Item CRVA base", .tpCredenKgid213 = iTpCreden, .tpCredenKgid213Specified = True, .indHomologacaoCaf = "S", .tpSituacao = 1, .tpSituacaoSpecified = True})
         Dim wsCrit As New CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("CriterioFiscalizacaoCredenciado"))
         wsCrit.incluiLista({New CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED With {
-            .descricao = CriterioCRVA, .codTipoCredenciado = 5, .codTipoCredenciadoSpecified = True,
+            .descricao = CriterioCRVA, .codTipoCredenciado = iTpCreden, .codTipoCredenciadoSpecified = True,
             .nroIntItemCreden = oItem.nroIntItemCreden, .nroIntItemCredenSpecified = True,
             .codGddTipoAvaliacao = 1, .codGddTipoAvaliacaoSpecified = True, .indHomologacaoCaf = "S",
             .tipoDestinoCriterioCredenciado = {2, 4}.Select(Function(t) New CriterioFiscalizacaoCredenciadoWS.tipoDestinoCriterioCredenciadoED With {.codGddTipoDestino = CShort(t), .codGddTipoDestinoSpecified = True}).ToArray,
             .tpSituacao = 1, .tpSituacaoSpecified = True}})
-        mbCatalogo = True
+        moCatalogos.Add(iTpCreden)
     End Sub
 
     ''' <summary>An open inspection of CRVA001 by team 1 (needs a logged-on Geral).</summary>
@@ -46,6 +46,16 @@ Public Module Dados
         Dim r = Servico().lista(New FWS.fiscalizacaoED With {.codClienteKgid200 = sCodCliente}, New FWS.propriedadesLista)
         Return If(r, New FWS.fiscalizacaoED() {})
     End Function
+    ''' <summary>An expedient distributed to team 1 (a record another system owns: the module only reads it), put in the service stand-in by a plain SOAP call.</summary>
+    Public Sub NovoExpediente(ByVal sCodAnoSeq As String, ByVal iTipo As Integer)
+        Dim sRegistro As String = "<arg0><codAnoSeq>" & sCodAnoSeq & "</codAnoSeq><codClienteKgid200>" & CRVA & "</codClienteKgid200><tpCredenKgid213>5</tpCredenKgid213>" &
+            "<codGddTipoExpediente>" & iTipo & "</codGddTipoExpediente><codGddSituacaoExpediente>2</codGddSituacaoExpediente>" &
+            "<distribuicaoExpedienteDevolNull><nroIntFiscal>0</nroIntFiscal><nroIntEquipe>1</nroIntEquipe></distribuicaoExpedienteDevolNull></arg0>"
+        Using wc As New Net.WebClient
+            wc.Headers(Net.HttpRequestHeader.ContentType) = "text/xml; charset=utf-8"
+            wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress("Expediente").Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:inclui xmlns:t=""urn:teste"">" & sRegistro & "</t:inclui></s:Body></s:Envelope>")
+        End Using
+    End Sub
 End Module
 
 ''' <summary>Inspections (job 3) and their forms (job 4).</summary>
@@ -238,6 +248,127 @@ Public Class Fiscalizacoes
             Assert.False(c.Erros, c.Texto)
         End Using
         Assert.Contains(sTexto, lidos)
+    End Sub
+
+    <Fact>
+    Public Sub J03_AlteraEquipeDaFiscalizacao()
+        Dim g As Geral = Sessao(True)
+        GaranteCatalogo()
+        Dim wsEq As New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe"))
+        Dim oEquipe = wsEq.inclui(New EquipeWS.equipeED With {.descricao = "EQUIPE ANTERIOR " & Sufixo()})
+        Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {
+            .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = oEquipe.nroIntEquipe, .nroIntEquipeSpecified = True,
+            .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Escolhe(CType(Ctl(dlg, "cmbEquipeFiscais"), ComboBox), "EQUIPE METRO")
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            ' As frmFiscalizacao's Editar does for the selected row.
+            g.ShowForm(New frmAlteracaoFiscalizacao("A", r.nroIntFiscalizacao), True)
+            Assert.Contains("Fiscalização alterada com sucesso.", d.Mensagens)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Equal(1, CInt(Consulta(r.nroIntFiscalizacao).nroIntEquipe))
+    End Sub
+
+    <Fact>
+    Public Sub J03_Conclusao_ExigeSPDEGrava()
+        Dim g As Geral = Sessao(True)
+        Dim oFisc = NovaFiscalizacao()
+        Dim sSpd As String = Sufixo()
+        Dim lidos As New List(Of String)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Clica(Ctl(dlg, "btnSalvar"))
+                    Ctl(dlg, "prSPD").Text = sSpd
+                    Ctl(dlg, "prDescricao").Text = "Concluida em teste"
+                    Clica(Ctl(dlg, "btnSalvar"))
+                    dlg.Close()
+                End Sub,
+                Sub(dlg)
+                    lidos.Add(Ctl(dlg, "prSPD").Text)
+                    lidos.Add(Ctl(dlg, "prDescricao").Text)
+                    dlg.Close()
+                End Sub)
+            ' As frmFiscalizacao's Conclusão does for the selected row; opened again, it shows what was saved.
+            For i As Integer = 1 To 2
+                Dim frm As New frmConclusao
+                frm.CarregaForm(oFisc.nroIntFiscalizacao, CStr(oFisc.codAnoSeq), CRVA, "PORTO ALEGRE")
+            Next
+            Assert.Contains("Número do SPD é obrigatório.", c.Texto)
+            Assert.Contains("Conclusão Salva com Sucesso.", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Equal({sSpd, "Concluida em teste"}, lidos)
+    End Sub
+
+    <Fact>
+    Public Sub J04_Veiculos_DoCredenciadoComKmAtual()
+        Dim g As Geral = Sessao(True)
+        GaranteCatalogo(1)
+        Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {
+            .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = 1, .nroIntEquipeSpecified = True,
+            .tpCredenKgid213 = 1, .tpCredenKgid213Specified = True, .codClienteKgid200 = "CFC003"})
+        Using c As New Console2
+            g.AbrirFormBase(r.nroIntFiscalizacao)
+            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+            Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
+            Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(tree.Nodes.Find("nodoVeiculos", True).First, TreeViewAction.ByMouse))
+            Dim veic As frmVeiculos = Ctl(fb, "pnlControl").Controls.OfType(Of frmVeiculos).Single
+            Dim dgv As DataGridView = CType(Ctl(veic, "dgvVinculados"), DataGridView)
+            Assert.True(dgv.Columns("KmAtual").Visible)
+            Dim linha = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(x) CStr(x.Cells("placa").Value) = "ABC1D23")
+            Assert.Equal(45000, CInt(linha.Cells("KmAtual").Value))
+            Assert.False(c.Erros, c.Texto)
+            fb.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J03_AbreNaoProgramadaComExpedienteTipo2_UmaFiscalizacao()
+        Dim g As Geral = Sessao(True)
+        GaranteCatalogo()
+        Dim sExp As String = "2026/" & Sufixo()
+        NovoExpediente(sExp, 2)
+        Dim iAntes As Integer = DoCredenciado(CRVA).Length
+        Dim f As Form = Abre(g, "mnuFiscalizacao")
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmAberturaNaoProgComExpediente: the team's expedients, the new one checked, OK.
+                    Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
+                    Dim pr As prLista = CType(Ctl(dlg, "prLista"), prLista)
+                    Localiza(pr)
+                    pr.Item("selecionado", Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).codAnoSeq) = sExp)) = True
+                    Clica(pr, "btnOK")
+                    dlg.Close()
+                End Sub,
+                Sub(dlg)
+                    ' frmSelGrupoItemCrit: the provider type's structure, all of it.
+                    Clica(Ctl(dlg, "btnLocalizar"))
+                    Dim marca As Action(Of TreeNodeCollection) = Nothing
+                    marca = Sub(nos)
+                                For Each n As TreeNode In nos
+                                    n.Checked = True
+                                    marca(n.Nodes)
+                                Next
+                            End Sub
+                    marca(CType(Ctl(dlg, "treeEstrutura"), TreeView).Nodes)
+                    Clica(Ctl(dlg, "btnOK"))
+                End Sub,
+                Sub(dlg)
+                    ' frmInclusaoFiscalAuxiliar: confirm (once: a second one is unexpected).
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(CType(Ctl(f, "prLista"), prLista), "btnNovaNaoProgramada")
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim novas = DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Skip(iAntes).ToArray
+        Assert.Single(novas)
+        Assert.Equal(2, CInt(novas(0).codGddTipoFiscalizacao))
+        f.Close()
     End Sub
 
 End Class

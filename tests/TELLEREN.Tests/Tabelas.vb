@@ -280,4 +280,65 @@ Public Class Tabelas
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub J07_CriterioFiscalizacaoCredenciado_GravaANaturezaDaInfracao()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoCred")
+        Dim sDesc As String = "Criterio natureza " & Sufixo()
+        Dim iNatureza As Integer = 0
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    Preenche(dlg)
+                    Preenche(dlg)
+                    Dim pc As prCombo = CType(Ctl(dlg, "prNaturezaInfr"), prCombo)
+                    pc.SelectedIndex = pc.ListCount - 1
+                    iNatureza = CInt(pc.Value)
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(CType(Ctl(f, "PrLista"), prLista), "btnNovo")
+            Assert.Contains("Critério Fiscalização Credenciado incluído com sucesso", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.NotEqual(0, iNatureza)
+        Dim ws As New CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("CriterioFiscalizacaoCredenciado"))
+        Dim crits = ws.lista(New CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED With {.descricao = sDesc}, New CriterioFiscalizacaoCredenciadoWS.propriedadesLista)
+        Assert.Equal(iNatureza, CInt(crits.Single.codGddNaturezaInfr))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J08_AssociacaoCriterio_AssociadoSelecionadoMostraSuaAjuda()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoVeiculo")
+        Dim sDesc As String = "Criterio associacao " & Sufixo()
+        Dim sTipo As String = Nothing, sTitulo As String = Nothing
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtDescricao").Text = sDesc
+                    Preenche(dlg)
+                    Preenche(dlg)
+                    OK(Botoes(dlg))
+                End Sub,
+                Sub(dlg)
+                    ' frmAssociacaoCritFisc: a process type moved to the associated grid is selected there.
+                    Dim disp As DataGridView = CType(Ctl(dlg, "dgvDisponiveis"), DataGridView)
+                    disp.ClearSelection()
+                    disp.Rows(0).Selected = True
+                    sTipo = CStr(disp.Rows(0).Cells("descricao").Value)
+                    Clica(Ctl(dlg, "btnAddUm"))
+                    sTitulo = Ctl(dlg, "txtTituloAjuda").Text
+                    dlg.Close()
+                End Sub)
+            Clica(Ctl(f, "btnNovo"))
+            Dim dgv As DataGridView = CType(Ctl(f, "dgvCriterioFisc"), DataGridView)
+            dgv.ClearSelection()
+            dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("criterio").Value) = sDesc).Selected = True
+            Clica(Ctl(f, "btnFuncao1"))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.StartsWith("Ajuda de " & sTipo & " em ", sTitulo)
+        f.Close()
+    End Sub
+
 End Class
