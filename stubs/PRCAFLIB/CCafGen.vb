@@ -94,54 +94,7 @@ Public Class CCafGen
 
         Public Sub AfterReceiveReply(ByRef reply As Message, ByVal correlationState As Object) Implements IClientMessageInspector.AfterReceiveReply
         End Sub
-    #Region "Relatórios"
-    Public Shared Sub SetaCaminhoRel(ByRef objRel As ReportDocument, ByVal sArquivoRPT As String)
-        objRel.Load(sArquivoRPT)
-    End Sub
-
-    Public Shared Sub SetaFormulaRel(ByRef objRel As ReportDocument, ByVal sFormula As String, ByVal sValor As String)
-        objRel.DataDefinition.FormulaFields(sFormula).Text = "'" & Replace("" & sValor, "'", "''") & "'"
-    End Sub
-
-    Public Shared Sub SetaFormulaSubRel(ByRef objRel As ReportDocument, ByVal sSubReport As String, ByVal sFormula As String, ByVal sValor As String)
-        Dim oSub As ReportDocument = objRel.OpenSubreport(sSubReport)
-        SetaFormulaRel(oSub, sFormula, sValor)
-    End Sub
-
-    Public Shared Sub SetaDataSourceRel(ByRef objRel As ReportDocument, ByVal sTabela As String, ByVal objDataSource As Object)
-        objRel.Database.Tables(sTabela).SetDataSource(objDataSource)
-    End Sub
-
-    Public Shared Sub SetaDataSourceSubRel(ByRef objRel As ReportDocument, ByVal sSubReport As String, ByVal sTabela As String, ByVal objDataSource As Object)
-        Dim oSub As ReportDocument = objRel.OpenSubreport(sSubReport)
-        SetaDataSourceRel(oSub, sTabela, objDataSource)
-    End Sub
-
-    ''' <summary>Reads the report's data from an XML file (with its schema when given) into the report.</summary>
-    Public Shared Sub SetaDataSourceXMLRel(ByRef objRel As ReportDocument, ByVal sArquivoXML As String, Optional ByVal sXSD As StringReader = Nothing)
-        Using oXml As New FileStream(sArquivoXML, FileMode.Open, FileAccess.Read)
-            objRel.SetDataSource(LeDataSet(oXml, sXSD))
-        End Using
-    End Sub
-
-    Public Shared Sub SetaDataSourceXMLRel(ByRef objRel As ReportDocument, ByVal objMemory As MemoryStream, Optional ByVal sXSD As StringReader = Nothing)
-        objMemory.Position = 0
-        objRel.SetDataSource(LeDataSet(objMemory, sXSD))
-    End Sub
-
-    Private Shared Function LeDataSet(ByVal oXml As Stream, ByVal sXSD As StringReader) As DataSet
-        Dim ds As New DataSet()
-        If sXSD IsNot Nothing Then
-            ds.ReadXmlSchema(sXSD)
-            ds.ReadXml(oXml, XmlReadMode.IgnoreSchema)
-        Else
-            ds.ReadXml(oXml)
-        End If
-        Return ds
-    End Function
-#End Region
-
-End Class
+    End Class
 
     ''' <summary>The signed-in user (setting Usuario).</summary>
     Public Shared Function Usuario() As String

@@ -211,29 +211,20 @@ Public Class ColunaED
     Inherits BaseColunaED
 End Class
 
-''' <summary>The columns of a prLista, by position or by name.</summary>
-Public Class ColunaEDCollection
-    Inherits System.Collections.ObjectModel.Collection(Of ColunaED)
+''' <summary>A collection that tells its prLista (Mudou) whenever its entries change.</summary>
+Public MustInherit Class ColecaoAvisada(Of T)
+    Inherits System.Collections.ObjectModel.Collection(Of T)
 
     Friend Event Mudou()
 
-    Default Public Overloads ReadOnly Property Item(ByVal sNome As String) As ColunaED
-        Get
-            For Each oCol As ColunaED In Me
-                If String.Equals(oCol.Name, sNome, StringComparison.OrdinalIgnoreCase) Then Return oCol
-            Next
-            Throw New ArgumentException("A lista não tem a coluna '" & sNome & "'.")
-        End Get
-    End Property
-
-    Public Sub AddRange(ByVal aColunas() As ColunaED)
-        For Each oCol As ColunaED In aColunas
-            Items.Add(oCol)
+    Public Sub AddRange(ByVal aItens() As T)
+        For Each oItem As T In aItens
+            Items.Add(oItem)
         Next
         RaiseEvent Mudou()
     End Sub
 
-    Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As ColunaED)
+    Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
         MyBase.InsertItem(index, item)
         RaiseEvent Mudou()
     End Sub
@@ -247,6 +238,21 @@ Public Class ColunaEDCollection
         MyBase.ClearItems()
         RaiseEvent Mudou()
     End Sub
+End Class
+
+''' <summary>The columns of a prLista, by position or by name.</summary>
+Public Class ColunaEDCollection
+    Inherits ColecaoAvisada(Of ColunaED)
+
+    Default Public Overloads ReadOnly Property Item(ByVal sNome As String) As ColunaED
+        Get
+            For Each oCol As ColunaED In Me
+                If String.Equals(oCol.Name, sNome, StringComparison.OrdinalIgnoreCase) Then Return oCol
+            Next
+            Throw New ArgumentException("A lista não tem a coluna '" & sNome & "'.")
+        End Get
+    End Property
+
 End Class
 
 ''' <summary>An item of a prLista's side menu (a button when GerarBotao); MenuClick gives its Name.</summary>
@@ -398,9 +404,7 @@ End Class
 
 ''' <summary>The items of a prLista's side menu, by position or by name.</summary>
 Public Class CItemMenuCollection
-    Inherits System.Collections.ObjectModel.Collection(Of CItemMenu)
-
-    Friend Event Mudou()
+    Inherits ColecaoAvisada(Of CItemMenu)
 
     Default Public Overloads ReadOnly Property Item(ByVal sNome As String) As CItemMenu
         Get
@@ -411,25 +415,4 @@ Public Class CItemMenuCollection
         End Get
     End Property
 
-    Public Sub AddRange(ByVal aItens() As CItemMenu)
-        For Each oItem As CItemMenu In aItens
-            Items.Add(oItem)
-        Next
-        RaiseEvent Mudou()
-    End Sub
-
-    Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As CItemMenu)
-        MyBase.InsertItem(index, item)
-        RaiseEvent Mudou()
-    End Sub
-
-    Protected Overrides Sub RemoveItem(ByVal index As Integer)
-        MyBase.RemoveItem(index)
-        RaiseEvent Mudou()
-    End Sub
-
-    Protected Overrides Sub ClearItems()
-        MyBase.ClearItems()
-        RaiseEvent Mudou()
-    End Sub
 End Class
