@@ -43,7 +43,7 @@ Public Module Relatorios
                     rel.Add(Trimestres(Linha(nome, "descricaoTipoCredenciado", TipoCredenciado(g.Key)), g))
                 Next
             Case "getRelatorioFiscalizacaoTotalPorTrimestreRegiaoED"
-                For Each g In fiscs.GroupBy(Function(f) Valor(Busca("nroIntRegiao", Numero(f, "nroIntRegiao")), "descricao"))
+                For Each g In fiscs.GroupBy(AddressOf Regiao)
                     rel.Add(Trimestres(Linha(nome, "nomeRegiao", If(g.Key, "(sem região)")), g))
                 Next
             Case "getRelatorioPorItemCriterioED"
@@ -63,15 +63,17 @@ Public Module Relatorios
                     rel.Add(Linha(nome, "descricaoCriterio", l(2), "descricaoItemFiscalizado", l(1), "nomeGrupoFiscalizado", l(0), "total", g.Count()))
                 Next
             Case "getRelatorioProcFisicosExaminadosED", "getRelatorioProcFisicosNaoLocalizadosED"
-                ' a process item counts as examined when its evaluations have a grade or result, as not found otherwise
+                ' a process item counts when an evaluation of a criterion printed in the physical processes report
+                ' (frmCriterioFiscalizacaoNovo: indRelatorioProcessoFisico, indRelProcFis for vehicles) is graded; as not
+                ' found when one has result 3 (Não verificado: offered for a process's criterion, never for a sub-criterion)
                 Dim examinados As Boolean = op.Contains("Examinados")
                 For Each f In fiscs
                     For Each it In f.Elements("gruposFiscalizados").Elements("itensFiscalizados")
                         Dim nro As String = {"nroProcessoKvin80Crva", "nroProcessoFpt", "nsuKcrd100Crd", "formRenachKgid161Cfc"}.Select(Function(c) Valor(it, c)).FirstOrDefault(Function(v) Not Vazio(v))
                         If nro Is Nothing Then Continue For
                         Dim ni As Long = Numero(it, "nroIntItemFiscalizado")
-                        Dim avaliado As Boolean = Tabela("nroIntAvaliacao").Any(Function(a) Numero(a, "nroIntItemFiscalizado") = ni AndAlso (Numero(a, "nroIntTipoGrau") <> 0 OrElse Numero(a, "nroIntTipoResultado") <> 0))
-                        If avaliado <> examinados Then Continue For
+                        Dim avs = Tabela("nroIntAvaliacao").Where(Function(a) Numero(a, "nroIntItemFiscalizado") = ni AndAlso Fisico(a) AndAlso (Numero(a, "nroIntTipoGrau") <> 0 OrElse Numero(a, "nroIntTipoResultado") <> 0)).ToList()
+                        If avs.Count = 0 OrElse avs.Any(Function(a) Numero(a, "nroIntTipoResultado") = 3) = examinados Then Continue For
                         rel.Add(Linha(nome, "codAnoSeq", Valor(f, "codAnoSeq"), "dthEncerramento", Valor(f, "dthEncerramento"), "nomeCredenciado", Valor(Credenciado(f), "k200NomeAbrev"), "nroProcesso", nro))
                     Next
                 Next
@@ -132,6 +134,19 @@ Public Module Relatorios
 
     Private Function Regional(ByVal f As XElement) As String
         Return If(Valor(Busca("nroIntRegional", Numero(Credenciado(f), "k200Regional")), "descRegional"), "(sem regional)")
+    End Function
+
+    ''' <summary>The region of the inspection's year (anoCodFisc) holding its municipality (its own, else its provider's).</summary>
+    Private Function Regiao(ByVal f As XElement) As String
+        Dim mun As Long = If(Numero(f, "codMunicKgid32") <> 0, Numero(f, "codMunicKgid32"), Numero(Credenciado(f), "k200CodMunic"))
+        Return Valor(Tabela("nroIntRegiao").FirstOrDefault(Function(r) Numero(r, "anoRegiao") = Numero(f, "anoCodFisc") AndAlso
+                         r.Elements("regiaoMunicipioList").Any(Function(l) Numero(l, "codMunicKgid32") = mun)), "descricao")
+    End Function
+
+    ''' <summary>An evaluation of a criterion marked for the physical processes report.</summary>
+    Private Function Fisico(ByVal a As XElement) As Boolean
+        Dim c As XElement = {"nroIntCritFiscVei", "nroIntCritFiscCrd", "nroIntCritFiscHab"}.Where(Function(k) Numero(a, k) <> 0).Select(Function(k) Busca(k, Numero(a, k))).FirstOrDefault()
+        Return Valor(c, "indRelatorioProcessoFisico") = "S" OrElse Valor(c, "indRelProcFis") = "S"
     End Function
 
     Private Function TipoCredenciado(ByVal codigo As Long) As String
