@@ -13,14 +13,15 @@ Public Module DadosEncerrados
         ServicoOnline().alteraListaTipoGrauTipoResultadoCoordenador(avals.Select(Function(a) New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 1, .nroIntTipoResultadoSpecified = True}).ToArray)
     End Sub
 
-    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated), as the reports need.</summary>
-    Public Function FiscalizacaoEncerrada() As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
+    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated, then as avalia leaves it), as the reports need.</summary>
+    Public Function FiscalizacaoEncerrada(Optional ByVal avalia As Action(Of Integer) = Nothing) As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim oFisc = NovaFiscalizacao()
         Dim ws = ServicoOnline()
         ws.alteraDataInicioDaFiscalizacaoCoordenador(New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True,
             .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
             .dthInicio = Date.Today, .dthInicioSpecified = True})
         AvaliaTudo(oFisc.nroIntFiscalizacao)
+        If avalia IsNot Nothing Then avalia(oFisc.nroIntFiscalizacao)
         ws.encerraFiscalizacaoCoordenador(New OWS.encerraFiscalizacaoCoordenadorRequest(
             New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True},
             New OWS.credenciadoProfissionalED With {.k205Nome = "RESPONSAVEL TESTE"}))
@@ -76,6 +77,23 @@ Public Class Relatorios
     End Sub
 
     <Fact>
+    Public Sub J20_TotalPorTrimestreERegiao_PelaRegiaoDoMunicipio()
+        Dim g As Geral = Sessao(True)
+        FiscalizacaoEncerrada()
+        Dim f As Form = Abre(g, "mnuRelTotalFiscTriRegiao")
+        Using c As New Console2, d As New Dialogos()
+            Preenche(Ctl(f, "prTpFisc"))
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
+            Clica(Ctl(f, "btnImprimir"))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            ' CRVA001 is in PORTO ALEGRE, which this year's region of the seed holds.
+            Assert.Contains("nomeRegiao=REGIAO METROPOLITANA;", Assert.Single(d.Relatorios))
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J21_RelatorioPorItemCriterio_DoCriterioEscolhido()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
@@ -123,6 +141,32 @@ Public Class Relatorios
             Assert.False(c.Erros, c.Texto)
             ' The closed inspection has no process items: the service answers and the form says so.
             Assert.True(d.Relatorios.Count = 1 OrElse c.Texto.Contains("Não foram encontrados dados para a geração do relatório."), c.Texto)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J22_ProcessosNaoLocalizados_NaoVerificadoNoCriterioFisico()
+        Dim g As Geral = Sessao(True)
+        Dim sCrit As String = "Processo fisico localizado " & Sufixo()
+        Dim tc As New TrataCriterios(Geral.TPCreden.VEICULO)
+        tc.inclui(New CriterioED With {.descricao = sCrit, .indHomologacaoCaf = "S", .codGddTipoAvaliacao = 1, .tpSituacao = 1, .codGddTipoDestino = {4}, .indRelatorioProcessoFisico = "S"})
+        Dim nCrit As Integer = tc.lista().First(Function(x) x.descricao = sCrit).nroIntCritFisc
+        tc.associa(nCrit, {New ItemAssociativoED With {.nroInt = 10}})
+        ' Of the two processes of the type, one was not found: "Não verificado" (3) in the criterion printed in the report.
+        Dim oFisc = FiscalizacaoEncerrada(
+            Sub(n)
+                Dim a = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = n, .nroIntFiscalizacaoSpecified = True}).First(Function(x) x.nroIntCritFiscVei = nCrit)
+                ServicoOnline().alteraListaTipoGrauTipoResultadoCoordenador({New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 3, .nroIntTipoResultadoSpecified = True}})
+            End Sub)
+        Dim f As Form = Abre(g, "mnuProcNaoLocalizados")
+        Using c As New Console2, d As New Dialogos()
+            Ctl(f, "txtPeriodoInicial").Text = Date.Now.ToString("dd/MM/yyyy")
+            Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
+            Clica(Ctl(f, "btnImprimir"))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Assert.Single(Assert.Single(d.Relatorios).Split(ChrW(10)), Function(l) l.Contains("codAnoSeq=" & oFisc.codAnoSeq & ";"))
         End Using
         f.Close()
     End Sub
