@@ -520,6 +520,7 @@ Public Class frmIdentificacao
 
                     fiscalizacao.nroIntFiscalizacao = fiscalizacaoEDWS.nroIntFiscalizacao
                     fiscalizacao.nroIntFiscalizacaoSpecified = True
+                    If Not funValidaDestino(fiscalizacao) Then Exit Try
                     ' Only the situation and the closing date are taken from the validation
                     ' result. The rest of fiscalizacaoEDWS stays as loaded for
                     ' frmListarResponsavel.
