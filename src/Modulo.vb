@@ -114,6 +114,8 @@ Partial Module Modulo
 
         Dim oCafCriterioFiscFptRN As New CriterioFiscFptRN
         Dim oTipoDestinoCritFptFptRN As New TipoDestinoCritFptRN
+        Dim oCriterioFiscCdvRN As New CriterioFiscCdvRN
+        Dim oTipoDestinoCritCdvRN As New TipoDestinoCritCdvRN
 
         Dim oEncaminhamentoRN As New EncaminhamentoRN
 
@@ -187,6 +189,16 @@ Partial Module Modulo
             bRetorno = oTipoDestinoCritFptFptRN.LimpaBaseTipoDestinoCritFpt(oConexao, oTransacao)
             If bRetorno = False Then
                 Throw New Exception("Erro ao excluir dados de CAFTPDESTINOFPT")
+            End If
+
+            bRetorno = oCriterioFiscCdvRN.LimpaBaseCriterioFiscCdv(oConexao, oTransacao)
+            If bRetorno = False Then
+                Throw New Exception("Erro ao excluir dados de CAFCRITERIOFISCCDV")
+            End If
+
+            bRetorno = oTipoDestinoCritCdvRN.LimpaBaseTipoDestinoCritCdv(oConexao, oTransacao)
+            If bRetorno = False Then
+                Throw New Exception("Erro ao excluir dados de CAFTPDESTINOCDV")
             End If
 
 
