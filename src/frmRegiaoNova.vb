@@ -435,12 +435,12 @@ Public Class frmRegiaoNova
                     If Not Trim(Me.txtDeslocamentoRegiao.Text).Equals(":") Then
                         ' Both TryParse calls write to nroInt only to test the two parts. The
                         ' parsed values are read again below.
-                        If Integer.TryParse(Mid(Trim(Me.txtDeslocamentoRegiao.Text), 1, 2), nroInt) And Integer.TryParse(Mid(Trim(Me.txtDeslocamentoRegiao.Text), 4, 2), nroInt) Then
+                        If Integer.TryParse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 1, 2), nroInt) And Integer.TryParse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 4, 2), nroInt) Then
                             ' Characters 1–2 are the hours and 4–5 the minutes of "HH:MM", so
                             ' "01:30" gives 1 and 30. Today's date only carries the time of day.
                             ' Hours above 23 or minutes above 59 make the Date constructor throw,
                             ' and the catch below reports it.
-                            Dim hsDeslocDentroRegiao = New Date(Today.Year, Today.Month, Today.Day, Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.Text), 1, 2)), Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.Text), 4, 2)), 0)
+                            Dim hsDeslocDentroRegiao = New Date(Today.Year, Today.Month, Today.Day, Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 1, 2)), Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 4, 2)), 0)
                             regiaoED.hsDeslocDentroRegiao = hsDeslocDentroRegiao
                             regiaoED.hsDeslocDentroRegiaoSpecified = True
                         Else
