@@ -66,6 +66,7 @@ Public Class frmAlteracaoFiscalizacao
                 Dim regiaoED As New EquipeWS.regiaoED
                 Dim municipioRegiaoEquipeED As New EquipeWS.municipioRegiaoEquipeED
                 Dim equipeED As New EquipeWS.equipeED
+                equipeED.descricao = ""
                 Dim wsMotivoCancelamento As New TELLEREN.MotivoCancelamentoFiscalizacaoWS.MotivoCancelamentoFiscalizacaoRNImplClient(GetBind, GetEndpointAddress("MotivoCancelamentoFiscalizacao"))
                 Dim wsFiscal As New PRCAFLIB.FiscalWS.FiscalRNImplClient(GetBind, GetEndpointAddress("Fiscal"))
                 Dim fiscalED As New PRCAFLIB.FiscalWS.fiscalED
