@@ -1,6 +1,6 @@
 ' Stand-in for the framework's PRD1LibC data layer (GDDtrataBD / _GDDtrataBD): the domain tables (GDD)
 ' answered from the plain data file Dominios.xml shipped beside the host, and the entry to the local
-' Access base (AbrePRBanco), which is not available here (see PRDataBase.vb).
+' Access base (AbrePRBanco, ExecTrans), through OleDb (see PRDataBase.vb).
 Imports System.IO
 Imports System.Xml
 
@@ -215,8 +215,8 @@ Public Class _GDDtrataBD
         End Get
     End Property
 
-    Private moConexaoTrans As OleDb.OleDbConnection
-    Private moTransacao As OleDb.OleDbTransaction
+    Friend moConexaoTrans As OleDb.OleDbConnection
+    Friend moTransacao As OleDb.OleDbTransaction
 
     ''' <summary>
     ''' Transactions of the local Access base, opened through OleDb with the program's StringConexao
@@ -235,9 +235,9 @@ Public Class _GDDtrataBD
         End If
     End Sub
 
-    ''' <summary>The local Access base of the module; every operation on it says it is not available.</summary>
+    ''' <summary>The local Access base of the module (through OleDb, in this object's ExecTrans transaction).</summary>
     Public Function AbrePRBanco(Optional ByVal eTipo As enTipoMDB = enTipoMDB.pPRD_MDB) As PRDataBase
-        Return New PRDataBase(eTipo)
+        Return New PRDataBase(eTipo, Me)
     End Function
 End Class
 

@@ -1,7 +1,8 @@
 ' Stand-in for the framework's PRD1LibC access to the module's local Access database (PRDataBase,
-' PRRecordSet). There is no Access engine here and Mono has no OleDb, and this stand-in has no SQL
-' engine of its own: every query or command says clearly that the local database is not available,
-' except plain reads of the central base's reference tables kept in Dominios.xml (<Tabela>).
+' PRRecordSet). Plain reads of the central base's reference tables kept in Dominios.xml (<Tabela>)
+' are answered from there; every other query or command goes to the local base through OleDb on the
+' program's StringConexao setting, inside the transaction GDDtrataBD.ExecTrans opened, if any (Mono
+' has no OleDb: there it stops at the connection).
 
 Public Enum prTipoPRRecordset
     prForwardOnly = 0
@@ -27,21 +28,14 @@ Public Enum prTipoPRRecordset
     prPesquisa = 5
 End Enum
 
-''' <summary>Raised by every operation that needs the local Access database.</summary>
-Public Class PRBaseLocalIndisponivelException
-    Inherits NotSupportedException
-
-    Public Sub New(ByVal sOperacao As String)
-        MyBase.New("A base de dados local (Access) não está disponível neste ambiente: não há motor Access/OleDb. Operação não executada: " & sOperacao)
-    End Sub
-End Class
-
 Public Class PRDataBase
 
     Private meTipo As enTipoMDB
+    Private moTrataBD As _GDDtrataBD
 
-    Public Sub New(Optional ByVal eTipo As enTipoMDB = enTipoMDB.pPRD_MDB)
+    Public Sub New(Optional ByVal eTipo As enTipoMDB = enTipoMDB.pPRD_MDB, Optional ByVal oTrataBD As _GDDtrataBD = Nothing)
         meTipo = eTipo
+        moTrataBD = oTrataBD
     End Sub
 
     Public ReadOnly Property Tipo As enTipoMDB
@@ -51,10 +45,10 @@ Public Class PRDataBase
     End Property
 
     Public Function OpenPRRecordSet(ByVal sSQL As String, Optional ByVal oTipo As Object = Nothing, Optional ByVal oOpcoes As Object = Nothing, Optional ByVal oTrava As Object = Nothing) As PRRecordSet
-        ' Only the central base's reference tables listed in Dominios.xml (<Tabela>) can be read.
+        ' The central base's reference tables listed in Dominios.xml (<Tabela>) are read from there; any other query from the local base.
         Dim m = System.Text.RegularExpressions.Regex.Match(sSQL, "^\s*SELECT\s+\*\s+FROM\s+(\w+)(?:\s+WHERE\s+(\w+)\s*=\s*'?([^'\s]*)'?)?(?:\s+ORDER\s+BY\s+(\w+))?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         Dim oNo As System.Xml.XmlElement = If(m.Success, DadosDominio.Documento.SelectSingleNode("/Dominios/Tabela[@nome='" & m.Groups(1).Value.ToUpperInvariant() & "']"), Nothing)
-        If oNo Is Nothing Then Throw New PRBaseLocalIndisponivelException(sSQL)
+        If oNo Is Nothing Then Return New PRRecordSet(Comando(sSQL))
         Dim oTabela As New DataTable(m.Groups(1).Value)
         Dim lsLinhas As List(Of System.Xml.XmlElement) = oNo.SelectNodes("Linha").Cast(Of System.Xml.XmlElement)().ToList()
         If m.Groups(4).Success Then lsLinhas = lsLinhas.OrderBy(Function(l) Val(l.GetAttribute(m.Groups(4).Value))).ToList()
@@ -73,8 +67,21 @@ Public Class PRDataBase
     End Function
 
     Public Sub Execute(ByVal sSQL As String, Optional ByVal oOpcoes As Object = Nothing)
-        Throw New PRBaseLocalIndisponivelException(sSQL)
+        Dim oCmd As OleDb.OleDbCommand = Comando(sSQL)
+        Dim bAbre As Boolean = oCmd.Connection.State <> ConnectionState.Open
+        If bAbre Then oCmd.Connection.Open()
+        Try
+            oCmd.ExecuteNonQuery()
+        Finally
+            If bAbre Then oCmd.Connection.Close()
+        End Try
     End Sub
+
+    ''' <summary>A command on the local base: in the open ExecTrans transaction, else on its own connection.</summary>
+    Private Function Comando(ByVal sSQL As String) As OleDb.OleDbCommand
+        If moTrataBD IsNot Nothing AndAlso moTrataBD.moTransacao IsNot Nothing Then Return New OleDb.OleDbCommand(sSQL, moTrataBD.moConexaoTrans, moTrataBD.moTransacao)
+        Return New OleDb.OleDbCommand(sSQL, New OleDb.OleDbConnection(Configuration.ConfigurationManager.AppSettings("StringConexao")))
+    End Function
 End Class
 
 ''' <summary>One field of the current record.</summary>
@@ -104,8 +111,9 @@ Public Class PRField
 End Class
 
 ''' <summary>
-''' A record set over rows held in memory (a DataTable), with the DAO-style cursor the callers use.
-''' PRDataBase hands one out only for the reference tables of Dominios.xml.
+''' A record set over rows held in a DataTable, with the DAO-style cursor the callers use: the
+''' reference tables of Dominios.xml, or a query of the local base filled through OleDb, whose
+''' Update and Delete are written back through the same adapter.
 ''' </summary>
 Public Class PRRecordSet
 
@@ -113,10 +121,18 @@ Public Class PRRecordSet
     Private miPos As Integer
     Private moNova As DataRow
     Private mbEditando As Boolean
+    Private moAdaptador As OleDb.OleDbDataAdapter
 
     Public Sub New(ByVal oTabela As DataTable)
         moTabela = oTabela
         miPos = 0
+    End Sub
+
+    Friend Sub New(ByVal oComando As OleDb.OleDbCommand)
+        moAdaptador = New OleDb.OleDbDataAdapter(oComando)
+        Dim oConstrutor As New OleDb.OleDbCommandBuilder(moAdaptador) ' gives the adapter its INSERT, UPDATE and DELETE
+        moTabela = New DataTable
+        moAdaptador.Fill(moTabela)
     End Sub
 
     Public ReadOnly Property Fields(ByVal sNome As String) As PRField
@@ -174,11 +190,17 @@ Public Class PRRecordSet
             moNova = Nothing
         End If
         mbEditando = False
+        If moAdaptador IsNot Nothing Then moAdaptador.Update(moTabela)
     End Sub
 
     Public Sub Delete()
         If EOF Then Throw New InvalidOperationException("Não há registro atual para excluir.")
-        moTabela.Rows.RemoveAt(miPos)
+        If moAdaptador Is Nothing Then
+            moTabela.Rows.RemoveAt(miPos)
+        Else
+            moTabela.Rows(miPos).Delete()
+            moAdaptador.Update(moTabela)
+        End If
     End Sub
 
     Public Sub CloseRSet()
