@@ -177,6 +177,11 @@ Public Class Fiscalizacoes
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         AvaliaTudo(oFisc.nroIntFiscalizacao)
+        ' An infraction and a pending item on the one criterion: closing asks to turn both into infractions.
+        Dim iAval As Integer = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})(0).nroIntAvaliacao
+        For Each iTipo As Short In {3, 1}
+            ServicoOnline().incluiDestinoCoordenador(New FiscalizacaoOnlineWS.destinoED With {.nroIntAvaliacao = iAval, .nroIntAvaliacaoSpecified = True, .codGddTipoDestino = iTipo, .codGddTipoDestinoSpecified = True, .descricao = "Destino " & iTipo})
+        Next
         Using c As New Console2, d As New Dialogos(
                 Sub(dlg)
                     ' frmListarResponsavel: name and function are required.
@@ -195,8 +200,11 @@ Public Class Fiscalizacoes
             Assert.Contains("Informe o nome do responsável.", c.Texto)
             Assert.Contains("Informe a função do responsável.", c.Texto)
             Assert.Contains("Fiscalização encerrada com sucesso!", c.Texto)
+            Assert.Contains(d.Mensagens, Function(m) m.StartsWith("A fiscalização não pode possuir destinos do tipo Infração"))
             Assert.False(c.Erros, c.Texto)
         End Using
+        Dim wsDestino As New DestinoWS.DestinoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Destino"))
+        Assert.Equal({3, 3}, wsDestino.lista(New DestinoWS.destinoED With {.nroIntAvaliacao = iAval, .nroIntAvaliacaoSpecified = True}, New DestinoWS.propriedadesLista).Select(Function(x) CInt(x.codGddTipoDestino)))
         Dim oFim = Consulta(oFisc.nroIntFiscalizacao)
         Assert.Contains(CInt(oFim.codGddSituacaoFiscaliz), {3, 6})
         Assert.Equal(Date.Today, oFim.dthInicio.Date)
@@ -262,7 +270,12 @@ Public Class Fiscalizacoes
             .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
         Using c As New Console2, d As New Dialogos(
                 Sub(dlg)
-                    Escolhe(CType(Ctl(dlg, "cmbEquipeFiscais"), ComboBox), "EQUIPE METRO")
+                    ' The blank entry is no team: the form warns and saves nothing.
+                    Dim cmb As ComboBox = CType(Ctl(dlg, "cmbEquipeFiscais"), ComboBox)
+                    cmb.SelectedIndex = cmb.Items.Count - 1
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                    Assert.Contains("Selecione uma equipe.", c.Texto)
+                    Escolhe(cmb, "EQUIPE METRO")
                     OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
                 End Sub)
             ' As frmFiscalizacao's Editar does for the selected row.

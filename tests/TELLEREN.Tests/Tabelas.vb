@@ -212,6 +212,7 @@ Public Class Tabelas
                     Combo(Ctl(dlg, "cmbAno")).SelectedIndex = 1
                     Ctl(dlg, "txtCodigo").Text = CStr(iCodigo)
                     Ctl(dlg, "txtDescricao").Text = "REGIAO " & iCodigo
+                    Ctl(dlg, "txtDeslocamentoRegiao").Text = "0130"
                     OK(Botoes(dlg))
                     Dim dgv As DataGridView = CType(Ctl(dlg, "dgvMunicipios"), DataGridView)
                     sSede = CStr(dgv.Rows(0).Cells("nomeMunicipio").Value)
@@ -229,6 +230,7 @@ Public Class Tabelas
         Dim regs = ws.lista(New RegiaoWS.regiaoED With {.codRegiao = iCodigo, .codRegiaoSpecified = True, .anoRegiao = Date.Now.Year + 1, .anoRegiaoSpecified = True}, New RegiaoWS.propriedadesLista)
         Assert.Single(regs)
         Assert.Equal(1, regs(0).regiaoMunicipioList.Length)
+        Assert.Equal("01:30", regs(0).hsDeslocDentroRegiao.ToString("HH:mm"))
         f.Close()
     End Sub
 
