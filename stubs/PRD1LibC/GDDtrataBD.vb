@@ -140,9 +140,7 @@ Public Class _GDDtrataBD
 
         ''' <summary>Case-file types (TIPO_EXPEDIENTE).</summary>
         Public Class GDDTpExpediente
-            Public Const FISCREBOQUE As Integer = 1
-            Public Const PROCINTERNO As Integer = 2
-            Public Const DENUNCIA As Integer = 3
+            Public Const DENUNCIA As Integer = 1
             Public Const COMPLEFISCAL As Integer = 4
             Public Const COMPLEDADOS As Integer = 5
             Public Const NOTIFICACAO As Integer = 6
