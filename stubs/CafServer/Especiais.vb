@@ -188,8 +188,9 @@ Public Module Especiais
                 Dim mun As Long = Numero(a0, "k200CodMunic")
                 res.AddRange(Tabela("k200CodCliente").Where(Function(c) mun = 0 OrElse Numero(c, "k200CodMunic") = mun))
             Case "listaProfissionalAFiscalizar"
+                ' the professionals inspected on their own: type 14 (frmAberturaFiscalizacaoNova opens any other type as a provider)
                 Dim mun As Long = Numero(a0, "k205CodMunic")
-                res.AddRange(Tabela("k205CodIndiv").Where(Function(c) mun = 0 OrElse Numero(c, "k205CodMunic") = mun))
+                res.AddRange(Tabela("k205CodIndiv").Where(Function(c) (mun = 0 OrElse Numero(c, "k205CodMunic") = mun) AndAlso Numero(c.Element("tipoProfissionalED"), "k206TpProfis") = 14))
             Case "consultaDadosCredenciado"
                 Dim cod As String = Cliente(args)
                 If cod Is Nothing AndAlso Numero(a0, FISC) <> 0 Then cod = Valor(Fiscalizacao(a0), "codClienteKgid200")

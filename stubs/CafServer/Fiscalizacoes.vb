@@ -180,7 +180,14 @@ Public Module Fiscalizacoes
     Public Sub DadosCredenciado(ByVal f As XElement)
         Dim cod As String = Valor(f, "codClienteKgid200")
         Dim cred As XElement = Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod)
-        If cred Is Nothing Then Exit Sub
+        If cred Is Nothing Then
+            ' a professional (tpProfisKgid206 14), found by document and state, is named on the inspection (credenciadoProfissionalED)
+            Dim p As XElement = Tabela("k205CodIndiv").FirstOrDefault(Function(x) Not Vazio(Valor(f, "docIdentKgid205")) AndAlso Valor(x, "k205DocIdent") = Valor(f, "docIdentKgid205") AndAlso Valor(x, "k205UfDocIdent") = Valor(f, "ufDocIdentKgid205"))
+            If p Is Nothing Then Exit Sub
+            Define(f, "credenciadoProfissionalED", Servicos.Completa(p))
+            cred = New XElement("r", New XElement("k200RzSocial", Valor(p, "k205Nome")), New XElement("k200CodMunic", Valor(p, "k205CodMunic")),
+                                New XElement("k200Regional", Valor(Busca("k32CodMunic", Numero(p, "k205CodMunic")), "k32RegionalAdm")))
+        End If
         Dim d As New XElement("r")
         Define(d, FISC, Valor(f, FISC))
         Define(d, "nome", Valor(cred, "k200RzSocial"))
@@ -190,10 +197,10 @@ Public Module Fiscalizacoes
         Define(d, "nomeMunicipio", Valor(Busca("k32CodMunic", Numero(cred, "k200CodMunic")), "k32NomeMunic"))
         Define(d, "codRegional", Valor(cred, "k200Regional"))
         Define(d, "nomeRegional", Valor(Busca("nroIntRegional", Numero(cred, "k200Regional")), "descRegional"))
-        For Each v In Tabela("nroPlaca").Where(Function(x) Valor(x, "codCliente") = cod)
+        For Each v In Tabela("nroPlaca").Where(Function(x) Not Vazio(cod) AndAlso Valor(x, "codCliente") = cod)
             d.Add(New XElement("listaVeiculosVinculados", v.Elements().Where(Function(e) e.Name.LocalName <> "codCliente")))
         Next
-        For Each p In Tabela("k205CodIndiv").Where(Function(x) Valor(x, "k205CodCliente") = cod)
+        For Each p In Tabela("k205CodIndiv").Where(Function(x) Not Vazio(cod) AndAlso Valor(x, "k205CodCliente") = cod)
             d.Add(New XElement("listaProfissionaisVinculados",
                                New XElement("docIdentProfis", Valor(p, "k205DocIdent")), New XElement("nomeProfis", Valor(p, "k205Nome")),
                                New XElement("txtFuncao", Valor(p.Element("tipoProfissionalED"), "k206Descricao")), New XElement("ufDocIdentProfis", Valor(p, "k205UfDocIdent"))))

@@ -69,7 +69,7 @@ Public Module Servicos
         {"itemCredenciadoED", "nroIntItemCreden", "nroIntItemCreden"}, {"avaliacaoED", "nroIntAvaliacao", "nroIntAvaliacao"},
         {"midiaED", "nroIntMidia", "nroIntMidia"}, {"criterioFiscalizacaoCredenciadoED", "nroIntCritFiscCreden", "nroIntCritFiscCreden"},
         {"subCriterioFiscED", "nroIntSubCriterioFisc", "nroIntSubCriterioFisc"}, {"credenciadoED", "k200CodCliente", "k200CodCliente"}, {"credenciadoED", "codClienteKgid200", "k200CodCliente"},
-        {"municipioED", "codMunicKgid32", "k32CodMunic"}, {"municipioED", "k200CodMunic", "k32CodMunic"}, {"regionalED", "nroIntRegional", "nroIntRegional"},
+        {"municipioED", "codMunicKgid32", "k32CodMunic"}, {"municipioED", "k200CodMunic", "k32CodMunic"}, {"municipioED", "k205CodMunic", "k32CodMunic"}, {"regionalED", "nroIntRegional", "nroIntRegional"},
         {"tipoProcessoED", "k83TipoProcesso", "k83TipoProcesso"}, {"habServicoED", "codServKgid154", "k154CodServ"},
         {"crdMotivoRetencaoED", "nroIntMotRetencaoCrd", "nroIntMotRetencaoCrd"}, {"crdMotivoLiberacaoED", "nroIntMotLiberacaoCrd", "nroIntMotLiberacaoCrd"}}
 
