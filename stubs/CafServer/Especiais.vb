@@ -25,6 +25,7 @@ Public Module Especiais
         Select Case op
             ' ---- inspections ----
             Case "incluiFiscalizacaoFiscal", "incluiFiscalizacaoCoordenador"
+                Fiscalizacoes.ConfereGrupos(a0)
                 Dim r As XElement = Servicos.Inclui(FISC, a0)
                 Dim n As Long = Numero(r, FISC)
                 Define(r, "codGddSituacaoFiscaliz", 1)

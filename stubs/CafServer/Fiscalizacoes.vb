@@ -48,6 +48,17 @@ Public Module Fiscalizacoes
         Return grupos
     End Function
 
+    ''' <summary>Before opening: the module's forms read every opened inspection's groups (frmBase), so an
+    ''' inspection that would get none (no item of its provider type, no process group) is refused.</summary>
+    Public Sub ConfereGrupos(ByVal f As XElement)
+        Dim tpCreden As Long = Numero(f, "tpCredenKgid213"), tpProfis As Long = Numero(f, "tpProfisKgid206")
+        If tpCreden = 0 AndAlso tpProfis = 0 Then tpCreden = Numero(Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = Valor(f, "codClienteKgid200")), "k200TpCreden")
+        If Catalogo(tpCreden, tpProfis, f).Count > 0 OrElse GruposProcessos(f, tpCreden, f).Count > 0 Then Exit Sub
+        Throw New ApplicationException("A fiscalização de " & If(Vazio(Valor(f, "codClienteKgid200")), Valor(f, "docIdentKgid205"), Valor(f, "codClienteKgid200")) &
+            " não foi aberta: não há itens de fiscalização do tipo " & Valor(Busca("codTipoCredenciado", If(tpCreden <> 0, tpCreden, tpProfis)), "descricao") &
+            ". Cadastre os itens e os seus critérios antes de abrir a fiscalização.")
+    End Sub
+
     ''' <summary>On opening: the inspection gets its groups and items (numbered) and one evaluation per criterion.</summary>
     Public Sub MontaEstrutura(ByVal f As XElement, ByVal selecao As XElement)
         Dim tpCreden As Long = Numero(f, "tpCredenKgid213"), tpProfis As Long = Numero(f, "tpProfisKgid206")

@@ -113,6 +113,39 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J03_AbreFiscalizacaoSemItensDoTipo_RecusadaComAviso()
+        Dim g As Geral = Sessao(True)
+        Dim f As Form = Abre(g, "mnuFiscalizacao")
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmAberturaFiscalizacaoNova: the seed's professional (type 14, no items of that type), OK.
+                    Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
+                    CType(Ctl(dlg, "cmbRegiao"), ComboBox).SelectedIndex = 0
+                    Dim cmbMun As ComboBox = CType(Ctl(dlg, "cmbMunicipio"), ComboBox)
+                    cmbMun.SelectedIndex = Enumerable.Range(0, cmbMun.Items.Count).First(Function(i) cmbMun.GetItemText(cmbMun.Items(i)).Contains("PORTO ALEGRE"))
+                    Clica(Ctl(dlg, "btnLocalizar"))
+                    Dim dgv As DataGridView = CType(Ctl(dlg, "dgvCredenciadosFiscalizar"), DataGridView)
+                    dgv.ClearSelection()
+                    dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("credenciadoAberta").Value) = "HELENA MARTINS").Selected = True
+                    Clica(Ctl(dlg, "Button3"))
+                    Clica(Ctl(dlg, "btnOK"))
+                    dlg.Close()
+                End Sub,
+                Sub(dlg) dlg.Close(),
+                Sub(dlg)
+                    ' frmInclusaoFiscalAuxiliar: the opening is refused and the dialog stays.
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                    dlg.Close()
+                End Sub)
+            Clica(CType(Ctl(f, "prLista"), prLista), "btnNovaProgramada")
+            Assert.Empty(d.Inesperados)
+            Assert.Contains("A fiscalização de 7004004 não foi aberta: não há itens de fiscalização do tipo DESPACHANTE.", c.Texto)
+        End Using
+        Assert.Empty(If(Servico().lista(New FWS.fiscalizacaoED With {.docIdentKgid205 = "7004004"}, New FWS.propriedadesLista), {}))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J03_CancelaFiscalizacao_ExigeMotivoEDescricao()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
