@@ -291,9 +291,16 @@ Public Module Fiscalizacoes
                 If Not Vazio(Valor(f, campo)) Then Define(h, campo, Valor(f, campo))
             Next
             If d IsNot Nothing Then
-                For Each campo In {AVAL, "codGddTipoDestino", "descricao", "dthLimitePendencia", "descricaoCriterio", "descricaoItemFiscalizado"}
+                For Each campo In {AVAL, "codGddTipoDestino", "descricao", "dthLimitePendencia"}
                     If Not Vazio(Valor(d, campo)) Then Define(h, campo, Valor(d, campo))
                 Next
+                ' and the group, item and criterion of its evaluation, from the inspection (frmHistorico shows them)
+                Dim a As XElement = Busca(AVAL, Numero(d, AVAL))
+                Dim it As XElement = f.Elements("gruposFiscalizados").Elements("itensFiscalizados").FirstOrDefault(Function(i) Numero(i, "nroIntItemFiscalizado") = Numero(a, "nroIntItemFiscalizado"))
+                Dim chaveCrit As String = {CRIT, "nroIntCritFiscVei", "nroIntCritFiscHab", "nroIntCritFiscCrd", "nroIntCritFiscFpt"}.FirstOrDefault(Function(c) Numero(a, c) <> 0)
+                Define(h, "descricaoNomeGrupo", Valor(it?.Parent, "nomeGrupoFiscalizado"))
+                Define(h, "descricaoItemFiscalizado", Valor(it, "descricao"))
+                If chaveCrit IsNot Nothing Then Define(h, "descricaoCriterio", Valor(Busca(chaveCrit, Numero(a, chaveCrit)), "descricao"))
             End If
             Define(h, chave, ProximoNumero(chave))
             Tabela(chave).Add(h)

@@ -68,7 +68,8 @@ Public Class frmHistoricoOnline
             Dim box As New GroupBox With {.Location = New Point(8, posY), .Width = dgvPenalidades.Width, .AutoSize = True,
                                           .Text = "Cod. Fiscalização: " & h0.codAnoSeq & "   Data: " & If(h0.dthAberturaSpecified, h0.dthAbertura.ToString("dd/MM/yyyy"), "")}
             Dim y As Integer = 20
-            For Each h As HistoricoFiscalizacaoWS.historicoFiscalizacaoED In grupo
+            ' its pending items and findings (destination types 1 and 2, as frmHistorico lists them)
+            For Each h As HistoricoFiscalizacaoWS.historicoFiscalizacaoED In grupo.Where(Function(x) x.codGddTipoDestino = 1 OrElse x.codGddTipoDestino = 2)
                 Dim sLinha As String = h.descricaoItemFiscalizado & "/ " & h.descricaoNomeGrupo & "/ " & h.descricaoCriterio & ": " & h.descricao
                 If h.dthLimitePendenciaSpecified Then sLinha &= "  (limite " & h.dthLimitePendencia.ToString("dd/MM/yyyy") & ")"
                 box.Controls.Add(New Label With {.Text = sLinha, .AutoSize = True, .Location = New Point(8, y)})

@@ -284,6 +284,25 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J04_Historico_MostraItemGrupoECriterioDoApontamento()
+        Dim g As Geral = Sessao(True)
+        Dim sTexto As String = "Apontamento anterior " & Sufixo()
+        FiscalizacaoEncerrada(sTexto)
+        Dim oFisc = NovaFiscalizacao()
+        Using c As New Console2
+            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
+            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+            Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
+            Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(tree.Nodes.Find("nodoHistorico", True).First, TreeViewAction.ByMouse))
+            Dim hist As frmHistorico = Ctl(fb, "pnlControl").Controls.OfType(Of frmHistorico).Single
+            Dim linhas = hist.Controls.OfType(Of GroupBox).SelectMany(Function(b) b.Controls.OfType(Of Label)).Select(Function(l) l.Text).ToList
+            Assert.Contains("Item CRVA base/ Verificações/ " & CriterioCRVA & ": " & sTexto, linhas)
+            Assert.False(c.Erros, c.Texto)
+            fb.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J03_AlteraEquipeDaFiscalizacao()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()

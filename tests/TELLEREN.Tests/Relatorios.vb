@@ -13,10 +13,16 @@ Public Module DadosEncerrados
         ServicoOnline().alteraListaTipoGrauTipoResultadoCoordenador(avals.Select(Function(a) New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 1, .nroIntTipoResultadoSpecified = True}).ToArray)
     End Sub
 
-    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated), as the reports need.</summary>
-    Public Function FiscalizacaoEncerrada() As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
+    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated, with an apontamento on the base criterion when one is given), as the reports need.</summary>
+    Public Function FiscalizacaoEncerrada(Optional ByVal sApontamento As String = Nothing) As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim oFisc = NovaFiscalizacao()
         Dim ws = ServicoOnline()
+        If sApontamento IsNot Nothing Then
+            Dim oAval = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True}).
+                First(Function(a) a.criterioFiscalizacaoCredenciadoED IsNot Nothing AndAlso a.criterioFiscalizacaoCredenciadoED.descricao = CriterioCRVA)
+            ws.incluiDestinoCoordenador(New OWS.destinoED With {.nroIntAvaliacao = oAval.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True,
+                .codGddTipoDestino = 2, .codGddTipoDestinoSpecified = True, .descricao = sApontamento})
+        End If
         ws.alteraDataInicioDaFiscalizacaoCoordenador(New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True,
             .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
             .dthInicio = Date.Today, .dthInicioSpecified = True})
