@@ -48,6 +48,17 @@ Public Module Fiscalizacoes
         Return grupos
     End Function
 
+    ''' <summary>Before opening: the module's forms read every opened inspection's groups (frmBase), so an
+    ''' inspection that would get none (no item of its provider type, no process group) is refused.</summary>
+    Public Sub ConfereGrupos(ByVal f As XElement)
+        Dim tpCreden As Long = Numero(f, "tpCredenKgid213"), tpProfis As Long = Numero(f, "tpProfisKgid206")
+        If tpCreden = 0 AndAlso tpProfis = 0 Then tpCreden = Numero(Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = Valor(f, "codClienteKgid200")), "k200TpCreden")
+        If Catalogo(tpCreden, tpProfis, f).Count > 0 OrElse GruposProcessos(f, tpCreden, f).Count > 0 Then Exit Sub
+        Throw New ApplicationException("A fiscalização de " & If(Vazio(Valor(f, "codClienteKgid200")), Valor(f, "docIdentKgid205"), Valor(f, "codClienteKgid200")) &
+            " não foi aberta: não há itens de fiscalização do tipo " & Valor(Busca("codTipoCredenciado", If(tpCreden <> 0, tpCreden, tpProfis)), "descricao") &
+            ". Cadastre os itens e os seus critérios antes de abrir a fiscalização.")
+    End Sub
+
     ''' <summary>On opening: the inspection gets its groups and items (numbered) and one evaluation per criterion.</summary>
     Public Sub MontaEstrutura(ByVal f As XElement, ByVal selecao As XElement)
         Dim tpCreden As Long = Numero(f, "tpCredenKgid213"), tpProfis As Long = Numero(f, "tpProfisKgid206")
@@ -180,7 +191,14 @@ Public Module Fiscalizacoes
     Public Sub DadosCredenciado(ByVal f As XElement)
         Dim cod As String = Valor(f, "codClienteKgid200")
         Dim cred As XElement = Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod)
-        If cred Is Nothing Then Exit Sub
+        If cred Is Nothing Then
+            ' a professional (tpProfisKgid206 14), found by document and state, is named on the inspection (credenciadoProfissionalED)
+            Dim p As XElement = Tabela("k205CodIndiv").FirstOrDefault(Function(x) Not Vazio(Valor(f, "docIdentKgid205")) AndAlso Valor(x, "k205DocIdent") = Valor(f, "docIdentKgid205") AndAlso Valor(x, "k205UfDocIdent") = Valor(f, "ufDocIdentKgid205"))
+            If p Is Nothing Then Exit Sub
+            Define(f, "credenciadoProfissionalED", Servicos.Completa(p))
+            cred = New XElement("r", New XElement("k200RzSocial", Valor(p, "k205Nome")), New XElement("k200CodMunic", Valor(p, "k205CodMunic")),
+                                New XElement("k200Regional", Valor(Busca("k32CodMunic", Numero(p, "k205CodMunic")), "k32RegionalAdm")))
+        End If
         Dim d As New XElement("r")
         Define(d, FISC, Valor(f, FISC))
         Define(d, "nome", Valor(cred, "k200RzSocial"))
@@ -190,10 +208,10 @@ Public Module Fiscalizacoes
         Define(d, "nomeMunicipio", Valor(Busca("k32CodMunic", Numero(cred, "k200CodMunic")), "k32NomeMunic"))
         Define(d, "codRegional", Valor(cred, "k200Regional"))
         Define(d, "nomeRegional", Valor(Busca("nroIntRegional", Numero(cred, "k200Regional")), "descRegional"))
-        For Each v In Tabela("nroPlaca").Where(Function(x) Valor(x, "codCliente") = cod)
+        For Each v In Tabela("nroPlaca").Where(Function(x) Not Vazio(cod) AndAlso Valor(x, "codCliente") = cod)
             d.Add(New XElement("listaVeiculosVinculados", v.Elements().Where(Function(e) e.Name.LocalName <> "codCliente")))
         Next
-        For Each p In Tabela("k205CodIndiv").Where(Function(x) Valor(x, "k205CodCliente") = cod)
+        For Each p In Tabela("k205CodIndiv").Where(Function(x) Not Vazio(cod) AndAlso Valor(x, "k205CodCliente") = cod)
             d.Add(New XElement("listaProfissionaisVinculados",
                                New XElement("docIdentProfis", Valor(p, "k205DocIdent")), New XElement("nomeProfis", Valor(p, "k205Nome")),
                                New XElement("txtFuncao", Valor(p.Element("tipoProfissionalED"), "k206Descricao")), New XElement("ufDocIdentProfis", Valor(p, "k205UfDocIdent"))))
@@ -273,9 +291,16 @@ Public Module Fiscalizacoes
                 If Not Vazio(Valor(f, campo)) Then Define(h, campo, Valor(f, campo))
             Next
             If d IsNot Nothing Then
-                For Each campo In {AVAL, "codGddTipoDestino", "descricao", "dthLimitePendencia", "descricaoCriterio", "descricaoItemFiscalizado"}
+                For Each campo In {AVAL, "codGddTipoDestino", "descricao", "dthLimitePendencia"}
                     If Not Vazio(Valor(d, campo)) Then Define(h, campo, Valor(d, campo))
                 Next
+                ' and the group, item and criterion of its evaluation, from the inspection (frmHistorico shows them)
+                Dim a As XElement = Busca(AVAL, Numero(d, AVAL))
+                Dim it As XElement = f.Elements("gruposFiscalizados").Elements("itensFiscalizados").FirstOrDefault(Function(i) Numero(i, "nroIntItemFiscalizado") = Numero(a, "nroIntItemFiscalizado"))
+                Dim chaveCrit As String = {CRIT, "nroIntCritFiscVei", "nroIntCritFiscHab", "nroIntCritFiscCrd", "nroIntCritFiscFpt"}.FirstOrDefault(Function(c) Numero(a, c) <> 0)
+                Define(h, "descricaoNomeGrupo", Valor(it?.Parent, "nomeGrupoFiscalizado"))
+                Define(h, "descricaoItemFiscalizado", Valor(it, "descricao"))
+                If chaveCrit IsNot Nothing Then Define(h, "descricaoCriterio", Valor(Busca(chaveCrit, Numero(a, chaveCrit)), "descricao"))
             End If
             Define(h, chave, ProximoNumero(chave))
             Tabela(chave).Add(h)
