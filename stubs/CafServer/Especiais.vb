@@ -55,6 +55,8 @@ Public Module Especiais
                 Else
                     Dim r As XElement = Limpa(a0)
                     r.Add(Fiscalizacoes.Catalogo(Numero(a0, "tpCredenKgid213"), Numero(a0, "tpProfisKgid206"), Nothing))
+                    ' and after the provider items, the type's process groups (the forms stop their first pass at them)
+                    r.Add(Fiscalizacoes.GruposProcessos(Nothing, Numero(a0, "tpCredenKgid213"), Nothing))
                     res.Add(r)
                 End If
             Case "listaAvaliacoes"

@@ -28,7 +28,8 @@ Public Module Fiscalizacoes
                 If selItem Is Nothing Then Continue For
             End If
             Dim nItem As Long = Numero(item, ITEMCRED)
-            Dim ligados = Especiais.Associacoes(CRIT).Where(Function(l) Numero(l, ITEMCRED) = nItem).Select(Function(l) Numero(l, CRIT)).ToList()
+            Dim links = Especiais.Associacoes(CRIT).Where(Function(l) Numero(l, ITEMCRED) = nItem).ToList()
+            Dim ligados = links.Select(Function(l) Numero(l, CRIT)).ToList()
             Dim criterios = Tabela(CRIT).Where(Function(c) Numero(c, "tpSituacao") <> 2 AndAlso (Numero(c, ITEMCRED) = nItem OrElse ligados.Contains(Numero(c, CRIT)))).ToList()
             If selItem IsNot Nothing AndAlso selItem.Elements("criterioFiscalizacaoCredenciado").Any() Then
                 Dim nomes = selItem.Elements("criterioFiscalizacaoCredenciado").Select(Function(c) Valor(c, "descricao")).ToList()
@@ -41,7 +42,11 @@ Public Module Fiscalizacoes
             End If
             Dim it As New XElement("itensFiscalizados", New XElement("descricao", Valor(item, "descricao")), New XElement(ITEMCRED, nItem))
             For Each c In criterios
-                it.Add(New XElement("criterioFiscalizacaoCredenciado", c.Nodes()))
+                ' the criterion as the item shows it carries the help of its association with the item
+                Dim ce As New XElement("criterioFiscalizacaoCredenciado", c.Nodes())
+                Dim ajuda As String = Valor(links.FirstOrDefault(Function(l) Numero(l, CRIT) = Numero(c, CRIT)), "ajuda")
+                If Not Vazio(ajuda) Then Define(ce, "ajuda", ajuda)
+                it.Add(ce)
             Next
             grupo.Add(it)
         Next
@@ -74,6 +79,7 @@ Public Module Fiscalizacoes
                     Define(a, CRIT, Valor(c, CRIT))
                     Define(a, "codGddTipoAvaliacao", Valor(c, "codGddTipoAvaliacao"))
                     Define(a, "ajuda", Valor(c, "ajuda"))
+                    a.Add(New XElement("criterioFiscalizacaoCredenciadoED", c.Nodes()))
                     Define(a, AVAL, ProximoNumero(AVAL))
                     Tabela(AVAL).Add(a)
                 Next
@@ -105,21 +111,25 @@ Public Module Fiscalizacoes
     ''' <summary>Process groups by provider type (frmGeral): the criterion kind (its key, the element
     ''' that shows it in an evaluation), what its criteria are associated with (process types,
     ''' services, deposit release/retention reasons), the field that ties the provider's processes to
-    ''' that, the group's name and quantity of processes, and the sub-criteria association type
-    ''' (frmAssociacaoCritFisc). CDV is left out: frmGeral shows no CDV criterion.</summary>
+    ''' that, the group's name and quantity of processes, the sub-criteria association type
+    ''' (frmAssociacaoCritFisc), and as the structure query shows the group (frmConGrupoItemCrit,
+    ''' frmRelPorItemCriterio): its one item's name and the item's list of criteria. CDV is left out:
+    ''' frmGeral shows no CDV criterion.</summary>
     Private ReadOnly TiposProcesso As String(,) = {
-        {"5", "nroIntCritFiscVei", "veiCriterioFiscalizacaoED", "k83TipoProcesso", "k83TipoProcesso", "k83Descricao", "k83QtdItem", "1"},
-        {"20", "nroIntCritFiscFpt", "criterioFiscFptED", "k83TipoProcesso", "k83TipoProcesso", "k83Descricao", "k83QtdItemFpt", "5"},
-        {"1", "nroIntCritFiscHab", "habCriterioFiscalizacaoED", "k154CodServ", "k154CodServ", "k154Desc", "k154QtdItem", "2"},
-        {"10", "nroIntCritFiscCrd", "crdCriterioFiscalizacaoED", "nroIntMotLiberacaoCrd", "codGddMotLiberacao", "descricao", "", "4"},
-        {"10", "nroIntCritFiscCrd", "crdCriterioFiscalizacaoED", "nroIntMotRetencaoCrd", "codGddMotRetencao", "descricao", "", "3"}}
+        {"5", "nroIntCritFiscVei", "veiCriterioFiscalizacaoED", "k83TipoProcesso", "k83TipoProcesso", "k83Descricao", "k83QtdItem", "1", "Processo - CRVA", "veiCriterioFiscalizacao"},
+        {"20", "nroIntCritFiscFpt", "criterioFiscFptED", "k83TipoProcesso", "k83TipoProcesso", "k83Descricao", "k83QtdItemFpt", "5", "Autorizações - FPT", "fptCriterioFiscalizacao"},
+        {"1", "nroIntCritFiscHab", "habCriterioFiscalizacaoED", "k154CodServ", "k154CodServ", "k154Desc", "k154QtdItem", "2", "Renach - CFC", "habCriterioFiscalizacao"},
+        {"10", "nroIntCritFiscCrd", "crdCriterioFiscalizacaoED", "nroIntMotLiberacaoCrd", "codGddMotLiberacao", "descricao", "", "4", "Processo - CRD", "crdCriterioFiscalizacao"},
+        {"10", "nroIntCritFiscCrd", "crdCriterioFiscalizacaoED", "nroIntMotRetencaoCrd", "codGddMotRetencao", "descricao", "", "3", "Processo - CRD", "crdCriterioFiscalizacao"}}
 
     ''' <summary>On opening: one group per process type (service, deposit reason) that has active
     ''' criteria of the provider's type associated, named by it, holding the provider's latest processes
     ''' of it (as many as the type says; seed kind nroIntProcessoCreden) as items, each with one evaluation
-    ''' per criterion and one per active sub-criterion associated with that criterion and type. The
-    ''' opening dialog does not list processes: a selection naming process groups keeps only those.</summary>
-    Private Function GruposProcessos(ByVal f As XElement, ByVal tpCreden As Long, ByVal selecao As XElement) As List(Of XElement)
+    ''' per criterion and one per active sub-criterion associated with that criterion and type (each
+    ''' showing the criterion). The opening dialog does not list processes: a selection naming process
+    ''' groups keeps only those. Without an inspection (f Nothing, the structure query) each group holds
+    ''' one item, named for its kind, listing the criteria.</summary>
+    Public Function GruposProcessos(ByVal f As XElement, ByVal tpCreden As Long, ByVal selecao As XElement) As List(Of XElement)
         Dim grupos As New List(Of XElement)
         Dim cod As String = Valor(f, "codClienteKgid200")
         For i As Integer = 0 To TiposProcesso.GetUpperBound(0)
@@ -135,22 +145,28 @@ Public Module Fiscalizacoes
                 Dim qtd As Integer = If(campoQtd = "", Integer.MaxValue, CInt(Numero(tipo, campoQtd)))
                 Dim processos = Tabela("nroIntProcessoCreden").Where(Function(p) Valor(p, "codCliente") = cod AndAlso Valor(p, liga) = Valor(tipo, liga)).
                     OrderByDescending(Function(p) Numero(p, "nroIntProcessoCreden")).Take(qtd).ToList()
+                ' the criteria as shown carry the help of their association with the type
+                Dim copias = criterios.Select(Function(c) New XElement(elemento, c.Elements().Where(Function(e) Not e.HasElements))).ToList()
+                For Each ce In copias
+                    Dim link As XElement = meus.First(Function(l) Valor(l, chaveCrit) = Valor(ce, chaveCrit))
+                    If Not Vazio(Valor(link, "ajuda")) Then Define(ce, "ajuda", Valor(link, "ajuda"))
+                Next
+                If f Is Nothing AndAlso copias.Count > 0 Then
+                    grupos.Add(New XElement("gruposFiscalizados", New XElement("nomeGrupoFiscalizado", nome), New XElement("itensFiscalizados",
+                        New XElement("descricao", TiposProcesso(i, 8)), copias.Select(Function(ce) New XElement(TiposProcesso(i, 9), ce.Nodes())))))
+                End If
                 If criterios.Count = 0 OrElse processos.Count = 0 Then Continue For
                 Dim g As New XElement("gruposFiscalizados", New XElement("nomeGrupoFiscalizado", nome))
                 If liga = "k154CodServ" Then Define(g, "codServico", Valor(tipo, liga))
                 For Each p In processos
                     Dim it As New XElement("itensFiscalizados", p.Elements().Where(Function(e) e.Name.LocalName <> "nroIntProcessoCreden" AndAlso e.Name.LocalName <> "codCliente" AndAlso e.Name.LocalName <> liga))
-                    For Each c In criterios
-                        Dim nc As Long = Numero(c, chaveCrit)
-                        Dim link As XElement = meus.First(Function(l) Numero(l, chaveCrit) = nc)
+                    For Each ce In copias
+                        Dim nc As Long = Numero(ce, chaveCrit)
                         Dim a As New XElement("avaliacoes")
                         Define(a, chaveCrit, nc)
-                        Define(a, "codGddTipoAvaliacao", Valor(c, "codGddTipoAvaliacao"))
-                        Define(a, "ajuda", If(Vazio(Valor(link, "ajuda")), Valor(c, "ajuda"), Valor(link, "ajuda")))
-                        ' the criterion as the evaluation shows it carries the help of its association with the type
-                        Dim ce As New XElement(elemento, c.Elements().Where(Function(e) Not e.HasElements))
-                        Define(ce, "ajuda", Valor(a, "ajuda"))
-                        a.Add(ce)
+                        Define(a, "codGddTipoAvaliacao", Valor(ce, "codGddTipoAvaliacao"))
+                        Define(a, "ajuda", Valor(ce, "ajuda"))
+                        a.Add(New XElement(ce))
                         it.Add(a)
                         For Each sc In Tabela("nroIntSubCritAssocCrit").Where(Function(x) Numero(x, "nroIntCriterio") = nc AndAlso Valor(x, "tipoProcesso") = Valor(tipo, assoc) AndAlso Valor(x, "tipoAssociacao") = tpAssoc).ToList()
                             Dim subc As XElement = Busca("nroIntSubCriterioFisc", Numero(sc, "nroIntSubCriterioFisc"))
@@ -159,6 +175,7 @@ Public Module Fiscalizacoes
                             Define(s, chaveCrit, nc)
                             Define(s, "codGddTipoAvaliacao", 1)
                             Define(s, "nroIntSubCritAssocCrit", Valor(sc, "nroIntSubCritAssocCrit"))
+                            s.Add(New XElement(ce))
                             s.Add(New XElement("subCritAssocCritED", New XElement("nroIntSubCritAssocCrit", Valor(sc, "nroIntSubCritAssocCrit")),
                                                New XElement("nroIntSubCriterioFisc", Valor(subc, "nroIntSubCriterioFisc")), New XElement("nroIntCritFiscCreden", Numero(sc, "nroIntCriterioFixo")),
                                                New XElement("subCriterioFiscED", subc.Elements().Where(Function(e) Not e.HasElements))))
@@ -201,6 +218,15 @@ Public Module Fiscalizacoes
         Define(d, "nroIntDadosCredenciado", ProximoNumero("nroIntDadosCredenciado"))
         Tabela("nroIntDadosCredenciado").Add(d)
     End Sub
+
+    ''' <summary>The item and criterion of an evaluation of a process group as the by-item report names
+    ''' them ("Processo - CRVA" …, the criterion's description); Nothing for any other evaluation.</summary>
+    Public Function CriterioDeProcesso(ByVal a As XElement) As String()
+        For i As Integer = 0 To TiposProcesso.GetUpperBound(0)
+            If Numero(a, TiposProcesso(i, 1)) <> 0 Then Return {TiposProcesso(i, 8), Valor(a.Element(TiposProcesso(i, 2)), "descricao")}
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>On the way out: each item of an inspection lists its current evaluations.</summary>
     Public Sub PreencheAvaliacoes(ByVal f As XElement)

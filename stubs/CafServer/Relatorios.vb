@@ -54,6 +54,12 @@ Public Module Relatorios
                             For Each c In it.Elements("criterioFiscalizacaoCredenciado")
                                 linhas.Add({Valor(g, "nomeGrupoFiscalizado"), Valor(it, "descricao"), Valor(c, "descricao")})
                             Next
+                            ' a process group's item (one process) counts each evaluation of its criteria
+                            Dim ni As Long = Numero(it, "nroIntItemFiscalizado")
+                            For Each a In Tabela("nroIntAvaliacao").Where(Function(x) Numero(x, "nroIntItemFiscalizado") = ni AndAlso Numero(x, "nroIntSubCritAssocCrit") = 0)
+                                Dim p As String() = Fiscalizacoes.CriterioDeProcesso(a)
+                                If p IsNot Nothing Then linhas.Add({Valor(g, "nomeGrupoFiscalizado"), p(0), p(1)})
+                            Next
                         Next
                     Next
                 Next
