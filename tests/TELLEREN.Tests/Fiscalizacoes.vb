@@ -27,6 +27,22 @@ Public Module Dados
         moCatalogos.Add(iTpCreden)
     End Sub
 
+    ''' <summary>A vehicle criterion on process type 10 (with help there) and a sub-criterion linked to it for that type (made once), so CRVA inspections have a process group with sub-criterion evaluations; its description.</summary>
+    Public Function CriterioDeProcesso() As String
+        Static sCrit As String = Nothing
+        If sCrit IsNot Nothing Then Return sCrit
+        sCrit = "Criterio processo " & Sufixo()
+        Dim tc As New TrataCriterios(Geral.TPCreden.VEICULO)
+        tc.inclui(New CriterioED With {.descricao = sCrit, .indHomologacaoCaf = "S", .codGddTipoAvaliacao = 1, .tpSituacao = 1, .codGddTipoDestino = {4}})
+        Dim nCrit As Integer = tc.lista.Single(Function(c) c.descricao = sCrit).nroIntCritFisc
+        tc.associa(nCrit, {New ItemAssociativoED With {.nroInt = 10, .ajuda = "Ajuda de " & sCrit}})
+        Dim ws As New SubCriterioFiscWS.SubCriterioFiscRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("SubCriterioFisc"))
+        Dim oSub = ws.inclui(New SubCriterioFiscWS.subCriterioFiscED With {.descricao = "Subcriterio de " & sCrit, .tpSituacao = 1, .tpSituacaoSpecified = True})
+        ws.associa({New SubCriterioFiscWS.subCriterioFiscED With {.nroIntCriterio = nCrit, .nroIntCriterioSpecified = True, .tipoProcesso = 10, .tipoProcessoSpecified = True,
+            .tipoAssociacao = 1, .tipoAssociacaoSpecified = True, .nroIntSubCriterioFisc = oSub.nroIntSubCriterioFisc, .nroIntSubCriterioFiscSpecified = True}})
+        Return sCrit
+    End Function
+
     ''' <summary>An open inspection of CRVA001 by team 1 (needs a logged-on Geral).</summary>
     Public Function NovaFiscalizacao() As FWS.fiscalizacaoED
         GaranteCatalogo()
@@ -200,6 +216,29 @@ Public Class Fiscalizacoes
         Dim oFim = Consulta(oFisc.nroIntFiscalizacao)
         Assert.Contains(CInt(oFim.codGddSituacaoFiscaliz), {3, 6})
         Assert.Equal(Date.Today, oFim.dthInicio.Date)
+    End Sub
+
+    <Fact>
+    Public Sub J04_Identificacao_EncerraComSubcriteriosAvaliados()
+        Dim g As Geral = Sessao(True)
+        CriterioDeProcesso()
+        Dim oFisc = NovaFiscalizacao()
+        AvaliaTudo(oFisc.nroIntFiscalizacao)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Ctl(dlg, "txtNome").Text = "RESPONSAVEL PRESENTE"
+                    Ctl(dlg, "txtFuncao").Text = "GERENTE"
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
+            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+            Dim ident As frmIdentificacao = Ctl(fb, "pnlControl").Controls.OfType(Of frmIdentificacao).Single
+            Ctl(ident, "txtInicioFiscalizacao").Text = Date.Today.ToString("dd/MM/yyyy")
+            Clica(Ctl(ident, "btnEncerrarFiscalizacao"))
+            Assert.False(c.Erros, c.Texto)
+            Assert.Contains("Fiscalização encerrada com sucesso!", c.Texto)
+        End Using
+        Assert.Contains(CInt(Consulta(oFisc.nroIntFiscalizacao).codGddSituacaoFiscaliz), {3, 6})
     End Sub
 
     <Fact>

@@ -108,6 +108,27 @@ Public Class Relatorios
     End Sub
 
     <Fact>
+    Public Sub J21_RelatorioPorItemCriterio_ContaOsProcessos()
+        Dim g As Geral = Sessao(True)
+        Dim sCrit As String = CriterioDeProcesso()
+        FiscalizacaoEncerrada()
+        Dim f As Form = Abre(g, "mnuRelPorItemCriterio")
+        Using c As New Console2, d As New Dialogos()
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
+            Ctl(f, "txtPeriodoInicial").Text = "01/01/" & Date.Now.Year
+            Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
+            Clica(Ctl(f, "btnLocalizar"))
+            Dim tree As TreeView = CType(Ctl(f, "treeEstrutura"), TreeView)
+            tree.SelectedNode = tree.Nodes("Processos").Nodes("PRIMEIRO EMPLACAMENTO").Nodes.Cast(Of TreeNode).First(Function(n) n.Text = sCrit)
+            Clica(Ctl(f, "btnImprimir"))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Assert.Contains(sCrit, Assert.Single(d.Relatorios))
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J22_ProcessosExaminados_ValidaPeriodoEConsulta()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()

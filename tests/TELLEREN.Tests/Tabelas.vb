@@ -178,6 +178,38 @@ Public Class Tabelas
     End Sub
 
     <Fact>
+    Public Sub J11_ConsultaGrupoItemCriterio_ProcessosEAjudaDaAssociacao()
+        Dim g As Geral = Sessao(True)
+        Dim sProc As String = CriterioDeProcesso()
+        ' an item with a criterion associated with help of its own, as frmAssociacaoItemCriterioFiscalizacao's OK sends it
+        Dim sItem As String = "Item ajuda " & Sufixo(), sAjuda As String = "Ajuda no item " & Sufixo()
+        Dim wsItem As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
+        Dim oItem = wsItem.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = sItem, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .indHomologacaoCaf = "S"})
+        Dim wsCrit As New CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("CriterioFiscalizacaoCredenciado"))
+        Dim oCrit = wsCrit.incluiLista({New CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED With {.descricao = "Criterio " & sItem, .codTipoCredenciado = 5, .codTipoCredenciadoSpecified = True,
+            .codGddTipoAvaliacao = 1, .codGddTipoAvaliacaoSpecified = True, .tpSituacao = 1, .tpSituacaoSpecified = True}})(0)
+        wsCrit.associaCriterioItem(New CriterioFiscalizacaoCredenciadoWS.itemCredenciadoED With {.nroIntItemCreden = oItem.nroIntItemCreden, .nroIntItemCredenSpecified = True},
+            {New CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED With {.nroIntCritFiscCreden = oCrit.nroIntCritFiscCreden, .nroIntCritFiscCredenSpecified = True, .ajuda = sAjuda}})
+        Dim f As Form = Abre(g, "mnuConGrupoItemCriterio")
+        Using c As New Console2
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
+            Clica(Ctl(f, "btnLocalizar"))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim caminhos As New List(Of String)
+        Dim visita As Action(Of TreeNodeCollection) = Sub(nos)
+                                                          For Each n As TreeNode In nos
+                                                              caminhos.Add(n.FullPath)
+                                                              visita(n.Nodes)
+                                                          Next
+                                                      End Sub
+        visita(CType(Ctl(f, "treeEstrutura"), TreeView).Nodes)
+        Assert.Contains("Processos\PRIMEIRO EMPLACAMENTO\" & sProc & "\Ajuda de " & sProc, caminhos)
+        Assert.Contains("Verificações\" & sItem & "\Criterio " & sItem & "\" & sAjuda, caminhos)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J15_MunicipioCompartilhado_Inclui()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMunicipioCompartilhado")
@@ -338,6 +370,41 @@ Public Class Tabelas
             Assert.False(c.Erros, c.Texto)
         End Using
         Assert.StartsWith("Ajuda de " & sTipo & " em ", sTitulo)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J08_SubCriterios_MarcaSoOsDoCriterioETipo()
+        Dim g As Geral = Sessao(True)
+        ' a sub-criterion linked to another criterion on process type 10, and this criterion on type 10 too
+        Dim sOutro As String = CriterioDeProcesso()
+        Dim sCrit As String = "Criterio sem subcriterio " & Sufixo()
+        Dim tc As New TrataCriterios(Geral.TPCreden.VEICULO)
+        tc.inclui(New CriterioED With {.descricao = sCrit, .indHomologacaoCaf = "S", .codGddTipoAvaliacao = 1, .tpSituacao = 1, .codGddTipoDestino = {4}})
+        tc.associa(tc.lista.Single(Function(x) x.descricao = sCrit).nroIntCritFisc, {New ItemAssociativoED With {.nroInt = 10}})
+        Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoVeiculo")
+        Dim marcado As Boolean? = Nothing
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmAssociacaoCritFisc: the associated process type, Subcritérios.
+                    Dim assoc As DataGridView = CType(Ctl(dlg, "dgvAssociados"), DataGridView)
+                    assoc.ClearSelection()
+                    assoc.Rows(0).Selected = True
+                    Clica(Ctl(dlg, "btnSubCriterio"))
+                    dlg.Close()
+                End Sub,
+                Sub(dlg)
+                    Dim pr As prLista = CType(Ctl(dlg, "prListaSubCriterio"), prLista)
+                    marcado = CBool(pr.Item("associados", Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).descricao) = "Subcriterio de " & sOutro)))
+                    dlg.Close()
+                End Sub)
+            Dim dgv As DataGridView = CType(Ctl(f, "dgvCriterioFisc"), DataGridView)
+            dgv.ClearSelection()
+            dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("criterio").Value) = sCrit).Selected = True
+            Clica(Ctl(f, "btnFuncao1"))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.False(marcado)
         f.Close()
     End Sub
 
