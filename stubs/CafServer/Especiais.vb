@@ -56,6 +56,8 @@ Public Module Especiais
                 Else
                     Dim r As XElement = Limpa(a0)
                     r.Add(Fiscalizacoes.Catalogo(Numero(a0, "tpCredenKgid213"), Numero(a0, "tpProfisKgid206"), Nothing))
+                    ' and after the provider items, the type's process groups (the forms stop their first pass at them)
+                    r.Add(Fiscalizacoes.GruposProcessos(Nothing, Numero(a0, "tpCredenKgid213"), Nothing))
                     res.Add(r)
                 End If
             Case "listaAvaliacoes"
@@ -403,9 +405,9 @@ Public Module Especiais
                 For Each sc In Armazem.Pagina(Tabela(Servicos.Chaves("SubCriterioFisc")).Where(Function(x) Numero(x, "tpSituacao") <> 2), a1)
                     Dim nsc As Long = Numero(sc, "nroIntSubCriterioFisc")
                     Dim c As New XElement(sc)
-                    Dim todos = links.Where(Function(x) Numero(x, "nroIntSubCriterioFisc") = nsc).ToList()
-                    Dim meu As XElement = todos.FirstOrDefault(Function(x) Numero(x, "nroIntCriterio") = crit AndAlso Numero(x, "tipoProcesso") = tp AndAlso Numero(x, "tipoAssociacao") = ta)
-                    Define(c, "possuiAssociacao", todos.Count > 0)
+                    ' linked to the criterion, process type and association type asked (frmSubCritAssocCritFisc's tick)
+                    Dim meu As XElement = links.FirstOrDefault(Function(x) Numero(x, "nroIntSubCriterioFisc") = nsc AndAlso Numero(x, "nroIntCriterio") = crit AndAlso Numero(x, "tipoProcesso") = tp AndAlso Numero(x, "tipoAssociacao") = ta)
+                    Define(c, "possuiAssociacao", meu IsNot Nothing)
                     Define(c, "possuiAssociacaoAtiva", meu IsNot Nothing)
                     If meu IsNot Nothing Then Define(c, "nroIntCriterioFixo", Valor(meu, "nroIntCriterioFixo"))
                     res.Add(c)
