@@ -205,7 +205,7 @@ Public Class Fiscalizacoes
                          Next
                      End Sub
             visita(tree.Nodes)
-            Dim noItem As TreeNode = nos.First(Function(n) n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
+            Dim noItem As TreeNode = nos.First(Function(n) n.Text = "Item CRVA base" AndAlso n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
             Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(noItem, TreeViewAction.ByMouse))
             Dim painel As Control = Ctl(fb, "pnlControl")
             Dim verif As frmVerificacoes = painel.Controls.OfType(Of frmVerificacoes).Single
@@ -317,7 +317,7 @@ Public Class Fiscalizacoes
                          Next
                      End Sub
             visita(tree.Nodes)
-            Dim noItem As TreeNode = nos.First(Function(n) n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
+            Dim noItem As TreeNode = nos.First(Function(n) n.Text = "Item CRVA base" AndAlso n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
             Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(noItem, TreeViewAction.ByMouse))
             Dim verif As frmVerificacoes = Ctl(fb, "pnlControl").Controls.OfType(Of frmVerificacoes).Single
             Dim destino As prDestino = Ctl(verif, "gbxVerificacoes").Controls.OfType(Of prDestino).First
