@@ -36,7 +36,7 @@ Public Class CCafGen
     Public Shared Property AumentaTimeout As Boolean
 
     Public Shared Function GetBind() As BasicHttpBinding
-        Dim oBind As New BasicHttpBinding()
+        Dim oBind As New CafBinding()
         oBind.MaxReceivedMessageSize = Integer.MaxValue
         oBind.MaxBufferSize = Integer.MaxValue
         oBind.ReaderQuotas.MaxStringContentLength = Integer.MaxValue
@@ -55,6 +55,143 @@ Public Class CCafGen
         End If
         Return New EndpointAddress(sBase.TrimEnd("/"c) & "/" & tipoWS)
     End Function
+
+    ''' <summary>
+    ''' The binding GetBind gives. The forms call the services on the UI thread and block it until
+    ''' the reply. When the request stream is ready at once, Mono's HTTP channel asks for the
+    ''' response on the caller's thread, and HttpWebRequest (an await without ConfigureAwait(false))
+    ''' then posts a step of it to the caller's SynchronizationContext: the blocked UI thread gets
+    ''' it only after the binding's timeout. So each request runs without that context.
+    ''' </summary>
+    Private Class CafBinding
+        Inherits BasicHttpBinding
+
+        Public Overrides Function CreateBindingElements() As BindingElementCollection
+            Dim oElementos As BindingElementCollection = MyBase.CreateBindingElements()
+            oElementos.Insert(0, New SemContextoElemento())
+            Return oElementos
+        End Function
+    End Class
+
+    Private Class SemContextoElemento
+        Inherits BindingElement
+
+        Public Overrides Function Clone() As BindingElement
+            Return New SemContextoElemento()
+        End Function
+
+        Public Overrides Function GetProperty(Of T As Class)(ByVal context As BindingContext) As T
+            Return context.GetInnerProperty(Of T)()
+        End Function
+
+        Public Overrides Function BuildChannelFactory(Of TChannel)(ByVal context As BindingContext) As IChannelFactory(Of TChannel)
+            Return New SemContextoFabrica(context.BuildInnerChannelFactory(Of IRequestChannel)())
+        End Function
+    End Class
+
+    Private Class SemContextoFabrica
+        Inherits ChannelFactoryBase(Of IRequestChannel)
+
+        Private ReadOnly moInterna As IChannelFactory(Of IRequestChannel)
+
+        Public Sub New(ByVal oInterna As IChannelFactory(Of IRequestChannel))
+            moInterna = oInterna
+        End Sub
+
+        Protected Overrides Function OnCreateChannel(ByVal address As EndpointAddress, ByVal via As Uri) As IRequestChannel
+            Return New SemContextoCanal(Me, moInterna.CreateChannel(address, via))
+        End Function
+
+        Protected Overrides Sub OnOpen(ByVal timeout As TimeSpan)
+            moInterna.Open(timeout)
+        End Sub
+
+        Protected Overrides Function OnBeginOpen(ByVal timeout As TimeSpan, ByVal callback As AsyncCallback, ByVal state As Object) As IAsyncResult
+            Return moInterna.BeginOpen(timeout, callback, state)
+        End Function
+
+        Protected Overrides Sub OnEndOpen(ByVal result As IAsyncResult)
+            moInterna.EndOpen(result)
+        End Sub
+    End Class
+
+    Private Class SemContextoCanal
+        Inherits ChannelBase
+        Implements IRequestChannel
+
+        Private ReadOnly moInterno As IRequestChannel
+
+        Public Sub New(ByVal oFabrica As ChannelManagerBase, ByVal oInterno As IRequestChannel)
+            MyBase.New(oFabrica)
+            moInterno = oInterno
+        End Sub
+
+        Public ReadOnly Property RemoteAddress As EndpointAddress Implements IRequestChannel.RemoteAddress
+            Get
+                Return moInterno.RemoteAddress
+            End Get
+        End Property
+
+        Public ReadOnly Property Via As Uri Implements IRequestChannel.Via
+            Get
+                Return moInterno.Via
+            End Get
+        End Property
+
+        Public Function Request(ByVal message As Message) As Message Implements IRequestChannel.Request
+            Return Request(message, DefaultSendTimeout)
+        End Function
+
+        Public Function Request(ByVal message As Message, ByVal timeout As TimeSpan) As Message Implements IRequestChannel.Request
+            Dim oContexto As System.Threading.SynchronizationContext = System.Threading.SynchronizationContext.Current
+            System.Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+            Try
+                Return moInterno.Request(message, timeout)
+            Finally
+                System.Threading.SynchronizationContext.SetSynchronizationContext(oContexto)
+            End Try
+        End Function
+
+        Public Function BeginRequest(ByVal message As Message, ByVal callback As AsyncCallback, ByVal state As Object) As IAsyncResult Implements IRequestChannel.BeginRequest
+            Return moInterno.BeginRequest(message, callback, state)
+        End Function
+
+        Public Function BeginRequest(ByVal message As Message, ByVal timeout As TimeSpan, ByVal callback As AsyncCallback, ByVal state As Object) As IAsyncResult Implements IRequestChannel.BeginRequest
+            Return moInterno.BeginRequest(message, timeout, callback, state)
+        End Function
+
+        Public Function EndRequest(ByVal result As IAsyncResult) As Message Implements IRequestChannel.EndRequest
+            Return moInterno.EndRequest(result)
+        End Function
+
+        Protected Overrides Sub OnAbort()
+            moInterno.Abort()
+        End Sub
+
+        Protected Overrides Sub OnClose(ByVal timeout As TimeSpan)
+            moInterno.Close(timeout)
+        End Sub
+
+        Protected Overrides Function OnBeginClose(ByVal timeout As TimeSpan, ByVal callback As AsyncCallback, ByVal state As Object) As IAsyncResult
+            Return moInterno.BeginClose(timeout, callback, state)
+        End Function
+
+        Protected Overrides Sub OnEndClose(ByVal result As IAsyncResult)
+            moInterno.EndClose(result)
+        End Sub
+
+        Protected Overrides Sub OnOpen(ByVal timeout As TimeSpan)
+            moInterno.Open(timeout)
+        End Sub
+
+        Protected Overrides Function OnBeginOpen(ByVal timeout As TimeSpan, ByVal callback As AsyncCallback, ByVal state As Object) As IAsyncResult
+            Return moInterno.BeginOpen(timeout, callback, state)
+        End Function
+
+        Protected Overrides Sub OnEndOpen(ByVal result As IAsyncResult)
+            moInterno.EndOpen(result)
+        End Sub
+    End Class
 
     ''' <summary>Hands the signed-in user's session to a service client (HTTP header CafUsuario).</summary>
     Public Shared Sub gSubSetaDadosSessao(ByRef oWebService As Object)
