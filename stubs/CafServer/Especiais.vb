@@ -601,7 +601,7 @@ Public Module Especiais
     End Function
 
     ''' <summary>An inspection's municipality: its own, else its provider's.</summary>
-    Private Function MunicipioDe(ByVal f As XElement) As Long
+    Public Function MunicipioDe(ByVal f As XElement) As Long
         If Numero(f, "codMunicKgid32") <> 0 Then Return Numero(f, "codMunicKgid32")
         Dim cod As String = Valor(f, "codClienteKgid200")
         Return Numero(Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod), "k200CodMunic")

@@ -74,7 +74,8 @@ Public Module Fiscalizacoes
         End If
         Dim n As Long = Numero(f, FISC)
         f.Elements("gruposFiscalizados").Remove()
-        For Each g In Catalogo(tpCreden, tpProfis, selecao)
+        ' the provider's items (one evaluation per criterion), then the process groups (evaluations built with them)
+        For Each g In Catalogo(tpCreden, tpProfis, selecao).Concat(GruposProcessos(f, tpCreden, selecao))
             Dim ng As Long = ProximoNumero("nroIntGrupoFiscalizado")
             Define(g, "nroIntGrupoFiscalizado", ng)
             Define(g, FISC, n)
@@ -94,18 +95,6 @@ Public Module Fiscalizacoes
                     Define(a, AVAL, ProximoNumero(AVAL))
                     Tabela(AVAL).Add(a)
                 Next
-            Next
-            f.Add(g)
-        Next
-        For Each g In GruposProcessos(f, tpCreden, selecao)
-            Dim ng As Long = ProximoNumero("nroIntGrupoFiscalizado")
-            Define(g, "nroIntGrupoFiscalizado", ng)
-            Define(g, FISC, n)
-            For Each it In g.Elements("itensFiscalizados")
-                Dim ni As Long = ProximoNumero("nroIntItemFiscalizado")
-                Define(it, "nroIntItemFiscalizado", ni)
-                Define(it, "nroIntGrupoFiscalizado", ng)
-                Define(it, FISC, n)
                 For Each a In it.Elements("avaliacoes").ToList()
                     Dim r As New XElement("r", a.Nodes())
                     Define(r, FISC, n)

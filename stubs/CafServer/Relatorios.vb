@@ -144,7 +144,7 @@ Public Module Relatorios
 
     ''' <summary>The region of the inspection's year (anoCodFisc) holding its municipality (its own, else its provider's).</summary>
     Private Function Regiao(ByVal f As XElement) As String
-        Dim mun As Long = If(Numero(f, "codMunicKgid32") <> 0, Numero(f, "codMunicKgid32"), Numero(Credenciado(f), "k200CodMunic"))
+        Dim mun As Long = Especiais.MunicipioDe(f)
         Return Valor(Tabela("nroIntRegiao").FirstOrDefault(Function(r) Numero(r, "anoRegiao") = Numero(f, "anoCodFisc") AndAlso
                          r.Elements("regiaoMunicipioList").Any(Function(l) Numero(l, "codMunicKgid32") = mun)), "descricao")
     End Function
