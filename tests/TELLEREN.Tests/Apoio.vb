@@ -269,4 +269,18 @@ Public Module Apoio3
         Next
         Return Nothing
     End Function
+
+    ''' <summary>Every node of a tree, each before its children.</summary>
+    Public Function Nos(ByVal tree As TreeView) As List(Of TreeNode)
+        Dim lista As New List(Of TreeNode)
+        Dim visita As Action(Of TreeNodeCollection) = Nothing
+        visita = Sub(col)
+                     For Each n As TreeNode In col
+                         lista.Add(n)
+                         visita(n.Nodes)
+                     Next
+                 End Sub
+        visita(tree.Nodes)
+        Return lista
+    End Function
 End Module

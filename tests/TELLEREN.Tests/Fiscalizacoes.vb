@@ -44,6 +44,16 @@ Public Module Dados
     End Function
 
     ''' <summary>An open inspection of CRVA001 by team 1 (needs a logged-on Geral).</summary>
+    ''' <summary>The inspection's forms (Geral.AbrirFormBase) showing the base item's criteria, chosen in the tree as a click does.</summary>
+    Public Function Verificacoes(ByVal g As Geral, ByVal nroIntFiscalizacao As Integer) As frmVerificacoes
+        g.AbrirFormBase(nroIntFiscalizacao)
+        Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+        Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
+        Dim noItem As TreeNode = Nos(tree).First(Function(n) n.Text = "Item CRVA base" AndAlso n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
+        Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(noItem, TreeViewAction.ByMouse))
+        Return Ctl(fb, "pnlControl").Controls.OfType(Of frmVerificacoes).Single
+    End Function
+
     Public Function NovaFiscalizacao() As FWS.fiscalizacaoED
         GaranteCatalogo()
         Dim ws = Servico()
@@ -192,23 +202,8 @@ Public Class Fiscalizacoes
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Using c As New Console2
-            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
+            Dim verif As frmVerificacoes = Verificacoes(g, oFisc.nroIntFiscalizacao)
             Assert.False(c.Erros, c.Texto)
-            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
-            Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
-            Dim nos As New List(Of TreeNode)
-            Dim visita As Action(Of TreeNodeCollection) = Nothing
-            visita = Sub(col)
-                         For Each n As TreeNode In col
-                             nos.Add(n)
-                             visita(n.Nodes)
-                         Next
-                     End Sub
-            visita(tree.Nodes)
-            Dim noItem As TreeNode = nos.First(Function(n) n.Text = "Item CRVA base" AndAlso n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
-            Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(noItem, TreeViewAction.ByMouse))
-            Dim painel As Control = Ctl(fb, "pnlControl")
-            Dim verif As frmVerificacoes = painel.Controls.OfType(Of frmVerificacoes).Single
             Dim aval As prTipoAvaliacaoPesquisa = Ctl(verif, "gbxVerificacoes").Controls.OfType(Of prTipoAvaliacaoPesquisa).First
             Dim cmb As ComboBox = CType(Ctl(aval, "cmbTipoAvaliacao"), ComboBox)
             Assert.True(aval.Enabled, "o formulário de uma fiscalização aberta deve ser editável")
@@ -305,21 +300,7 @@ Public Class Fiscalizacoes
                     Next
                     dlg.Close()
                 End Sub)
-            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
-            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
-            Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
-            Dim nos As New List(Of TreeNode)
-            Dim visita As Action(Of TreeNodeCollection) = Nothing
-            visita = Sub(col)
-                         For Each n As TreeNode In col
-                             nos.Add(n)
-                             visita(n.Nodes)
-                         Next
-                     End Sub
-            visita(tree.Nodes)
-            Dim noItem As TreeNode = nos.First(Function(n) n.Text = "Item CRVA base" AndAlso n.Parent IsNot Nothing AndAlso n.Parent.Text = "Verificações")
-            Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(noItem, TreeViewAction.ByMouse))
-            Dim verif As frmVerificacoes = Ctl(fb, "pnlControl").Controls.OfType(Of frmVerificacoes).Single
+            Dim verif As frmVerificacoes = Verificacoes(g, oFisc.nroIntFiscalizacao)
             Dim destino As prDestino = Ctl(verif, "gbxVerificacoes").Controls.OfType(Of prDestino).First
             Clica(Ctl(destino, "btnDestino"))
             Assert.Contains("Informe Descrição", c.Texto)

@@ -112,16 +112,7 @@ Public Class Relatorios
             Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
             Clica(Ctl(f, "btnLocalizar"))
             Dim tree As TreeView = CType(Ctl(f, "treeEstrutura"), TreeView)
-            Dim nos As New List(Of TreeNode)
-            Dim visita As Action(Of TreeNodeCollection) = Nothing
-            visita = Sub(col)
-                         For Each n As TreeNode In col
-                             nos.Add(n)
-                             visita(n.Nodes)
-                         Next
-                     End Sub
-            visita(tree.Nodes)
-            tree.SelectedNode = nos.First(Function(n) n.Text = CriterioCRVA)
+            tree.SelectedNode = Nos(tree).First(Function(n) n.Text = CriterioCRVA)
             Clica(Ctl(f, "btnImprimir"))
             d.ColheRelatoriosAbertos()
             Assert.False(c.Erros, c.Texto)

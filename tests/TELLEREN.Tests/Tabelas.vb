@@ -164,15 +164,7 @@ Public Class Tabelas
             Clica(Ctl(f, "btnLocalizar"))
             Assert.False(c.Erros, c.Texto)
         End Using
-        Dim tree As TreeView = CType(Ctl(f, "treeEstrutura"), TreeView)
-        Dim nomes As New List(Of String)
-        Dim visita As Action(Of TreeNodeCollection) = Sub(nos)
-                                                          For Each n As TreeNode In nos
-                                                              nomes.Add(n.Text)
-                                                              visita(n.Nodes)
-                                                          Next
-                                                      End Sub
-        visita(tree.Nodes)
+        Dim nomes = Nos(CType(Ctl(f, "treeEstrutura"), TreeView)).Select(Function(n) n.Text)
         Assert.Contains(sItem, nomes)
         f.Close()
     End Sub
@@ -196,14 +188,7 @@ Public Class Tabelas
             Clica(Ctl(f, "btnLocalizar"))
             Assert.False(c.Erros, c.Texto)
         End Using
-        Dim caminhos As New List(Of String)
-        Dim visita As Action(Of TreeNodeCollection) = Sub(nos)
-                                                          For Each n As TreeNode In nos
-                                                              caminhos.Add(n.FullPath)
-                                                              visita(n.Nodes)
-                                                          Next
-                                                      End Sub
-        visita(CType(Ctl(f, "treeEstrutura"), TreeView).Nodes)
+        Dim caminhos = Nos(CType(Ctl(f, "treeEstrutura"), TreeView)).Select(Function(n) n.FullPath)
         Assert.Contains("Processos\PRIMEIRO EMPLACAMENTO\" & sProc & "\Ajuda de " & sProc, caminhos)
         Assert.Contains("Verificações\" & sItem & "\Criterio " & sItem & "\" & sAjuda, caminhos)
         f.Close()
