@@ -54,6 +54,20 @@ Public Module Dados
         Return Ctl(fb, "pnlControl").Controls.OfType(Of frmVerificacoes).Single
     End Function
 
+    ''' <summary>frmAberturaFiscalizacaoNova: team, region, municipality, search, the one row whose column holds the value, to the list, OK.</summary>
+    Public Sub AbreComUm(ByVal dlg As Form, ByVal sColuna As String, ByVal sValor As String)
+        Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
+        CType(Ctl(dlg, "cmbRegiao"), ComboBox).SelectedIndex = 0
+        Dim cmbMun As ComboBox = CType(Ctl(dlg, "cmbMunicipio"), ComboBox)
+        cmbMun.SelectedIndex = Enumerable.Range(0, cmbMun.Items.Count).First(Function(i) cmbMun.GetItemText(cmbMun.Items(i)).Contains("PORTO ALEGRE"))
+        Clica(Ctl(dlg, "btnLocalizar"))
+        Dim dgv As DataGridView = CType(Ctl(dlg, "dgvCredenciadosFiscalizar"), DataGridView)
+        dgv.ClearSelection()
+        dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(sColuna).Value) = sValor).Selected = True
+        Clica(Ctl(dlg, "Button3"))
+        Clica(Ctl(dlg, "btnOK"))
+    End Sub
+
     Public Function NovaFiscalizacao() As FWS.fiscalizacaoED
         GaranteCatalogo()
         Dim ws = Servico()
@@ -96,16 +110,7 @@ Public Class Fiscalizacoes
         Using c As New Console2, d As New Dialogos(
                 Sub(dlg)
                     ' frmAberturaFiscalizacaoNova: team, region, municipality, search, one provider, OK.
-                    Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
-                    CType(Ctl(dlg, "cmbRegiao"), ComboBox).SelectedIndex = 0
-                    Dim cmbMun As ComboBox = CType(Ctl(dlg, "cmbMunicipio"), ComboBox)
-                    cmbMun.SelectedIndex = Enumerable.Range(0, cmbMun.Items.Count).First(Function(i) cmbMun.GetItemText(cmbMun.Items(i)).Contains("PORTO ALEGRE"))
-                    Clica(Ctl(dlg, "btnLocalizar"))
-                    Dim dgv As DataGridView = CType(Ctl(dlg, "dgvCredenciadosFiscalizar"), DataGridView)
-                    dgv.ClearSelection()
-                    dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("nroIntCredenciado").Value) = CRVA).Selected = True
-                    Clica(Ctl(dlg, "Button3"))
-                    Clica(Ctl(dlg, "btnOK"))
+                    AbreComUm(dlg, "nroIntCredenciado", CRVA)
                     dlg.Close()
                 End Sub,
                 Sub(dlg)
@@ -145,16 +150,7 @@ Public Class Fiscalizacoes
         Using c As New Console2, d As New Dialogos(
                 Sub(dlg)
                     ' frmAberturaFiscalizacaoNova: the seed's professional (type 14, no items of that type), OK.
-                    Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
-                    CType(Ctl(dlg, "cmbRegiao"), ComboBox).SelectedIndex = 0
-                    Dim cmbMun As ComboBox = CType(Ctl(dlg, "cmbMunicipio"), ComboBox)
-                    cmbMun.SelectedIndex = Enumerable.Range(0, cmbMun.Items.Count).First(Function(i) cmbMun.GetItemText(cmbMun.Items(i)).Contains("PORTO ALEGRE"))
-                    Clica(Ctl(dlg, "btnLocalizar"))
-                    Dim dgv As DataGridView = CType(Ctl(dlg, "dgvCredenciadosFiscalizar"), DataGridView)
-                    dgv.ClearSelection()
-                    dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("credenciadoAberta").Value) = "HELENA MARTINS").Selected = True
-                    Clica(Ctl(dlg, "Button3"))
-                    Clica(Ctl(dlg, "btnOK"))
+                    AbreComUm(dlg, "credenciadoAberta", "HELENA MARTINS")
                     dlg.Close()
                 End Sub,
                 Sub(dlg) dlg.Close(),
