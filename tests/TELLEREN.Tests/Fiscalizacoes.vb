@@ -86,10 +86,12 @@ Public Module Dados
         Dim r = Servico().lista(New FWS.fiscalizacaoED With {.codClienteKgid200 = sCodCliente}, New FWS.propriedadesLista)
         Return If(r, New FWS.fiscalizacaoED() {})
     End Function
-    ''' <summary>An expedient distributed to team 1 (a record another system owns: the module only reads it), put in the service stand-in by a plain SOAP call.</summary>
-    Public Sub NovoExpediente(ByVal sCodAnoSeq As String, ByVal iTipo As Integer)
-        Dim sRegistro As String = "<arg0><codAnoSeq>" & sCodAnoSeq & "</codAnoSeq><codClienteKgid200>" & CRVA & "</codClienteKgid200><tpCredenKgid213>5</tpCredenKgid213>" &
-            "<codGddTipoExpediente>" & iTipo & "</codGddTipoExpediente><codGddSituacaoExpediente>2</codGddSituacaoExpediente>" &
+    ''' <summary>An expedient distributed to team 1 (a record another system owns: the module only reads it), put in the service stand-in by a plain SOAP call; of CRVA001 unless told, naming oOrigem as its origin inspection when given.</summary>
+    Public Sub NovoExpediente(ByVal sCodAnoSeq As String, ByVal iTipo As Integer, Optional ByVal oOrigem As FWS.fiscalizacaoED = Nothing,
+                              Optional ByVal sCliente As String = CRVA, Optional ByVal iTpCreden As Integer = 5, Optional ByVal iSituacao As Integer = 2)
+        Dim sRegistro As String = "<arg0><codAnoSeq>" & sCodAnoSeq & "</codAnoSeq><codClienteKgid200>" & sCliente & "</codClienteKgid200><tpCredenKgid213>" & iTpCreden & "</tpCredenKgid213>" &
+            "<codGddTipoExpediente>" & iTipo & "</codGddTipoExpediente><codGddSituacaoExpediente>" & iSituacao & "</codGddSituacaoExpediente>" &
+            If(oOrigem Is Nothing, "", "<nroIntFiscalizacaoOrigem>" & oOrigem.nroIntFiscalizacao & "</nroIntFiscalizacaoOrigem><codFiscalizacaoFormatado>" & oOrigem.codAnoSeq & "</codFiscalizacaoFormatado>") &
             "<distribuicaoExpedienteDevolNull><nroIntFiscal>0</nroIntFiscal><nroIntEquipe>1</nroIntEquipe></distribuicaoExpedienteDevolNull></arg0>"
         Using wc As New Net.WebClient
             wc.Headers(Net.HttpRequestHeader.ContentType) = "text/xml; charset=utf-8"
