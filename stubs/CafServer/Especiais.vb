@@ -123,6 +123,14 @@ Public Module Especiais
                 res.Add(f)
             Case "getNroFiscalizacaoDistinct"
                 res.AddRange(Tabela(Servicos.Chaves("HistoricoFiscalizacao")).Where(Function(h) Confere(h, a0)).Select(Function(h) Numero(h, FISC)).Distinct().Cast(Of Object)())
+            Case "listaHistFiscalizacao"
+                ' as the offline twin (HistoricoFiscalizacaoBD.9 BuscaHistoricoSuspensoPendencia): the history that the origin
+                ' inspection of each of the inspection's expedients of type 3 or 4 left on the asked evaluation's criterion
+                Dim origens = Fiscalizacao(a0).Elements("fiscalizacaoExpedienteED").Elements("expedienteED").Where(Function(x) {3L, 4L}.Contains(Numero(x, "codGddTipoExpediente"))).Select(Function(x) Numero(x, "nroIntFiscalizacaoOrigem")).ToList()
+                Dim av As XElement = Busca(AVALIACAO, Numero(a0, AVALIACAO))
+                Dim crits = {"nroIntCritFiscCreden", "nroIntCritFiscVei", "nroIntCritFiscHab", "nroIntCritFiscCrd", "nroIntCritFiscFpt"}.Where(Function(c) Numero(av, c) <> 0).ToList()
+                res.AddRange(Tabela(Servicos.Chaves("HistoricoFiscalizacao")).Where(Function(h) origens.Contains(Numero(h, FISC)) AndAlso
+                    crits.Any(Function(c) Numero(Busca(AVALIACAO, Numero(h, AVALIACAO)), c) = Numero(av, c))))
             Case "excluiMidiasFiscalizacao"
                 Dim n As Long = Numero(a0, FISC)
                 Tabela(MIDIA).RemoveAll(Function(m) Numero(m, FISC) = n)

@@ -329,6 +329,40 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J04_HistoricoDaOrigem_BotaoHECopiaDoExpedienteTipo4()
+        Dim g As Geral = Sessao(True)
+        Dim sTexto As String = "Apontamento da origem " & Sufixo()
+        Dim sExp As String = "2026/" & Sufixo()
+        NovoExpediente(sExp, 4, FiscalizacaoEncerrada(sApontamento:=sTexto))
+        ' The second inspection opened from the expedient, as frmAberturaNaoProgComExpediente sends it.
+        Dim oExp = New PRCAFLIB.ExpedienteWS.ExpedienteRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Expediente")).
+            pesquisaExpedienteDistribuidos(New PRCAFLIB.ExpedienteWS.expedienteED With {.codAnoSeq = sExp}, Nothing, New PRCAFLIB.ExpedienteWS.propriedadesLista).Single
+        Dim n As Integer = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
+            .expedientes = {New FWS.expedienteED With {.nroIntExpediente = oExp.nroIntExpediente, .nroIntExpedienteSpecified = True, .codGddTipoExpediente = 4, .codGddTipoExpedienteSpecified = True,
+                .nroIntFiscalizacaoOrigem = oExp.nroIntFiscalizacaoOrigem, .nroIntFiscalizacaoOrigemSpecified = True}}}).nroIntFiscalizacao
+        Dim lidos As New List(Of String)
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmHistoricoFiscalizacaoLista (H): the origin's destinations of the criterion.
+                    lidos.AddRange(dlg.Controls.OfType(Of GroupBox).SelectMany(Function(b) b.Controls.OfType(Of TextBox)).Select(Function(t) t.Text))
+                    dlg.Close()
+                End Sub,
+                Sub(dlg)
+                    ' frmDestinoSeleciona: copy from the history.
+                    Clica(Ctl(dlg, "btnCopiar"))
+                    lidos.Add(Ctl(dlg, "txtTexto").Text)
+                    dlg.Close()
+                End Sub)
+            Dim gbx As Control = Ctl(Verificacoes(g, n), "gbxVerificacoes")
+            Clica(Ctl(gbx.Controls.OfType(Of prHistorico).First, "btnHistorico"))
+            Clica(Ctl(gbx.Controls.OfType(Of prDestino).First, "btnDestino"))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Equal({sTexto, sTexto}, lidos)
+    End Sub
+
+    <Fact>
     Public Sub J03_AlteraEquipeDaFiscalizacao()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
