@@ -813,6 +813,8 @@ Public Class prLista
             ElseIf TypeOf ctl Is prCombo Then
                 CType(ctl, prCombo).SelectedIndex = -1
             ElseIf TypeOf ctl Is ComboBox Then
+                ' Mono moves a data-bound combo back to its first entry on the first -1; the second clears it.
+                CType(ctl, ComboBox).SelectedIndex = -1
                 CType(ctl, ComboBox).SelectedIndex = -1
             ElseIf ctl.HasChildren Then
                 LimpaCriterios(ctl)
