@@ -72,8 +72,11 @@ Public Class frmHistoricoOnline
             For Each h As HistoricoFiscalizacaoWS.historicoFiscalizacaoED In grupo.Where(Function(x) x.codGddTipoDestino = 1 OrElse x.codGddTipoDestino = 2)
                 Dim sLinha As String = h.descricaoItemFiscalizado & "/ " & h.descricaoNomeGrupo & "/ " & h.descricaoCriterio & ": " & h.descricao
                 If h.dthLimitePendenciaSpecified Then sLinha &= "  (limite " & h.dthLimitePendencia.ToString("dd/MM/yyyy") & ")"
-                box.Controls.Add(New Label With {.Text = sLinha, .AutoSize = True, .Location = New Point(8, y)})
-                y += 18
+                ' wrapped to the box (Mono's AutoSize label ignores MaximumSize)
+                Dim lbl As New Label With {.Text = sLinha, .Width = box.Width - 16, .Location = New Point(8, y)}
+                lbl.Height = lbl.GetPreferredSize(New Size(lbl.Width, 0)).Height
+                box.Controls.Add(lbl)
+                y += lbl.Height + 1
             Next
             Controls.Add(box)
             posY = box.Bottom + 10
