@@ -38,6 +38,7 @@ Public Class frmCarga
             loEquipeED.tpSituacao = 1
             loEquipeED.tpSituacaoSpecified = True
             loEquipeEDListado = loUsuario.lista(loEquipeED, loPropLista)
+            loEquipeED.descricao = ""
 
             ' The array grows by one and the query object itself is added as the last entry. For
             ' example, five teams returned give six combo items.

@@ -776,6 +776,7 @@ Public Class frmFiscalizacao
                 Dim eds() As EquipeWS.equipeED
 
                 eds = ws.lista(ed, p)
+                ed.descricao = ""
 
                 If Not eds Is Nothing Then
                     ' Grows the array by one to append an empty equipeED as a blank choice.
