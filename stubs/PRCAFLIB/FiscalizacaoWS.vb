@@ -34,11 +34,11 @@ Namespace FiscalizacaoWS
 
     <XmlType([Namespace]:="http://fiscalizacao.caf.teltalix.com/")> Public Enum enumGddTipoDistribuicao
         denuncia=1
-        certifSuspensa=2
-        pendencia=3
-        apontamentos=4
-        pendApont=5
-        fiscalizAcompanhada=6
+        certifSuspensa=3
+        pendencia=5
+        apontamentos=6
+        pendApont=4
+        fiscalizAcompanhada=2
     End Enum
 
     <XmlType([Namespace]:="http://fiscalizacao.caf.teltalix.com/")> Public Enum TipoFiscalizacaoEnum
