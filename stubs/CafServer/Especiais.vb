@@ -218,8 +218,9 @@ Public Module Especiais
             Case "listaPenalidadesCredenciadoProfissional"
                 res.AddRange(Tabela("k228SeqTexto").Where(Function(p) Not Vazio(Valor(a0, "k205DocIdent")) AndAlso Valor(p, "k228DocIdent") = Valor(a0, "k205DocIdent") AndAlso Valor(p, "k228UfDocIdent") = Valor(a0, "k205UfDocIdent")))
             Case "listaExpedientesCredenciadoPorTipo"
-                Dim situacoes = args.Skip(1).Select(Function(s) s.Value).Where(Function(s) s <> "").ToList()
-                res.AddRange(Tabela("nroIntExpediente").Where(Function(e) Confere(e, a0) AndAlso (situacoes.Count = 0 OrElse situacoes.Contains(Valor(e, "codGddSituacaoExpediente")))))
+                ' the provider's complementary-inspection expedients (type 4) in the situations named: EMP distributed (2), NDA not yet distributed (1)
+                Dim situacoes = args.Skip(1).Select(Function(s) If(s.Value = "EMP", "2", If(s.Value = "NDA", "1", s.Value))).Where(Function(s) s <> "").ToList()
+                res.AddRange(Tabela("nroIntExpediente").Where(Function(e) Confere(e, a0) AndAlso Numero(e, "codGddTipoExpediente") = 4 AndAlso (situacoes.Count = 0 OrElse situacoes.Contains(Valor(e, "codGddSituacaoExpediente")))))
             Case "pesquisaExpedienteDistribuidos"
                 res.AddRange(Armazem.Pagina(Tabela("nroIntExpediente").Where(Function(e) Confere(e, a0) AndAlso
                     (a1 Is Nothing OrElse e.Element("distribuicaoExpedienteDevolNull") IsNot Nothing AndAlso Confere(e.Element("distribuicaoExpedienteDevolNull"), a1))), args.ElementAtOrDefault(2)))
