@@ -98,6 +98,49 @@ Public Module Dados
             wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress("Expediente").Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:inclui xmlns:t=""urn:teste"">" & sRegistro & "</t:inclui></s:Body></s:Envelope>")
         End Using
     End Sub
+
+    ''' <summary>An unprogrammed inspection opened through the forms from the team's expedient sExp (checked in frmAberturaNaoProgComExpediente, all of the structure, confirmed); the one new inspection of CRVA001.</summary>
+    Public Function AbreComExpediente(ByVal g As Geral, ByVal sExp As String) As FWS.fiscalizacaoED
+        GaranteCatalogo()
+        Dim iAntes As Integer = DoCredenciado(CRVA).Length
+        Dim f As Form = Abre(g, "mnuFiscalizacao")
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    ' frmAberturaNaoProgComExpediente: the team's expedients, the new one checked, OK.
+                    Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
+                    Dim pr As prLista = CType(Ctl(dlg, "prLista"), prLista)
+                    Localiza(pr)
+                    pr.Item("selecionado", Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).codAnoSeq) = sExp)) = True
+                    Clica(pr, "btnOK")
+                    dlg.Close()
+                End Sub,
+                Sub(dlg)
+                    ' frmSelGrupoItemCrit (type 2): the provider type's structure, all of it; a type 4 goes straight to frmInclusaoFiscalAuxiliar: confirm.
+                    If Not TypeOf dlg Is frmSelGrupoItemCrit Then
+                        OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                        Exit Sub
+                    End If
+                    Clica(Ctl(dlg, "btnLocalizar"))
+                    Dim marca As Action(Of TreeNodeCollection) = Nothing
+                    marca = Sub(nos)
+                                For Each n As TreeNode In nos
+                                    n.Checked = True
+                                    marca(n.Nodes)
+                                Next
+                            End Sub
+                    marca(CType(Ctl(dlg, "treeEstrutura"), TreeView).Nodes)
+                    Clica(Ctl(dlg, "btnOK"))
+                End Sub,
+                Sub(dlg)
+                    ' frmInclusaoFiscalAuxiliar: confirm (once: a second one is unexpected).
+                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                End Sub)
+            Clica(CType(Ctl(f, "prLista"), prLista), "btnNovaNaoProgramada")
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        f.Close()
+        Return Assert.Single(DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Skip(iAntes))
+    End Function
 End Module
 
 ''' <summary>Inspections (job 3) and their forms (job 4).</summary>
@@ -412,45 +455,30 @@ Public Class Fiscalizacoes
 
     <Fact>
     Public Sub J03_AbreNaoProgramadaComExpedienteTipo2_UmaFiscalizacao()
-        Dim g As Geral = Sessao(True)
-        GaranteCatalogo()
         Dim sExp As String = "2026/" & Sufixo()
         NovoExpediente(sExp, 2)
-        Dim iAntes As Integer = DoCredenciado(CRVA).Length
+        Assert.Equal(2, CInt(AbreComExpediente(Sessao(True), sExp).codGddTipoFiscalizacao))
+    End Sub
+
+    <Fact>
+    Public Sub J03_AbreProgramada_PerguntaSeHaExpedienteComplementarDistribuido()
+        Dim g As Geral = Sessao(True)
+        GaranteCatalogo()
         Dim f As Form = Abre(g, "mnuFiscalizacao")
-        Using c As New Console2, d As New Dialogos(
-                Sub(dlg)
-                    ' frmAberturaNaoProgComExpediente: the team's expedients, the new one checked, OK.
-                    Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
-                    Dim pr As prLista = CType(Ctl(dlg, "prLista"), prLista)
-                    Localiza(pr)
-                    pr.Item("selecionado", Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).codAnoSeq) = sExp)) = True
-                    Clica(pr, "btnOK")
-                    dlg.Close()
-                End Sub,
-                Sub(dlg)
-                    ' frmSelGrupoItemCrit: the provider type's structure, all of it.
-                    Clica(Ctl(dlg, "btnLocalizar"))
-                    Dim marca As Action(Of TreeNodeCollection) = Nothing
-                    marca = Sub(nos)
-                                For Each n As TreeNode In nos
-                                    n.Checked = True
-                                    marca(n.Nodes)
-                                Next
-                            End Sub
-                    marca(CType(Ctl(dlg, "treeEstrutura"), TreeView).Nodes)
-                    Clica(Ctl(dlg, "btnOK"))
-                End Sub,
-                Sub(dlg)
-                    ' frmInclusaoFiscalAuxiliar: confirm (once: a second one is unexpected).
-                    OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
-                End Sub)
-            Clica(CType(Ctl(f, "prLista"), prLista), "btnNovaNaoProgramada")
-            Assert.False(c.Erros, c.Texto)
-        End Using
-        Dim novas = DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Skip(iAntes).ToArray
-        Assert.Single(novas)
-        Assert.Equal(2, CInt(novas(0).codGddTipoFiscalizacao))
+        ' CRVA001 with a distributed OF/OS (type 2): no question; with a distributed Fiscalização Complementar (type 4): asked.
+        For Each iTipo As Integer In {2, 4}
+            NovoExpediente("2026/" & Sufixo(), iTipo)
+            Using d As New Dialogos(
+                    Sub(dlg)
+                        AbreComUm(dlg, "nroIntCredenciado", CRVA)
+                        dlg.Close()
+                    End Sub,
+                    Sub(dlg) dlg.Close(),
+                    Sub(dlg) OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)))
+                Clica(CType(Ctl(f, "prLista"), prLista), "btnNovaProgramada")
+                Assert.Equal(iTipo = 4, d.Mensagens.Any(Function(m) m.StartsWith("Existe expediente de fiscalização complementar distribuído ou a distribuir")))
+            End Using
+        Next
         f.Close()
     End Sub
 

@@ -62,6 +62,27 @@ Public Class Relatorios
     End Sub
 
     <Fact>
+    Public Sub J19_RelatorioDaFiscalizacaoDeExpediente_TextoDoTipo()
+        Dim g As Geral = Sessao(True)
+        Dim oOrigem = FiscalizacaoEncerrada()
+        Dim f As Form = Abre(g, "mnuRelatorioFiscalizacao")
+        ' Type 4 (Pendências/Apontamentos) of the closed origin; type 2 (no origin) reads as an ordinary inspection.
+        For Each t In {Tuple.Create(4, "Esta fiscalização verificou a situação das Pendências/Apontamentos registrados na fiscalização Nº " & oOrigem.codAnoSeq), Tuple.Create(2, "Examinamos as instalações do CRVA001")}
+            Dim sExp As String = "2026/" & Sufixo()
+            NovoExpediente(sExp, t.Item1, If(t.Item1 = 4, oOrigem, Nothing))
+            Dim oFisc = AbreComExpediente(g, sExp)
+            Using c As New Console2, d As New Dialogos()
+                Ctl(f, "txtCodFiscalizacao").Text = CStr(oFisc.codAnoSeq)
+                OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                d.ColheRelatoriosAbertos()
+                Assert.False(c.Erros, c.Texto)
+                Assert.Contains(t.Item2, Assert.Single(d.Relatorios))
+            End Using
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J20_ResumoGeral_ContaAsEncerradasDoAno()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
