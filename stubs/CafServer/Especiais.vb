@@ -252,7 +252,7 @@ Public Module Especiais
                     Fiscalizacao(a0)
                     Dim r As XElement = Servicos.Inclui(Servicos.Chaves(servico), a0)
                     Define(r, "dthInclusao", Now)
-                    Define(r, "nomeUsuario", Servicos.Usuario)
+                    Define(r, "nomeUsuario", Valor(Tabela(FISCAL).FirstOrDefault(Function(x) Valor(x, "codOperSCA") = Servicos.Usuario), "nomeFiscal"))
                     Define(r, "inclusaoCoordenador", If(op = "incluiCoordenador", 1, 0))
                     Define(r, "tpSituacao", 1)
                     res.Add(r)

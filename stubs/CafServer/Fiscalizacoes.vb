@@ -218,9 +218,16 @@ Public Module Fiscalizacoes
             d.Add(New XElement("listaVeiculosVinculados", v.Elements().Where(Function(e) e.Name.LocalName <> "codCliente")))
         Next
         For Each p In Tabela("k205CodIndiv").Where(Function(x) Not Vazio(cod) AndAlso Valor(x, "k205CodCliente") = cod)
+            ' the licence as consultaDadosCredenciado gives it: the professional's own record when k205CodIndiv is 0, else its individuoED (frmCarga's rule)
+            Dim proprio As Boolean = Numero(p, "k205CodIndiv") = 0, ind As XElement = p.Element("individuoED")
             d.Add(New XElement("listaProfissionaisVinculados",
                                New XElement("docIdentProfis", Valor(p, "k205DocIdent")), New XElement("nomeProfis", Valor(p, "k205Nome")),
-                               New XElement("txtFuncao", Valor(p.Element("tipoProfissionalED"), "k206Descricao")), New XElement("ufDocIdentProfis", Valor(p, "k205UfDocIdent"))))
+                               New XElement("txtFuncao", Valor(p.Element("tipoProfissionalED"), "k206Descricao")), New XElement("ufDocIdentProfis", Valor(p, "k205UfDocIdent")),
+                               New XElement("dthContrat", Valor(p, "k228SamdTrans")), New XElement("dthEncerram", Valor(p, "k228SamdEncvinc")),
+                               New XElement("dthVenctoGad", Valor(p.Element("tipoProfissionalED"), "k206SamdVenGad")),
+                               New XElement("nroCnh", If(proprio, Valor(p, "k205Registro"), Valor(ind, "k251Registro"))),
+                               New XElement("dthValidadeCnh", If(proprio, Valor(p, "k205DtValCnh"), Valor(ind, "k251SamdValid"))),
+                               New XElement("tpCateg2r", If(proprio, Valor(p, "k205Categ2r"), Valor(ind, "k251CategAtual"))), New XElement("tpCateg4r", If(proprio, Valor(p, "k205Categ4r"), Nothing))))
         Next
         Define(d, "nroIntDadosCredenciado", ProximoNumero("nroIntDadosCredenciado"))
         Tabela("nroIntDadosCredenciado").Add(d)
