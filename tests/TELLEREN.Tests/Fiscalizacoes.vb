@@ -121,14 +121,7 @@ Public Module Dados
                         Exit Sub
                     End If
                     Clica(Ctl(dlg, "btnLocalizar"))
-                    Dim marca As Action(Of TreeNodeCollection) = Nothing
-                    marca = Sub(nos)
-                                For Each n As TreeNode In nos
-                                    n.Checked = True
-                                    marca(n.Nodes)
-                                Next
-                            End Sub
-                    marca(CType(Ctl(dlg, "treeEstrutura"), TreeView).Nodes)
+                    Nos(CType(Ctl(dlg, "treeEstrutura"), TreeView)).ForEach(Sub(n) n.Checked = True)
                     Clica(Ctl(dlg, "btnOK"))
                 End Sub,
                 Sub(dlg)
@@ -161,15 +154,7 @@ Public Class Fiscalizacoes
                 Sub(dlg)
                     ' frmSelGrupoItemCrit: search the provider type's structure, take all of it.
                     Clica(Ctl(dlg, "btnLocalizar"))
-                    Dim tree As TreeView = CType(Ctl(dlg, "treeEstrutura"), TreeView)
-                    Dim marca As Action(Of TreeNodeCollection) = Nothing
-                    marca = Sub(nos)
-                                For Each n As TreeNode In nos
-                                    n.Checked = True
-                                    marca(n.Nodes)
-                                Next
-                            End Sub
-                    marca(tree.Nodes)
+                    Nos(CType(Ctl(dlg, "treeEstrutura"), TreeView)).ForEach(Sub(n) n.Checked = True)
                     Clica(Ctl(dlg, "btnOK"))
                 End Sub,
                 Sub(dlg)
@@ -377,13 +362,8 @@ Public Class Fiscalizacoes
         Dim sTexto As String = "Apontamento da origem " & Sufixo()
         Dim sExp As String = "2026/" & Sufixo()
         NovoExpediente(sExp, 4, FiscalizacaoEncerrada(sApontamento:=sTexto))
-        ' The second inspection opened from the expedient, as frmAberturaNaoProgComExpediente sends it.
-        Dim oExp = New PRCAFLIB.ExpedienteWS.ExpedienteRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Expediente")).
-            pesquisaExpedienteDistribuidos(New PRCAFLIB.ExpedienteWS.expedienteED With {.codAnoSeq = sExp}, Nothing, New PRCAFLIB.ExpedienteWS.propriedadesLista).Single
-        Dim n As Integer = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
-            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
-            .expedientes = {New FWS.expedienteED With {.nroIntExpediente = oExp.nroIntExpediente, .nroIntExpedienteSpecified = True, .codGddTipoExpediente = 4, .codGddTipoExpedienteSpecified = True,
-                .nroIntFiscalizacaoOrigem = oExp.nroIntFiscalizacaoOrigem, .nroIntFiscalizacaoOrigemSpecified = True}}}).nroIntFiscalizacao
+        ' The second inspection opened from the expedient through the forms.
+        Dim n As Integer = AbreComExpediente(g, sExp).nroIntFiscalizacao
         Dim lidos As New List(Of String)
         Using c As New Console2, d As New Dialogos(
                 Sub(dlg)
