@@ -99,6 +99,15 @@ Public Module Dados
         End Using
     End Sub
 
+    ''' <summary>The inspection's forms opened, today typed as its start on Identificação and Encerrar clicked.</summary>
+    Public Sub EncerraPelaIdentificacao(ByVal g As Geral, ByVal nroInt As Integer)
+        g.AbrirFormBase(nroInt)
+        Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+        Dim ident As frmIdentificacao = Ctl(fb, "pnlControl").Controls.OfType(Of frmIdentificacao).Single
+        Ctl(ident, "txtInicioFiscalizacao").Text = Date.Today.ToString("dd/MM/yyyy")
+        Clica(Ctl(ident, "btnEncerrarFiscalizacao"))
+    End Sub
+
     ''' <summary>An unprogrammed inspection opened through the forms from the team's expedient sExp (checked in frmAberturaNaoProgComExpediente, all of the structure, confirmed); the one new inspection of CRVA001.</summary>
     Public Function AbreComExpediente(ByVal g As Geral, ByVal sExp As String) As FWS.fiscalizacaoED
         GaranteCatalogo()
@@ -262,11 +271,7 @@ Public Class Fiscalizacoes
                     Ctl(dlg, "txtFuncao").Text = "GERENTE"
                     OK(botoes)
                 End Sub)
-            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
-            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
-            Dim ident As frmIdentificacao = Ctl(fb, "pnlControl").Controls.OfType(Of frmIdentificacao).Single
-            Ctl(ident, "txtInicioFiscalizacao").Text = Date.Today.ToString("dd/MM/yyyy")
-            Clica(Ctl(ident, "btnEncerrarFiscalizacao"))
+            EncerraPelaIdentificacao(g, oFisc.nroIntFiscalizacao)
             Assert.Contains("Informe o nome do responsável.", c.Texto)
             Assert.Contains("Informe a função do responsável.", c.Texto)
             Assert.Contains("Fiscalização encerrada com sucesso!", c.Texto)
@@ -292,11 +297,7 @@ Public Class Fiscalizacoes
                     Ctl(dlg, "txtFuncao").Text = "GERENTE"
                     OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
                 End Sub)
-            g.AbrirFormBase(oFisc.nroIntFiscalizacao)
-            Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
-            Dim ident As frmIdentificacao = Ctl(fb, "pnlControl").Controls.OfType(Of frmIdentificacao).Single
-            Ctl(ident, "txtInicioFiscalizacao").Text = Date.Today.ToString("dd/MM/yyyy")
-            Clica(Ctl(ident, "btnEncerrarFiscalizacao"))
+            EncerraPelaIdentificacao(g, oFisc.nroIntFiscalizacao)
             Assert.False(c.Erros, c.Texto)
             Assert.Contains("Fiscalização encerrada com sucesso!", c.Texto)
         End Using

@@ -350,10 +350,7 @@ Public Class Tabelas
                     dlg.Close()
                 End Sub)
             Clica(Ctl(f, "btnNovo"))
-            Dim dgv As DataGridView = CType(Ctl(f, "dgvCriterioFisc"), DataGridView)
-            dgv.ClearSelection()
-            dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("criterio").Value) = sDesc).Selected = True
-            Clica(Ctl(f, "btnFuncao1"))
+            AssociaCriterio(f, sDesc)
             Assert.False(c.Erros, c.Texto)
         End Using
         Assert.StartsWith("Ajuda de " & sTipo & " em ", sTitulo)
@@ -385,14 +382,18 @@ Public Class Tabelas
                     marcado = CBool(pr.Item("associados", Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).descricao) = "Subcriterio de " & sOutro)))
                     dlg.Close()
                 End Sub)
-            Dim dgv As DataGridView = CType(Ctl(f, "dgvCriterioFisc"), DataGridView)
-            dgv.ClearSelection()
-            dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("criterio").Value) = sCrit).Selected = True
-            Clica(Ctl(f, "btnFuncao1"))
+            AssociaCriterio(f, sCrit)
             Assert.False(c.Erros, c.Texto)
         End Using
         Assert.False(marcado)
         f.Close()
     End Sub
 
+    ''' <summary>The criterion sDesc chosen in the list and its associations (btnFuncao1) opened.</summary>
+    Private Sub AssociaCriterio(ByVal f As Form, ByVal sDesc As String)
+        Dim dgv As DataGridView = CType(Ctl(f, "dgvCriterioFisc"), DataGridView)
+        dgv.ClearSelection()
+        dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("criterio").Value) = sDesc).Selected = True
+        Clica(Ctl(f, "btnFuncao1"))
+    End Sub
 End Class
