@@ -11,8 +11,8 @@ Imports System.Collections.Generic
 Public Class frmInclusaoFiscalAuxiliar
 
     ''' <summary>
-    ''' Set only by the single-inspection constructor. In batch mode it is also the loop variable,
-    ''' so after the loop it holds the last item processed.
+    ''' Set only by the single-inspection constructor. The batch loop declares its own local of the
+    ''' same name, so this field stays Nothing in batch mode.
     ''' </summary>
     Private m_fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
 
@@ -122,7 +122,7 @@ Public Class frmInclusaoFiscalAuxiliar
                 oCafWSExpediente = New ExpedienteWS.ExpedienteRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Expediente"))
                 CCafGen.gSubSetaDadosSessao(oCafWSExpediente)
 
-                For Each m_fiscalizacaoEDWS In m_listaFiscalizacoes
+                For Each m_fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED In m_listaFiscalizacoes
                     '   Card #376
                     m_fiscalizacaoEDWS.indProfisDesvinc = IIf(chkProfisDesvinc.Checked = True, "S", "N")
                     m_fiscalizacaoEDWS.indProfisVinc = IIf(chkProfisVinc.Checked = True, "S", "N")
