@@ -587,7 +587,7 @@ Public Module Especiais
     End Function
 
     ''' <summary>The search fields of pesquisaFiscalizacao that are not stored as such: the municipality
-    ''' (the inspection's, else its provider's), the region holding it, the inspector and the team (the
+    ''' (MunicipioDe), the region holding it, the inspector and the team (the
     ''' inspection's own or those of its expedients' distribution); the other filled fields as Confere.</summary>
     Private Function ConferePesquisa(ByVal f As XElement, ByVal filtro As XElement) As Boolean
         If filtro Is Nothing Then Return True
@@ -609,10 +609,11 @@ Public Module Especiais
         Return True
     End Function
 
-    ''' <summary>An inspection's municipality: its own, else its provider's.</summary>
+    ''' <summary>An inspection's municipality: its own, else its provider's, else that of the professional named on it at opening.</summary>
     Public Function MunicipioDe(ByVal f As XElement) As Long
         If Numero(f, "codMunicKgid32") <> 0 Then Return Numero(f, "codMunicKgid32")
         Dim cod As String = Valor(f, "codClienteKgid200")
+        If Vazio(cod) Then Return Numero(f.Element("credenciadoProfissionalED"), "k205CodMunic")
         Return Numero(Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod), "k200CodMunic")
     End Function
 

@@ -142,7 +142,7 @@ Public Module Relatorios
         Return If(Valor(Busca("nroIntRegional", Numero(Credenciado(f), "k200Regional")), "descRegional"), "(sem regional)")
     End Function
 
-    ''' <summary>The region of the inspection's year (anoCodFisc) holding its municipality (its own, else its provider's).</summary>
+    ''' <summary>The region of the inspection's year (anoCodFisc) holding its municipality (Especiais.MunicipioDe).</summary>
     Private Function Regiao(ByVal f As XElement) As String
         Dim mun As Long = Especiais.MunicipioDe(f)
         Return Valor(Tabela("nroIntRegiao").FirstOrDefault(Function(r) Numero(r, "anoRegiao") = Numero(f, "anoCodFisc") AndAlso

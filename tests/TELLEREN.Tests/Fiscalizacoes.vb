@@ -207,6 +207,24 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J03_PesquisaPorMunicipio_AchaFiscalizacaoDeProfissional()
+        Dim g As Geral = Sessao(True)
+        ' The seed's professional HELENA MARTINS (type 14, in PORTO ALEGRE) opened while an item of type 14 exists (removed after: the test above needs none).
+        Dim wsItem As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
+        Dim oItem = wsItem.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = "Item despachante", .tpProfisKgid206 = 14, .tpProfisKgid206Specified = True, .indHomologacaoCaf = "S", .tpSituacao = 1, .tpSituacaoSpecified = True})
+        Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpProfisKgid206 = 14, .tpProfisKgid206Specified = True, .docIdentKgid205 = "7004004", .ufDocIdentKgid205 = "RS"})
+        wsItem.exclui(oItem)
+        Dim f As Form = Abre(g, "mnuFiscalizacao")
+        Escolhe(Combo(Ctl(f, "prTipoCredenciado")), "DESPACHANTE")
+        Escolhe(CType(Ctl(f, "cmbMunicipio"), ComboBox), "PORTO ALEGRE")
+        Dim lista As prLista = CType(Ctl(f, "prLista"), prLista)
+        Localiza(lista)
+        Assert.Contains(r.nroIntFiscalizacao, Enumerable.Range(0, lista.ContaItens).Select(Function(i) CInt(lista.ItemED(i).nroIntFiscalizacao)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J03_CancelaFiscalizacao_ExigeMotivoEDescricao()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
