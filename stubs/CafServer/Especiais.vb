@@ -142,7 +142,8 @@ Public Module Especiais
                 Dim motivo As XElement = Busca("nroIntMotCancFiscaliz", Numero(a0, "nroIntMotCancFiscaliz"))
                 If motivo IsNot Nothing Then Define(canc, "motivoCancelamentoFiscalizacaoED", motivo)
                 Define(canc, "dthCancelamento", Now)
-                Define(canc, "nomeUsuarioCancelamento", Servicos.Usuario)
+                Define(canc, "nomeUsuarioCancelamento", NomeUsuario())
+                Define(canc, "codUsuarioCancelamento", Servicos.Usuario)
                 Define(f, "cancelamentoFiscalizacao", canc)
                 Define(f, "dthCancelamento", Now)
                 Define(f, "codGddSituacaoFiscaliz", 4)
@@ -261,7 +262,7 @@ Public Module Especiais
                     Fiscalizacao(a0)
                     Dim r As XElement = Servicos.Inclui(Servicos.Chaves(servico), a0)
                     Define(r, "dthInclusao", Now)
-                    Define(r, "nomeUsuario", Valor(Tabela(FISCAL).FirstOrDefault(Function(x) Valor(x, "codOperSCA") = Servicos.Usuario), "nomeFiscal"))
+                    Define(r, "nomeUsuario", NomeUsuario())
                     Define(r, "inclusaoCoordenador", If(op = "incluiCoordenador", 1, 0))
                     Define(r, "tpSituacao", 1)
                     res.Add(r)
@@ -615,6 +616,11 @@ Public Module Especiais
         Dim cod As String = Valor(f, "codClienteKgid200")
         If Vazio(cod) Then Return Numero(f.Element("credenciadoProfissionalED"), "k205CodMunic")
         Return Numero(Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod), "k200CodMunic")
+    End Function
+
+    ''' <summary>The signed-in user's name: that of the inspector whose codOperSCA is the user's.</summary>
+    Private Function NomeUsuario() As String
+        Return Valor(Tabela(FISCAL).FirstOrDefault(Function(x) Valor(x, "codOperSCA") = Servicos.Usuario), "nomeFiscal")
     End Function
 
     Private Function Aberta(ByVal f As XElement) As Boolean
