@@ -123,6 +123,14 @@ Public Module Especiais
                 res.Add(f)
             Case "getNroFiscalizacaoDistinct"
                 res.AddRange(Tabela(Servicos.Chaves("HistoricoFiscalizacao")).Where(Function(h) Confere(h, a0)).Select(Function(h) Numero(h, FISC)).Distinct().Cast(Of Object)())
+            Case "consultaPorNroIntFiscalizacao"
+                If Not servico.Equals("HistoricoFiscalizacao", StringComparison.OrdinalIgnoreCase) Then res = Nothing : Return False
+                ' the inspection's pendência row whose limit is latest (frmAberturaNaoProgComExpediente refuses while it is
+                ' ahead), else its own row
+                Dim hs = Tabela(Servicos.Chaves("HistoricoFiscalizacao")).Where(Function(h) Numero(h, FISC) = Numero(a0, FISC)).ToList()
+                Dim r As XElement = hs.Where(Function(h) Not Vazio(Valor(h, "dthLimitePendencia"))).OrderByDescending(Function(h) Date.Parse(Valor(h, "dthLimitePendencia"))).FirstOrDefault()
+                If r Is Nothing Then r = hs.FirstOrDefault(Function(h) Numero(h, AVALIACAO) = 0)
+                If r IsNot Nothing Then res.Add(r)
             Case "listaHistFiscalizacao"
                 ' as the offline twin (HistoricoFiscalizacaoBD.9 BuscaHistoricoSuspensoPendencia): the history that the origin
                 ' inspection of each of the inspection's expedients of type 3 or 4 left on the asked evaluation's criterion

@@ -86,18 +86,18 @@ Public Module Dados
         Dim r = Servico().lista(New FWS.fiscalizacaoED With {.codClienteKgid200 = sCodCliente}, New FWS.propriedadesLista)
         Return If(r, New FWS.fiscalizacaoED() {})
     End Function
-    ''' <summary>An expedient distributed to team 1 (a record another system owns: the module only reads it), put in the service stand-in by a plain SOAP call; of CRVA001 unless told, naming oOrigem as its origin inspection when given.</summary>
-    Public Sub NovoExpediente(ByVal sCodAnoSeq As String, ByVal iTipo As Integer, Optional ByVal oOrigem As FWS.fiscalizacaoED = Nothing,
-                              Optional ByVal sCliente As String = CRVA, Optional ByVal iTpCreden As Integer = 5, Optional ByVal iSituacao As Integer = 2)
-        Dim sRegistro As String = "<arg0><codAnoSeq>" & sCodAnoSeq & "</codAnoSeq><codClienteKgid200>" & sCliente & "</codClienteKgid200><tpCredenKgid213>" & iTpCreden & "</tpCredenKgid213>" &
+    ''' <summary>An expedient distributed to team 1 (a record another system owns: the module only reads it), put in the service stand-in by a plain SOAP call (over expedient nroInt when given); of CRVA001 unless told, naming oOrigem as its origin inspection when given; its nroInt.</summary>
+    Public Function NovoExpediente(ByVal sCodAnoSeq As String, ByVal iTipo As Integer, Optional ByVal oOrigem As FWS.fiscalizacaoED = Nothing,
+                              Optional ByVal sCliente As String = CRVA, Optional ByVal iTpCreden As Integer = 5, Optional ByVal iSituacao As Integer = 2, Optional ByVal nroInt As Integer = 0) As Integer
+        Dim sRegistro As String = "<arg0>" & If(nroInt = 0, "", "<nroIntExpediente>" & nroInt & "</nroIntExpediente>") & "<codAnoSeq>" & sCodAnoSeq & "</codAnoSeq><codClienteKgid200>" & sCliente & "</codClienteKgid200><tpCredenKgid213>" & iTpCreden & "</tpCredenKgid213>" &
             "<codGddTipoExpediente>" & iTipo & "</codGddTipoExpediente><codGddSituacaoExpediente>" & iSituacao & "</codGddSituacaoExpediente>" &
             If(oOrigem Is Nothing, "", "<nroIntFiscalizacaoOrigem>" & oOrigem.nroIntFiscalizacao & "</nroIntFiscalizacaoOrigem><codFiscalizacaoFormatado>" & oOrigem.codAnoSeq & "</codFiscalizacaoFormatado>") &
             "<distribuicaoExpedienteDevolNull><nroIntFiscal>0</nroIntFiscal><nroIntEquipe>1</nroIntEquipe></distribuicaoExpedienteDevolNull></arg0>"
         Using wc As New Net.WebClient
             wc.Headers(Net.HttpRequestHeader.ContentType) = "text/xml; charset=utf-8"
-            wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress("Expediente").Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:inclui xmlns:t=""urn:teste"">" & sRegistro & "</t:inclui></s:Body></s:Envelope>")
+            Return CInt(XElement.Parse(wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress("Expediente").Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:salva xmlns:t=""urn:teste"">" & sRegistro & "</t:salva></s:Body></s:Envelope>")).Descendants("nroIntExpediente").First)
         End Using
-    End Sub
+    End Function
 
     ''' <summary>The inspection's forms opened, today typed as its start on Identificação and Encerrar clicked.</summary>
     Public Sub EncerraPelaIdentificacao(ByVal g As Geral, ByVal nroInt As Integer)
@@ -108,7 +108,7 @@ Public Module Dados
         Clica(Ctl(ident, "btnEncerrarFiscalizacao"))
     End Sub
 
-    ''' <summary>An unprogrammed inspection opened through the forms from the team's expedient sExp (checked in frmAberturaNaoProgComExpediente, all of the structure, confirmed); the one new inspection of CRVA001.</summary>
+    ''' <summary>An unprogrammed inspection opened through the forms from the team's expedient sExp (checked in frmAberturaNaoProgComExpediente, all of the structure, confirmed); the one new inspection of CRVA001 (Nothing when none).</summary>
     Public Function AbreComExpediente(ByVal g As Geral, ByVal sExp As String) As FWS.fiscalizacaoED
         GaranteCatalogo()
         Dim iAntes As Integer = DoCredenciado(CRVA).Length
@@ -141,7 +141,7 @@ Public Module Dados
             Assert.False(c.Erros, c.Texto)
         End Using
         f.Close()
-        Return Assert.Single(DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Skip(iAntes))
+        Return DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Skip(iAntes).SingleOrDefault
     End Function
 End Module
 
@@ -384,6 +384,21 @@ Public Class Fiscalizacoes
             Assert.False(c.Erros, c.Texto)
         End Using
         Assert.Equal({sTexto, sTexto}, lidos)
+    End Sub
+
+    <Fact>
+    Public Sub J04_ExpedienteTipo4_RecusadoEnquantoPendenciaDaOrigemAVencer()
+        Dim g As Geral = Sessao(True)
+        Dim sExp As String = "2026/" & Sufixo()
+        Dim oOrigem = FiscalizacaoEncerrada(sApontamento:="Pendência da origem", dLimite:=Date.Today.AddDays(30))
+        Dim nExp As Integer = NovoExpediente(sExp, 4, oOrigem)
+        Using c As New Console2
+            Assert.Null(AbreComExpediente(g, sExp))
+            Assert.Contains("porque a data limite da pendência da fiscalização " & oOrigem.codAnoSeq & " é maior que a data atual.", c.Texto)
+        End Using
+        ' Its origin one whose pendência's limit has passed: it opens.
+        NovoExpediente(sExp, 4, FiscalizacaoEncerrada(sApontamento:="Pendência vencida", dLimite:=Date.Today.AddDays(-1)), nroInt:=nExp)
+        Assert.NotNull(AbreComExpediente(g, sExp))
     End Sub
 
     <Fact>

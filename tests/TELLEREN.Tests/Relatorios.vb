@@ -13,15 +13,16 @@ Public Module DadosEncerrados
         ServicoOnline().alteraListaTipoGrauTipoResultadoCoordenador(avals.Select(Function(a) New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 1, .nroIntTipoResultadoSpecified = True}).ToArray)
     End Sub
 
-    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated, with an apontamento on the base criterion when one is given, then as avalia leaves it), as the reports need.</summary>
-    Public Function FiscalizacaoEncerrada(Optional ByVal avalia As Action(Of Integer) = Nothing, Optional ByVal sApontamento As String = Nothing) As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
+    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated, with an apontamento on the base criterion when one is given – a pendência with dLimite as its limit when that is given –, then as avalia leaves it), as the reports need.</summary>
+    Public Function FiscalizacaoEncerrada(Optional ByVal avalia As Action(Of Integer) = Nothing, Optional ByVal sApontamento As String = Nothing, Optional ByVal dLimite As Date = Nothing) As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim oFisc = NovaFiscalizacao()
         Dim ws = ServicoOnline()
         If sApontamento IsNot Nothing Then
             Dim oAval = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True}).
                 First(Function(a) a.criterioFiscalizacaoCredenciadoED IsNot Nothing AndAlso a.criterioFiscalizacaoCredenciadoED.descricao = CriterioCRVA)
             ws.incluiDestinoCoordenador(New OWS.destinoED With {.nroIntAvaliacao = oAval.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True,
-                .codGddTipoDestino = 2, .codGddTipoDestinoSpecified = True, .descricao = sApontamento})
+                .codGddTipoDestino = If(dLimite = Nothing, 2, 1), .codGddTipoDestinoSpecified = True, .descricao = sApontamento,
+                .dthLimitePendencia = dLimite, .dthLimitePendenciaSpecified = dLimite <> Nothing})
         End If
         ws.alteraDataInicioDaFiscalizacaoCoordenador(New OWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True,
             .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
