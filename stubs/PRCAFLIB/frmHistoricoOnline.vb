@@ -17,7 +17,7 @@ Public Class frmHistoricoOnline
             dgvPenalidades.Columns.Add(c(0), c(1))
         Next
         Controls.Add(dgvPenalidades)
-        AutoScroll = True
+        AutoSize = True
         Size = New Size(630, 400)
     End Sub
 
