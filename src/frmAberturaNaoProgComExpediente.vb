@@ -395,6 +395,7 @@ Public Class frmAberturaNaoProgComExpediente
             ' The empty equipeED used as the request is appended as an extra item, giving a blank
             ' entry for "no team".
             oEquipeRetorno = oServico.lista(oED2, oED3)
+            oED2.descricao = ""
             ReDim Preserve oEquipeRetorno(oEquipeRetorno.Length)
             oEquipeRetorno(oEquipeRetorno.Length - 1) = oED2
             Me.cmbEquipe.DataSource = oEquipeRetorno

@@ -53,6 +53,7 @@ Public Class frmCarga
             cmbEquipeFiscais.SelectedIndex = -1
 
             loFiscalEDListado = loUsuarioFiscal.lista(loFiscalED, loFiscalPropLista)
+            loFiscalED.nomeFiscal = ""
 
             ' Same as for teams: the filter object is added as one extra item.
             ReDim Preserve loFiscalEDListado(loFiscalEDListado.Length)
