@@ -362,8 +362,9 @@ Public Class frmAlteracaoFiscalizacao
                         End If
 
                     Else
-                        Me.GroupBox1.Height -= (pnlCancelamento.Height + pnlEncaminhamento.Height)
-                        Me.Height -= (pnlCancelamento.Height + pnlEncaminhamento.Height)
+                        ' Only the forwarding panel here: the cancellation panel is taken off below.
+                        Me.GroupBox1.Height -= pnlEncaminhamento.Height
+                        Me.Height -= pnlEncaminhamento.Height
                     End If
 
                     'Verifica se a fiscalizacao possui complementacao ou nao.
