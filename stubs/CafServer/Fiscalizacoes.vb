@@ -192,18 +192,27 @@ Public Module Fiscalizacoes
         Return grupos
     End Function
 
+    ''' <summary>An inspection's provider; for a professional's (no provider), one made of the professional named on it at
+    ''' opening (credenciadoProfissionalED): its document as the code, its name, municipality and that municipality's regional.</summary>
+    Public Function Credenciado(ByVal f As XElement) As XElement
+        Dim cod As String = Valor(f, "codClienteKgid200"), p As XElement = f.Element("credenciadoProfissionalED")
+        Dim cred As XElement = Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod)
+        If cred IsNot Nothing OrElse p Is Nothing Then Return cred
+        Return New XElement("r", New XElement("k200CodCliente", Valor(p, "k205DocIdent")), New XElement("k200RzSocial", Valor(p, "k205Nome")), New XElement("k200NomeAbrev", Valor(p, "k205Nome")),
+                            New XElement("k200CodMunic", Valor(p, "k205CodMunic")), New XElement("k200Regional", Valor(Busca("k32CodMunic", Numero(p, "k205CodMunic")), "k32RegionalAdm")))
+    End Function
+
     ''' <summary>On opening: the provider's data as the inspection found it (DadosCredenciado), with
     ''' the vehicles and professionals bound to the provider.</summary>
     Public Sub DadosCredenciado(ByVal f As XElement)
         Dim cod As String = Valor(f, "codClienteKgid200")
-        Dim cred As XElement = Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod)
+        Dim cred As XElement = Credenciado(f)
         If cred Is Nothing Then
             ' a professional (tpProfisKgid206 14), found by document and state, is named on the inspection (credenciadoProfissionalED)
             Dim p As XElement = Tabela("k205CodIndiv").FirstOrDefault(Function(x) Not Vazio(Valor(f, "docIdentKgid205")) AndAlso Valor(x, "k205DocIdent") = Valor(f, "docIdentKgid205") AndAlso Valor(x, "k205UfDocIdent") = Valor(f, "ufDocIdentKgid205"))
             If p Is Nothing Then Exit Sub
             Define(f, "credenciadoProfissionalED", Servicos.Completa(p))
-            cred = New XElement("r", New XElement("k200RzSocial", Valor(p, "k205Nome")), New XElement("k200CodMunic", Valor(p, "k205CodMunic")),
-                                New XElement("k200Regional", Valor(Busca("k32CodMunic", Numero(p, "k205CodMunic")), "k32RegionalAdm")))
+            cred = Credenciado(f)
         End If
         Dim d As New XElement("r")
         Define(d, FISC, Valor(f, FISC))

@@ -14,7 +14,7 @@ Public Module Relatorios
         Select Case op
             Case "getRelatorioResumoGeralED"
                 nome = "relatorioResumoGeral"
-                For Each g In fiscs.GroupBy(Function(f) Numero(f, "tpCredenKgid213"))
+                For Each g In fiscs.GroupBy(AddressOf Tipo)
                     rel.Add(Linha(nome, "descricaoTipoCredenciado", TipoCredenciado(g.Key), "total", g.Count()))
                 Next
                 For Each g In fiscs.Where(Function(f) Numero(f, "nroIntEquipe") <> 0).GroupBy(Function(f) New With {Key .e = Numero(f, "nroIntEquipe"), Key .r = Regional(f)})
@@ -26,20 +26,20 @@ Public Module Relatorios
                 Next
             Case "getRelatorioFiscalizacaoPorCredenciadoED"
                 Dim reg As Long = Numero(filtro, "nroIntRegional")
-                For Each g In fiscs.Where(Function(f) reg = 0 OrElse Numero(Credenciado(f), "k200Regional") = reg).GroupBy(Function(f) Valor(f, "codClienteKgid200"))
+                For Each g In fiscs.Where(Function(f) reg = 0 OrElse Numero(Credenciado(f), "k200Regional") = reg).GroupBy(Function(f) Valor(Credenciado(f), "k200CodCliente"))
                     rel.Add(Linha(nome, "codCredenciado", g.Key, "nomeCredenciado", Valor(Credenciado(g.First()), "k200NomeAbrev"), "total", g.Count()))
                 Next
             Case "getRelatorioFiscalizacaoPorCredenciadoPorTrimestreED"
-                For Each g In fiscs.Where(Function(f) TrimestreEscolhido(filtro, f)).GroupBy(Function(f) Valor(f, "codClienteKgid200"))
+                For Each g In fiscs.Where(Function(f) TrimestreEscolhido(filtro, f)).GroupBy(Function(f) Valor(Credenciado(f), "k200CodCliente"))
                     rel.Add(Trimestres(Linha(nome, "codCredenciado", g.Key, "nomeCredenciado", Valor(Credenciado(g.First()), "k200NomeAbrev")), g))
                 Next
             Case "getRelatorioFiscalizacaoPorCredenciadoPorTrimestreDetalhadoED"
                 For Each f In fiscs.Where(Function(x) TrimestreEscolhido(filtro, x))
-                    rel.Add(Linha(nome, "codAnoSeq", Valor(f, "codAnoSeq"), "codCredenciado", Valor(f, "codClienteKgid200"), "dthEncerramento", Valor(f, "dthEncerramento"),
+                    rel.Add(Linha(nome, "codAnoSeq", Valor(f, "codAnoSeq"), "codCredenciado", Valor(Credenciado(f), "k200CodCliente"), "dthEncerramento", Valor(f, "dthEncerramento"),
                                   "nomeCredenciado", Valor(Credenciado(f), "k200NomeAbrev"), "trimestre", Trimestre(f)))
                 Next
             Case "getRelatorioFiscalizacaoTotalPorTrimestreED"
-                For Each g In fiscs.GroupBy(Function(f) Numero(f, "tpCredenKgid213"))
+                For Each g In fiscs.GroupBy(AddressOf Tipo)
                     rel.Add(Trimestres(Linha(nome, "descricaoTipoCredenciado", TipoCredenciado(g.Key)), g))
                 Next
             Case "getRelatorioFiscalizacaoTotalPorTrimestreRegiaoED"
@@ -134,8 +134,12 @@ Public Module Relatorios
     End Function
 
     Private Function Credenciado(ByVal f As XElement) As XElement
-        Dim cod As String = Valor(f, "codClienteKgid200")
-        Return Tabela("k200CodCliente").FirstOrDefault(Function(c) Valor(c, "k200CodCliente") = cod)
+        Return Fiscalizacoes.Credenciado(f)
+    End Function
+
+    ''' <summary>The provider type; a professional's type (tpProfisKgid206) when the inspection has none.</summary>
+    Private Function Tipo(ByVal f As XElement) As Long
+        Return If(Numero(f, "tpCredenKgid213") <> 0, Numero(f, "tpCredenKgid213"), Numero(f, "tpProfisKgid206"))
     End Function
 
     Private Function Regional(ByVal f As XElement) As String

@@ -7,15 +7,15 @@ Public Module DadosEncerrados
         Return New OWS.FiscalizacaoOnlineRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("FiscalizacaoOnline"))
     End Function
 
-    ''' <summary>Every criterion of the inspection evaluated (result 1), as the inspector's forms leave it.</summary>
+    ''' <summary>Every criterion of the inspection evaluated (result 1; none may be), as the inspector's forms leave it.</summary>
     Public Sub AvaliaTudo(ByVal nroInt As Integer)
-        Dim avals = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = nroInt, .nroIntFiscalizacaoSpecified = True})
+        Dim avals = If(Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = nroInt, .nroIntFiscalizacaoSpecified = True}), {})
         ServicoOnline().alteraListaTipoGrauTipoResultadoCoordenador(avals.Select(Function(a) New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 1, .nroIntTipoResultadoSpecified = True}).ToArray)
     End Sub
 
-    ''' <summary>An inspection of CRVA001 opened and closed this year (its criterion evaluated, with an apontamento on the base criterion when one is given – a pendência with dLimite as its limit when that is given –, then as avalia leaves it), as the reports need.</summary>
-    Public Function FiscalizacaoEncerrada(Optional ByVal avalia As Action(Of Integer) = Nothing, Optional ByVal sApontamento As String = Nothing, Optional ByVal dLimite As Date = Nothing) As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
-        Dim oFisc = NovaFiscalizacao()
+    ''' <summary>An inspection of CRVA001 (or oAberta, already opened) opened and closed this year (its criterion evaluated, with an apontamento on the base criterion when one is given – a pendência with dLimite as its limit when that is given –, then as avalia leaves it), as the reports need.</summary>
+    Public Function FiscalizacaoEncerrada(Optional ByVal avalia As Action(Of Integer) = Nothing, Optional ByVal sApontamento As String = Nothing, Optional ByVal dLimite As Date = Nothing, Optional ByVal oAberta As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED = Nothing) As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
+        Dim oFisc = If(oAberta, NovaFiscalizacao())
         Dim ws = ServicoOnline()
         If sApontamento IsNot Nothing Then
             Dim oAval = Servico().listaAvaliacoes(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True}).
@@ -117,6 +117,36 @@ Public Class Relatorios
             Assert.False(c.Erros, c.Texto)
             ' CRVA001 is in PORTO ALEGRE, which this year's region of the seed holds.
             Assert.Contains("nomeRegiao=REGIAO METROPOLITANA;", Assert.Single(d.Relatorios))
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J20_PorCredenciado_ProfissionalNaSuaRegionalComSeuCodigoENome()
+        Dim g As Geral = Sessao(True)
+        ' A professional of type 14 in CANOAS (regional 1), opened while an item of type 14 exists.
+        Dim sDoc As String = Sufixo()
+        Using wc As New Net.WebClient
+            wc.Headers(Net.HttpRequestHeader.ContentType) = "text/xml; charset=utf-8"
+            wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress("CredenciadoProfissional").Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:inclui xmlns:t=""urn:teste""><arg0><k205Nome>DESPACHANTE " & sDoc &
+                "</k205Nome><k205DocIdent>" & sDoc & "</k205DocIdent><k205UfDocIdent>RS</k205UfDocIdent><k205CodMunic>8802</k205CodMunic></arg0></t:inclui></s:Body></s:Envelope>")
+        End Using
+        Dim wsItem As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
+        Dim oItem = wsItem.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = "Item despachante", .tpProfisKgid206 = 14, .tpProfisKgid206Specified = True, .indHomologacaoCaf = "S", .tpSituacao = 1, .tpSituacaoSpecified = True})
+        Dim oAberta = Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpProfisKgid206 = 14, .tpProfisKgid206Specified = True, .docIdentKgid205 = sDoc, .ufDocIdentKgid205 = "RS"})
+        wsItem.exclui(oItem)
+        FiscalizacaoEncerrada(oAberta:=oAberta)
+        Dim f As Form = Abre(g, "mnuRelDetFiscCreden")
+        Using c As New Console2, d As New Dialogos()
+            Ctl(f, "txtAno").Text = CStr(Date.Now.Year)
+            Preenche(Ctl(f, "prTpFisc"))
+            Escolhe(Combo(Ctl(f, "prTpCreden")), "DESPACHANTE")
+            Escolhe(CType(Ctl(f, "cmbRegional"), ComboBox), "1 - METROPOLITANA")
+            Clica(Ctl(f, "btnImprimir"))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Assert.Contains("codCredenciado=" & sDoc & "; nomeCredenciado=DESPACHANTE " & sDoc & ";", Assert.Single(d.Relatorios))
         End Using
         f.Close()
     End Sub
