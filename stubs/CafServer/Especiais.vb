@@ -82,7 +82,8 @@ Public Module Especiais
             Case "listaProfissionalResponsavel"
                 Dim f As XElement = Fiscalizacao(a0)
                 Dim cod As String = If(Vazio(Valor(a0, "codClienteKgid200")), Valor(f, "codClienteKgid200"), Valor(a0, "codClienteKgid200"))
-                For Each p In Tabela("k205CodIndiv").Where(Function(x) Valor(x, "k205CodCliente") = cod)
+                ' a professional's inspection (no provider) offers only the professional named on it
+                For Each p In If(Vazio(cod), f.Elements("credenciadoProfissionalED"), Tabela("k205CodIndiv").Where(Function(x) Valor(x, "k205CodCliente") = cod))
                     Dim pr As New XElement("r", New XElement("credenciadoProfissionalED", p.Nodes()))
                     If p.Element("tipoProfissionalED") IsNot Nothing Then
                         pr.Add(New XElement(p.Element("tipoProfissionalED")))
