@@ -93,9 +93,14 @@ Public Module Dados
             "<codGddTipoExpediente>" & iTipo & "</codGddTipoExpediente><codGddSituacaoExpediente>" & iSituacao & "</codGddSituacaoExpediente>" &
             If(oOrigem Is Nothing, "", "<nroIntFiscalizacaoOrigem>" & oOrigem.nroIntFiscalizacao & "</nroIntFiscalizacaoOrigem><codFiscalizacaoFormatado>" & oOrigem.codAnoSeq & "</codFiscalizacaoFormatado>") &
             "<distribuicaoExpedienteDevolNull><nroIntFiscal>0</nroIntFiscal><nroIntEquipe>1</nroIntEquipe></distribuicaoExpedienteDevolNull></arg0>"
+        Return CInt(Soap("Expediente", "salva", sRegistro).Descendants("nroIntExpediente").First)
+    End Function
+
+    ''' <summary>A plain SOAP call to the service stand-in, for records the module only reads; the answer.</summary>
+    Public Function Soap(ByVal sServico As String, ByVal sOperacao As String, ByVal sArgumentos As String) As XElement
         Using wc As New Net.WebClient
             wc.Headers(Net.HttpRequestHeader.ContentType) = "text/xml; charset=utf-8"
-            Return CInt(XElement.Parse(wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress("Expediente").Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:salva xmlns:t=""urn:teste"">" & sRegistro & "</t:salva></s:Body></s:Envelope>")).Descendants("nroIntExpediente").First)
+            Return XElement.Parse(wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress(sServico).Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:" & sOperacao & " xmlns:t=""urn:teste"">" & sArgumentos & "</t:" & sOperacao & "></s:Body></s:Envelope>"))
         End Using
     End Function
 

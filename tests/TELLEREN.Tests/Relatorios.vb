@@ -126,11 +126,7 @@ Public Class Relatorios
         Dim g As Geral = Sessao(True)
         ' A professional of type 14 in CANOAS (regional 1), opened while an item of type 14 exists.
         Dim sDoc As String = Sufixo()
-        Using wc As New Net.WebClient
-            wc.Headers(Net.HttpRequestHeader.ContentType) = "text/xml; charset=utf-8"
-            wc.UploadString(PRCAFLIB.CCafGen.GetEndpointAddress("CredenciadoProfissional").Uri, "<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><t:inclui xmlns:t=""urn:teste""><arg0><k205Nome>DESPACHANTE " & sDoc &
-                "</k205Nome><k205DocIdent>" & sDoc & "</k205DocIdent><k205UfDocIdent>RS</k205UfDocIdent><k205CodMunic>8802</k205CodMunic></arg0></t:inclui></s:Body></s:Envelope>")
-        End Using
+        Soap("CredenciadoProfissional", "inclui", "<arg0><k205Nome>DESPACHANTE " & sDoc & "</k205Nome><k205DocIdent>" & sDoc & "</k205DocIdent><k205UfDocIdent>RS</k205UfDocIdent><k205CodMunic>8802</k205CodMunic></arg0>")
         Dim wsItem As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
         Dim oItem = wsItem.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = "Item despachante", .tpProfisKgid206 = 14, .tpProfisKgid206Specified = True, .indHomologacaoCaf = "S", .tpSituacao = 1, .tpSituacaoSpecified = True})
         Dim oAberta = Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
