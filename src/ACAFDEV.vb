@@ -30,7 +30,7 @@ Public Class GrupoFiscalizadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                prRs.CloseRSet()
+                If Not prRs Is Nothing Then prRs.CloseRSet()
             End Try
         Else
             Dim oConn As New OleDbConnection
@@ -161,7 +161,7 @@ Public Class GrupoFiscalizadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                prRs.CloseRSet()
+                If Not prRs Is Nothing Then prRs.CloseRSet()
             End Try
 
         Else
@@ -239,7 +239,7 @@ Public Class GrupoFiscalizadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                prRs.CloseRSet()
+                If Not prRs Is Nothing Then prRs.CloseRSet()
             End Try
 
         Else
@@ -315,7 +315,7 @@ Public Class GrupoFiscalizadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                prRs.CloseRSet()
+                If Not prRs Is Nothing Then prRs.CloseRSet()
             End Try
         Else
             Dim oConn As New OleDbConnection
@@ -377,6 +377,7 @@ Public Class CafCriterioFiscalizacaoHabBD
             Try
 
                 prRs = pMDB.OpenPRRecordSet(sSQL, prTipoPRRecordset.prDynaset)
+                If prRs.RecordCount > 0 Then
 
                 ' Each column is copied only when it is not DBNull, so a null column leaves the
                 ' property at its default value.
@@ -399,11 +400,12 @@ Public Class CafCriterioFiscalizacaoHabBD
                 If Not prRs.Fields("codGddNaturezaInfr").Value Is DBNull.Value Then
                     retorno.CodGddNaturezaInfr = prRs.Fields("codGddNaturezaInfr").Value
                 End If
+                End If
 
             Catch ex As Exception
                 Throw ex
             Finally
-                prRs.CloseRSet()
+                If Not prRs Is Nothing Then prRs.CloseRSet()
             End Try
 
         Else
