@@ -30,18 +30,18 @@ Public Class AvaliacaoBD
             ' Only the first matching row is read. With no match the caller gets an empty
             ' AvaliacaoED, never Nothing.
             If dr.Read Then
-                If dr("CodGddTipoAvaliacao").Value IsNot DBNull.Value Then ed.CodGddTipoAvaliacao = dr("CodGddTipoAvaliacao").Value
-                If dr("NroIntAvaliacao").Value IsNot DBNull.Value Then ed.NroIntAvaliacao = dr("NroIntAvaliacao").Value
-                If dr("nroIntCritFiscCreden").Value IsNot DBNull.Value Then ed.NroIntCritFiscCreden = dr("nroIntCritFiscCreden").Value
-                If dr("NroIntCritFiscHab").Value IsNot DBNull.Value Then ed.NroIntCritFiscHab = dr("NroIntCritFiscHab").Value
-                If dr("NroIntCritFiscVei").Value IsNot DBNull.Value Then ed.NroIntCritVei = dr("NroIntCritFiscVei").Value
+                If dr("CodGddTipoAvaliacao") IsNot DBNull.Value Then ed.CodGddTipoAvaliacao = dr("CodGddTipoAvaliacao")
+                If dr("NroIntAvaliacao") IsNot DBNull.Value Then ed.NroIntAvaliacao = dr("NroIntAvaliacao")
+                If dr("nroIntCritFiscCreden") IsNot DBNull.Value Then ed.NroIntCritFiscCreden = dr("nroIntCritFiscCreden")
+                If dr("NroIntCritFiscHab") IsNot DBNull.Value Then ed.NroIntCritFiscHab = dr("NroIntCritFiscHab")
+                If dr("NroIntCritFiscVei") IsNot DBNull.Value Then ed.NroIntCritVei = dr("NroIntCritFiscVei")
                 If dr("NroIntCritFiscFPT") IsNot DBNull.Value Then ed.NroIntCritFiscFpt = dr("NroIntCritFiscFPT")
-                If dr("nroIntItemFiscaliz").Value IsNot DBNull.Value Then ed.NroIntItemFiscalizado = dr("nroIntItemFiscaliz").Value
-                If dr("NroIntTipoGrau").Value IsNot DBNull.Value Then ed.NroIntTipoGrau = dr("NroIntTipoGrau").Value
-                If dr("NroIntTipoResultado").Value IsNot DBNull.Value Then ed.NroIntTipoResultado = dr("NroIntTipoResultado").Value
-                If dr("NroIntCritFiscCrd").Value IsNot DBNull.Value Then ed.NroIntCritFiscCrd = dr("NroIntCritFiscCrd").Value
-                If dr("ajuda").Value IsNot DBNull.Value Then ed.Ajuda = dr("ajuda").Value
-                If dr("nroIntCritFiscDenun").Value IsNot DBNull.Value Then ed.NroIntCritFiscDenun = dr("nroIntCritFiscDenun").Value
+                If dr("nroIntItemFiscaliz") IsNot DBNull.Value Then ed.NroIntItemFiscalizado = dr("nroIntItemFiscaliz")
+                If dr("NroIntTipoGrau") IsNot DBNull.Value Then ed.NroIntTipoGrau = dr("NroIntTipoGrau")
+                If dr("NroIntTipoResultado") IsNot DBNull.Value Then ed.NroIntTipoResultado = dr("NroIntTipoResultado")
+                If dr("NroIntCritFiscCrd") IsNot DBNull.Value Then ed.NroIntCritFiscCrd = dr("NroIntCritFiscCrd")
+                If dr("ajuda") IsNot DBNull.Value Then ed.Ajuda = dr("ajuda")
+                If dr("nroIntCritFiscDenun") IsNot DBNull.Value Then ed.NroIntCritFiscDenun = dr("nroIntCritFiscDenun")
             End If
 
         Catch erro As Exception
