@@ -179,6 +179,7 @@ Public Class AvaliacaoRN
                 'Logado
                 Dim fiscWC As New FiscalizacaoWS.FiscalizacaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Fiscalizacao"))
                 CCafGen.gSubSetaDadosSessao(fiscWC)
+                Try
 
                 Dim fisED As New FiscalizacaoWS.fiscalizacaoED
                 Dim listaAvaliacao() As FiscalizacaoWS.avaliacaoED
@@ -193,6 +194,9 @@ Public Class AvaliacaoRN
                 If Not listaAvaliacao Is Nothing Then
                     nQtdeAval = listaAvaliacao.Length
                 End If
+                Finally
+                    FechaCliente(fiscWC)
+                End Try
             Else
                 'Offline
                 Dim bd As New AvaliacaoBD
