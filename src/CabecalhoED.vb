@@ -13,7 +13,7 @@ Public Class CabecalhoED
     Private m_codigoCredenciado As String
     Private m_codigoFiscalizacao As String
     Private m_dthAbertura As Date
-    Private m_equipe As Date
+    Private m_equipe As String
     ''' <summary>
     ''' Int64, while the other keys in these records are 32-bit.
     ''' </summary>
