@@ -44,7 +44,7 @@ Public Class CafCriterioFiscalizacaoVeiBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rst.CloseRSet()
+                If Not (rst Is Nothing) Then rst.CloseRSet()
             End Try
         Else
 
@@ -184,7 +184,7 @@ Public Class CafCriterioFiscalizacaoVeiBD
         Catch ex As Exception
             Throw ex
         Finally
-            dr.Close()
+            If Not (dr Is Nothing) Then dr.Close()
             conn.Close()
         End Try
         Return listaED
