@@ -16,9 +16,9 @@ Public Class CancelamentoFiscalizacaoBD
         ' Online, the cancellation goes straight to the service and nothing is written locally.
         If Logado() Then
 
+            Dim proxy As PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient = Nothing
             Try
 
-                Dim proxy As PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient
                 proxy = New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind(), GetEndpointAddress("Fiscalizacao"))
                 gSubSetaDadosSessao(proxy)
 
@@ -48,6 +48,8 @@ Public Class CancelamentoFiscalizacaoBD
 
             Catch ex As Exception
                 Throw ex
+            Finally
+                FechaCliente(proxy)
             End Try
         Else
 
@@ -132,7 +134,9 @@ Public Class CancelamentoFiscalizacaoBD
         Catch ex As Exception
             Throw ex
         Finally
-            rs.CloseRSet()
+            If Not rs Is Nothing Then
+                rs.CloseRSet()
+            End If
         End Try
     Else
 
@@ -235,7 +239,9 @@ Public Class CancelamentoFiscalizacaoBD
         Throw ex
     Finally
 
-        rr.Close()
+        If Not rr Is Nothing Then
+            rr.Close()
+        End If
         conn.Close()
 
     End Try
