@@ -12,8 +12,8 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseGrupoFiscalizado(ByVal fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED) As Boolean
 
+        Dim rsGrupoFiscalizado As PRD1LibC.PRRecordSet = Nothing
         Try
-            Dim rsGrupoFiscalizado As PRD1LibC.PRRecordSet
 
             For Each grupoFiscalizado As FiscalizacaoWS.grupoFiscalizadoED In fiscalizacaoEDWS.gruposFiscalizados
 
@@ -42,12 +42,14 @@ Partial Public Class CargaOffLineBD
                 rsGrupoFiscalizado.Update()
 
                 rsGrupoFiscalizado.CloseRSet()
+                rsGrupoFiscalizado = Nothing
 
             Next
 
             Return True
 
         Catch ex As Exception
+            If Not rsGrupoFiscalizado Is Nothing Then rsGrupoFiscalizado.CloseRSet()
             ' Rows already updated before the failure are not undone in this method.
             Throw ex
         End Try
@@ -64,7 +66,7 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseItemFiscalizado(ByVal fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED) As Boolean
 
-        Dim rsItemFiscalizado As PRD1LibC.PRRecordSet
+        Dim rsItemFiscalizado As PRD1LibC.PRRecordSet = Nothing
 
         Try
 
@@ -140,6 +142,7 @@ Partial Public Class CargaOffLineBD
 
                         rsItemFiscalizado.Update()
                         rsItemFiscalizado.CloseRSet()
+                        rsItemFiscalizado = Nothing
 
                     Next 'ITENS FISCALIZADOS
 
@@ -151,6 +154,7 @@ Partial Public Class CargaOffLineBD
 
 
         Catch ex As Exception
+            If Not rsItemFiscalizado Is Nothing Then rsItemFiscalizado.CloseRSet()
             Throw ex
         End Try
 
@@ -165,8 +169,8 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseCritFiscCreden(ByVal fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED) As Boolean
 
+        Dim rsCritFiscCreden As PRD1LibC.PRRecordSet = Nothing
         Try
-            Dim rsCritFiscCreden As PRD1LibC.PRRecordSet
 
             'Carrega GRUPOS FISCALIZADOS
             For Each grupoFiscalizado As FiscalizacaoWS.grupoFiscalizadoED In fiscalizacaoEDWS.gruposFiscalizados
@@ -212,6 +216,7 @@ Partial Public Class CargaOffLineBD
                                 rsCritFiscCreden.Fields("dthDownload").Value = fiscalizacaoEDWS.dthCargaOffline
                                 rsCritFiscCreden.Update()
                                 rsCritFiscCreden.CloseRSet()
+                                rsCritFiscCreden = Nothing
 
                             End If
 
@@ -226,6 +231,7 @@ Partial Public Class CargaOffLineBD
             Return True
 
         Catch ex As Exception
+            If Not rsCritFiscCreden Is Nothing Then rsCritFiscCreden.CloseRSet()
             Throw ex
         End Try
 
@@ -240,8 +246,8 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseVeiCriterioFiscaliz(ByVal fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED) As Boolean
 
+        Dim rsVeiCritFiscaliz As PRD1LibC.PRRecordSet = Nothing
         Try
-            Dim rsVeiCritFiscaliz As PRD1LibC.PRRecordSet
 
             'Carrega GRUPOS FISCALIZADOS
             For Each grupoFiscalizado As FiscalizacaoWS.grupoFiscalizadoED In fiscalizacaoEDWS.gruposFiscalizados
@@ -277,6 +283,7 @@ Partial Public Class CargaOffLineBD
                             rsVeiCritFiscaliz.Fields("codGddNaturezaInfr").Value = CInt(veiCritFiscalizED.codGddNaturezaInfr)
                             rsVeiCritFiscaliz.Update()
                             rsVeiCritFiscaliz.CloseRSet()
+                            rsVeiCritFiscaliz = Nothing
 
                         End If
 
@@ -289,6 +296,7 @@ Partial Public Class CargaOffLineBD
             Return True
 
         Catch ex As Exception
+            If Not rsVeiCritFiscaliz Is Nothing Then rsVeiCritFiscaliz.CloseRSet()
             Throw ex
         End Try
 
@@ -302,8 +310,8 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseCriterioFiscFpt(ByVal fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED) As Boolean
 
+        Dim rsCafCritFiscFpt As PRD1LibC.PRRecordSet = Nothing
         Try
-            Dim rsCafCritFiscFpt As PRD1LibC.PRRecordSet
 
             'Carrega GRUPOS FISCALIZADOS
             For Each grupoFiscalizado As FiscalizacaoWS.grupoFiscalizadoED In fiscalizacaoEDWS.gruposFiscalizados
@@ -342,6 +350,7 @@ Partial Public Class CargaOffLineBD
                             rsCafCritFiscFpt.Fields("codGddNaturezaInfr").Value = CInt(criterioFiscFptED.codGddNaturezaInfr)
                             rsCafCritFiscFpt.Update()
                             rsCafCritFiscFpt.CloseRSet()
+                            rsCafCritFiscFpt = Nothing
 
                         End If
 
@@ -354,6 +363,7 @@ Partial Public Class CargaOffLineBD
             Return True
 
         Catch ex As Exception
+            If Not rsCafCritFiscFpt Is Nothing Then rsCafCritFiscFpt.CloseRSet()
             Throw ex
         End Try
 
@@ -367,8 +377,8 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseCriterioFiscCdv(ByVal fiscalizacaoEDWS As FiscalizacaoWS.fiscalizacaoED) As Boolean
 
+        Dim rsCafCritFiscCdv As PRD1LibC.PRRecordSet = Nothing
         Try
-            Dim rsCafCritFiscCdv As PRD1LibC.PRRecordSet
 
             'Carrega GRUPOS FISCALIZADOS
             For Each grupoFiscalizado As FiscalizacaoWS.grupoFiscalizadoED In fiscalizacaoEDWS.gruposFiscalizados
@@ -406,6 +416,7 @@ Partial Public Class CargaOffLineBD
                             rsCafCritFiscCdv.Fields("codGddNaturezaInfr").Value = CInt(criterioFiscCdvED.codGddNaturezaInfr)
                             rsCafCritFiscCdv.Update()
                             rsCafCritFiscCdv.CloseRSet()
+                            rsCafCritFiscCdv = Nothing
 
                         End If
 
@@ -418,6 +429,7 @@ Partial Public Class CargaOffLineBD
             Return True
 
         Catch ex As Exception
+            If Not rsCafCritFiscCdv Is Nothing Then rsCafCritFiscCdv.CloseRSet()
             Throw ex
         End Try
 
