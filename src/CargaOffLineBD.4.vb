@@ -95,7 +95,7 @@ Partial Public Class CargaOffLineBD
         Catch ex As Exception
             Throw ex
         Finally
-            RSet.CloseRSet()
+            If Not RSet Is Nothing Then RSet.CloseRSet()
         End Try
 
         Return True
@@ -179,11 +179,13 @@ Partial Public Class CargaOffLineBD
 
                     RSet.Update()
                     RSet.CloseRSet()
+                    RSet = Nothing
                 Next
 
             End If
 
         Catch ex As Exception
+            If Not RSet Is Nothing Then RSet.CloseRSet()
             Throw ex
         End Try
 
@@ -239,6 +241,7 @@ Partial Public Class CargaOffLineBD
 
                         RSet.Update()
                         RSet.CloseRSet()
+                        RSet = Nothing
                         ' The key advances once per penalty. Starting at 10 with three penalties
                         ' writes rows 10, 11 and 12. The parameter is ByVal, so the caller's
                         ' variable still holds 10 afterwards.
@@ -248,6 +251,7 @@ Partial Public Class CargaOffLineBD
                 End If
 
             Catch ex As Exception
+                If Not RSet Is Nothing Then RSet.CloseRSet()
                 Throw ex
             End Try
 
@@ -299,13 +303,17 @@ Partial Public Class CargaOffLineBD
 
                         RSet.Update()
                         RSet.CloseRSet()
+                        RSet = Nothing
                         nroIntPenalidade = nroIntPenalidade + 1
 
                     Next
                 End If
 
             Catch ex As Exception
+                If Not RSet Is Nothing Then RSet.CloseRSet()
                 Throw ex
+            Finally
+                FechaCliente(objProfissionalRN)
             End Try
 
             Return True
