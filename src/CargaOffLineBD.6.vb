@@ -57,12 +57,14 @@ Partial Public Class CargaOffLineBD
                             ' the next lookup.
                             rs.Update()
                             rs.CloseRSet()
+                            rs = Nothing
                         End If
                     Next
                 Next
             Next
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             ' Failures reach the caller only as exceptions. The function never returns False.
             Throw ex
         End Try
@@ -130,6 +132,7 @@ Partial Public Class CargaOffLineBD
 
                                     rs.Update()
                                     rs.CloseRSet()
+                                    rs = Nothing
 
 
                                 Next
@@ -147,6 +150,7 @@ Partial Public Class CargaOffLineBD
             Next grupo
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -193,12 +197,14 @@ Partial Public Class CargaOffLineBD
 
                             rs.Update()
                             rs.CloseRSet()
+                            rs = Nothing
                         End If
                     Next
                 Next
             Next
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -258,6 +264,7 @@ Partial Public Class CargaOffLineBD
 
                                     rs.Update()
                                     rs.CloseRSet()
+                                    rs = Nothing
 
                                 Next
 
@@ -273,6 +280,7 @@ Partial Public Class CargaOffLineBD
             Next grupo
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -304,17 +312,19 @@ Partial Public Class CargaOffLineBD
                 End If
 
                 rs.Fields("nroIntCancFiscaliz").Value = cancelamentoFiscalizacaoEDWS.nroIntCancFiscaliz
-                rs.Fields("descricao").Value = CInt(cancelamentoFiscalizacaoEDWS.descricao)
+                rs.Fields("descricao").Value = cancelamentoFiscalizacaoEDWS.descricao
                 rs.Fields("nroIntMotCancFiscal").Value = cancelamentoFiscalizacaoEDWS.nroIntMotCancFiscaliz
                 rs.Fields("nroIntFiscalizacao").Value = cancelamentoFiscalizacaoEDWS.nroIntFiscalizacao
                 rs.Fields("dthCargaOffline").Value = fiscalizacaoEDWS.dthCargaOffline
 
                 rs.Update()
                 rs.CloseRSet()
+                rs = Nothing
 
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -375,13 +385,17 @@ Partial Public Class CargaOffLineBD
 
                     rs.Update()
                     rs.CloseRSet()
+                    rs = Nothing
 
                 Next
 
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
+        Finally
+            FechaCliente(servico)
         End Try
 
         Return True
@@ -423,12 +437,14 @@ Partial Public Class CargaOffLineBD
 
                     rs.Update()
                     rs.CloseRSet()
+                    rs = Nothing
 
                 Next
 
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -481,12 +497,14 @@ Partial Public Class CargaOffLineBD
 
                     rs.Update()
                     rs.CloseRSet()
+                    rs = Nothing
 
                 Next
 
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
