@@ -18,7 +18,7 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Private Function PopulaBaseCrdMotLibCriterio(ByVal listaCrdMotLibCriterio As List(Of PRCAFLIB.FiscalizacaoWS.crdMotivoLiberacaoCriterioED)) As Boolean
         Dim motLibCriterio As New PRCAFLIB.FiscalizacaoWS.crdMotivoLiberacaoCriterioED
-        Dim rstMotLibCriterio As PRD1LibC.PRRecordSet
+        Dim rstMotLibCriterio As PRD1LibC.PRRecordSet = Nothing
         Try
 
             If Not IsNothing(listaCrdMotLibCriterio) Then
@@ -45,9 +45,11 @@ Partial Public Class CargaOffLineBD
                     rstMotLibCriterio.Update()
                     ' Each recordset is closed before the next item opens a new one.
                     rstMotLibCriterio.CloseRSet()
+                    rstMotLibCriterio = Nothing
                 Next
             End If
         Catch ex As Exception
+            If Not rstMotLibCriterio Is Nothing Then rstMotLibCriterio.CloseRSet()
             ' This method opens no transaction and undoes nothing, so rows written for earlier
             ' items stay when a later item fails.
             Throw ex
@@ -61,7 +63,7 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Private Function PopulaBaseCrdMotRetCriterio(ByVal listaCrdMotRetCriterio As List(Of PRCAFLIB.FiscalizacaoWS.crdMotivoRetencaoCriterioED)) As Boolean
         Dim motRetCriterio As New PRCAFLIB.FiscalizacaoWS.crdMotivoRetencaoCriterioED
-        Dim rstMotRetCriterio As PRD1LibC.PRRecordSet
+        Dim rstMotRetCriterio As PRD1LibC.PRRecordSet = Nothing
         Try
 
             If Not IsNothing(listaCrdMotRetCriterio) Then
@@ -80,9 +82,11 @@ Partial Public Class CargaOffLineBD
                     rstMotRetCriterio.Fields("tpSituacao").Value = motRetCriterio.tpSituacao
                     rstMotRetCriterio.Update()
                     rstMotRetCriterio.CloseRSet()
+                    rstMotRetCriterio = Nothing
                 Next
             End If
         Catch ex As Exception
+            If Not rstMotRetCriterio Is Nothing Then rstMotRetCriterio.CloseRSet()
             Throw ex
         End Try
         Return True
@@ -94,7 +98,7 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Private Function PopulaBaseHabServicoCriterio(ByVal listaHabServicoCriterio As List(Of PRCAFLIB.FiscalizacaoWS.habServicoCriterioED)) As Boolean
         Dim habServicoCriterio As New PRCAFLIB.FiscalizacaoWS.habServicoCriterioED
-        Dim rstHabServicoCriterio As PRD1LibC.PRRecordSet
+        Dim rstHabServicoCriterio As PRD1LibC.PRRecordSet = Nothing
         Try
 
             If Not IsNothing(listaHabServicoCriterio) Then
@@ -113,9 +117,11 @@ Partial Public Class CargaOffLineBD
                     rstHabServicoCriterio.Fields("tpSituacao").Value = habServicoCriterio.tpSituacao
                     rstHabServicoCriterio.Update()
                     rstHabServicoCriterio.CloseRSet()
+                    rstHabServicoCriterio = Nothing
                 Next
             End If
         Catch ex As Exception
+            If Not rstHabServicoCriterio Is Nothing Then rstHabServicoCriterio.CloseRSet()
             Throw ex
         End Try
         Return True
@@ -125,7 +131,7 @@ Partial Public Class CargaOffLineBD
     ''' Same update-or-add copy, into VEITIPOPROCESSOCRIT.
     ''' </summary>
     Private Function PopulaBaseVeiTpProcessoCrit(ByVal listaVeiTpProcessoCrit As List(Of PRCAFLIB.FiscalizacaoWS.tipoProcessoCriterioED)) As Boolean
-        Dim rstVeiTpProcessoCrit As PRD1LibC.PRRecordSet
+        Dim rstVeiTpProcessoCrit As PRD1LibC.PRRecordSet = Nothing
         Dim tpProcessoCriterio As New PRCAFLIB.FiscalizacaoWS.tipoProcessoCriterioED
 
         Try
@@ -147,10 +153,12 @@ Partial Public Class CargaOffLineBD
                     rstVeiTpProcessoCrit.Fields("tpSituacao").Value = tpProcessoCriterio.tpSituacao
                     rstVeiTpProcessoCrit.Update()
                     rstVeiTpProcessoCrit.CloseRSet()
+                    rstVeiTpProcessoCrit = Nothing
                 Next
             End If
 
         Catch ex As Exception
+            If Not rstVeiTpProcessoCrit Is Nothing Then rstVeiTpProcessoCrit.CloseRSet()
             Throw ex
         End Try
         Return True
@@ -160,7 +168,7 @@ Partial Public Class CargaOffLineBD
     ''' Same update-or-add copy, into CAFTIPOPROCCRITFPT.
     ''' </summary>
     Private Function PopulaBaseTpProcessoCritFpt(ByVal listaTpProcessoCritFpt As List(Of PRCAFLIB.FiscalizacaoWS.tipoProcessoCriterioFptED)) As Boolean
-        Dim rstTpProcessoCritFpt As PRD1LibC.PRRecordSet
+        Dim rstTpProcessoCritFpt As PRD1LibC.PRRecordSet = Nothing
         Dim tpProcessoCriterio As New PRCAFLIB.FiscalizacaoWS.tipoProcessoCriterioFptED
 
         Try
@@ -181,9 +189,11 @@ Partial Public Class CargaOffLineBD
                     rstTpProcessoCritFpt.Fields("tpSituacao").Value = tpProcessoCriterio.tpSituacao
                     rstTpProcessoCritFpt.Update()
                     rstTpProcessoCritFpt.CloseRSet()
+                    rstTpProcessoCritFpt = Nothing
                 Next
             End If
         Catch ex As Exception
+            If Not rstTpProcessoCritFpt Is Nothing Then rstTpProcessoCritFpt.CloseRSet()
             Throw ex
         End Try
 
@@ -194,7 +204,7 @@ Partial Public Class CargaOffLineBD
     ''' Same update-or-add copy, into CAFTIPOPROCCRITCDV.
     ''' </summary>
     Private Function PopulaBaseTpProcessoCritCdv(ByVal listaTpProcessoCritCdv As List(Of PRCAFLIB.FiscalizacaoWS.tipoProcessoCriterioCdvED)) As Boolean
-        Dim rstTpProcessoCritCdv As PRD1LibC.PRRecordSet
+        Dim rstTpProcessoCritCdv As PRD1LibC.PRRecordSet = Nothing
         Dim tpProcessoCriterio As New PRCAFLIB.FiscalizacaoWS.tipoProcessoCriterioCdvED
 
         Try
@@ -216,9 +226,11 @@ Partial Public Class CargaOffLineBD
                     rstTpProcessoCritCdv.Fields("tpSituacao").Value = tpProcessoCriterio.tpSituacao
                     rstTpProcessoCritCdv.Update()
                     rstTpProcessoCritCdv.CloseRSet()
+                    rstTpProcessoCritCdv = Nothing
                 Next
             End If
         Catch ex As Exception
+            If Not rstTpProcessoCritCdv Is Nothing Then rstTpProcessoCritCdv.CloseRSet()
             Throw ex
         End Try
 
@@ -230,7 +242,7 @@ Partial Public Class CargaOffLineBD
     ''' fiscalizacaoEDWS, and copies their active referrals into CAFENCAMINHAMENTO.
     ''' </summary>
     Public Function PopulaBaseEncaminhamento(ByVal fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED) As Boolean
-        Dim rstEncaminhamento As PRD1LibC.PRRecordSet
+        Dim rstEncaminhamento As PRD1LibC.PRRecordSet = Nothing
         Dim fiscalizacaoPesquisa As New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim listaFiscalizacao() As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim lstPropEnc As PRCAFLIB.FiscalizacaoWS.propriedadesLista
@@ -286,6 +298,7 @@ Partial Public Class CargaOffLineBD
                                 rstEncaminhamento.Fields("ufDocIdentKgid205").Value = fiscalizacao.ufDocIdentKgid205
                                 rstEncaminhamento.Update()
                                 rstEncaminhamento.CloseRSet()
+                                rstEncaminhamento = Nothing
                             End If
                         Next
                     End If
@@ -293,7 +306,10 @@ Partial Public Class CargaOffLineBD
             End If
 
         Catch ex As Exception
+            If Not rstEncaminhamento Is Nothing Then rstEncaminhamento.CloseRSet()
             Throw ex
+        Finally
+            FechaCliente(proxy)
         End Try
         Return True
     End Function
