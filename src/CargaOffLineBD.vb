@@ -72,7 +72,7 @@ Partial Public Class CargaOffLineBD
         Catch ex As Exception
             Throw ex
         Finally
-            oRst.CloseRSet()
+            If Not oRst Is Nothing Then oRst.CloseRSet()
         End Try
         Return True
 
@@ -97,7 +97,7 @@ Partial Public Class CargaOffLineBD
 
                 For Each fiscalExped As PRCAFLIB.FiscalizacaoWS.fiscalizacaoExpedienteED In fiscalizacaoEDWS.fiscalizacaoExpedienteED
 
-                    If Not fiscalExped.expedienteED.distribuicaoExpedienteDevolNull Is Nothing Then
+                    If Not fiscalExped.expedienteED Is Nothing AndAlso Not fiscalExped.expedienteED.distribuicaoExpedienteDevolNull Is Nothing Then
 
                         sSql = "SELECT * FROM CAFDISTRIBUICAOEXPED WHERE nroIntDistribExped = " & CStr(fiscalExped.expedienteED.distribuicaoExpedienteDevolNull.nroIntDistribuicaoExp)
                         oRst = pMDB.OpenPRRecordSet(sSql, PRD1LibC.prTipoPRRecordset.prTipoPRRecordDynaset)
@@ -122,6 +122,8 @@ Partial Public Class CargaOffLineBD
                         oRst.Fields("dthDownload").value = fiscalizacaoEDWS.dthCargaOffline
 
                         oRst.Update()
+                        oRst.CloseRSet()
+                        oRst = Nothing
 
                     End If
 
@@ -197,6 +199,8 @@ Partial Public Class CargaOffLineBD
                         oRst.Fields("dthDownload").value = fiscalizacaoEDWS.dthCargaOffline
 
                         oRst.Update()
+                        oRst.CloseRSet()
+                        oRst = Nothing
 
                     End If
 
@@ -244,6 +248,8 @@ Partial Public Class CargaOffLineBD
                     oRst.Fields("dthDownload").value = fiscalizacaoEDWS.dthCargaOffline
 
                     oRst.Update()
+                    oRst.CloseRSet()
+                    oRst = Nothing
 
 
                 Next
@@ -313,6 +319,7 @@ Partial Public Class CargaOffLineBD
                             ' A new recordset is opened for each criterion, so each one is closed
                             ' right after its Update.
                             oRst.CloseRSet()
+                            oRst = Nothing
 
                         End If
 
@@ -323,6 +330,8 @@ Partial Public Class CargaOffLineBD
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If Not oRst Is Nothing Then oRst.CloseRSet()
         End Try
         Return True
 
@@ -378,6 +387,7 @@ Partial Public Class CargaOffLineBD
                                     ' Each destination type opens its own recordset, which is
                                     ' closed once its row is saved.
                                     oRst.CloseRSet()
+                                    oRst = Nothing
 
                                 Next
 
@@ -393,6 +403,8 @@ Partial Public Class CargaOffLineBD
 
         Catch ex As Exception
             Throw New Exception("Erro carga CAFTPDESTINODENUNCIA - " & "Credenciado: " & fiscalizacaoEDWS.codClienteKgid200 & " " & fiscalizacaoEDWS.nroIntFiscalizacao)
+        Finally
+            If Not oRst Is Nothing Then oRst.CloseRSet()
         End Try
         Return True
 
