@@ -22,6 +22,8 @@ Public Class CargaOffLineRN
         ' Stays False when the inspection is not found locally, which selects the full-load
         ' branch.
         Dim existeFiscalizacao As Boolean = False
+        ' Set once the commit has run, so the Catch does not roll back a closed transaction.
+        Dim transacaoFechada As Boolean = False
 
         Try
             Dim fiscalizacaoED As New FiscalizacaoED
@@ -47,13 +49,15 @@ Public Class CargaOffLineRN
                     'Fecha transação ON
                     goTrataBD.ExecTrans(enDAOTransaction.CommitTrans)
 
+                    transacaoFechada = True
+                    ' Counts only inspections actually written. The warning path below leaves the
+                    ' counter unchanged, so the caller can tell how many of a batch went through.
+                    fiscTransmitidas += 1
+
                     ' The lookup tables are refreshed only after the commit, so the inspection
                     ' rows are already saved when this runs. An exception here still reaches the
                     ' Catch below.
                     Call subAtualizaTabelasGDD()
-                    ' Counts only inspections actually written. The warning path below leaves the
-                    ' counter unchanged, so the caller can tell how many of a batch went through.
-                    fiscTransmitidas += 1
 
                 Else 'Se a situação não for efetivado, não fará a atualização, assim ele não as carrega novamente
                     ' The client code is appended only when it is not blank, giving "Fiscalização
@@ -72,15 +76,18 @@ Public Class CargaOffLineRN
                 'Fecha transação ON
                 goTrataBD.ExecTrans(enDAOTransaction.CommitTrans)
                 
-                Call subAtualizaTabelasGDD()
+                transacaoFechada = True
                 fiscTransmitidas += 1
+                Call subAtualizaTabelasGDD()
 
             End If
         Catch ex As Exception
             'Desfaz a transação
-            goTrataBD.ExecTrans(enDAOTransaction.RollbackTrans)
-            ' Rolls back every table written so far, then passes the error up. fiscTransmitidas is
-            ' not incremented on this path.
+            If Not transacaoFechada Then
+                goTrataBD.ExecTrans(enDAOTransaction.RollbackTrans)
+            End If
+            ' Rolls back every table written so far unless the commit already ran, then passes the
+            ' error up. fiscTransmitidas is incremented only when the commit already ran.
             Throw ex
         End Try
 
@@ -146,6 +153,7 @@ Public Class CargaOffLineRN
                 fiscalizacaoED = wsF.cargaOfflineFiscal(fiscalizacaoED)
             Else
                 goGeral.FunGen.Aviso("Usuário não tem permissão para carga offline", Nothing)
+                Throw New Exception("Usuário não tem permissão para carga offline")
             End If
 
 
@@ -156,15 +164,19 @@ Public Class CargaOffLineRN
             ' Nothing.
             If fiscalizacaoED.tpProfisKgid206 = 14 Then
                 Dim proxy As New PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(GetBind, GetEndpointAddress("CredenciadoProfissional"))
-                Dim iProxy As Object = proxy
-                gSubSetaDadosSessao(iProxy)
-                proxy = CType(iProxy, PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient)
+                Try
+                    Dim iProxy As Object = proxy
+                    gSubSetaDadosSessao(iProxy)
+                    proxy = CType(iProxy, PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient)
 
-                credenciadoEDProf.k205DocIdent = fiscalizacaoED.docIdentKgid205
-                credenciadoEDProf.k205UfDocIdent = fiscalizacaoED.ufDocIdentKgid205
-                ' The request object is replaced by the service reply. Only the document number
-                ' and its state are sent.
-                credenciadoEDProf = proxy.consulta(credenciadoEDProf)
+                    credenciadoEDProf.k205DocIdent = fiscalizacaoED.docIdentKgid205
+                    credenciadoEDProf.k205UfDocIdent = fiscalizacaoED.ufDocIdentKgid205
+                    ' The request object is replaced by the service reply. Only the document number
+                    ' and its state are sent.
+                    credenciadoEDProf = proxy.consulta(credenciadoEDProf)
+                Finally
+                    FechaCliente(proxy)
+                End Try
 
                 credenciadoWS = Nothing
             Else
@@ -415,6 +427,8 @@ Public Class CargaOffLineRN
         Catch ex As Exception
             
             Throw ex
+        Finally
+            FechaCliente(wsF)
         End Try
 
     End Sub
@@ -464,19 +478,24 @@ Public Class CargaOffLineRN
                 fiscalizacaoED = wsF.cargaOfflineFiscal(fiscalizacaoED)
             Else
                 goGeral.FunGen.Aviso("Usuário não tem permissão para carga offline", Nothing)
+                Throw New Exception("Usuário não tem permissão para carga offline")
             End If
 
             ' As in the full load, only one of credenciadoWS and credenciadoEDProf is filled,
             ' depending on the professional type.
             If fiscalizacaoED.tpProfisKgid206 = 14 Then
                 Dim proxy As New PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(GetBind, GetEndpointAddress("CredenciadoProfissional"))
-                Dim iProxy As Object = proxy
-                gSubSetaDadosSessao(iProxy)
-                proxy = CType(iProxy, PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient)
+                Try
+                    Dim iProxy As Object = proxy
+                    gSubSetaDadosSessao(iProxy)
+                    proxy = CType(iProxy, PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient)
 
-                credenciadoEDProf.k205DocIdent = fiscalizacaoED.docIdentKgid205
-                credenciadoEDProf.k205UfDocIdent = fiscalizacaoED.ufDocIdentKgid205
-                credenciadoEDProf = proxy.consulta(credenciadoEDProf)
+                    credenciadoEDProf.k205DocIdent = fiscalizacaoED.docIdentKgid205
+                    credenciadoEDProf.k205UfDocIdent = fiscalizacaoED.ufDocIdentKgid205
+                    credenciadoEDProf = proxy.consulta(credenciadoEDProf)
+                Finally
+                    FechaCliente(proxy)
+                End Try
 
                 credenciadoWS = Nothing
             Else
@@ -739,6 +758,8 @@ Public Class CargaOffLineRN
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(wsF)
         End Try
 
     End Sub
