@@ -804,13 +804,14 @@ Public Class CargaOnLineRN
                 ws_FiscalizacaoPdfED.caminhoArquivo = ws_FiscalizacaoPdfED.nomeArquivo
                 ws_FiscalizacaoPdfED.arquivoPdfW = ConvertFileToBase64(caminhoNotificacao)
                 nomeArquivo = caminhoNotificacao
-                ' If the upload fails, removal of all PDFs of this inspection is requested and the
-                ' method returns False directly. This path does not go through the stage cleanup
-                ' in the outer handler.
+                ' If the upload fails, removal of all PDFs and media of this inspection is requested
+                ' and the method returns False directly. This path does not go through the stage
+                ' cleanup in the outer handler.
                 Try
                     wsFiscalizacaoPdf.inclui(ws_FiscalizacaoPdfED)
                 Catch ex As Exception
                     wsFiscalizacaoPdf.excluiPDFsFiscalizacao(ws_FiscalizacaoPdfED)
+                    ExcluiMidias(wsMidia, nroIntFiscalizacao)
                     Return False
                 End Try
             End If
@@ -835,12 +836,13 @@ Public Class CargaOnLineRN
                 ws_FiscalizacaoPdfED.caminhoArquivo = ws_FiscalizacaoPdfED.nomeArquivo
                 ws_FiscalizacaoPdfED.arquivoPdfW = ConvertFileToBase64(caminhoEncaminhamento)
                 caminhoArquivo = caminhoEncaminhamento
-                ' Unlike the notification upload, a failure here only asks for removal of the
-                ' inspection's PDFs. It then carries on to cargaOnline instead of returning.
+                ' A failure here asks for removal of the inspection's PDFs and is then rethrown,
+                ' so the stage cleanup in the outer handler runs and cargaOnline is not called.
                 Try
                     wsFiscalizacaoPdf.inclui(ws_FiscalizacaoPdfED)
                 Catch ex As Exception
                     wsFiscalizacaoPdf.excluiPDFsFiscalizacao(ws_FiscalizacaoPdfED)
+                    Throw
                 End Try
             End If
 
@@ -903,6 +905,11 @@ Public Class CargaOnLineRN
         Finally
             ' Runs on success, on the early Returns and after the handler.
             CCafGen.AumentaTimeout = False
+            FechaCliente(wsFiscalizacaoPdf)
+            FechaCliente(wsMidia)
+            FechaCliente(wsCredenciado)
+            FechaCliente(wsCredenciadoProfissional)
+            FechaCliente(wsFiscalizacao)
         End Try
     End Function
 
@@ -1062,6 +1069,8 @@ Public Class CargaOnLineRN
                 oTrans.Rollback()
             End If
             goGeral.FunGen.TrataErro(ex)
+        Finally
+            oConn.Dispose()
         End Try
 
     End Function
