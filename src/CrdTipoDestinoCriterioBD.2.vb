@@ -36,14 +36,14 @@ Public Class CrdTipoDestinoCriterioBD
                   
                         ' A DBNull column is skipped and keeps the property default: Nothing for
                         ' the destination code, 0 for the keys. DthDownload is never read here.
-                        If Not recordset.Fields("codGddTipodestino").Value = DBNull.Value Then
+                        If Not recordset.Fields("codGddTipodestino").Value Is DBNull.Value Then
                             objCrdTipoDestinoED.CodGddTipoDestino = recordset.Fields("codGddTipodestino").Value
                         End If
  
-                        If Not recordset.Fields("nroIntCritFiscCrd").Value = DBNull.Value Then
+                        If Not recordset.Fields("nroIntCritFiscCrd").Value Is DBNull.Value Then
                             objCrdTipoDestinoED.NroIntCritFiscCrd = recordset.Fields("nroIntCritFiscCrd").Value
                         End If
-                        If Not recordset.Fields("NroIntTpDesCritCrd").Value = DBNull.Value Then
+                        If Not recordset.Fields("NroIntTpDesCritCrd").Value Is DBNull.Value Then
                             objCrdTipoDestinoED.NroIntTpDesCritCrd = recordset.Fields("NroIntTpDesCritCrd").Value
                         End If
               
