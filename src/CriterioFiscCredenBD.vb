@@ -75,7 +75,7 @@ Public Class CriterioFiscCredenBD
 
         Finally
 
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             conexao.Close()
 
         End Try
@@ -154,7 +154,7 @@ Public Class CriterioFiscCredenBD
 
         Finally
 
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             conexao.Close()
 
         End Try
@@ -262,7 +262,7 @@ Public Class CriterioFiscCredenBD
                         conexao2.ConnectionString = Modulo.GetStringConexao()
                         cmd2.CommandText = strSQL
                         conexao2.Open()
-                        cmd2.Connection = conexao
+                        cmd2.Connection = conexao2
                         dr2 = cmd2.ExecuteReader()
                         If (dr2.Read()) Then
                             ' Returning from inside Try still runs Finally, so the readers and
@@ -275,10 +275,12 @@ Public Class CriterioFiscCredenBD
                 If Not dr("nroIntCritFiscVei") Is DBNull.Value Then
                     If (dr("nroIntCritFiscVei") > 0) Then
                         strSQL = "SELECT * FROM VEICRITERIOFISCALIZ crit WHERE crit.nroIntCritFiscVei = " & dr("nroIntCritFiscVei") & " AND crit.codGddNaturezaInfr = 1"
+                        If Not dr2 Is Nothing Then dr2.Close()
+                        conexao2.Close()
                         conexao2.ConnectionString = Modulo.GetStringConexao()
                         cmd2.CommandText = strSQL
                         conexao2.Open()
-                        cmd2.Connection = conexao
+                        cmd2.Connection = conexao2
                         dr2 = cmd2.ExecuteReader()
                         If (dr2.Read()) Then
                             Return True
@@ -289,10 +291,12 @@ Public Class CriterioFiscCredenBD
                 If Not dr("nroIntCritFiscHab") Is DBNull.Value Then
                     If (dr("nroIntCritFiscHab") > 0) Then
                         strSQL = "SELECT * FROM HABCRITERIOFISCALIZ crit WHERE crit.nroIntCritFiscHab = " & dr("nroIntCritFiscHab") & " AND crit.codGddNaturezaInfr = 1"
+                        If Not dr2 Is Nothing Then dr2.Close()
+                        conexao2.Close()
                         conexao2.ConnectionString = Modulo.GetStringConexao()
                         cmd2.CommandText = strSQL
                         conexao2.Open()
-                        cmd2.Connection = conexao
+                        cmd2.Connection = conexao2
                         dr2 = cmd2.ExecuteReader()
                         If (dr2.Read()) Then
                             Return True
@@ -303,10 +307,12 @@ Public Class CriterioFiscCredenBD
                 If Not dr("nroIntCritFiscCrd") Is DBNull.Value Then
                     If (dr("nroIntCritFiscCrd") > 0) Then
                         strSQL = "SELECT * FROM CRDCRITERIOFISCALIZ crit WHERE crit.nroIntCritFiscCrd = " & dr("nroIntCritFiscCrd") & " AND crit.codGddNaturezaInfr = 1"
+                        If Not dr2 Is Nothing Then dr2.Close()
+                        conexao2.Close()
                         conexao2.ConnectionString = Modulo.GetStringConexao()
                         cmd2.CommandText = strSQL
                         conexao2.Open()
-                        cmd2.Connection = conexao
+                        cmd2.Connection = conexao2
                         dr2 = cmd2.ExecuteReader()
                         If (dr2.Read()) Then
                             Return True
@@ -317,10 +323,12 @@ Public Class CriterioFiscCredenBD
                 If Not dr("nroIntCritFiscFPT") Is DBNull.Value Then
                     If (dr("nroIntCritFiscFPT") > 0) Then
                         strSQL = "SELECT * FROM CAFCRITERIOFISCFPT crit WHERE crit.nroIntCritFiscFPT = " & dr("nroIntCritFiscFPT") & " AND crit.codGddNaturezaInfr = 1"
+                        If Not dr2 Is Nothing Then dr2.Close()
+                        conexao2.Close()
                         conexao2.ConnectionString = Modulo.GetStringConexao()
                         cmd2.CommandText = strSQL
                         conexao2.Open()
-                        cmd2.Connection = conexao
+                        cmd2.Connection = conexao2
                         dr2 = cmd2.ExecuteReader()
                         If (dr2.Read()) Then
                             Return True
@@ -338,7 +346,7 @@ Public Class CriterioFiscCredenBD
 
         Finally
 
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             conexao.Close()
 
             If Not dr2 Is Nothing Then dr2.Close()
