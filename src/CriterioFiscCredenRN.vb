@@ -114,12 +114,14 @@ Public Class CriterioFiscCredenRN
             ' local base through VerificaNaturezaLeve.
             If Logado() Then
                 Dim CriterioFiscalizacaoCredenciadoRNIC As New TELLEREN.CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("CriterioFiscalizacaoCredenciado"))
+                Dim FiscalizacaoRNC As PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient = Nothing
+                Try
                 ' Session data is set on each client before it is called. FiscalizacaoRNC gets
                 ' the same treatment below.
                 CCafGen.gSubSetaDadosSessao(CriterioFiscalizacaoCredenciadoRNIC)
 
                 criterioFiscCrd = New CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED()
-                Dim FiscalizacaoRNC As New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Fiscalizacao"))
+                FiscalizacaoRNC = New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Fiscalizacao"))
                 fiscalizacao = New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED()
                 avaliacao = New PRCAFLIB.FiscalizacaoWS.avaliacaoED()
                 CCafGen.gSubSetaDadosSessao(FiscalizacaoRNC)
@@ -182,6 +184,10 @@ Public Class CriterioFiscCredenRN
 
                 ' Empty lists, and items that match no evaluation, both lead to True.
                 Return True
+                Finally
+                    FechaCliente(CriterioFiscalizacaoCredenciadoRNIC)
+                    FechaCliente(FiscalizacaoRNC)
+                End Try
             Else
                 'Verifica se os apontamentos e pendências sem código da natureza que permita que seja autuado sem a necessidade de reincidência
                 For Each dstApont As DestinoED In listaApontamentos
