@@ -56,7 +56,7 @@ Public Class CriterioFiscDenunBD
                 Throw ex
             Finally
                 ' CloseRSet in Finally releases the recordset on both success and failure.
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
         Else
             'Buscando Dados
@@ -241,7 +241,7 @@ Public Class CriterioFiscDenunBD
 
         Finally
 
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             conexao.Close()
 
         End Try
