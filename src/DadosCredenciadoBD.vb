@@ -16,10 +16,10 @@ Public Class DadosCredenciadoBD
 
         Dim dadosCabecalho As New CabecalhoED
         Dim sqlStr = " SELECT " _
-                     & " f.codclientekgid200 || ‘ – ‘ || d.nomefantasia  codigocredenciado," _
+                     & " f.codclientekgid200 || ' - ' || d.nomefantasia  codigocredenciado," _
                      & " f.dthabertura," _
-                     & " e.descricao equipe " _
-                     & " f.dthabertura || nrointfiscalizacao codigofiscalizacao" _
+                     & " e.descricao equipe, " _
+                     & " f.dthabertura || f.nrointfiscalizacao codigofiscalizacao," _
                      & " f.nrointequipe " _
                      & "FROM cafdadoscredenciado d, " _
                      & "     caffiscalizacao f, " _
@@ -53,7 +53,7 @@ Public Class DadosCredenciadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsDadosCabecalho.CloseRSet()
+                If Not rsDadosCabecalho Is Nothing Then rsDadosCabecalho.CloseRSet()
             End Try
 
         Else
@@ -147,13 +147,14 @@ Public Class DadosCredenciadoBD
                     daodosCredenciaIdentif.Cep = rsCredenciadoIdentif.Fields("cep").Value
                 End If
                 If rsCredenciadoIdentif.Fields("telefone").Value IsNot DBNull.Value Then
+                    daodosCredenciaIdentif.Telefone = rsCredenciadoIdentif.Fields("telefone").Value
                 End If
                 daodosCredenciaIdentif.NroIntDadosCreden = rsCredenciadoIdentif.Fields("nroIntDadosCreden").Value
 
             Catch ex As Exception
                 Throw ex
             Finally
-                rsCredenciadoIdentif.CloseRSet()
+                If Not rsCredenciadoIdentif Is Nothing Then rsCredenciadoIdentif.CloseRSet()
             End Try
 
         Else
@@ -194,6 +195,7 @@ Public Class DadosCredenciadoBD
                         daodosCredenciaIdentif.Cep = sqlDR("cep")
                     End If
                     If sqlDR("telefone") IsNot DBNull.Value Then
+                        daodosCredenciaIdentif.Telefone = sqlDR("telefone")
                     End If
                     daodosCredenciaIdentif.NroIntDadosCreden = sqlDR("nroIntDadosCreden")
 
@@ -247,7 +249,7 @@ Public Class DadosCredenciadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsCredenciado.CloseRSet()
+                If Not rsCredenciado Is Nothing Then rsCredenciado.CloseRSet()
             End Try
 
         Else
@@ -313,25 +315,25 @@ Public Class DadosCredenciadoBD
                 rsCredenciado = pMDB.OpenPRRecordSet(sqlStr, prTipoPRRecordset.prRecordsetExtended)
 
                 While Not rsCredenciado.EOF
-                    ' The online path assigns every column as it comes, while the local path below
-                    ' skips DBNull columns and leaves those properties at their defaults.
+                    ' Like the local path below, the online path skips DBNull columns and leaves
+                    ' those properties at their defaults.
                     dadoCredenciado = New DadosCredenciadoED
                     'OBJETO CREDENCIADO
-                    dadoCredenciado.Nome = rsCredenciado.Fields("nome").Value
-                    dadoCredenciado.Endereco = rsCredenciado.Fields("endereco").Value
-                    dadoCredenciado.Cep = rsCredenciado.Fields("cep").Value
-                    dadoCredenciado.Telefone = rsCredenciado.Fields("telefone").Value
-                    dadoCredenciado.CodMunicipio = rsCredenciado.Fields("cod_municipio").Value
-                    dadoCredenciado.CodMunicipioSede = rsCredenciado.Fields("codMunicipioSede").Value
-                    dadoCredenciado.CodRegional = rsCredenciado.Fields("codRegional").Value
-                    dadoCredenciado.NroIntRegiao = rsCredenciado.Fields("nroIntRegiao").Value
-                    dadoCredenciado.DthDownload = rsCredenciado.Fields("dthDownload").Value
-                    dadoCredenciado.NomeFantasia = rsCredenciado.Fields("nomeFantasia").Value
-                    dadoCredenciado.NomeMunicipioSede = rsCredenciado.Fields("nomeMunicipioSede").Value
-                    dadoCredenciado.NomeRegional = rsCredenciado.Fields("nomeRegional").Value
-                    dadoCredenciado.NroIntDadosCreden = rsCredenciado.Fields("nroIntDadosCreden").Value
-                    dadoCredenciado.NroIntFiscalizacao = rsCredenciado.Fields("nroIntFiscalizacao").Value
-                    dadoCredenciado.TxtMunicipio = rsCredenciado.Fields("txtMunicipio").Value
+                    If rsCredenciado.Fields("nome").Value IsNot DBNull.Value Then dadoCredenciado.Nome = rsCredenciado.Fields("nome").Value
+                    If rsCredenciado.Fields("endereco").Value IsNot DBNull.Value Then dadoCredenciado.Endereco = rsCredenciado.Fields("endereco").Value
+                    If rsCredenciado.Fields("cep").Value IsNot DBNull.Value Then dadoCredenciado.Cep = rsCredenciado.Fields("cep").Value
+                    If rsCredenciado.Fields("telefone").Value IsNot DBNull.Value Then dadoCredenciado.Telefone = rsCredenciado.Fields("telefone").Value
+                    If rsCredenciado.Fields("cod_municipio").Value IsNot DBNull.Value Then dadoCredenciado.CodMunicipio = rsCredenciado.Fields("cod_municipio").Value
+                    If rsCredenciado.Fields("codMunicipioSede").Value IsNot DBNull.Value Then dadoCredenciado.CodMunicipioSede = rsCredenciado.Fields("codMunicipioSede").Value
+                    If rsCredenciado.Fields("codRegional").Value IsNot DBNull.Value Then dadoCredenciado.CodRegional = rsCredenciado.Fields("codRegional").Value
+                    If rsCredenciado.Fields("nroIntRegiao").Value IsNot DBNull.Value Then dadoCredenciado.NroIntRegiao = rsCredenciado.Fields("nroIntRegiao").Value
+                    If rsCredenciado.Fields("dthDownload").Value IsNot DBNull.Value Then dadoCredenciado.DthDownload = rsCredenciado.Fields("dthDownload").Value
+                    If rsCredenciado.Fields("nomeFantasia").Value IsNot DBNull.Value Then dadoCredenciado.NomeFantasia = rsCredenciado.Fields("nomeFantasia").Value
+                    If rsCredenciado.Fields("nomeMunicipioSede").Value IsNot DBNull.Value Then dadoCredenciado.NomeMunicipioSede = rsCredenciado.Fields("nomeMunicipioSede").Value
+                    If rsCredenciado.Fields("nomeRegional").Value IsNot DBNull.Value Then dadoCredenciado.NomeRegional = rsCredenciado.Fields("nomeRegional").Value
+                    If rsCredenciado.Fields("nroIntDadosCreden").Value IsNot DBNull.Value Then dadoCredenciado.NroIntDadosCreden = rsCredenciado.Fields("nroIntDadosCreden").Value
+                    If rsCredenciado.Fields("nroIntFiscalizacao").Value IsNot DBNull.Value Then dadoCredenciado.NroIntFiscalizacao = rsCredenciado.Fields("nroIntFiscalizacao").Value
+                    If rsCredenciado.Fields("txtMunicipio").Value IsNot DBNull.Value Then dadoCredenciado.TxtMunicipio = rsCredenciado.Fields("txtMunicipio").Value
 
                     listDadoCredenciado.Add(dadoCredenciado)
 
@@ -342,7 +344,7 @@ Public Class DadosCredenciadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsCredenciado.CloseRSet()
+                If Not rsCredenciado Is Nothing Then rsCredenciado.CloseRSet()
             End Try
 
         Else
@@ -448,7 +450,7 @@ Public Class DadosCredenciadoBD
                     If rsCredenciado.Fields("txtMunicipio").Value IsNot DBNull.Value Then dadoCredenciado.TxtMunicipio = rsCredenciado.Fields("txtMunicipio").Value
                     If rsCredenciado.Fields("dthValidadeCreden").Value IsNot DBNull.Value Then dadoCredenciado.DthValidadeCreden = rsCredenciado.Fields("dthValidadeCreden").Value
                     If rsCredenciado.Fields("indResponsPresente").Value IsNot DBNull.Value Then dadoCredenciado.IndResponsPresente = rsCredenciado.Fields("indResponsPresente").Value
-                    If rsCredenciado.Fields("nroIntRegiao") IsNot DBNull.Value Then dadoCredenciado.NroIntRegiao = rsCredenciado.Fields("nroIntRegiao").Value
+                    If rsCredenciado.Fields("nroIntRegiao").Value IsNot DBNull.Value Then dadoCredenciado.NroIntRegiao = rsCredenciado.Fields("nroIntRegiao").Value
                     rsCredenciado.MoveNext()
 
                 End While
@@ -456,7 +458,7 @@ Public Class DadosCredenciadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsCredenciado.CloseRSet()
+                If Not rsCredenciado Is Nothing Then rsCredenciado.CloseRSet()
             End Try
 
         Else
@@ -556,7 +558,7 @@ Public Class DadosCredenciadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsConsulta.CloseRSet()
+                If Not rsConsulta Is Nothing Then rsConsulta.CloseRSet()
             End Try
 
         Else
@@ -640,7 +642,7 @@ Public Class DadosCredenciadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsConsulta.CloseRSet()
+                If Not rsConsulta Is Nothing Then rsConsulta.CloseRSet()
             End Try
 
         Else
@@ -729,11 +731,13 @@ Public Class DadosCredenciadoBD
         Dim listMunicicipios As New List(Of DadosCredenciadoED)
         Dim municipio As DadosCredenciadoED
 
-        ' DISTINCT covers name, region number and description together, so a sede appears once for
-        ' each region it belongs to in anoRegiao. This method reads only the local database,
+        ' DISTINCT covers name, region number and code, regional name and description together,
+        ' so a sede appears once for each region it belongs to in anoRegiao. This method reads only the local database,
         ' whatever Logado() returns.
         Dim sqlstr As String = "SELECT DISTINCT C.nomeMunicipioSede, " _
                                 & "                C.nroIntRegiao, " _
+                                & "                R.codRegiao AS codigo, " _
+                                & "                C.nomeRegional, " _
                                 & "                R.descricao " _
                                 & "  FROM CAFDADOSCREDENCIADO C, CAFREGIAO R " _
                                 & " WHERE R.anoRegiao = " & anoRegiao _
