@@ -16,6 +16,7 @@ Public Class DestinoBD
 
                 rs = pMDB().OpenPRRecordSet(sSql, prTipoPRRecordset.prPRRSetTipoForwardOnly)
 
+                If Not rs.EOF Then
                 If rs.Fields("CodGddTipoDestino").Value IsNot DBNull.Value Then _
                    destinoED.CodGddTipoDestino = rs.Fields("CodGddTipoDestino").Value
 
@@ -33,11 +34,12 @@ Public Class DestinoBD
 
                 If rs.Fields("NroIntDestino").Value IsNot DBNull.Value Then _
                    destinoED.NroIntDestino = rs.Fields("NroIntDestino").Value
+                End If
 
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -184,7 +186,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -282,7 +284,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -449,28 +451,10 @@ Public Class DestinoBD
             Dim rs As PRRecordSet
 
             Try
-                Dim descricaoTratada As String = String.Empty
-
-                If destinoED.Descricao.Contains("'") Then
-                    Dim aDescricao() As String = destinoED.Descricao.Split("'")
-
-                    Dim primeiro As Boolean = True
-                    For Each descricao As String In aDescricao
-                        If primeiro Then
-                            descricaoTratada = descricao
-                            primeiro = False
-                        Else
-                            descricaoTratada = descricaoTratada & "''" & descricao
-                        End If
-                    Next
-                Else
-                    descricaoTratada = destinoED.Descricao
-                End If
-
                 rs = pMDB().OpenPRRecordSet("SELECT * FROM CAFDESTINO WHERE nroIntDestino = " & destinoED.NroIntDestino.ToString, prTipoPRRecordset.prPRRSetTipoDynaset)
 
                 rs.Edit()
-                rs.Fields("descricao").Value = descricaoTratada
+                rs.Fields("descricao").Value = destinoED.Descricao
 
                 If destinoED.CodGddTipoDestino = 1 Then _
                    rs.Fields("DthLimitePendencia").Value = destinoED.DthLimitePendencia
@@ -480,7 +464,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -547,7 +531,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -630,6 +614,7 @@ Public Class DestinoBD
             Throw ex
         Finally
             If Not sqlReader Is Nothing Then sqlReader.Close()
+            oConn.Close()
         End Try
 
         Return True
@@ -701,24 +686,6 @@ Public Class DestinoBD
             Dim rs As PRRecordSet
 
             Try
-                Dim descricaoTratada As String = String.Empty
-
-                If destinoED.Descricao.Contains("'") Then
-                    Dim aDescricao() As String = destinoED.Descricao.Split("'")
-
-                    Dim primeiro As Boolean = True
-                    For Each descricao As String In aDescricao
-                        If primeiro Then
-                            descricaoTratada = descricao
-                            primeiro = False
-                        Else
-                            descricaoTratada = descricaoTratada & "''" & descricao
-                        End If
-                    Next
-                Else
-                    descricaoTratada = destinoED.Descricao
-                End If
-
                 rs = pMDB().OpenPRRecordSet("CAFDESTINO", prTipoPRRecordset.prPRRSetTipoDynaset)
 
                 rs.AddNew()
@@ -726,7 +693,7 @@ Public Class DestinoBD
                 rs.Fields("NroIntDestino").Value = destinoED.NroIntDestino
                 rs.Fields("NroIntAvaliacao").Value = destinoED.NroIntAvaliacao
                 rs.Fields("CodGddTipoDestino").Value = destinoED.CodGddTipoDestino
-                rs.Fields("descricao").Value = descricaoTratada
+                rs.Fields("descricao").Value = destinoED.Descricao
 
                 If destinoED.CodGddTipoDestino = 1 Then _
                    rs.Fields("DthLimitePendencia").Value = destinoED.DthLimitePendencia
@@ -736,7 +703,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -767,14 +734,14 @@ Public Class DestinoBD
 
                 sSql = "INSERT INTO CAFDESTINO (NroIntDestino, NroIntAvaliacao, CodGddTipoDestino, descricao"
                 If destinoED.CodGddTipoDestino = 1 Then
-                    sSql += ", TpSituacaoPendencia, DthLimitePendencia)"
+                    sSql += ", DthLimitePendencia)"
                 Else
                     sSql += ")"
                 End If
                 sSql += " VALUES('" & destinoED.NroIntDestino & "', '" & destinoED.NroIntAvaliacao & "', '" & destinoED.CodGddTipoDestino & "', '" & descricaoTratada & "'"
 
                 If destinoED.CodGddTipoDestino = 1 Then
-                    sSql += "', '" & destinoED.DthLimitePendencia & "')"
+                    sSql += ", '" & destinoED.DthLimitePendencia & "')"
                 Else
                     sSql += ")"
                 End If
@@ -817,7 +784,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -873,7 +840,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -927,7 +894,7 @@ Public Class DestinoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
