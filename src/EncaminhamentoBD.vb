@@ -227,7 +227,7 @@ Public Class EncaminhamentoBD
                 Throw ex
 
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
 
             End Try
 
@@ -312,7 +312,7 @@ Public Class EncaminhamentoBD
                 Throw ex
             Finally
                 If Not dr Is Nothing Then dr.Close()
-
+                conn.Close()
             End Try
 
         End If
@@ -357,7 +357,7 @@ Public Class EncaminhamentoBD
                 Throw ex
 
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
 
             End Try
 
