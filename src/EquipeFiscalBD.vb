@@ -65,6 +65,8 @@ Public Class EquipeFiscalBD
             Catch ex As Exception
                 Throw ex
 
+            Finally
+                FechaCliente(equipeRNImpl)
             End Try
         Else
 
