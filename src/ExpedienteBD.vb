@@ -105,6 +105,7 @@ Public Class ExpedienteBD
             Throw ex
         Finally
             If Not dr Is Nothing Then dr.Close()
+            conn.Dispose()
         End Try
         Return retorno
     End Function
