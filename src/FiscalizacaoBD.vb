@@ -235,7 +235,7 @@ Public Class FiscalizacaoBD
       Catch ex As Exception
         Throw ex
       Finally
-        rs.CloseRSet()
+        If rs IsNot Nothing Then rs.CloseRSet()
       End Try
 
     Else
@@ -295,7 +295,7 @@ Public Class FiscalizacaoBD
       Catch ex As Exception
         Throw ex
       Finally
-        rs.CloseRSet()
+        If rs IsNot Nothing Then rs.CloseRSet()
       End Try
 
 
@@ -353,10 +353,11 @@ Public Class FiscalizacaoBD
     dbConn = New Data.OleDb.OleDbConnection
     dbCmd = New Data.OleDb.OleDbCommand
     Dim strSQL As String
-    ' These four tables are joined only by conditions added at the end. When neither an inspector
-    ' nor a team is given, de and fe stay unconstrained, and each inspection repeats once per row
-    ' of their cross product; DISTINCT collapses those repeats.
-    strSQL = "SELECT DISTINCT f.nroIntFiscalizacao FROM CAFFISCALIZACAO f, CAFDADOSCREDENCIADO d, CAFDISTRIBUICAOEXPED de, CAFFISCALIZEXPEDIEN fe"
+    ' The expedient tables de and fe are added to the FROM list only when an inspector or a team
+    ' is given, and are joined by conditions added at the end. An inspection linked to several
+    ' expedients repeats; DISTINCT collapses those repeats.
+    Dim strTabelas As String = "SELECT DISTINCT f.nroIntFiscalizacao FROM CAFFISCALIZACAO f, CAFDADOSCREDENCIADO d"
+    strSQL = strTabelas
 
     Try
 
@@ -465,6 +466,10 @@ Public Class FiscalizacaoBD
           strSQL += " AND f.nroIntFiscalizacao = fe.nroIntFiscalizacao"
 
         End If
+      End If
+
+      If Not nroIntFiscal.Equals(0) Or nroIntEquipe <> 0 Then
+        strSQL = strSQL.Insert(strTabelas.Length, ", CAFDISTRIBUICAOEXPED de, CAFFISCALIZEXPEDIEN fe")
       End If
 
       dbCmd.CommandText = strSQL
@@ -642,7 +647,7 @@ Public Class FiscalizacaoBD
       Catch ex As Exception
         Throw ex
       Finally
-        rs.CloseRSet()
+        If rs IsNot Nothing Then rs.CloseRSet()
       End Try
 
 
@@ -749,7 +754,7 @@ Public Class FiscalizacaoBD
       Catch ex As Exception
         Throw ex
       Finally
-        rs.CloseRSet()
+        If rs IsNot Nothing Then rs.CloseRSet()
       End Try
 
 
@@ -810,7 +815,7 @@ Public Class FiscalizacaoBD
     Catch ex As Exception
       Throw ex
     Finally
-      rs.CloseRSet()
+      If rs IsNot Nothing Then rs.CloseRSet()
     End Try
 
     Return True
@@ -996,7 +1001,7 @@ Public Class FiscalizacaoBD
       Catch ex As Exception
         Throw ex
       Finally
-        rs.CloseRSet()
+        If rs IsNot Nothing Then rs.CloseRSet()
       End Try
 
 
