@@ -14,8 +14,9 @@ Public Class FiscalizacaoED
     Private m_codClienteKgid200 As String
     Private m_dthAbertura As DateTime
     ''' <summary>
-    ''' Only these date fields and the two codes below are Nullable. The other DateTime fields read
-    ''' as DateTime.MinValue when never assigned.
+    ''' Only these date fields and the two codes below are Nullable. DthInicio and DthEncerramento
+    ''' read as 12/30/1899, the year callers treat as unset, when never assigned. The other DateTime
+    ''' fields read as DateTime.MinValue when never assigned.
     ''' </summary>
     Private m_dthInicio As Nullable(Of DateTime)
     Private m_dthEncerramento As Nullable(Of DateTime)
@@ -146,7 +147,7 @@ Public Class FiscalizacaoED
 
     Public Property DthInicio() As DateTime
         Get
-            Return m_dthInicio
+            Return m_dthInicio.GetValueOrDefault(#12/30/1899#)
         End Get
         Set(value As DateTime)
             m_dthInicio = value
@@ -155,7 +156,7 @@ Public Class FiscalizacaoED
 
     Public Property DthEncerramento() As DateTime
         Get
-            Return m_dthEncerramento
+            Return m_dthEncerramento.GetValueOrDefault(#12/30/1899#)
         End Get
         Set(value As DateTime)
             m_dthEncerramento = value
@@ -164,10 +165,10 @@ Public Class FiscalizacaoED
 
     Public Property CodGddSituacaoFiscaliz() As String
         Get
-            Return m_codGddSituacaoFiscaliz
+            Return If(m_codGddSituacaoFiscaliz.HasValue, m_codGddSituacaoFiscaliz.Value.ToString(), Nothing)
         End Get
         Set(value As String)
-            m_codGddSituacaoFiscaliz = value
+            m_codGddSituacaoFiscaliz = If(String.IsNullOrEmpty(value), New Nullable(Of Integer)(), CInt(value))
         End Set
     End Property
 
@@ -218,7 +219,7 @@ Public Class FiscalizacaoED
 
     Public Property CodGddTipoFiscaliz() As Short
         Get
-            Return m_codGddTipoFiscaliz
+            Return m_codGddTipoFiscaliz.GetValueOrDefault()
         End Get
         Set(value As Short)
             m_codGddTipoFiscaliz = value
