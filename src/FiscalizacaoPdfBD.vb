@@ -34,7 +34,7 @@ Public Class FiscalizacaoPdfBD
 		Catch ex As System.Exception
 			Throw ex
 		Finally
-			rs.CloseRSet()
+			If rs IsNot Nothing Then rs.CloseRSet()
 		End Try
 
 	End Function
@@ -94,7 +94,7 @@ Public Class FiscalizacaoPdfBD
 		Try
 
 			rs = pMDB.OpenPRRecordSet("CAFFISCALIZACAOPDF", prTipoPRRecordset.prOpenDynaset)
-			rs.Edit()
+			rs.AddNew()
 
 			rs.Fields("NroIntFiscPdf").Value = fiscalizacaoPdfED.NroIntFiscPdf
 			rs.Fields("NroIntFiscalizacao").Value = fiscalizacaoPdfED.NroIntFiscalizacao
@@ -107,7 +107,7 @@ Public Class FiscalizacaoPdfBD
 		Catch ex As System.Exception
 			Throw ex
 		Finally
-			rs.CloseRSet()
+			If rs IsNot Nothing Then rs.CloseRSet()
 		End Try
 
 		Return True
@@ -201,7 +201,7 @@ Public Class FiscalizacaoPdfBD
 			Catch ex As System.Exception
 				Throw ex
 			Finally
-				rs.CloseRSet()
+				If rs IsNot Nothing Then rs.CloseRSet()
 			End Try
 		Else
 			cn = New OleDbConnection
@@ -310,7 +310,7 @@ Public Class FiscalizacaoPdfBD
 			Catch ex As System.Exception
 				Throw ex
 			Finally
-				rs.CloseRSet()
+				If rs IsNot Nothing Then rs.CloseRSet()
 			End Try
 		Else
 			Try
@@ -373,6 +373,7 @@ Public Class FiscalizacaoPdfBD
 		Dim sql As String
 
 		If Logado() Then
+			Dim fiscalizacaoRN As FiscalizacaoPdfRNImplClient
 			Try
 				Dim binding As BasicHttpBinding = GetBind()
 				' Limits are raised to just below Int32.MaxValue (2147483647) so a reply
@@ -380,7 +381,7 @@ Public Class FiscalizacaoPdfBD
 				binding.ReaderQuotas.MaxStringContentLength = 2147399999
 				binding.MaxReceivedMessageSize = 2147399999
 
-				Dim fiscalizacaoRN As New FiscalizacaoPdfRNImplClient(binding, GetEndpointAddress("FiscalizacaoPdf"))
+				fiscalizacaoRN = New FiscalizacaoPdfRNImplClient(binding, GetEndpointAddress("FiscalizacaoPdf"))
 				' Este comando joga os dados de sessão para o WS...
 
 				gSubSetaDadosSessao(fiscalizacaoRN)
@@ -426,6 +427,8 @@ Public Class FiscalizacaoPdfBD
 
 			Catch ex As Exception
 				Throw ex
+			Finally
+				FechaCliente(fiscalizacaoRN)
 			End Try
 
 		Else
