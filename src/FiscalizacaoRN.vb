@@ -172,11 +172,16 @@ Public Class FiscalizacaoRN
                 transacao.Rollback()
             End If
 
+            conexao.Close()
             Throw New Exception(ex.Message)
         End Try
 
         ' Reached only when the Try completes, because the Catch always rethrows.
-        transacao.Commit()
+        Try
+            transacao.Commit()
+        Finally
+            conexao.Close()
+        End Try
 
         Return True
     End Function
@@ -277,6 +282,7 @@ Public Class FiscalizacaoRN
                                 ' destination row is deleted rather than kept empty.
                                 If mensagemFinal.Equals("") Or mensagemFinal.Equals("/") Then
                                     destinoRN.ExcluirDestino(mDestino)
+                                    mDestino.Descricao = ""
                                 Else
                                     ' The write is skipped when removing the prefix left the text
                                     ' unchanged.
@@ -459,6 +465,7 @@ Public Class FiscalizacaoRN
                                         ElseIf Modulo.PossuiPerm("CAF", "FISCALIZACAO", "PFF") Then
                                             FiscalizacaoOnlineRN.excluiListaDestinoFiscal(listaDestino)
                                         End If
+                                        mDestino.descricao = ""
                                     Else
                                         If Not mensagemFinal.Equals(mDestino.descricao) Then
                                             mDestino.descricao = mensagemFinal
@@ -959,6 +966,8 @@ Public Class FiscalizacaoRN
 
             ' The original exception is kept as InnerException.
             Throw New Exception(ex.Message, ex)
+        Finally
+            conexao.Close()
         End Try
 
         retorno = True
@@ -972,6 +981,7 @@ Public Class FiscalizacaoRN
 
         Try
             Dim ret As Boolean = cafFiscalizacaoBD.LimpaBaseFiscalizacao(conn, transaction)
+            Return ret
         Catch ex As Exception
             Throw ex
         End Try
@@ -991,6 +1001,7 @@ Public Class FiscalizacaoRN
 
         Try
             Dim ret As Boolean = cafFiscalizacaoBD.LimpaRegistroFiscalizacao(nroIntFiscaliz, conn, transaction)
+            Return ret
         Catch ex As Exception
             Throw ex
         End Try

@@ -328,6 +328,31 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J04_Processos_SubcriterioQueVoltaAAtenderTiraONaoAtende()
+        Dim g As Geral = Sessao(True)
+        CriterioDeProcesso()
+        Dim oFisc = NovaFiscalizacao()
+        ' A process's sub-criterion answered Não Atende (2), then Atende (1); each time the user goes on to Histórico, which saves the group.
+        For Each iResultado As Integer In {2, 1}
+            Using c As New Console2
+                g.AbrirFormBase(oFisc.nroIntFiscalizacao)
+                Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+                Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
+                Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(tree.Nodes("nodoProcessos").Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "PRIMEIRO EMPLACAMENTO"), TreeViewAction.ByMouse))
+                Dim gbx As Control = Ctl(Ctl(fb, "pnlControl").Controls.OfType(Of frmGeral).Single, "gbxGeral")
+                Dim cmb As ComboBox = CType(Ctl(gbx.Controls.OfType(Of prTipoAvaliacaoPesquisa).First(Function(p) Campo(p, "m_subCriterioAssoc") IsNot Nothing), "cmbTipoAvaliacao"), ComboBox)
+                cmb.SelectedIndex = Enumerable.Range(0, cmb.Items.Count).First(Function(i) CInt(cmb.Items(i).NroIntTipoResultado) = iResultado)
+                Chama(fb, "TreeView1_AfterSelect", tree, New TreeViewEventArgs(tree.Nodes.Find("nodoHistorico", True).First, TreeViewAction.ByMouse))
+                fb.Close()
+                Assert.False(c.Erros, c.Texto)
+            End Using
+        Next
+        ' No sub-criterion fails any more: no evaluation is left at Não Atende.
+        Dim avals = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})
+        Assert.DoesNotContain(avals, Function(a) CInt(a.nroIntTipoResultado) = 2)
+    End Sub
+
+    <Fact>
     Public Sub J04_Destino_ApontamentoDoCriterio()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
