@@ -257,7 +257,7 @@ Public Class Geral
                 Case "mnuRelTotalFiscTri"
                     HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RTT")
                 Case "mnuRelTotalFiscTriRegiao"
-                    HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RCR")
+                    HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RTT")
                 Case "mnuProcessosExaminados"
                     HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RPF")
                 Case "mnuProcNaoLocalizados"
@@ -277,7 +277,7 @@ Public Class Geral
                 Case "mnuProcessosExaminados"
                     HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RNL")
                 Case "mnuProcessosNaoLocalizados"
-                    HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RPF")
+                    HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RNL")
                 Case "mnuRelConclusaoFiscalizacao"
                     HabilitarItemMenu = PossuiPerm("CAF", "RELATORIO", "RCF")
                 Case Else
