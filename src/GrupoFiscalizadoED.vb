@@ -25,7 +25,7 @@ Public Class GrupoFiscalizadoED
 
     Public Property CodServico() As Integer
         Get
-            Return m_codServico
+            Return m_codServico.GetValueOrDefault()
         End Get
         Set(value As Integer)
             m_codServico = value
