@@ -86,7 +86,7 @@ Partial Public Class HistoricoFiscalizacaoBD
             Finally
                 ' Runs whether reading succeeded or failed, so the recordset is always released
                 ' after an error.
-                rs.CloseRSet()
+                If rs IsNot Nothing Then rs.CloseRSet()
             End Try
 
 
