@@ -29,7 +29,7 @@ Partial Public Class HistoricoFiscalizacaoBD
         ' local database through OLE DB.
         If Modulo.Logado() Then
 
-            Dim rstDados As PRRecordSet
+            Dim rstDados As PRRecordSet = Nothing
 
             Try
 
@@ -101,7 +101,7 @@ Partial Public Class HistoricoFiscalizacaoBD
             Finally
 
                 ' The recordset is closed whether the loop finished or threw.
-                rstDados.CloseRSet()
+                If Not rstDados Is Nothing Then rstDados.CloseRSet()
 
             End Try
 
