@@ -162,8 +162,10 @@ Partial Public Class HistoricoFiscalizacaoBD
                 ' Any failure reaches the caller, and the Finally block below still runs first.
                 Throw ex
             Finally
-                ' The record set is closed after both a full read and a failure.
-                pRs.CloseRSet()
+                ' The record set, once opened, is closed after both a full read and a failure.
+                If Not pRs Is Nothing Then
+                    pRs.CloseRSet()
+                End If
             End Try
         Else
             Dim cn As New OleDbConnection
