@@ -80,7 +80,7 @@ Partial Public Class HistoricoFiscalizacaoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsCmd.CloseRSet()
+                If rsCmd IsNot Nothing Then rsCmd.CloseRSet()
             End Try
         Else
             ' Without a logged-in session, the query runs on a separate OLE DB connection built
