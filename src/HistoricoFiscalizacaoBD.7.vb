@@ -299,7 +299,9 @@ Partial Public Class HistoricoFiscalizacaoBD
             Catch ex As System.Exception
                 Throw ex
             Finally
-                oRSet.CloseRSet()
+                If Not oRSet Is Nothing Then
+                    oRSet.CloseRSet()
+                End If
             End Try
 
         Else
