@@ -150,7 +150,7 @@ Partial Public Class HistoricoFiscalizacaoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rsDados.CloseRSet()
+                If rsDados IsNot Nothing Then rsDados.CloseRSet()
             End Try
         Else
             ' In the local branch the method opens and closes its own connection. It does not join
