@@ -16,7 +16,7 @@ Partial Public Class HistoricoFiscalizacaoBD
         Try
 
             RsTab = pMDB.OpenPRRecordSet("CAFHISTORICOFISCALIZ", PRD1LibC.prTipoPRRecordset.prOpenDynamic)
-            RsTab.Edit()
+            RsTab.AddNew()
 
             ' NroIntHistoricoFisc
             RsTab.Fields("NroIntHistoricoFisc").Value = historicoFiscalizacaoED.NroIntHistoricoFisc
@@ -111,7 +111,7 @@ Partial Public Class HistoricoFiscalizacaoBD
             Throw (ex)
         Finally
             ' Runs on success and on failure so the recordset is always released.
-            RsTab.CloseRSet()
+            If Not RsTab Is Nothing Then RsTab.CloseRSet()
         End Try
 
         GerarHistoricoFiscalizacao = True
@@ -274,7 +274,7 @@ Partial Public Class HistoricoFiscalizacaoBD
             Catch ex As Exception
                 Throw (ex)
             Finally
-                prRs.CloseRSet()
+                If Not prRs Is Nothing Then prRs.CloseRSet()
             End Try
         Else
             Dim prConn As New OleDbConnection
@@ -332,7 +332,7 @@ Partial Public Class HistoricoFiscalizacaoBD
             Catch ex As Exception
                 Throw (ex)
             Finally
-                prRs.CloseRSet()
+                If Not prRs Is Nothing Then prRs.CloseRSet()
             End Try
         Else
             Dim prCmd As OleDbCommand
