@@ -74,7 +74,9 @@ Public Class ItemFiscalizadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rst.CloseRSet()
+                If rst IsNot Nothing Then
+                    rst.CloseRSet()
+                End If
             End Try
 
 
@@ -211,7 +213,9 @@ Public Class ItemFiscalizadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rst.CloseRSet()
+                If rst IsNot Nothing Then
+                    rst.CloseRSet()
+                End If
             End Try
 
 
@@ -403,7 +407,9 @@ Public Class ItemFiscalizadoBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rst.CloseRSet()
+                If rst IsNot Nothing Then
+                    rst.CloseRSet()
+                End If
             End Try
 
 
