@@ -33,7 +33,9 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then
+                    rs.CloseRSet()
+                End If
             End Try
         Else
             'Declaração de variáveis
@@ -108,7 +110,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
         Else
             'Declaração de variáveis
@@ -158,27 +160,6 @@ Public Class MidiaBD
             Dim rs As PRRecordSet
 
             Try
-                Dim str As String = String.Empty
-                Dim teste1() As String
-                ' Each single quote in the name is doubled, so "a'b.jpg" becomes "a''b.jpg".
-                ' NomeArquivo must not be Nothing, or Contains throws. The local branch passes the
-                ' name unchanged as a parameter.
-                If midiaED.NomeArquivo.Contains("'") Then
-                    teste1 = midiaED.NomeArquivo.Split("'")
-                    Dim prim As Boolean = True
-
-                    For Each teste As String In teste1
-                        If prim Then
-                            str = teste
-                            prim = False
-                        Else
-                            str &= "''" & teste
-                        End If
-                    Next
-                Else
-                    str = midiaED.NomeArquivo
-                End If
-
                 ' Opens the table by name for writing (type 2) so AddNew can append a row.
                 rs = Modulo.pMDB.OpenPRRecordSet("CAFMIDIA", CType(2, prTipoPRRecordset))
                 rs.AddNew()
@@ -186,7 +167,7 @@ Public Class MidiaBD
                 rs.Fields("NroIntAvaliacao").Value = midiaED.NroIntAvaliacao
                 rs.Fields("CodGddTipoMidia").Value = midiaED.CodGddTipoMidia
                 rs.Fields("CaminhoArquivo").Value = midiaED.CaminhoArquivo
-                rs.Fields("NomeArquivo").Value = str
+                rs.Fields("NomeArquivo").Value = midiaED.NomeArquivo
                 rs.Fields("IndRelatorio").Value = midiaED.IndRelatorio
                 rs.Fields("TamanhoMidia").Value = midiaED.TamanhoMidia
                 rs.Update()
@@ -194,7 +175,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -256,31 +237,13 @@ Public Class MidiaBD
             Dim rs As PRRecordSet
 
             Try
-                Dim str As String = String.Empty
-                Dim teste1() As String
-                If midiaED.NomeArquivo.Contains("'") Then
-                    teste1 = midiaED.NomeArquivo.Split("'")
-                    Dim prim As Boolean = True
-
-                    For Each teste As String In teste1
-                        If prim Then
-                            str = teste
-                            prim = False
-                        Else
-                            str &= "''" & teste
-                        End If
-                    Next
-                Else
-                    str = midiaED.NomeArquivo
-                End If
-
                 rs = Modulo.pMDB.OpenPRRecordSet("CAFMIDIA", CType(2, prTipoPRRecordset))
                 rs.AddNew()
                 rs.Fields("NroIntMidia").Value = midiaED.NroIntMidia
                 rs.Fields("NroIntAvaliacao").Value = midiaED.NroIntAvaliacao
                 rs.Fields("CodGddTipoMidia").Value = midiaED.CodGddTipoMidia
                 rs.Fields("CaminhoArquivo").Value = midiaED.CaminhoArquivo
-                rs.Fields("NomeArquivo").Value = str
+                rs.Fields("NomeArquivo").Value = midiaED.NomeArquivo
                 rs.Fields("IndRelatorio").Value = midiaED.IndRelatorio
                 rs.Fields("TamanhoMidia").Value = midiaED.TamanhoMidia
                 rs.Update()
@@ -288,7 +251,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -369,7 +332,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
         Else
             Dim conn As New OleDb.OleDbConnection
@@ -444,7 +407,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
         Else
             Try
@@ -493,7 +456,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
         Else
             'Declaração de variáveis
@@ -542,7 +505,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
 
         Else
@@ -665,7 +628,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
         Else
             'Declaração de variáveis
@@ -794,7 +757,7 @@ Public Class MidiaBD
             Catch ex As Exception
                 Throw ex
             Finally
-                rs.CloseRSet()
+                If Not rs Is Nothing Then rs.CloseRSet()
             End Try
         Else
             'Declaração de variáveis
