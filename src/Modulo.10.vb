@@ -423,7 +423,7 @@ Partial Module Modulo
                 End If
 
                 ' * setando fiscal 2
-                If lstFiscalED.Count = 2 Then
+                If lstFiscalED.Count >= 2 Then
                     SetaFormulaRel(cr, "FISCAL2", lstFiscalED(1).NomeFiscal)
                 Else
                     SetaFormulaRel(cr, "FISCAL2", "")
@@ -577,17 +577,16 @@ Partial Module Modulo
                         ElseIf lstExpediente.Count > 1 Then
                             'Se tiver mais de um acrescenta "nas fiscalizações"
                             analise &= " nas fiscalizações"
-                            ' The loop reuses primeiroExpediente as its own variable, so after it
-                            ' ends primeiroExpediente holds the last expediente in the list, not
-                            ' the first. The conclusion further down reads CodGddTpExpediente from
-                            ' that last one.
-                            For Each primeiroExpediente In lstExpediente
-                                codFiscalizacao = historicoRN.BuscaCodFiscalizacaoFormatado(primeiroExpediente.NroIntFiscalizOrigem)
+                            ' The loop uses its own variable, so primeiroExpediente still holds
+                            ' the first expediente in the list. The conclusion further down reads
+                            ' CodGddTpExpediente from that first one.
+                            For Each expedienteOrigem As ExpedienteED In lstExpediente
+                                codFiscalizacao = historicoRN.BuscaCodFiscalizacaoFormatado(expedienteOrigem.NroIntFiscalizOrigem)
                                 If objFiscalizacaoED.TpCredenKgid213 > 0 Then
-                                    fiscalizacaoOrigemED = historicoRN.BuscaDadosFiscalizacao(objFiscalizacaoED.CodClienteKgid200, primeiroExpediente.NroIntFiscalizOrigem)
+                                    fiscalizacaoOrigemED = historicoRN.BuscaDadosFiscalizacao(objFiscalizacaoED.CodClienteKgid200, expedienteOrigem.NroIntFiscalizOrigem)
                                 Else
                                     'Se o avaliado for um fiscalizado
-                                    fiscalizacaoOrigemED = historicoRN.BuscaDadosFiscalizacao(objFiscalizacaoED.UfDocIdentKgid205, objFiscalizacaoED.DocIdentKgid205, primeiroExpediente.NroIntFiscalizOrigem)
+                                    fiscalizacaoOrigemED = historicoRN.BuscaDadosFiscalizacao(objFiscalizacaoED.UfDocIdentKgid205, objFiscalizacaoED.DocIdentKgid205, expedienteOrigem.NroIntFiscalizOrigem)
 
                                 End If
                                 analise &= " Nº " & codFiscalizacao & ", realizada em " & fiscalizacaoOrigemED.dthEncerramento.ToString("dd/MM/yyyy") & ","
@@ -762,7 +761,7 @@ Partial Module Modulo
                         strConclusao += ", constatou-se necessário o registro de:"
                     Else
                         ' When tipo is 2, primeiroExpediente must be set here. After the
-                        ' multi-origin loop it holds the last expediente.
+                        ' multi-origin loop it still holds the first expediente.
                         If objFiscalizacaoED.CodGddTipoFiscaliz = 2 And primeiroExpediente.CodGddTpExpediente <> 2 Then
                             If objFiscalizacaoED.CodGddSituacaoFiscaliz = 6 Then
                                 strTituloConclusao = "CONCLUSÃO PARCIAL"
