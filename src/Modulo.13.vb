@@ -227,6 +227,8 @@ Partial Module Modulo
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(rnDestinoWS)
         End Try
 
     End Function
@@ -258,7 +260,7 @@ Partial Module Modulo
 
         Try
             ' One filter object serves every query in this method, so a field set for an earlier
-            ' query, such as codGddTipoDestino, stays set when the next case file is queried.
+            ' query stays set unless cleared, as codGddTipoDestino is before each case file's check.
             destinoEDWS = New PRCAFLIB.HistoricoFiscalizacaoWS.historicoFiscalizacaoED
             propListaWS = New PRCAFLIB.HistoricoFiscalizacaoWS.propriedadesLista
             histOnLineRNWS = New PRCAFLIB.HistoricoFiscalizacaoWS.HistoricoFiscalizacaoRNImplClient(GetBind, _
@@ -287,6 +289,7 @@ Partial Module Modulo
                         ' Only checks that the origin inspection has any history. The list is
                         ' discarded and replaced by the two typed queries below, so an empty
                         ' result here skips the case file entirely.
+                        destinoEDWS.codGddTipoDestinoSpecified = False
                         destinoEDWSLista = histOnLineRNWS.lista(destinoEDWS, propListaWS)
 
                         If Not destinoEDWSLista Is Nothing Then
@@ -422,6 +425,8 @@ Partial Module Modulo
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(histOnLineRNWS)
         End Try
 
     End Function
@@ -536,8 +541,23 @@ Partial Module Modulo
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(rnDestino)
         End Try
 
     End Function
+
+    Friend Sub FechaCliente(ByVal cliente As ICommunicationObject)
+        If cliente Is Nothing Then Return
+        Try
+            If cliente.State = CommunicationState.Faulted Then
+                cliente.Abort()
+            Else
+                cliente.Close()
+            End If
+        Catch
+            cliente.Abort()
+        End Try
+    End Sub
 
 End Module
