@@ -19,6 +19,7 @@ Partial Module Modulo
             Dim BindingMidia As MidiaWS.MidiaRNImplClient = New MidiaWS.MidiaRNImplClient(GetBind, GetEndpointAddress("Midia"))
             Dim BindingInfraPdf As FiscalizacaoPdfWS.FiscalizacaoPdfRNImplClient = New FiscalizacaoPdfWS.FiscalizacaoPdfRNImplClient(GetBind, GetEndpointAddress("FiscalizacaoPdf"))
             Dim BindingComplementacaoFisc As ComplementacaoFiscalizacaoWS.ComplementacaoFiscRNImplClient = New ComplementacaoFiscalizacaoWS.ComplementacaoFiscRNImplClient(GetBind, GetEndpointAddress("ComplementacaoFisc"))
+            Try
             Dim filtroComplementacaoED As ComplementacaoFiscalizacaoWS.complementacaoFiscED = New ComplementacaoFiscalizacaoWS.complementacaoFiscED
             Dim propLista As ComplementacaoFiscalizacaoWS.propriedadesLista = New ComplementacaoFiscalizacaoWS.propriedadesLista
             Dim propListaMidia As MidiaWS.propriedadesLista = New MidiaWS.propriedadesLista
@@ -52,6 +53,7 @@ Partial Module Modulo
                         ' attachments.
                         Dim BindingMidiaBlob As MidiaWS.MidiaRNImplClient = New MidiaWS.MidiaRNImplClient(PRCAFLIB.CCafGen.GetBind(), PRCAFLIB.CCafGen.GetEndpointAddress("Midia"))
                         PRCAFLIB.CCafGen.gSubSetaDadosSessao(BindingMidiaBlob)
+                        Try
                         For Each midia As ComplementacaoFiscalizacaoWS.midiaED In complementacao.midia
                             Dim midiaBlobED As MidiaWS.midiaED = New MidiaWS.midiaED
                             midiaBlobED.nroIntMidia = midia.nroIntMidia
@@ -67,6 +69,9 @@ Partial Module Modulo
                             objComplementacaoRel.Imagem1 = Convert.FromBase64String(midiaBlobED.blobMidiaW)
                             lisComplementacaoRel.Add(objComplementacaoRel)
                         Next
+                        Finally
+                            FechaCliente(BindingMidiaBlob)
+                        End Try
                     Else
                         Dim objComplementacaoRel As RelProcessosED = New RelProcessosED
                         objComplementacaoRel.Campo1 = complementacao.dthInclusao
@@ -87,6 +92,7 @@ Partial Module Modulo
             Dim sTexto = "Após o encerramento da fiscalização " & codAnoSeqFisc & " foram incluídos os complementos listados abaixo."
 
             Dim report As ReportDocument = New ReportDocument
+            Try
             SetaCaminhoRel(report, "CAFRelFiscComplementacao.rpt")
             SetaDataSourceRel(report, "TELLEREN_RelProcessosED", lisComplementacaoRel)
 
@@ -131,6 +137,15 @@ Partial Module Modulo
                 Dim FormRelatorio = New frmShowRelatorio(report)
                 FormRelatorio.ShowDialog()
             End If
+            Finally
+                report.Close()
+                report.Dispose()
+            End Try
+            Finally
+                FechaCliente(BindingMidia)
+                FechaCliente(BindingInfraPdf)
+                FechaCliente(BindingComplementacaoFisc)
+            End Try
         Catch ex As Exception
             Throw ex
         End Try
@@ -255,9 +270,9 @@ Partial Module Modulo
                 End If
 
 
-                ' FISCAL2 is filled only when the list holds exactly two names. With one, three or
-                ' four entries it is blank, and FISCAL1 shows only the first name.
-                If listaFiscais.Count = 2 Then
+                ' FISCAL2 is filled when the list holds two or more names. With one entry it is
+                ' blank, and FISCAL1 shows only the first name.
+                If listaFiscais.Count >= 2 Then
                     SetaFormulaRel(report, "FISCAL2", listaFiscais.Item(1).nomeFiscal)
                 Else
                     SetaFormulaRel(report, "FISCAL2", "")
