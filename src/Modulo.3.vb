@@ -25,13 +25,14 @@ Partial Module Modulo
     ''' inspection, as coordinator or as inspector depending on permission.
     ''' </summary>
     Public Sub SalvaFormularioOnLine(ByVal subCritAssocCritLista As List(Of SubCritAssocCritED), ByVal iNroIntFiscalizacao As Integer)
+        Dim objFiscalizacaoOnlineRN As TELLEREN.FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient = Nothing
         Try
             ' Nothing is built or sent unless this check passes for the given inspection number.
             If Modulo.VerificaPreencherFormularioOnLine(iNroIntFiscalizacao) Then
                 Dim objBind As System.ServiceModel.Channels.Binding = Modulo.GetBind
                 Dim objEndPoint As System.ServiceModel.EndpointAddress = Modulo.GetEndpointAddress("FiscalizacaoOnline")
 
-                Dim objFiscalizacaoOnlineRN As New TELLEREN.FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(objBind, objEndPoint)
+                objFiscalizacaoOnlineRN = New TELLEREN.FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(objBind, objEndPoint)
                 Modulo.gSubSetaDadosSessao(objFiscalizacaoOnlineRN)
 
                 Dim objAvaliacaoEDArray() As FiscalizacaoOnlineWS.avaliacaoED
@@ -77,16 +78,19 @@ Partial Module Modulo
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(objFiscalizacaoOnlineRN)
         End Try
     End Sub
 #End Region
 
     Public Function gCarregaComboAnoRegiao(ByRef prCmbAnoRegiao As prCombo) As Boolean
+        Dim objRegiaoRN As TELLEREN.RegiaoWS.RegiaoRNImplClient = Nothing
         Try
             Dim objBind As System.ServiceModel.Channels.Binding = PRCAFLIB.CCafGen.GetBind
             Dim objEndPoint As System.ServiceModel.EndpointAddress = PRCAFLIB.CCafGen.GetEndpointAddress("Regiao")
 
-            Dim objRegiaoRN As New TELLEREN.RegiaoWS.RegiaoRNImplClient(objBind, objEndPoint)
+            objRegiaoRN = New TELLEREN.RegiaoWS.RegiaoRNImplClient(objBind, objEndPoint)
 
             CCafGen.gSubSetaDadosSessao(objRegiaoRN)
 
@@ -116,6 +120,8 @@ Partial Module Modulo
             ' Callers only ever get a plain Exception with the original message, not the original
             ' exception type.
             Throw New Exception(ex.Message)
+        Finally
+            FechaCliente(objRegiaoRN)
         End Try
     End Function
 
@@ -200,12 +206,13 @@ Partial Module Modulo
     End Function
 
     Public Function gCarregaComboRegiaoAno(ByVal iAnoRegiao As Short, ByRef prCmbRegiao As ComboBox) As Boolean
+        Dim objRegiaoRN As TELLEREN.RegiaoWS.RegiaoRNImplClient = Nothing
         Try
             If iAnoRegiao > 0 Then
                 Dim objBind As System.ServiceModel.Channels.Binding = Modulo.GetBind
                 Dim objEndPoint As System.ServiceModel.EndpointAddress = Modulo.GetEndpointAddress("Regiao")
 
-                Dim objRegiaoRN As New TELLEREN.RegiaoWS.RegiaoRNImplClient(objBind, objEndPoint)
+                objRegiaoRN = New TELLEREN.RegiaoWS.RegiaoRNImplClient(objBind, objEndPoint)
 
                 Modulo.gSubSetaDadosSessao(objRegiaoRN)
 
@@ -231,6 +238,8 @@ Partial Module Modulo
             Return False
         Catch ex As Exception
             Throw New Exception(ex.Message)
+        Finally
+            FechaCliente(objRegiaoRN)
         End Try
     End Function
 
