@@ -737,6 +737,9 @@ Partial Module Modulo
             ' stay open, and the method returns False.
             goGeral.FunGen.TrataErro("Ocorreu um erro ao montar a sessão de itens", ex)
             Return False
+        Finally
+            FechaCliente(oDestinoWS)
+            FechaCliente(oMidiaWS)
         End Try
 
         Return True
