@@ -23,6 +23,8 @@ Partial Module Modulo
     Public Function MontaRelatorioPossiveisInfracoesOff(nroIntFisc As Integer, nomeResponsavel As String, funcaoResponsavel As String, respPresente As String, _
                                            sArquivoPdf As String, Optional conn As OleDbConnection = Nothing, Optional transaction As OleDbTransaction = Nothing) As Boolean
 
+        Dim ReportDoc As New ReportDocument
+        Dim viewerCriado As Boolean = False
         Try
             Dim numProcRelatorio As String
 
@@ -50,7 +52,6 @@ Partial Module Modulo
             Dim listaDestino As List(Of DestinoED)
             Dim listaExpTpexped As List(Of ExpedienteED)
             Dim listaFiscais As List(Of FiscalED)
-            Dim ReportDoc As New ReportDocument
             Dim listaOcorrencia As New List(Of RelProcessosED)
             Dim relProcessosED As RelProcessosED
             Dim equipeRN As EquipeRN
@@ -214,7 +215,7 @@ Partial Module Modulo
             SetaFormulaRel(ReportDoc, "SITUACAO", goTrataBD.DescrDominio("SITUACAO_FISCALIZ", fiscalizacaoED.CodGddSituacaoFiscaliz))
 
             ' Type 1 shows only the type name. Other types append the dossier type of the first
-            ' dossier returned for the inspection.
+            ' dossier returned for the inspection, when there is one.
             If fiscalizacaoED.CodGddTipoFiscaliz = 1 Then
                 SetaFormulaRel(ReportDoc, "TIPO_FISC", GetTipoFiscalizacao(fiscalizacaoED.CodGddTipoFiscaliz))
             Else
@@ -224,7 +225,11 @@ Partial Module Modulo
                         Exptpexped = listaExpTpexped(0)
                     End If
                 End If
-                SetaFormulaRel(ReportDoc, "TIPO_FISC", GetTipoFiscalizacao(fiscalizacaoED.CodGddTipoFiscaliz) & " - " & goTrataBD.DescrDominio("TIPO_EXPEDIENTE", Exptpexped.CodGddTpExpediente))
+                If Exptpexped Is Nothing Then
+                    SetaFormulaRel(ReportDoc, "TIPO_FISC", GetTipoFiscalizacao(fiscalizacaoED.CodGddTipoFiscaliz))
+                Else
+                    SetaFormulaRel(ReportDoc, "TIPO_FISC", GetTipoFiscalizacao(fiscalizacaoED.CodGddTipoFiscaliz) & " - " & goTrataBD.DescrDominio("TIPO_EXPEDIENTE", Exptpexped.CodGddTpExpediente))
+                End If
             End If
 
             SetaFormulaRel(ReportDoc, "COD_FISC", fiscalizacaoED.SeqCodFisc)
@@ -290,9 +295,9 @@ Partial Module Modulo
             End If
 
             If listaFiscais.Count >= 1 Then SetaFormulaRel(ReportDoc, "FISCAL_1", listaFiscais.Item(0).NomeFiscal)
-            ' FISCAL_2 is filled only when there are exactly two names. With three or more names,
-            ' FISCAL_2 is blank and only the first name is shown.
-            If listaFiscais.Count = 2 Then
+            ' FISCAL_2 is filled when there are two or more names. With one name it is blank and
+            ' only the first name is shown.
+            If listaFiscais.Count >= 2 Then
                 SetaFormulaRel(ReportDoc, "FISCAL_2", listaFiscais.Item(1).NomeFiscal)
             Else
                 SetaFormulaRel(ReportDoc, "FISCAL_2", "")
@@ -323,9 +328,11 @@ Partial Module Modulo
                     ' a path the viewer is modeless and the function returns at once.
                     ReportDoc.ExportToDisk(ExportFormatType.PortableDocFormat, CaminhoPDF(sArquivoPdf, nroIntFisc))
                     Dim goFormMostraRel As New frmShowRelatorio(ReportDoc)
+                    viewerCriado = True
                     goFormMostraRel.ShowDialog()
                 Else
                     Dim goFormMostraRel As New frmShowRelatorio(ReportDoc)
+                    viewerCriado = True
                     goFormMostraRel.Show()
                 End If
             Catch ex As Exception
@@ -334,6 +341,10 @@ Partial Module Modulo
 
             MontaRelatorioPossiveisInfracoesOff = True
         Catch ex As Exception
+            If Not viewerCriado Then
+                ReportDoc.Close()
+                ReportDoc.Dispose()
+            End If
             TrataErro(ex)
 
         End Try
