@@ -152,14 +152,18 @@ Partial Module Modulo
                                         vMemoryStream2 = New System.IO.MemoryStream
                                         vFoto.Save(vMemoryStream2, System.Drawing.Imaging.ImageFormat.Jpeg)
                                         vRelProcessosED.Imagem1 = vMemoryStream2.ToArray ' Imagem landscape
+                                        vMemoryStream2.Dispose()
                                     Else
                                         vRelProcessosED.Imagem1 = System.Convert.FromBase64String(vMidiaED.blobMidiaW)  ' Seta imagem portrait
                                     End If
+                                    vFoto.Dispose()
+                                    vMemoryStream.Dispose()
                                     vListaProcessosED.Add(vRelProcessosED)
                                 End If
 
                             Next
-                        Else    ' MIDIA NÃO ENCONTRADA
+                        End If
+                        If vContExp = 0 Then    ' MIDIA NÃO ENCONTRADA
                             vRelProcessosED.Campo4 = "N"
                             vListaProcessosED.Add(vRelProcessosED)
                         End If
@@ -189,8 +193,12 @@ Partial Module Modulo
                 SetaFormulaRel(mRelCreds, "TIPO_FISC", GetTipoFiscalizacao(vFiscalizacaoED.codGddTipoFiscalizacao)) ' OBTER DESCRICAO
             Else                                                ' OUTROS
                 ' Inspections of other types add the expediente type, read from the distribution
-                ' record loaded above.
-                SetaFormulaRel(mRelCreds, "TIPO_FISC", GetTipoFiscalizacao(vFiscalizacaoED.codGddTipoFiscalizacao) & " - " & goTrataBD.DescrDominio("TIPO_EXPEDIENTE", vOrdServED.codGddTipoExpediente))
+                ' record loaded above when there is one.
+                If vOrdServED IsNot Nothing Then
+                    SetaFormulaRel(mRelCreds, "TIPO_FISC", GetTipoFiscalizacao(vFiscalizacaoED.codGddTipoFiscalizacao) & " - " & goTrataBD.DescrDominio("TIPO_EXPEDIENTE", vOrdServED.codGddTipoExpediente))
+                Else
+                    SetaFormulaRel(mRelCreds, "TIPO_FISC", GetTipoFiscalizacao(vFiscalizacaoED.codGddTipoFiscalizacao))
+                End If
             End If
 
             ' d. Data de Encerramento
@@ -304,9 +312,9 @@ Partial Module Modulo
             If vListaFiscaisED.Count >= 1 Then
                 SetaFormulaRel(mRelCreds, "FISCAL_1", vListaFiscaisED(0).nomeFiscal)
             End If
-            ' FISCAL_2 is set only when the list holds exactly two entries. With one, three or
-            ' four entries it is set to an empty string, and only the first name is printed.
-            If vListaFiscaisED.Count = 2 Then
+            ' FISCAL_2 is set when the list holds two or more entries. With one entry it is set
+            ' to an empty string, and only the first name is printed.
+            If vListaFiscaisED.Count >= 2 Then
                 SetaFormulaRel(mRelCreds, "FISCAL_2", vListaFiscaisED(1).nomeFiscal)
             Else
                 SetaFormulaRel(mRelCreds, "FISCAL_2", "")
@@ -357,9 +365,20 @@ Partial Module Modulo
             Return True ' SUCESSO
 
         Catch ex As Exception
+            If vRelatorio Is Nothing Then
+                mRelCreds.Close()
+                mRelCreds.Dispose()
+            End If
             ' After TrataErro the function reaches its end without Return, so the Boolean result
             ' is False.
             CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(vFiscalizacaoRN)
+            FechaCliente(vDestinoRN)
+            FechaCliente(vMidiaRN)
+            FechaCliente(vCredRN)
+            FechaCliente(vCredProfRN)
+            FechaCliente(vEquipeRN)
         End Try
 
     End Function
