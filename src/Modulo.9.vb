@@ -371,6 +371,7 @@ Partial Module Modulo
                     ' object needs its flag set alongside it.
                     historicoFiscalizacaoED.nroIntFiscalizacao = nroFiscalizacao
                     historicoFiscalizacaoED.nroIntFiscalizacaoSpecified = True
+                    historicoFiscalizacaoED.codGddTipoDestinoSpecified = False
 
                     Dim temAposFinalLista() As PRCAFLIB.HistoricoFiscalizacaoWS.historicoFiscalizacaoED
                     ' The first element of this result supplies the cod_fisc, data and tipo
@@ -642,6 +643,8 @@ Partial Module Modulo
             ' turn into a False return.
             goGeral.FunGen.TrataErro("Ocorreu um erro ao montar a sessão de histórico ", ex)
             Return False
+        Finally
+            FechaCliente(wsHistFisc)
         End Try
         Return True
 

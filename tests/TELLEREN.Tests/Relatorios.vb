@@ -84,6 +84,29 @@ Public Class Relatorios
     End Sub
 
     <Fact>
+    Public Sub J19_ProcedimentoInterno_HistoricoDeCadaFiscalizacaoSoComPendencia()
+        Dim g As Geral = Sessao(True)
+        ' Two closed inspections with only a pendência: the second one read must keep its history too.
+        Dim sPend() As String = {"Pendencia A " & Sufixo(), "Pendencia B " & Sufixo()}
+        For Each s As String In sPend
+            FiscalizacaoEncerrada(sApontamento:=s, dLimite:=Date.Today.AddDays(30))
+        Next
+        Dim oFisc = NovaFiscalizacao()
+        Dim f As Form = Abre(g, "mnuProcedimentoInternoFiscalizacao")
+        Using c As New Console2, d As New Dialogos()
+            Ctl(f, "txtCodFiscalizacao").Text = CStr(oFisc.codAnoSeq)
+            OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Dim sRel As String = Assert.Single(d.Relatorios)
+            For Each s As String In sPend
+                Assert.Contains(s, sRel)
+            Next
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J20_ResumoGeral_ContaAsEncerradasDoAno()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
