@@ -342,6 +342,8 @@ Partial Module Modulo
                 oTransacao.Rollback()
             End If
 
+            oConexao.Close()
+
             PRD1LibNET.CFunGen.TrataErro(ex)
 
             Return False
@@ -457,6 +459,7 @@ Partial Module Modulo
                     End If
 
                 Next
+                FechaCliente(oCriterioFiscalizacaoCredenciadoRN)
 
             End If
 
@@ -491,6 +494,7 @@ Partial Module Modulo
                         End If
                     End If
                 Next
+                FechaCliente(oCriterioFiscalizacaoVeiRN)
 
             End If
 
@@ -525,6 +529,7 @@ Partial Module Modulo
                         End If
                     End If
                 Next
+                FechaCliente(oCriterioFiscalizacaoHabRN)
 
             End If
 
@@ -559,6 +564,7 @@ Partial Module Modulo
                         End If
                     End If
                 Next
+                FechaCliente(oCriterioFiscalizacaoCrdRN)
 
             End If
 
@@ -592,6 +598,7 @@ Partial Module Modulo
                         End If
                     End If
                 Next
+                FechaCliente(oCriterioFiscFptWSRN)
 
             End If
 
@@ -625,6 +632,7 @@ Partial Module Modulo
                         End If
                     End If
                 Next
+                FechaCliente(oCriterioFiscDenunciaRN)
 
             End If
 
@@ -717,7 +725,9 @@ Partial Module Modulo
         Try
             ' FuncaoDeResize is expected to fill newBitMap. If it does not, Save below fails and
             ' the method returns Nothing.
-            FuncaoDeResize(newBitMap, Image.FromFile(fileName), True)
+            Using oImagemOrigem As Image = Image.FromFile(fileName)
+                FuncaoDeResize(newBitMap, oImagemOrigem, True)
+            End Using
 
             Dim newEncoderParameters As EncoderParameters = New EncoderParameters(1)
             ' Quality 100 is the highest encoder quality. It trades file size for no extra loss
@@ -737,6 +747,10 @@ Partial Module Modulo
             Return newMemoryStream
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
+        Finally
+            If newBitMap IsNot Nothing Then
+                newBitMap.Dispose()
+            End If
         End Try
     End Function
 #End Region
