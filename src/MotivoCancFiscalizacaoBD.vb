@@ -149,6 +149,7 @@ Public Class MotivoCancFiscalizacaoBD
         'Inclusão
         Try
             motivoCancFiscEdWSCopia = ws.inclui(motivoCancFiscEDWS)
+            goTrataBD.AtualizaUmaTabela("CAFMOTCANCELFISC", -1, True)
         Catch ex As System.Exception
             Throw ex
         End Try

@@ -146,6 +146,14 @@ Public Class Cadastros
     End Sub
 
     <Fact>
+    Public Sub J12_MotivoCancelamento_InclusaoPedeAtualizacaoDaTabelaLocal()
+        Dim g As Geral = Sessao(True)
+        g.TrataBD.TabelasAtualizar.Clear()
+        Call New MotivoCancFiscalizacaoRN().inclui(New MotivoCancelamentoFiscalizacaoWS.motivoCancelamentoFiscalizacaoED With {.descricao = "Novo " & Sufixo()})
+        Assert.Contains("CAFMOTCANCELFISC", g.TrataBD.TabelasAtualizar)
+    End Sub
+
+    <Fact>
     Public Sub J13_MotivoAfastamento_IncluiComDataFinalObrigatoria()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMotivoAfastFiscal")
