@@ -16,11 +16,16 @@ Public Class ObsEncaminhamentoBD
                 Do While Not rSet.EOF
                     Dim aux As New ObsEncaminhamentoED
 
-                    ' This path converts each column with no DBNull check, so every column must be
-                    ' filled or the conversion raises.
-                    aux.nroIntObsEncamin = CLng(rSet.Fields("nroIntObsEncamin").Value)
-                    aux.descricao = CStr(rSet.Fields("descricao").Value)
-                    aux.tpSituacao = CInt(rSet.Fields("tpSituacao").Value)
+                    ' DBNull columns are skipped and the properties keep their defaults.
+                    If rSet.Fields("nroIntObsEncamin").Value IsNot DBNull.Value Then
+                        aux.nroIntObsEncamin = CLng(rSet.Fields("nroIntObsEncamin").Value)
+                    End If
+                    If rSet.Fields("descricao").Value IsNot DBNull.Value Then
+                        aux.descricao = CStr(rSet.Fields("descricao").Value)
+                    End If
+                    If rSet.Fields("tpSituacao").Value IsNot DBNull.Value Then
+                        aux.tpSituacao = CInt(rSet.Fields("tpSituacao").Value)
+                    End If
 
                     RetList.Add(aux)
                     rSet.MoveNext()
@@ -28,7 +33,9 @@ Public Class ObsEncaminhamentoBD
             Catch ex As System.Exception
                 Throw ex
             Finally
-                rSet.CloseRSet()
+                If rSet IsNot Nothing Then
+                    rSet.CloseRSet()
+                End If
             End Try
         Else
 
