@@ -38,7 +38,7 @@ Public Class PenalidadeBD
             Catch ex As System.Exception
                 Throw ex
             Finally
-                rSet.CloseRSet()
+                If rSet IsNot Nothing Then rSet.CloseRSet()
             End Try
         Else
             Try
@@ -144,7 +144,7 @@ Public Class PenalidadeBD
             Catch ex As System.Exception
                 Throw ex
             Finally
-                rSet.CloseRSet()
+                If rSet IsNot Nothing Then rSet.CloseRSet()
             End Try
         Else
             Dim prodReader As OleDb.OleDbDataReader
@@ -208,6 +208,10 @@ Public Class PenalidadeBD
                         aux.TextoKgid260 = prodReader("textoKgid260")
                     End If
 
+                    If prodReader("tpHistK528") IsNot DBNull.Value Then
+                        aux.TpHistK528 = prodReader("tpHistK528")
+                    End If
+
 
                     RetList.Add(aux)
 
@@ -253,7 +257,7 @@ Public Class PenalidadeBD
             Catch ex As System.Exception
                 Throw ex
             Finally
-                rSet.CloseRSet()
+                If rSet IsNot Nothing Then rSet.CloseRSet()
             End Try
         Else
             Try
