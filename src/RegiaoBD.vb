@@ -41,6 +41,11 @@ Public Class RegiaoBD
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If Not oDr Is Nothing Then
+                oDr.Close()
+            End If
+            oConn.Close()
         End Try
 
         Return lstAnosRegionalED
@@ -130,6 +135,11 @@ Public Class RegiaoBD
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If Not oDr Is Nothing Then
+                oDr.Close()
+            End If
+            oConn.Close()
         End Try
 
         Return "Não encontrado (" & iNroIntRegiao & ")"
@@ -161,6 +171,11 @@ Public Class RegiaoBD
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If Not oDr Is Nothing Then
+                oDr.Close()
+            End If
+            oConn.Close()
         End Try
 
         Return "Não encontrado (" & iNroIntRegiao & ")"
