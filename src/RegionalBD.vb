@@ -62,6 +62,9 @@ Public Class RegionalBD
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If oDr IsNot Nothing Then oDr.Close()
+            oConn.Close()
         End Try
 
         Return lstDados
@@ -110,6 +113,9 @@ Public Class RegionalBD
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If oDr IsNot Nothing Then oDr.Close()
+            oConn.Close()
         End Try
 
         Return oDado
