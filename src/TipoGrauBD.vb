@@ -32,7 +32,7 @@ Public Class TipoGrauBD
 
             Finally
                 ' The recordset is closed even when reading fails.
-                Rst.CloseRSet()
+                If Not (Rst Is Nothing) Then Rst.CloseRSet()
             End Try
         Else
             Dim conn As New Data.OleDb.OleDbConnection
@@ -89,7 +89,7 @@ Public Class TipoGrauBD
                 Throw ex
 
             Finally
-                Rst.CloseRSet()
+                If Not (Rst Is Nothing) Then Rst.CloseRSet()
             End Try
         Else
             Dim conn As New Data.OleDb.OleDbConnection
