@@ -33,7 +33,7 @@ Public Class TipoResultadoBD
 
             Finally
                 ' The recordset is closed whether or not reading succeeds.
-                Rst.CloseRSet()
+                If Not (Rst Is Nothing) Then Rst.CloseRSet()
             End Try
         Else
             Dim conn As New Data.OleDb.OleDbConnection
@@ -90,7 +90,7 @@ Public Class TipoResultadoBD
                 Throw ex
 
             Finally
-                Rst.CloseRSet()
+                If Not (Rst Is Nothing) Then Rst.CloseRSet()
             End Try
         Else
             Dim conn As New Data.OleDb.OleDbConnection
