@@ -178,6 +178,8 @@ Public Class TrataCriterios
             ' unless they unwrap it.
             Throw New Exception("Ocorreu um erro ao listar os critérios.", ex)
 
+        Finally
+            FechaCliente(ws)
         End Try
 
     End Function
@@ -234,6 +236,8 @@ Public Class TrataCriterios
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao excluir o critério.", ex)
 
+        Finally
+            FechaCliente(ws)
         End Try
 
     End Sub
@@ -332,6 +336,8 @@ Public Class TrataCriterios
 
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao consultar os dados do critério.", ex)
+        Finally
+            FechaCliente(ws)
         End Try
 
     End Function
@@ -390,6 +396,8 @@ Public Class TrataCriterios
 
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao alterar os dados do critério.", ex)
+        Finally
+            FechaCliente(ws)
         End Try
 
 
@@ -438,6 +446,8 @@ Public Class TrataCriterios
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao incluir o critério.", ex)
 
+        Finally
+            FechaCliente(ws)
         End Try
 
     End Sub
@@ -564,10 +574,9 @@ Public Class TrataCriterios
     Private Sub SetacodGddTipoDestino(ByVal critEDWS As Object, ByVal critED As CriterioED)
 
         Try
-            ' A null codGddTipoDestino throws here. The error then reaches the caller wrapped
-            ' three times: here, in PopulaEDWS, then in altera or inclui. An empty array sets
-            ' nothing, so the request goes out without a destination list.
-            If critED.codGddTipoDestino.Length > 0 Then
+            ' A null or empty codGddTipoDestino sets nothing, so the request goes out without a
+            ' destination list.
+            If critED.codGddTipoDestino IsNot Nothing AndAlso critED.codGddTipoDestino.Length > 0 Then
                 Select Case miTPCreden
                     Case Geral.TPCreden.HABITUALIDADE
 
@@ -800,6 +809,8 @@ Public Class TrataCriterios
 
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao associar o critério.", ex)
+        Finally
+            FechaCliente(ws)
         End Try
 
     End Sub
@@ -987,6 +998,8 @@ Public Class TrataCriterios
 
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao listar os itens disponiveis.", ex)
+        Finally
+            FechaCliente(ws)
         End Try
 
     End Function
@@ -1171,6 +1184,8 @@ Public Class TrataCriterios
 
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao listar os itens associados.", ex)
+        Finally
+            FechaCliente(ws)
         End Try
 
     End Function
