@@ -102,7 +102,9 @@ Public Class VeicVincDesvincBD
             Catch e As Exception
                 Throw e
             Finally
-                pRs.CloseRSet()
+                If pRs IsNot Nothing Then
+                    pRs.CloseRSet()
+                End If
             End Try
         Else
             Dim cnPRD1 As New OleDbConnection()
@@ -266,7 +268,7 @@ Public Class VeicVincDesvincBD
             Catch e As Exception
                 Throw e
             Finally
-                pRs.CloseRSet()
+                If pRs IsNot Nothing Then pRs.CloseRSet()
             End Try
         Else
             Dim cnPRD1 As New OleDbConnection()
@@ -364,7 +366,7 @@ Public Class VeicVincDesvincBD
             Catch e As Exception
                 Throw e
             Finally
-                pRs.CloseRSet()
+                If pRs IsNot Nothing Then pRs.CloseRSet()
             End Try
         Else
             Dim cnPRD1 As New OleDbConnection()
@@ -420,7 +422,7 @@ Public Class VeicVincDesvincBD
             Catch e As Exception
                 Throw e
             Finally
-                pRs.CloseRSet()
+                If pRs IsNot Nothing Then pRs.CloseRSet()
             End Try
         Else
             Dim cnPRD1 As New OleDbConnection()
