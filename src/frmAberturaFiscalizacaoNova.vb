@@ -334,10 +334,11 @@ Public Class frmAberturaFiscalizacaoNova
     Private Sub btnLocalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocalizar.Click
 
         Dim liContador As Integer
+        Dim liFiscalizacaoClient As PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient = Nothing
 
         Try
 
-            Dim liFiscalizacaoClient As New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Fiscalizacao"))
+            liFiscalizacaoClient = New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Fiscalizacao"))
             Dim lFiscalizacao As New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
             Dim liCredenciado As New PRCAFLIB.FiscalizacaoWS.credenciadoED
             Dim liCredenciadoPr As New PRCAFLIB.FiscalizacaoWS.credenciadoProfissionalED
@@ -435,13 +436,15 @@ Public Class frmAberturaFiscalizacaoNova
 
             PRD1LibNET.CFunGen.TrataErro(ex)
 
+        Finally
+            FechaCliente(liFiscalizacaoClient)
         End Try
 
     End Sub
 
     Private Sub cmbRegiao_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbRegiao.SelectedIndexChanged
 
-        Dim liRegiaoEquipeClient As RegiaoEquipeWS.RegiaoEquipeRNImplClient
+        Dim liRegiaoEquipeClient As RegiaoEquipeWS.RegiaoEquipeRNImplClient = Nothing
         Dim lRegiaoEquipeED As New RegiaoEquipeWS.regiaoEquipeED
         Dim lMunicListaED As RegiaoEquipeWS.municipioRegiaoEquipeED()
 
@@ -460,7 +463,7 @@ Public Class frmAberturaFiscalizacaoNova
                 ' The municipalities come from the team and region pair, not from the region
                 ' alone.
                 lMunicListaED = liRegiaoEquipeClient.consultaPorRegiaoEquipe(lRegiaoEquipeED).municipioRegiaoEquipeList
-                cmbMunicipio.Sorted = True
+                cmbMunicipio.Sorted = False
                 cmbMunicipio.DataSource = lMunicListaED
                 cmbMunicipio.DisplayMember = "codMunicENomeMunic"
                 cmbMunicipio.Enabled = True
@@ -474,6 +477,8 @@ Public Class frmAberturaFiscalizacaoNova
 
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(liRegiaoEquipeClient)
         End Try
 
     End Sub
