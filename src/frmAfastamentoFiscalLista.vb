@@ -81,7 +81,11 @@ Public Class frmAfastamentoFiscalLista
             edAux.nroIntFiscalSpecified = True
             edAux.nroIntFiscal = Me.miNroIntFiscal
 
-            edVarios = rnClient.lista(edAux, pl)
+            Try
+                edVarios = rnClient.lista(edAux, pl)
+            Finally
+                FechaCliente(rnClient)
+            End Try
 
             ' When the service returns Nothing the list stays empty, but the buttons are still
             ' re-evaluated below.
@@ -109,7 +113,11 @@ Public Class frmAfastamentoFiscalLista
                     edAux.nroIntFiscal = miNroIntFiscal
                     ' A Nothing result means the inspector is not available (still on a team or
                     ' already absent), so no new-absence form is opened.
-                    edAux = rnClient.consultaFiscalDisponivel(edAux)
+                    Try
+                        edAux = rnClient.consultaFiscalDisponivel(edAux)
+                    Finally
+                        FechaCliente(rnClient)
+                    End Try
                     If Not edAux Is Nothing Then
                         Dim frm As New frmAfastamentoFiscal("I", Me.miNroIntFiscal)
                         resultado = frm.ShowDialog()
