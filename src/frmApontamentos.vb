@@ -241,6 +241,9 @@ Public Class frmApontamentos
         Catch ex As Exception
             ' Controls added before the failure stay on the panel.
             CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(oFiscalizacaoRN)
+            FechaCliente(oDestinoRN)
         End Try
     End Sub
     ''' <summary>
@@ -470,15 +473,15 @@ Public Class frmApontamentos
                                     End If
 
                                     If myItem.nroProcessoKvin80Crva > 0 Then
-                                        sTxtMensagem = "PROCESSO: " + myItem.nroProcessoKvin80Crva
+                                        sTxtMensagem = "PROCESSO: " & myItem.nroProcessoKvin80Crva
                                     End If
 
                                     If myItem.nsuKcrd100Crd > 0 Then
-                                        sTxtMensagem = "PROCESSO: " + myItem.nsuKcrd100Crd
+                                        sTxtMensagem = "PROCESSO: " & myItem.nsuKcrd100Crd
                                     End If
 
                                     If myItem.nroProcessoFPT > 0 Then
-                                        sTxtMensagem = "AUTORIZAÇÃO: " + myItem.nroProcessoFPT
+                                        sTxtMensagem = "AUTORIZAÇÃO: " & myItem.nroProcessoFPT
                                     End If
 
                                     ' The group name leads only for the three general groups,
@@ -533,9 +536,9 @@ Public Class frmApontamentos
                                         lblDataLimite = New Label
                                         sDataLimite = dsitem.DthLimitePendencia
                                         lblDataLimite.Text = "Data Limite:  " + sDataLimite
-                                        ' Unlike the other branches, the deadline sits at x = 16,
-                                        ' 20 pixels above the rating row, not beside the rating.
-                                        lblDataLimite.Location = New Point(16, iInicioY - 20)
+                                        ' As in the other branches, the deadline sits at x = 300,
+                                        ' on the rating row, beside the rating.
+                                        lblDataLimite.Location = New Point(300, iInicioY)
                                         lblDataLimite.AutoSize = True
                                         Me.Controls.Add(lblDataLimite)
                                     End If
