@@ -34,7 +34,7 @@ Public Class frmAssociacaoCritFisc
             ' Any other iTpCreden keeps the designer texts and icon and leaves mTpAssociacao at 0.
             Select Case miTpCreden
                 Case 1 'Habilitação
-                    Me.Icon = Icon.FromHandle(CType(imgIcones.Images(0), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(0)
                     Me.Text = "Lista Critério Fiscalização Habilitação"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Habilitação:"
                     Me.lblTituloLista1.Text = "Tipos serviços:"
@@ -42,7 +42,7 @@ Public Class frmAssociacaoCritFisc
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "HAB-SERV", "ATS")
                     mTpAssociacao = 2
                 Case 5 'Veículos
-                    Me.Icon = Icon.FromHandle(CType(imgIcones.Images(1), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(1)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Veículo"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Veículo:"
                     Me.lblTituloLista1.Text = "Tipos processos:"
@@ -50,7 +50,7 @@ Public Class frmAssociacaoCritFisc
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "TIPO-PROC", "ATC")
                     mTpAssociacao = 1
                 Case 10 'Depósito
-                    Me.Icon = Icon.FromHandle(CType(imgIcones.Images(2), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(2)
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Depósito:"
                     ' sMotCRD is kept only for depots; every other type passes an empty string to
                     ' TrataCriterios.
@@ -72,7 +72,7 @@ Public Class frmAssociacaoCritFisc
                             mTpAssociacao = 3
                     End Select
                 Case 20 'Fabricante de placas
-                    Me.Icon = Icon.FromHandle(CType(imgIcones.Images(3), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(3)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Fabricante de Placas"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização FPT:"
                     Me.lblTituloLista1.Text = "Tipos processos:"
@@ -80,7 +80,7 @@ Public Class frmAssociacaoCritFisc
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "TIPO-PROC-FPT", "ATC")
                     mTpAssociacao = 5
                 Case 24 'Desmanche
-                    Me.Icon = Icon.FromHandle(CType(imgIcones.Images(3), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(3)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Desmanche"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Desmanche:"
                     Me.lblTituloLista1.Text = "Tipos processos:"
@@ -316,6 +316,17 @@ Public Class frmAssociacaoCritFisc
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
+    ''' makes, so it is made once per image, not once per opening.
+    ''' </summary>
+    Private Shared maIcones(3) As Icon
+
+    Private Function CriaIcone(ByVal indice As Int32) As Icon
+        If maIcones(indice) Is Nothing Then maIcones(indice) = Icon.FromHandle(CType(imgIcones.Images(indice), Bitmap).GetHicon)
+        Return maIcones(indice)
+    End Function
+
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
 
         'Associa os processos com a lista pré-definida de Serviços Veículos
@@ -377,14 +388,18 @@ Public Class frmAssociacaoCritFisc
             ' Ignored during a move, so the transfer loops' own reselection decides what is shown.
             If Not transferindoRegistro Then
                 ' Selecting an available item clears the associated selection and locks the help
-                ' box, since help belongs only to associated items. Clearing that selection runs
-                ' dgvAssociados_SelectionChanged, which empties the help box and its title.
+                ' box, since help belongs only to associated items. That selection is cleared with
+                ' the flag set, and the help box and its title are emptied here.
                 If Me.dgvDisponiveis.SelectedRows.Count > 0 Then
                     If Not Me.dgvAssociados.SelectedRows Is Nothing Then
                         Dim row As DataGridViewRow
+                        transferindoRegistro = True
                         For Each row In dgvAssociados.SelectedRows
                             row.Selected = False
                         Next row
+                        transferindoRegistro = False
+                        Me.txtAjuda.Text = ""
+                        Me.txtTituloAjuda.Text = ""
                     End If
                     Me.txtAjuda.Enabled = False
                 Else
@@ -432,9 +447,11 @@ Public Class frmAssociacaoCritFisc
                     End If
                     If Not Me.dgvDisponiveis.SelectedRows Is Nothing Then
                         Dim row As DataGridViewRow
+                        transferindoRegistro = True
                         For Each row In dgvDisponiveis.SelectedRows
                             row.Selected = False
                         Next row
+                        transferindoRegistro = False
                     End If
                     Me.txtAjuda.Enabled = True
                 Else
