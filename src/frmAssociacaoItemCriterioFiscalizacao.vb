@@ -94,8 +94,12 @@ Public Class frmAssociacaoItemCriterioFiscalizacao
                     End If
                     dgvDisponiveis.ClearSelection()
                     dgvDisponiveis.Rows(index).Selected = True
+                Else
+                    transferindoRegistro = True
+                    dgvAssociados.SelectedRows(0).Selected = False
                 End If
             Next
+            transferindoRegistro = False
         Catch ex As Exception
             CFunGen.TrataErro(ex)
         End Try
@@ -271,6 +275,7 @@ Public Class frmAssociacaoItemCriterioFiscalizacao
             itemCredenciadoED.nroIntItemCreden = iNroIntItemCreden
             itemCredenciadoED.nroIntItemCredenSpecified = True
             itemCredenciadoED = clienteItemCredenciado.consulta(itemCredenciadoED)
+            clienteItemCredenciado.Close()
             If Not itemCredenciadoED Is Nothing Then
 
                 itemCredenciadoWSED = mapeiaEDs(itemCredenciadoED)
@@ -377,7 +382,7 @@ Public Class frmAssociacaoItemCriterioFiscalizacao
             If Not transferindoRegistro Then
                 If dgvAssociados.SelectedRows.Count > 0 Then
                     ' Removing is allowed only for a criterion without an evaluation.
-                    btnRemoveUm.Enabled = (dgvAssociados.SelectedRows(0).Cells("temAvaliacao").Value = False)
+                    btnRemoveUm.Enabled = PrOkCancelarAjuda1.OKEnabled AndAlso (dgvAssociados.SelectedRows(0).Cells("temAvaliacao").Value = False)
 
                     If Not dgvAssociados.Item("ajudaAssociado", dgvAssociados.SelectedRows(0).Index) Is Nothing Then
                         txtAjuda.Text = dgvAssociados.Item("ajudaAssociado", dgvAssociados.SelectedRows(0).Index).Value
