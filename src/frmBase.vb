@@ -72,6 +72,7 @@ Public Class frmBase
                         ' fetched again so Identificação shows current server data.
                         fiscalizacaoEDWS.nroIntFiscalizacaoSpecified = True
                         fiscalizacaoEDWS = ws.consulta(fiscalizacaoEDWS)
+                        ws.Close()
 
                         formAberto = New frmIdentificacao(fiscalizacaoEDWS)
                     Else
@@ -285,11 +286,13 @@ Public Class frmBase
                 fiscalizacaoEDWS.nroIntFiscalizacaoSpecified = True
 
                 fiscalizacaoEDWS = ws.consulta(fiscalizacaoEDWS)
+                ws.Close()
 
 
                 Dim nroIntDenuncia As Integer
 
                 Dim listaDeGruposWS As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED() = fiscalizacaoEDWS.gruposFiscalizados
+                If listaDeGruposWS Is Nothing Then listaDeGruposWS = New PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED() {}
                 ' Code 1 renames Processos to RENACHs and code 20 renames it to Autorizações.
                 ' AfterSelect depends on these exact texts.
                 If fiscalizacaoEDWS.tpCredenKgid213 = 1 Then
@@ -327,7 +330,7 @@ Public Class frmBase
 
                     ' Every group except the four fixed section names becomes a child of
                     ' Processos. Its text is the group name later used for lookup in listaGrupo.
-                    If Not itemGrupoWS.nomeGrupoFiscalizado = "Verificações" And Not itemGrupoWS.nomeGrupoFiscalizado = "Fiscalização Geral" And Not itemGrupoWS.nomeGrupoFiscalizado = "Pesquisa de Satisfação" And Not itemGrupoWS.nomeGrupoFiscalizado = "Denúncia" Then
+                    If Not itemGrupoWS.nomeGrupoFiscalizado = "Verificações" And Not itemGrupoWS.nomeGrupoFiscalizado = "Fiscalização Geral" And Not itemGrupoWS.nomeGrupoFiscalizado = "Pesquisa de Satisfação" And Not itemGrupoWS.nomeGrupoFiscalizado = "Denúncia" AndAlso Not treeMenu.Nodes.Item("nodoProcessos") Is Nothing Then
                         treeMenu.Nodes.Item("nodoProcessos").Nodes.Add(itemGrupoWS.nomeGrupoFiscalizado)
                     End If
 
@@ -414,15 +417,15 @@ Public Class frmBase
                             ' only marks that processes exist. Its group node was already added
                             ' under Processos.
                             If itemFiscalizadoWS.nroIntGrupoFiscalizado = nroIntVerificacoes Then
-                                treeMenu.Nodes("nodoVerificacoes").Nodes.Add(itemFiscalizado.Descricao)
+                                If Not treeMenu.Nodes.Item("nodoVerificacoes") Is Nothing Then treeMenu.Nodes("nodoVerificacoes").Nodes.Add(itemFiscalizado.Descricao)
                                 itemFiscalizadoVerificacoesLista.Add(itemFiscalizado)
                                 verificacao = True
                             ElseIf itemFiscalizadoWS.nroIntGrupoFiscalizado = nroIntFiscalizacaoGeral Then
-                                treeMenu.Nodes("nodoFiscalizacaoGeral").Nodes.Add(itemFiscalizado.Descricao)
+                                If Not treeMenu.Nodes.Item("nodoFiscalizacaoGeral") Is Nothing Then treeMenu.Nodes("nodoFiscalizacaoGeral").Nodes.Add(itemFiscalizado.Descricao)
                                 itemFiscalizadoFiscalizacaoLista.Add(itemFiscalizado)
                                 fiscalizacao = True
                             ElseIf itemFiscalizadoWS.nroIntGrupoFiscalizado = nroIntPesquisaSatisfacao Then
-                                treeMenu.Nodes("nodoPesquisaSatisfacao").Nodes.Add(itemFiscalizado.Descricao)
+                                If Not treeMenu.Nodes.Item("nodoPesquisaSatisfacao") Is Nothing Then treeMenu.Nodes("nodoPesquisaSatisfacao").Nodes.Add(itemFiscalizado.Descricao)
                                 itemFiscalizadoPesquisaLista.Add(itemFiscalizado)
                                 pesquisa = True
                             Else
@@ -448,7 +451,7 @@ Public Class frmBase
                     lblTPCredenciado.Text = "CRD"
                 ElseIf fiscalizacaoEDWS.tpProfisKgid206 = 14 Then
                     lblTPCredenciado.Text = "DESPACHANTE"
-                    treeMenu.Nodes("nodoProcessos").Remove()
+                    If Not treeMenu.Nodes.Item("nodoProcessos") Is Nothing Then treeMenu.Nodes("nodoProcessos").Remove()
                 ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 20 Then
                     lblTPCredenciado.Text = "FPT"
                 ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 24 Then
@@ -512,7 +515,7 @@ Public Class frmBase
                     lblTPCredenciado.Text = ted.Sigla
                 End If
 
-                If Not treeMenu.Nodes.Item("nodoProcessos") Is Nothing Then
+                If Not treeMenu.Nodes.Item("nodoProcessos") Is Nothing AndAlso Not ted Is Nothing Then
                     If ted.Sigla.Equals("CFC") Then
                         treeMenu.Nodes.Item("nodoProcessos").Text = "RENACHs"
                     ElseIf ted.Sigla.Equals("FPT") Then
@@ -535,12 +538,12 @@ Public Class frmBase
                 listaGrupo = grupoRN.BuscaGruposFiscalizacao(nroIntFiscalizacao)
 
                 For Each itemGerenciadorDePro In listaGrupo
-                    treeMenu.Nodes.Item("nodoProcessos").Nodes.Add(itemGerenciadorDePro.NomeGrupoFiscalizado)
+                    If Not treeMenu.Nodes.Item("nodoProcessos") Is Nothing Then treeMenu.Nodes.Item("nodoProcessos").Nodes.Add(itemGerenciadorDePro.NomeGrupoFiscalizado)
                     processos = True
                 Next
 
                 itemGerenciadorDePro = grupoRN.ConsultaGrupoInterface("Verificações", nroIntFiscalizacao)
-                If Not itemGerenciadorDePro Is Nothing And Not itemGerenciadorDePro.NroIntGrupoFiscalizado.Equals(0) Then
+                If Not itemGerenciadorDePro Is Nothing AndAlso Not itemGerenciadorDePro.NroIntGrupoFiscalizado.Equals(0) Then
                     ' Offline, Verificações items come from ListaApresentacaoGuiaOFF, while the
                     ' other sections use Lista.
                     itemFiscalizadoVerificacoesLista = itemFiscalizadoRN.ListaApresentacaoGuiaOFF(itemGerenciadorDePro.NroIntGrupoFiscalizado)
@@ -552,7 +555,7 @@ Public Class frmBase
                 Next
 
                 itemGerenciadorDePro = grupoRN.ConsultaGrupoInterface("Fiscalização Geral", nroIntFiscalizacao)
-                If Not itemGerenciadorDePro Is Nothing And Not itemGerenciadorDePro.NroIntGrupoFiscalizado.Equals(0) Then
+                If Not itemGerenciadorDePro Is Nothing AndAlso Not itemGerenciadorDePro.NroIntGrupoFiscalizado.Equals(0) Then
                     itemFiscalizadoFiscalizacaoLista = itemFiscalizadoRN.Lista(itemGerenciadorDePro.NroIntGrupoFiscalizado)
                 End If
 
@@ -563,7 +566,7 @@ Public Class frmBase
                 Next
 
                 itemGerenciadorDePro = grupoRN.ConsultaGrupoInterface("Pesquisa de Satisfação", nroIntFiscalizacao)
-                If Not itemGerenciadorDePro Is Nothing And Not itemGerenciadorDePro.NroIntGrupoFiscalizado.Equals(0) Then
+                If Not itemGerenciadorDePro Is Nothing AndAlso Not itemGerenciadorDePro.NroIntGrupoFiscalizado.Equals(0) Then
                     itemFiscalizadoPesquisaLista = itemFiscalizadoRN.Lista(itemGerenciadorDePro.NroIntGrupoFiscalizado)
                 End If
 
@@ -573,7 +576,7 @@ Public Class frmBase
                 Next
 
                 itemGerenciadorDePro = grupoRN.ConsultaGrupoInterface("Denúncia", nroIntFiscalizacao)
-                If Not itemGerenciadorDePro Is Nothing And Not itemGerenciadorDePro.NroIntGrupoFiscalizado = 0 Then
+                If Not itemGerenciadorDePro Is Nothing AndAlso Not itemGerenciadorDePro.NroIntGrupoFiscalizado = 0 Then
                     itemFiscalizadoDenunciaLista = itemFiscalizadoRN.Lista(itemGerenciadorDePro.NroIntGrupoFiscalizado)
                     ' The Denúncia node is created only when that group exists locally with a
                     ' nonzero id. Its items are added only after that.

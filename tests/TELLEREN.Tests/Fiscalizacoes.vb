@@ -275,6 +275,24 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J04_Formularios_VistoriaPropriaAbreSemAsSecoesDeGrupos()
+        Dim g As Geral = Sessao(True)
+        GaranteCatalogo()
+        CriterioDeProcesso()
+        Dim nExp As Integer = NovoExpediente("2026/" & Sufixo(), 7)
+        Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
+            .expedientes = {New FWS.expedienteED With {.nroIntExpediente = nExp, .nroIntExpedienteSpecified = True}}})
+        Using c As New Console2
+            g.AbrirFormBase(r.nroIntFiscalizacao)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+        Assert.DoesNotContain(CType(Ctl(fb, "treeMenu"), TreeView).Nodes.Cast(Of TreeNode), Function(n) n.Text = "Verificações" OrElse n.Text = "Processos")
+        fb.Close()
+    End Sub
+
+    <Fact>
     Public Sub J04_Identificacao_EncerraComResponsavel()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
