@@ -106,6 +106,9 @@ Public Class frmCarga
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao carregar a tela de carga", ex)
 
+        Finally
+            FechaCliente(loUsuario)
+            FechaCliente(loUsuarioFiscal)
         End Try
 
     End Sub
@@ -270,6 +273,8 @@ Public Class frmCarga
             End If
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao localizar as fiscalizações.", ex)
+        Finally
+            FechaCliente(loFiscalizacaoRN)
         End Try
 
     End Sub
