@@ -92,6 +92,7 @@ Public Class frmComplementacaoFiscalizacao
                     End If
 
                 End If
+                ComplementacaoFiscWS.Close()
 
                 For i = 0 To prListaMidia.DgvListaNroRegistros - 1
 
@@ -149,6 +150,10 @@ Public Class frmComplementacaoFiscalizacao
                         End If
 
                         loMidiaED = loMidiaWS.inclui(loMidiaED)
+                        loMidiaWS.Close()
+                        If loMidiaED IsNot Nothing AndAlso loMidiaED.nroIntMidiaSpecified Then
+                            prListaMidia.AdicionaRegistro("nroIntMidia", i, loMidiaED.nroIntMidia.ToString)
+                        End If
 
                     End If
 
@@ -174,6 +179,7 @@ Public Class frmComplementacaoFiscalizacao
                             ' The variable holds the whole inspection record; only codAnoSeq is
                             ' used from it.
                             Dim nroIntFiscalizacao = fiscWS.consulta(fiscED)
+                            fiscWS.Close()
 
                             Dim pdfED = New FiscalizacaoPdfWS.fiscalizacaoPdfED
                             pdfED.nroIntFiscPdfSpecified = True
@@ -184,6 +190,7 @@ Public Class frmComplementacaoFiscalizacao
                         End If
                     Next
                 End If
+                loFiscalizacaoPdfWS.Close()
 
                 goGeral.FunGen.Aviso("Complementação gravada com sucesso.")
                 DialogResult = System.Windows.Forms.DialogResult.OK
@@ -223,6 +230,7 @@ Public Class frmComplementacaoFiscalizacao
                 complementacaoFiscED.nroIntComplementacaoFisc = moNroIntComplementacao
                 complementacaoFiscED.nroIntComplementacaoFiscSpecified = True
                 retComplementacaoFiscED = ComplementacaoFiscWS.consultaSimples(complementacaoFiscED)
+                ComplementacaoFiscWS.Close()
 
                 txtObs.Text = retComplementacaoFiscED.observacao
                 Call AtualizarLista()
@@ -256,6 +264,7 @@ Public Class frmComplementacaoFiscalizacao
                 fiscED.nroIntFiscalizacao = nroIntFiscalizacao
                 fiscED.nroIntFiscalizacaoSpecified = True
                 fiscED = loFiscalizacaoWS.consulta(fiscED)
+                loFiscalizacaoWS.Close()
 
                 If Not fiscED.encaminhamentos Is Nothing Then
                     ' Only the first forwarding is checked. The checkbox appears only when it is
@@ -293,6 +302,7 @@ Public Class frmComplementacaoFiscalizacao
             loMidiaED.nroIntComplementacaoFisc = moNroIntComplementacao
             loMidiaED.nroIntComplementacaoFiscSpecified = True
             lista = loMidiaWS.lista(loMidiaED, listapropriedade)
+            loMidiaWS.Close()
 
             If Not lista Is Nothing Then
                 If lista.Length > 0 Then
@@ -361,13 +371,17 @@ Public Class frmComplementacaoFiscalizacao
                             lista(i).nroIntFiscalizacaoSpecified = True
                         Next
 
-                        ' The service delete runs only with the PFC or PFF permission, but the
-                        ' rows below are removed from the grid either way.
+                        ' The service delete runs only with the PFC or PFF permission; without
+                        ' either, nothing is removed from the grid.
                         If PossuiPerm("CAF", "FISCALIZACAO", "PFC") Then
                             loMidiaWS.excluiLista(lista)
                         ElseIf PossuiPerm("CAF", "FISCALIZACAO", "PFF") Then
                             loMidiaWS.excluiLista(lista)
+                        Else
+                            goGeral.FunGen.Aviso("Usuário sem permissão para excluir mídias.")
+                            Exit Sub
                         End If
+                        loMidiaWS.Close()
 
                         ' The loop count is fixed before removal, and each pass removes whatever
                         ' row is first in the current selection.
@@ -419,13 +433,14 @@ Public Class frmComplementacaoFiscalizacao
                 loMidiaED.nroIntMidia = prListaMidia.Item("nroIntMidia", prListaMidia.LinhaSelecionada)
                 loMidiaED.nroIntMidiaSpecified = True
                 loMidiaED = loMidiaWS.consulta(loMidiaED)
+                loMidiaWS.Close()
 
                 If Not loMidiaED Is Nothing Then
 
                     ' The blob arrives base64-encoded. Type 1 is decoded as an image, type 4 is
                     ' written to the temp folder with a "~" prefix and opened, and any other type
                     ' is played as video.
-                    Dim imageBytes As Byte() = Convert.FromBase64String(loMidiaED.blobMidiaW)
+                    Dim imageBytes As Byte() = If(loMidiaED.blobMidiaW Is Nothing, Nothing, Convert.FromBase64String(loMidiaED.blobMidiaW))
 
                     If loMidiaED.codGddTipoMidia = 1 Then
                         Dim st As New System.IO.MemoryStream(imageBytes)
@@ -479,6 +494,11 @@ Public Class frmComplementacaoFiscalizacao
             arquivos = txtMidia.Text()
 
             Dim arrLinhas As String() = arquivos.Split(Chr(13))
+
+            If cmbTipoMidia.SelectedItem Is Nothing Then
+                goGeral.FunGen.Aviso("Selecione o tipo de mídia.")
+                Exit Sub
+            End If
 
             ' Row indexes continue after the rows already in the grid. The last split element is
             ' never added. For example, with two existing rows and text "a\r\nb\r\n", Split gives
