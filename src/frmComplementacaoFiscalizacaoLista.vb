@@ -43,7 +43,7 @@ Public Class frmComplementacaoFiscalizacaoLista
                 ' so 5 <= 7 and delete can open. The upload date wins over the closing date. If
                 ' neither is set, both flags stay False and delete stays disabled.
                 bMenor7Dias = Math.Abs(DateDiff(DateInterval.Day, Date.Today, mFiscalizacaoED.dthCargaOnline)) <= 7
-                bEntre7e30Dias = Not bMenor7Dias And Math.Abs(DateDiff(DateInterval.Day, Date.Today, mFiscalizacaoED.dthEncerramento)) <= 30
+                bEntre7e30Dias = Not bMenor7Dias And Math.Abs(DateDiff(DateInterval.Day, Date.Today, mFiscalizacaoED.dthCargaOnline)) <= 30
             ElseIf mFiscalizacaoED.dthEncerramentoSpecified Then
                 bMenor7Dias = Math.Abs(DateDiff(DateInterval.Day, Date.Today, mFiscalizacaoED.dthEncerramento)) <= 7
                 bEntre7e30Dias = Not bMenor7Dias And Math.Abs(DateDiff(DateInterval.Day, Date.Today, mFiscalizacaoED.dthEncerramento)) <= 30
@@ -54,6 +54,8 @@ Public Class frmComplementacaoFiscalizacaoLista
 
         Catch ex As Exception
             Throw New Exception("frmComplementacaoFiscalizacaoLista.New.", ex)
+        Finally
+            FechaCliente(mFiscalizacaoWS)
         End Try
     End Sub
 
@@ -86,6 +88,7 @@ Public Class frmComplementacaoFiscalizacaoLista
             ComplementacaoFiscED.nroIntFiscalizacaoSpecified = True
 
             ' A new client is built on every reload and given session data before the call.
+            FechaCliente(ComplementacaoFiscWS)
             ComplementacaoFiscWS = New ComplementacaoFiscalizacaoWS.ComplementacaoFiscRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("ComplementacaoFisc"))
             Modulo.gSubSetaDadosSessao(ComplementacaoFiscWS)
 
@@ -114,6 +117,7 @@ Public Class frmComplementacaoFiscalizacaoLista
 
     Private Sub BtnExcluir()
         Dim ComplementacaoFiscED As New ComplementacaoFiscalizacaoWS.complementacaoFiscED
+        FechaCliente(ComplementacaoFiscWS)
         ComplementacaoFiscWS = New ComplementacaoFiscalizacaoWS.ComplementacaoFiscRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("ComplementacaoFisc"))
 
         Modulo.gSubSetaDadosSessao(ComplementacaoFiscWS)
