@@ -7,6 +7,7 @@ Public Class frmConclusao
 
     Public Function CarregaForm(ByVal iNroIntFisc As Integer, ByVal sSeqCodFisc As String, ByVal sCreden As String, ByVal sCidade As String) As Boolean
 
+        Dim wcf As ConclusaoFiscalizacaoWS.ConclusaoFiscalizacaoRNImplClient = Nothing
         Try
 
             Me.Text = "Conclusão da Fiscalização " & sSeqCodFisc
@@ -18,7 +19,7 @@ Public Class frmConclusao
             prCredenciado.Text = msCreden
             prCidade.Text = msCidade
 
-            Dim wcf As New ConclusaoFiscalizacaoWS.ConclusaoFiscalizacaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ConclusaoFiscalizacao"))
+            wcf = New ConclusaoFiscalizacaoWS.ConclusaoFiscalizacaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ConclusaoFiscalizacao"))
             PRCAFLIB.CCafGen.gSubSetaDadosSessao(wcf)
 
             Dim ed As New ConclusaoFiscalizacaoWS.conclusaoFiscalizacaoED
@@ -29,6 +30,7 @@ Public Class frmConclusao
                 .nroIntFiscalizacao = miNroIntFisc
             End With
             Dim ListaConc = wcf.consultaPorNroIntFiscalizacao(ed)
+            FechaCliente(wcf)
 
             ' If no conclusion has been saved, the SPD and text fields stay empty.
             If ListaConc IsNot Nothing Then
@@ -44,6 +46,8 @@ Public Class frmConclusao
 
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(wcf)
         End Try
 
     End Function
@@ -89,9 +93,10 @@ Public Class frmConclusao
     End Sub
 
     Private Sub Salvar()
+        Dim wcf As ConclusaoFiscalizacaoWS.ConclusaoFiscalizacaoRNImplClient = Nothing
         Try
 
-            Dim wcf As New ConclusaoFiscalizacaoWS.ConclusaoFiscalizacaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ConclusaoFiscalizacao"))
+            wcf = New ConclusaoFiscalizacaoWS.ConclusaoFiscalizacaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ConclusaoFiscalizacao"))
             PRCAFLIB.CCafGen.gSubSetaDadosSessao(wcf)
 
             Dim ed As New ConclusaoFiscalizacaoWS.conclusaoFiscalizacaoED
@@ -109,6 +114,8 @@ Public Class frmConclusao
 
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(wcf)
         End Try
 
     End Sub
