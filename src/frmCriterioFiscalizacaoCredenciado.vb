@@ -57,6 +57,8 @@ Public Class frmCriterioFiscalizacaoCredenciado
             End If
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro na inicialização do formulário de inclusão.", ex)
+        Finally
+            FechaCliente(Me.ws)
         End Try
     End Function
 
@@ -135,6 +137,8 @@ Public Class frmCriterioFiscalizacaoCredenciado
 
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro na inicialização do formulário de " & IIf(Modulo.Logado, "edição", "consulta"), ex)
+        Finally
+            FechaCliente(Me.ws)
         End Try
 
 
