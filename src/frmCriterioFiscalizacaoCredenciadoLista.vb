@@ -261,6 +261,8 @@ Public Class frmCriterioFiscalizacaoCredenciadoLista
             End If
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao excluir o registro", ex)
+        Finally
+            FechaCliente(ws)
         End Try
     End Sub
 
