@@ -22,6 +22,17 @@ Public Class frmCriterioFiscalizacaoLista
     End Sub
 
     ''' <summary>
+    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
+    ''' makes, so it is made once per image, not once per opening.
+    ''' </summary>
+    Private Shared maIcones(3) As Icon
+
+    Private Function CriaIcone(ByVal indice As Int32) As Icon
+        If maIcones(indice) Is Nothing Then maIcones(indice) = Icon.FromHandle(CType(Me.imgIcones.Images.Item(indice), Bitmap).GetHicon)
+        Return maIcones(indice)
+    End Function
+
+    ''' <summary>
     ''' The credential type fixes the title, icon, permission codes and extra buttons for the life
     ''' of the form. AtualizaLista runs here, so the grid is filled before the form is shown.
     ''' </summary>
@@ -33,7 +44,7 @@ Public Class frmCriterioFiscalizacaoLista
             Select Case Me.miTpCreden
                 Case Geral.TPCreden.eLDA
                     msTransacao = "CRIT-FISC-HAB"
-                    Me.Icon = Icon.FromHandle(CType(Me.imgIcones.Images.Item(0), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(0)
                     Me.Text = "Critério Fiscalização Habilitação"
                     btnFuncao1.Text = "Tipos de Serviço"
                     btnFuncao1.Visible = True
@@ -41,7 +52,7 @@ Public Class frmCriterioFiscalizacaoLista
                     btnFuncao2.Visible = False
                 Case Geral.TPCreden.eVEI
                     msTransacao = "CRIT-FISC-VEI"
-                    Me.Icon = Icon.FromHandle(CType(Me.imgIcones.Images.Item(1), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(1)
                     Me.Text = "Critério Fiscalização Veículo"
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True
@@ -49,7 +60,7 @@ Public Class frmCriterioFiscalizacaoLista
                     btnFuncao2.Visible = False
                 Case Geral.TPCreden.eCRD
                     msTransacao = "CRIT-FISC-CRD"
-                    Me.Icon = Icon.FromHandle(CType(Me.imgIcones.Images.Item(2), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(2)
                     Me.Text = "Critério Fiscalização Depósito"
                     btnFuncao1.Text = "Motivos de Liberação"
                     btnFuncao1.Visible = True
@@ -59,7 +70,7 @@ Public Class frmCriterioFiscalizacaoLista
                     msFuncao2 = "LMR"
                 Case Geral.TPCreden.eFPT
                     msTransacao = "CRIT-FISC-FPT"
-                    Me.Icon = Icon.FromHandle(CType(Me.imgIcones.Images.Item(3), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(3)
                     Me.Text = "Critério Fiscalização Fabricante de Placas"
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True
@@ -70,7 +81,7 @@ Public Class frmCriterioFiscalizacaoLista
                 ' same permissions.
                 Case Geral.TPCreden.eDSM
                     msTransacao = "CRIT-FISC-FPT"
-                    Me.Icon = Icon.FromHandle(CType(Me.imgIcones.Images.Item(3), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(3)
                     Me.Text = "Critério Fiscalização Desmanche de Veículos"
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True
@@ -230,6 +241,8 @@ Public Class frmCriterioFiscalizacaoLista
 
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao abrir a janela de visualização de impressão", ex)
+        Finally
+            loPrintPreview.Dispose()
         End Try
     End Sub
 
@@ -338,7 +351,7 @@ Public Class frmCriterioFiscalizacaoLista
             Try
                 AtualizaLista()
             Catch exAtualiza As Exception
-                PRD1LibNET.CFunGen.TrataErro(ex)
+                PRD1LibNET.CFunGen.TrataErro(exAtualiza)
             End Try
         End Try
     End Sub
