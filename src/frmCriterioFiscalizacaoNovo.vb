@@ -25,6 +25,20 @@ Public Class frmCriterioFiscalizacaoNovo
     ''' uncheck any of them.
     ''' </summary>
     Private m_listaDestino As New List(Of Int32)
+    ''' <summary>
+    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
+    ''' makes, so it is made once per image, not once per form.
+    ''' </summary>
+    Private Shared maIcones(3) As System.Drawing.Icon
+
+    Private Function CriaIcone(ByVal indice As Int32) As System.Drawing.Icon
+        If maIcones(indice) Is Nothing Then maIcones(indice) = System.Drawing.Icon.FromHandle(CType(imgIcones.Images(indice), Bitmap).GetHicon)
+        Return maIcones(indice)
+    End Function
+
+    Private Sub FechaAoCarregar(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
 
 #End Region
 
@@ -92,7 +106,7 @@ Public Class frmCriterioFiscalizacaoNovo
             m_critFisc = trataCriterio.consulta(nroIntCritFisc)
             If m_critFisc Is Nothing Then
                 Call goGeral.FunGen.Aviso("Critério não localizado", Nothing)
-                Me.Close()
+                AddHandler Me.Load, AddressOf FechaAoCarregar
                 Exit Sub
             End If
             altera = True
@@ -196,22 +210,22 @@ Public Class frmCriterioFiscalizacaoNovo
             Select Case (miTpCreden)
                 Case 1 ' Habilitação
 
-                    Me.Icon = System.Drawing.Icon.FromHandle(CType(imgIcones.Images(0), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(0)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Habilitação"
 
                 Case 5 ' Veículo
 
-                    Me.Icon = System.Drawing.Icon.FromHandle(CType(imgIcones.Images(1), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(1)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Veículo"
 
                 Case 10 ' Depósito
 
-                    Me.Icon = System.Drawing.Icon.FromHandle(CType(imgIcones.Images(2), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(2)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Depósito"
 
                 Case 20 ' Fabricante de Placas
 
-                    Me.Icon = System.Drawing.Icon.FromHandle(CType(imgIcones.Images(3), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(3)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Fabricante de Placas"
                     ' Fabricante de placas não tem Relatório de Processo Físico
                     cmbImpRelProcFis.Visible = False
@@ -220,7 +234,7 @@ Public Class frmCriterioFiscalizacaoNovo
                 Case 24 ' Desmanche
 
                     ' Desmanche reuses the same icon as Fabricante de Placas (image 3).
-                    Me.Icon = System.Drawing.Icon.FromHandle(CType(imgIcones.Images(3), Bitmap).GetHicon)
+                    Me.Icon = CriaIcone(3)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Desmanche"
                     ' Desmanche não tem Relatório de Processo Físico
                     cmbImpRelProcFis.Visible = False
