@@ -62,7 +62,7 @@ Public Class frmDestinoSeleciona
 
                     oCritED = oCrit.consulta(oCritED)
 
-                    If Not oCritED Is Nothing And Not oCritED.tipoDestinoCriterioCredenciado Is Nothing Then
+                    If Not oCritED Is Nothing AndAlso Not oCritED.tipoDestinoCriterioCredenciado Is Nothing Then
 
                         For Each tipoDestinoCriterioCredEnv As CriterioFiscalizacaoCredenciadoWS.tipoDestinoCriterioCredenciadoED In oCritED.tipoDestinoCriterioCredenciado
                             Dim tipoDestinoCriterioCredenciadoED As New TipoDestinoCritCredenED
@@ -93,7 +93,7 @@ Public Class frmDestinoSeleciona
 
                     oCritED = oCrit.consulta(oCritED)
 
-                    If Not oCritED Is Nothing And Not oCritED.crdTipoDestinoCriterioED Is Nothing Then
+                    If Not oCritED Is Nothing AndAlso Not oCritED.crdTipoDestinoCriterioED Is Nothing Then
                         For Each objCrdTipoDestinoWS As CafCriterioFiscalizacaoCrdWS.crdTipoDestinoCriterioED In oCritED.crdTipoDestinoCriterioED
                             Dim ocrdTipoDestino As New CrdTipoDestinoCriterioED
                             ocrdTipoDestino.CodGddTipoDestino = objCrdTipoDestinoWS.codGddTipoDestino
@@ -123,7 +123,7 @@ Public Class frmDestinoSeleciona
 
                     oCritED = oCrit.consulta(oCritED)
 
-                    If Not oCritED Is Nothing And Not oCritED.habTipoDestinoCriterioED Is Nothing Then
+                    If Not oCritED Is Nothing AndAlso Not oCritED.habTipoDestinoCriterioED Is Nothing Then
                         For Each objHabTipoDestinoWS As CafCriterioFiscalizacaoHabWS.habTipoDestinoCriterioED In oCritED.habTipoDestinoCriterioED
                             Dim ohabTipoDestino As New HabTipoDestinoCriterioED
                             ohabTipoDestino.CodGddTipoDestino = objHabTipoDestinoWS.codGddTipoDestino
@@ -153,7 +153,7 @@ Public Class frmDestinoSeleciona
 
                     oCritED = oCrit.consulta(oCritED)
 
-                    If Not oCritED Is Nothing And Not oCritED.veiTipoDestinoCriterioED Is Nothing Then
+                    If Not oCritED Is Nothing AndAlso Not oCritED.veiTipoDestinoCriterioED Is Nothing Then
                         For Each objVeiTipoDestinoWS As CafCriterioFiscalizacaoVeiWS.veiTipoDestinoCriterioED In oCritED.veiTipoDestinoCriterioED
                             Dim oVeiTipoDestino As New VeiTipoDestinoCriterioED
                             oVeiTipoDestino.CodGddTipodestino = objVeiTipoDestinoWS.codGddTipoDestino
@@ -180,7 +180,7 @@ Public Class frmDestinoSeleciona
                     oCritED.nroIntCritFiscFpt = m_avaliacaoED.NroIntCritFiscFpt
                     oCritED.nroIntCritFiscFptSpecified = True
                     oCritED = oCrit.consulta(oCritED)
-                    If Not oCritED Is Nothing And Not oCritED.tipoDestinoCritFptED Is Nothing Then
+                    If Not oCritED Is Nothing AndAlso Not oCritED.tipoDestinoCritFptED Is Nothing Then
                         For Each objHabTipoDestinoWS As CriterioFiscFptWS.tipoDestinoCritFptED In oCritED.tipoDestinoCritFptED
                             Dim oVeiTipoDestino As New TipoDestinoCritFptED
                             oVeiTipoDestino.CodGddTipodestino = objHabTipoDestinoWS.codGddTipoDestino
@@ -204,7 +204,7 @@ Public Class frmDestinoSeleciona
                     oCritED.nroIntCritFiscDenuncia = m_avaliacaoED.NroIntCritFiscDenun
                     oCritED.nroIntCritFiscDenunciaSpecified = True
                     oCritED = oCrit.consulta(oCritED)
-                    If Not oCritED Is Nothing And Not oCritED.tipoDestinoCritDenunciaED Is Nothing Then
+                    If Not oCritED Is Nothing AndAlso Not oCritED.tipoDestinoCritDenunciaED Is Nothing Then
                         For Each objHabTipoDestinoWS As PRCAFLIB.CriterioFiscDenunciaWS.tipoDestinoCritDenunciaED In oCritED.tipoDestinoCritDenunciaED
                             Dim oVeiTipoDestino As New TipoDestinoCritDenunciaED
                             oVeiTipoDestino.CodGddTipoDestino = objHabTipoDestinoWS.codGddTipoDestino
@@ -576,6 +576,7 @@ Public Class frmDestinoSeleciona
                         End If
                     Catch ex As Exception
                         goGeral.FunGen.Aviso(ex.Message)
+                        Exit Sub
                     End Try
 
                 Else
@@ -1155,7 +1156,7 @@ Public Class frmDestinoSeleciona
                     For Each oHistFiscEDWS In lstHistFisc
                         ' Online, every non-empty history description is appended in the order the
                         ' service returns them.
-                        If Not oHistFiscEDWS.descricao.Equals("") Then
+                        If Not String.IsNullOrEmpty(oHistFiscEDWS.descricao) Then
                             subConcatenaTextoHistorico(oHistFiscEDWS.descricao)
                         End If
                     Next
