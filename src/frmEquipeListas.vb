@@ -94,6 +94,7 @@ Public Class frmEquipeListas
             If poForm.DialogResult = Windows.Forms.DialogResult.OK Then
                 Call AtualizaLista()
             End If
+            poForm.Dispose()
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -138,6 +139,7 @@ Public Class frmEquipeListas
                 poED.nroIntEquipeSpecified = True
 
                 poED = poProxy.consulta(poED)
+                FechaCliente(poProxy)
 
                 If Not poED.equipeFiscal Is Nothing Then
                     If poED.equipeFiscal.Length <> 0 Then
@@ -151,9 +153,11 @@ Public Class frmEquipeListas
                             dtString2 = poED.equipeFiscal(0).dthFinalVigencia
                         End If
 
-                        dtString3 = poED.equipeFiscal(1).dthInicioVigencia
-                        If Not poED.equipeFiscal(1).dthFinalVigencia.Year.Equals(1) Then
-                            dtString4 = poED.equipeFiscal(1).dthFinalVigencia
+                        If poED.equipeFiscal.Length > 1 Then
+                            dtString3 = poED.equipeFiscal(1).dthInicioVigencia
+                            If Not poED.equipeFiscal(1).dthFinalVigencia.Year.Equals(1) Then
+                                dtString4 = poED.equipeFiscal(1).dthFinalVigencia
+                            End If
                         End If
 
                     End If
@@ -187,9 +191,11 @@ Public Class frmEquipeListas
                             dtString2 = polstEquipeFiscalED.Item(0).DthFinalVigencia
                         End If
 
-                        dtString3 = polstEquipeFiscalED.Item(1).DthInicioVigencia
-                        If Not polstEquipeFiscalED.Item(1).DthFinalVigencia.Year.Equals(1) Then
-                            dtString4 = polstEquipeFiscalED.Item(1).DthFinalVigencia
+                        If polstEquipeFiscalED.Count > 1 Then
+                            dtString3 = polstEquipeFiscalED.Item(1).DthInicioVigencia
+                            If Not polstEquipeFiscalED.Item(1).DthFinalVigencia.Year.Equals(1) Then
+                                dtString4 = polstEquipeFiscalED.Item(1).DthFinalVigencia
+                            End If
                         End If
 
                     End If
@@ -289,7 +295,11 @@ Public Class frmEquipeListas
 
                 ' An empty equipeED and an empty propriedadesLista apply no filter, so every team
                 ' is listed.
-                paEquipe = poProxy.lista(poED, poPL)
+                Try
+                    paEquipe = poProxy.lista(poED, poPL)
+                Finally
+                    FechaCliente(poProxy)
+                End Try
 
                 If (Not paEquipe Is Nothing) AndAlso (paEquipe.Length > 0) Then
                     ' Grid row N is paeEquipe(N). The loop below writes each team's inspector
@@ -465,6 +475,8 @@ Public Class frmEquipeListas
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(poProxy)
         End Try
 
     End Sub
@@ -594,6 +606,8 @@ Public Class frmEquipeListas
                     Call AtualizaLista()
                 End If
             End If
+            FechaCliente(poProxy)
+            FechaCliente(poProxRegiaoEquipe)
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -655,6 +669,8 @@ Public Class frmEquipeListas
                     Call AtualizaLista()
                 End If
             End If
+            FechaCliente(poProxy)
+            FechaCliente(poProxRegiaoEquipe)
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)

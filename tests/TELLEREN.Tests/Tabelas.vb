@@ -33,6 +33,28 @@ Public Class Tabelas
     End Sub
 
     <Fact>
+    Public Sub J05_EditarEquipe_ComUmSoFiscal()
+        Dim g As Geral = Sessao(True)
+        Dim sNome As String = "EQUIPE UM FISCAL " & Sufixo()
+        Dim ws As New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe"))
+        ws.adicionaEquipeFiscal(New EquipeWS.equipeED With {.descricao = sNome}, {New EquipeWS.fiscalED With {.nroIntFiscal = 3, .nroIntFiscalSpecified = True}})
+        Dim f As Form = Abre(g, "mnuListaEquipes")
+        Dim pr As prLista = CType(Ctl(f, "prLista"), prLista)
+        pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).descricao) = sNome))
+        Dim sInicio As String = Nothing
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    sInicio = Ctl(dlg, "lblInicioVinculoFiscal1").Text
+                    dlg.Close()
+                End Sub)
+            Clica(pr, "btnEditar")
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.False(String.IsNullOrEmpty(sInicio))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J06_ItemCredenciado_Inclui()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuItemCredenciado")
