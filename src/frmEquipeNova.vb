@@ -102,6 +102,9 @@ Public Class frmEquipeNova
                 End If
                 moEquipeWS.ativar(oEquipe, oaFiscais)
 
+                goTrataBD.AtualizaUmaTabela("CAFEQUIPE")
+                goTrataBD.AtualizaUmaTabela("CAFEQUIPEFISCAL")
+
                 goGeral.FunGen.Aviso("Equipe ativada com sucesso!")
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 Me.Close()
@@ -123,6 +126,8 @@ Public Class frmEquipeNova
         Catch ex As Exception
             ' On any failure the form stays open and DialogResult stays unset.
             goGeral.FunGen.TrataErro("Não foi possível incluir ou alterar a equipe. ", ex)
+        Finally
+            FechaCliente(moEquipeWS)
         End Try
     End Sub
 End Class
