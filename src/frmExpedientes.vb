@@ -116,7 +116,11 @@ Public Class frmExpedientes
                             objTipoDenunciaED.nroIntTipoDenunciaSpecified = True
                             ' The returned entity replaces the request object, and the description
                             ' is read from that result.
-                            objTipoDenunciaED = ObjTipoDenunciaRN.consulta(objTipoDenunciaED)
+                            Try
+                                objTipoDenunciaED = ObjTipoDenunciaRN.consulta(objTipoDenunciaED)
+                            Finally
+                                FechaCliente(ObjTipoDenunciaRN)
+                            End Try
                             lblTpDen.Text = objTipoDenunciaED.descricao
                             GroupBox.Controls.Add(lblTpDen)
 
