@@ -134,6 +134,8 @@ Public Class frmFiscais
         Dim codigoOperadorSCA As String = ""
         Dim nomeFiscal As String = ""
         Dim siglaClienteSCA As String = ""
+        Dim fiscal As FiscalWS.FiscalRNImplClient = Nothing
+        Dim afastamentoWS As AfastamentoFiscalWS.AfastamentoFiscalRNImplClient = Nothing
         Try
             ' The grid is cleared first, so a failed validation or an empty result leaves it
             ' empty.
@@ -175,10 +177,10 @@ Public Class frmFiscais
             End If
 
             If Logado() Then
-                Dim fiscal As FiscalWS.FiscalRNImplClient = New FiscalWS.FiscalRNImplClient(GetBind(), GetEndpointAddress("Fiscal"))
+                fiscal = New FiscalWS.FiscalRNImplClient(GetBind(), GetEndpointAddress("Fiscal"))
                 gSubSetaDadosSessao(fiscal)
 
-                Dim afastamentoWS As AfastamentoFiscalWS.AfastamentoFiscalRNImplClient = New AfastamentoFiscalWS.AfastamentoFiscalRNImplClient(GetBind(), GetEndpointAddress("AfastamentoFiscal"))
+                afastamentoWS = New AfastamentoFiscalWS.AfastamentoFiscalRNImplClient(GetBind(), GetEndpointAddress("AfastamentoFiscal"))
                 gSubSetaDadosSessao(afastamentoWS)
 
                 Dim fiscalAfastmentoED_WS As New AfastamentoFiscalWS.fiscalED
@@ -253,6 +255,9 @@ Public Class frmFiscais
         Catch ex As Exception
             ' Rethrown so the caller's handler reports it.
             Throw New Exception(ex.Message, ex)
+        Finally
+            FechaCliente(fiscal)
+            FechaCliente(afastamentoWS)
         End Try
     End Sub
 
