@@ -112,11 +112,15 @@ Public Class frmFiscalNovo
         Catch faultEx As FaultException
             If (faultEx.Code.Name.Equals("alerta")) Then
                 goGeral.FunGen.Aviso(faultEx.Message)
+            Else
+                goGeral.FunGen.TrataErro("Não foi possível incluir o fiscal.", faultEx)
             End If
         Catch soapEx As Web.Services.Protocols.SoapException
             goGeral.FunGen.TrataErro("Não foi possível incluir o fiscal.", soapEx)
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao incluir o fiscal.", ex)
+        Finally
+            FechaCliente(foFiscal)
         End Try
 
     End Sub
