@@ -133,15 +133,15 @@ Public Class frmFiscalizacao
 
             If ValidaCampos() Then
                 If Not txtPeriodoInicial.Text = "" And Not txtPeriodoFinal.Text = "" Then
-                    Dim dInicial As Date = Nothing
-                    Dim dFinal As Date = Nothing
+                    Dim dInicial As Date = Date.Parse(txtPeriodoInicial.TextMask)
+                    Dim dFinal As Date = Date.Parse(txtPeriodoFinal.TextMask)
                     oCriterios.Add(New CriteriosBusca("dthAberturaInicial", dInicial))       'Período Inicial
                     oCriterios.Add(New CriteriosBusca("dthAberturaFinal", dFinal))       'Período Final
                 End If
 
                 If Not txtEncerInicial.Text = "" And Not txtEncerFinal.Text = "" Then
-                    Dim dInicial As Date = Nothing
-                    Dim dFinal As Date = Nothing
+                    Dim dInicial As Date = Date.Parse(txtEncerInicial.TextMask)
+                    Dim dFinal As Date = Date.Parse(txtEncerFinal.TextMask)
                     oCriterios.Add(New CriteriosBusca("dthEncerramentoInicial", dInicial))       'Período Inicial
                     oCriterios.Add(New CriteriosBusca("dthEncerramentoFinal", dFinal))       'Período Final
                 End If
@@ -396,7 +396,11 @@ Public Class frmFiscalizacao
                 ed.codGddTipoFiscalizacaoSpecified = True
             End If
 
-            eds = ws.pesquisaFiscalizacao(ed, p)
+            Try
+                eds = ws.pesquisaFiscalizacao(ed, p)
+            Finally
+                FechaCliente(ws)
+            End Try
             ed = New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED()
 
             If Not eds Is Nothing Then
@@ -432,9 +436,9 @@ Public Class frmFiscalizacao
                     ss(3, i) = ""
 
                     If Not ed.credenciadoED Is Nothing Then
-                        ss(3, i) = ed.credenciadoED.municipioED.k32NomeMunic
+                        If Not ed.credenciadoED.municipioED Is Nothing Then ss(3, i) = ed.credenciadoED.municipioED.k32NomeMunic
                     ElseIf Not ed.credenciadoProfissionalED Is Nothing Then
-                        ss(3, i) = ed.credenciadoProfissionalED.municipioED.k32NomeMunic
+                        If Not ed.credenciadoProfissionalED.municipioED Is Nothing Then ss(3, i) = ed.credenciadoProfissionalED.municipioED.k32NomeMunic
                     End If
                     ss(6, i) = goTrataBD.DescrDominio("TIPO_FISCALIZACAO", ed.codGddTipoFiscalizacao)
                     ss(4, i) = ""
@@ -775,7 +779,11 @@ Public Class frmFiscalizacao
                 Dim p As New EquipeWS.propriedadesLista()
                 Dim eds() As EquipeWS.equipeED
 
-                eds = ws.lista(ed, p)
+                Try
+                    eds = ws.lista(ed, p)
+                Finally
+                    FechaCliente(ws)
+                End Try
                 ed.descricao = ""
 
                 If Not eds Is Nothing Then
@@ -930,7 +938,7 @@ Public Class frmFiscalizacao
                             ' Editable only in situation 1 with no offline load; a team-owned type
                             ' 2 inspection still opens as details.
                             If CBool(prLista.LinhasSelecionadas.Item(0).Cells("tpSituacao").Value = 1 And prLista.LinhasSelecionadas.Item(0).Cells("DthCargaOffline").Value = "") Then
-                                If prLista.LinhasSelecionadas.Item(0).Cells("nroIntEquipe").Value > 0 And prLista.LinhasSelecionadas.Item(0).Cells("tpFiscalizacao").Value = 2 Then
+                                If Val(prLista.LinhasSelecionadas.Item(0).Cells("nroIntEquipe").Value) > 0 And prLista.LinhasSelecionadas.Item(0).Cells("tpFiscalizacao").Value = 2 Then
                                     prLista.ItemMenu("btnEditarPer").Titulo = "Detalhes"
                                 Else
                                     prLista.ItemMenu("btnEditarPer").Titulo = "Editar"
@@ -1056,7 +1064,11 @@ Public Class frmFiscalizacao
                 ed.nroIntFiscalizacao = nrIntFiscalizacao
                 ed.nroIntFiscalizacaoSpecified = True
 
-                ed = ws.consultaSimples(ed)
+                Try
+                    ed = ws.consultaSimples(ed)
+                Finally
+                    FechaCliente(ws)
+                End Try
 
                 prLista.ItemSelecionadoPorColuna("tpSituacao") = CStr(ed.codGddSituacaoFiscaliz)
                 prLista.ItemSelecionadoPorColuna("situacao") = goTrataBD.DescrDominio("SITUACAO_FISCALIZ", ed.codGddSituacaoFiscaliz)

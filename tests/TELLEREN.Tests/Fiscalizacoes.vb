@@ -230,6 +230,25 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J03_PesquisaNaoProgramadaSemDistribuicao_SelecionadaHabilitaEditar()
+        Dim g As Geral = Sessao(True)
+        GaranteCatalogo()
+        ' An unprogrammed inspection (type 2) opened with no expedient: its row has no team, the cell is empty.
+        Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
+            .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
+        Dim f As Form = Abre(g, "mnuFiscalizacao")
+        Escolhe(Combo(Ctl(f, "prTipoCredenciado")), "CRVA")
+        Dim lista As prLista = CType(Ctl(f, "prLista"), prLista)
+        Using c As New Console2
+            Localiza(lista)
+            lista.SelecionarLinha(Enumerable.Range(0, lista.ContaItens).Single(Function(i) CInt(lista.ItemED(i).nroIntFiscalizacao) = r.nroIntFiscalizacao))
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.Equal("Editar", lista.ItemMenu("btnEditarPer").Titulo)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J03_CancelaFiscalizacao_ExigeMotivoEDescricao()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
