@@ -14,6 +14,7 @@ Public Class frmGeral
     Private iTpExpediente As Short
     Private itemListaON As ArrayList
     Private mGrupoFiscalizado As GrupoFiscalizadoED
+    Private mSitFiscaliz As SByte = 0
 
     Public Sub New(ByVal itemLista As List(Of ItemAvaliacaoCriteriosED), ByVal grupoFisc As GrupoFiscalizadoED, ByVal nroIntFiscalizacao As Integer)
         InitializeComponent()
@@ -34,6 +35,7 @@ Public Class frmGeral
                 fiscON.nroIntFiscalizacaoSpecified = True
                 fiscON = irn.consulta(fiscON)
                 Dim isitfisc As SByte = fiscON.codGddSituacaoFiscaliz
+                mSitFiscaliz = isitfisc
 
                 itemListaON = New ArrayList
                 podeEditar = VerificaPermissaoPreencherFormularioOnLine(fiscON)
@@ -196,10 +198,10 @@ Public Class frmGeral
                                                         onedinClassASubCrit.NroIntAvaliacao = avalONED.nroIntAvaliacao
                                                         onedinClassASubCrit.NroIntTipoResultado = avalONED.nroIntTipoResultado
                                                         onedinClassASubCrit.CtrDthAtu = avalONED.controlePropriedades.ctrDthAtu
-                                                        ' Only a sub-criterion that has a description object
-                                                        ' counts as consumed here.
-                                                        iavalpo += 1
                                                     End If
+                                                    ' Every sub-criterion association counts as
+                                                    ' consumed here.
+                                                    iavalpo += 1
 
                                                     inONSubCrit = Nothing
                                                     ' The entry is added even when subCriterioFiscED is
@@ -321,6 +323,8 @@ Public Class frmGeral
                                                         End If
 
                                                         iavalpo += 1
+                                                    Else
+                                                        iavalpo += 1
                                                     End If
                                                 End If
                                             End If
@@ -367,6 +371,7 @@ Public Class frmGeral
                 Dim fiscED As FiscalizacaoED = New FiscalizacaoED
                 fiscED = fiscRN.ConsultaFiscalizacao(nroIntFiscalizacao)
                 Dim isitfisc As SByte = fiscED.CodGddSituacaoFiscaliz
+                mSitFiscaliz = isitfisc
 
                 ' Offline, situations 4, 3 and 6 block editing, and podeVisualizar stays True.
                 If (fiscED.CodGddSituacaoFiscaliz = 4) Or (fiscED.CodGddSituacaoFiscaliz = 3) Or (fiscED.CodGddSituacaoFiscaliz = 6) Then
@@ -426,7 +431,7 @@ Public Class frmGeral
             Dim iyPosicao As Integer = 40
             Dim res As prTipoAvaliacaoPesquisa = Nothing
             Dim grau As prTipoGrauPesquisa = Nothing
-            Dim isitfisc As SByte = 0
+            Dim isitfisc As SByte = mSitFiscaliz
 
             For Each itemAvalicaoCritED As ItemAvaliacaoCriteriosED In itemLista
                 ' The four blocks below are chosen by which identifying field is set, and an item
