@@ -16,12 +16,14 @@ Public Class frmGerarRegioes
         ' This method is required by the Windows Form Designer.
         InitializeComponent()
 
+        Dim regiaoRN As RegiaoRNImplClient = Nothing
+
         Try
             ' The target year is always the current year plus one, and the OK handler uses the
             ' same value.
             lblAno.Text = (Date.Now.Year + 1)
 
-            Dim regiaoRN As New RegiaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Regiao"))
+            regiaoRN = New RegiaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Regiao"))
             CCafGen.gSubSetaDadosSessao(regiaoRN)
             Dim regiaoED As New RegiaoWS.regiaoED
 
@@ -41,6 +43,8 @@ Public Class frmGerarRegioes
         Catch ex As Exception
             ' If loading fails, the error is reported and the dialog is never shown.
             TrataErro(ex)
+        Finally
+            FechaCliente(regiaoRN)
         End Try
     End Sub
 
@@ -51,9 +55,10 @@ Public Class frmGerarRegioes
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
 
         Dim resposta As DialogResult
+        Dim regiaoRN As RegiaoRNImplClient = Nothing
 
         Try
-            Dim regiaoRN As New RegiaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Regiao"))
+            regiaoRN = New RegiaoRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Regiao"))
             CCafGen.gSubSetaDadosSessao(regiaoRN)
             Dim regiaoED As New RegiaoWS.regiaoED
             Dim propriedadesLista As New propriedadesLista
@@ -101,6 +106,8 @@ Public Class frmGerarRegioes
 
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            FechaCliente(regiaoRN)
         End Try
 
     End Sub
