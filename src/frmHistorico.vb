@@ -53,10 +53,11 @@ Public Class frmHistorico
             ' A converted date in year 1 is treated as no date and the cell stays empty; the same
             ' rule applies to the other date columns.
             If FormataDataYYYYMMDD(oPenalidadeED.SamdTransKgid228).Year.Equals(1) = False Then
-                ' Values above 1 are cut as six characters hhmmss, so "093015" shows as 09:30:15
-                ' and a shorter value would fail in Substring.
+                ' Values above 1 are cut as six characters hhmmss, so "093015" shows as 09:30:15;
+                ' a shorter value is left-padded with zeros first, so "93015" also shows as 09:30:15.
                 If oPenalidadeED.HmsTransKgid228 > 1 Then
-                    dgvPenalidades.Item("dataHora", intLinhaGrid).Value = FormataDataYYYYMMDD(oPenalidadeED.SamdTransKgid228).ToString("dd/MM/yyyy") & " " & oPenalidadeED.HmsTransKgid228.Substring(0, 2) & ":" & oPenalidadeED.HmsTransKgid228.Substring(2, 2) & ":" & oPenalidadeED.HmsTransKgid228.Substring(4, 2)
+                    Dim strHms As String = oPenalidadeED.HmsTransKgid228.ToString().PadLeft(6, "0"c)
+                    dgvPenalidades.Item("dataHora", intLinhaGrid).Value = FormataDataYYYYMMDD(oPenalidadeED.SamdTransKgid228).ToString("dd/MM/yyyy") & " " & strHms.Substring(0, 2) & ":" & strHms.Substring(2, 2) & ":" & strHms.Substring(4, 2)
                 Else
                     ' Values of 0 or 1 are appended after "00:00:0", so 1 shows as 00:00:01.
                     dgvPenalidades.Item("dataHora", intLinhaGrid).Value = FormataDataYYYYMMDD(oPenalidadeED.SamdTransKgid228).ToString("dd/MM/yyyy") & " 00:00:0" & oPenalidadeED.HmsTransKgid228.ToString()
