@@ -50,9 +50,13 @@ Public Class frmHistoricoFiscalizacaoLista
 
                 ' Filtered by both the evaluation and the inspection number; without the Specified
                 ' flags these value fields would not be sent.
-                arrHistoricoFiscalizacaoED = histFiscalizacaoRN.listaHistFiscalizacao(
-                                                    histFiscalizacaoED,
-                                                    propriedadesLista)
+                Try
+                    arrHistoricoFiscalizacaoED = histFiscalizacaoRN.listaHistFiscalizacao(
+                                                        histFiscalizacaoED,
+                                                        propriedadesLista)
+                Finally
+                    FechaCliente(histFiscalizacaoRN)
+                End Try
                 ' Nothing shows the no-records message, while an empty array adds neither groups
                 ' nor the message.
                 If Not arrHistoricoFiscalizacaoED Is Nothing Then
