@@ -290,6 +290,11 @@ Public Class frmIdentificacao
         Catch ex As Exception
             ' Wrapping keeps the original error as InnerException for the caller.
             Throw New Exception("Ocorreu um erro ao abrir a identificação", ex)
+        Finally
+            FechaCliente(fiscalizacaoRNImplClient)
+            FechaCliente(dadosCredenciadoRNImplClient)
+            FechaCliente(fiscalRNImplClient)
+            FechaCliente(credProfissionalRNImplClient)
         End Try
 
     End Sub
@@ -373,7 +378,7 @@ Public Class frmIdentificacao
 
                 If listaFiscais.Count > 0 Then
                     lblNomeFiscal1.Text = listaFiscais(0).NomeFiscal
-                    lblNomeFiscal2.Text = listaFiscais(1).NomeFiscal
+                    If listaFiscais.Count > 1 Then lblNomeFiscal2.Text = listaFiscais(1).NomeFiscal
                 End If
 
             ElseIf fiscalizacaoED.CodGddTipoFiscaliz = 2 Then
@@ -590,12 +595,14 @@ Public Class frmIdentificacao
     End Sub
 
     Private Sub AlteraDataInicioFiscalizacao()
+        Dim fiscalizacaoOnlineRNImplClient As FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient
+        Dim fiscalizacaoRNImplClient As PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient
         Try
             ' This is a text comparison with the stored date in dd/MM/yyyy. The services are
             ' called only when the text differs.
             If txtInicioFiscalizacao.TextMask <> fiscalizacaoEDWS.dthInicio.ToString("dd/MM/yyyy") Then
                 If VerificaPreencherFormularioOnLine(fiscalizacaoEDWS) Then
-                    Dim fiscalizacaoOnlineRNImplClient As New FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(GetBind, GetEndpointAddress("FiscalizacaoOnline"))
+                    fiscalizacaoOnlineRNImplClient = New FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(GetBind, GetEndpointAddress("FiscalizacaoOnline"))
 
                     gSubSetaDadosSessao(fiscalizacaoOnlineRNImplClient)
 
@@ -629,7 +636,7 @@ Public Class frmIdentificacao
                         fiscalizacaoOnlineRNImplClient.alteraDataInicioDaFiscalizacaoFiscal(fiscalizacaoEDWS)
                     End If
 
-                    Dim fiscalizacaoRNImplClient As New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind, GetEndpointAddress("Fiscalizacao"))
+                    fiscalizacaoRNImplClient = New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind, GetEndpointAddress("Fiscalizacao"))
 
                     gSubSetaDadosSessao(fiscalizacaoRNImplClient)
 
@@ -644,6 +651,9 @@ Public Class frmIdentificacao
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(fiscalizacaoOnlineRNImplClient)
+            FechaCliente(fiscalizacaoRNImplClient)
         End Try
     End Sub
 
@@ -734,7 +744,7 @@ Public Class frmIdentificacao
 
     ''' <summary>
     ''' Offline only, this saves the start date every time the box loses focus, after the
-    ''' opening-date check. A date that does not parse is cleared instead of saved.
+    ''' opening-date and current-date checks. A date that does not parse is cleared instead of saved.
     ''' </summary>
     Private Sub txtInicioFiscalizacao_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInicioFiscalizacao.Leave
         Dim oFiscalizacaoRN As New FiscalizacaoRN
@@ -748,6 +758,10 @@ Public Class frmIdentificacao
                         If Date.TryParse(txtInicioFiscalizacao.TextMask, dataIniFiscal) Then
                             If Date.Compare(fiscalizacaoED.DthAbertura.ToString("dd/MM/yyyy"), dataIniFiscal) > 0 Then
                                 goGeral.FunGen.Aviso("Data de inicio deve ser maior ou igual à data de abertura da fiscalização", Nothing)
+                                Exit Sub
+                            End If
+                            If Date.Compare(dataIniFiscal, Date.Now) > 0 Then
+                                goGeral.FunGen.Aviso("Data de início deve ser menor ou igual à data atual.", Nothing)
                                 Exit Sub
                             End If
                             oFiscalizacaoRN.AtualizaDataFiscalizacao(fiscalizacaoED.NroIntFiscalizacao, txtInicioFiscalizacao.TextMask)
@@ -788,6 +802,7 @@ Public Class frmIdentificacao
                 Dim fiscalizacaoWS As New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind, GetEndpointAddress("Fiscalizacao"))
 
                 gSubSetaDadosSessao(fiscalizacaoWS)
+                FechaCliente(fiscalizacaoWS)
 
                 ' The groups come from the record loaded when the screen opened, or from the one
                 ' reloaded after a start-date change.
@@ -1127,6 +1142,7 @@ Public Class frmIdentificacao
             Dim vfrmShowRelatorio As New PRD1LibRpt.frmShowRelatorio(oCrystalReportRenach)
             ' The viewer is modal, so the RENACH extract prompt appears only after it is closed.
             vfrmShowRelatorio.ShowDialog()
+            vfrmShowRelatorio.Dispose()
 
             ' -----------------------------------------------------------------
             ' Imprime o extrato dos RENACHs no SCO
@@ -1151,6 +1167,8 @@ Public Class frmIdentificacao
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
         Finally
+            oCrystalReportRenach.Close()
+            oCrystalReportRenach.Dispose()
             lblStatus.Visible = False
             lblStatus.Text = String.Empty
         End Try
