@@ -90,7 +90,7 @@ Public Class frmItemCredenciado
     End Function
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
-        Dim ulWS As ItemCredenciadoWS.ItemCredenciadoRNImplClient
+        Dim ulWS As ItemCredenciadoWS.ItemCredenciadoRNImplClient = Nothing
 
         Try
             m_IncluiuRegistro = False
@@ -146,6 +146,8 @@ Public Class frmItemCredenciado
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(ulWS)
         End Try
     End Sub
 
