@@ -62,6 +62,7 @@ Partial Public Class CargaOffLineBD
                                     ' The recordset is opened and closed once per destination
                                     ' type, so there is one query and one write per row.
                                     objRs.CloseRSet()
+                                    objRs = Nothing
                                 Next
                             End If
                         End If
@@ -69,6 +70,7 @@ Partial Public Class CargaOffLineBD
                 Next
             Next
         Catch ex As Exception
+            If Not objRs Is Nothing Then objRs.CloseRSet()
             Throw ex
         End Try
         ' This is reached only if every row was saved. Any failure is rethrown, so the caller
@@ -117,6 +119,7 @@ Partial Public Class CargaOffLineBD
                                     objRs.Fields("dthDownload").Value = fiscalizacaoEDWS.dthCargaOffline
                                     objRs.Update()
                                     objRs.CloseRSet()
+                                    objRs = Nothing
                                 Next
                             End If
                         End If
@@ -124,6 +127,7 @@ Partial Public Class CargaOffLineBD
                 Next
             Next
         Catch ex As Exception
+            If Not objRs Is Nothing Then objRs.CloseRSet()
             Throw ex
         End Try
         Return True
@@ -234,6 +238,7 @@ Partial Public Class CargaOffLineBD
 
                             objRs.Update()
                             objRs.CloseRSet()
+                            objRs = Nothing
                         Next
                     Next
                 End If
@@ -256,6 +261,7 @@ Partial Public Class CargaOffLineBD
             If processosFpt.Count > 0 Then PopulaBaseTpProcessoCritFpt(processosFpt)
 
         Catch ex As Exception
+            If Not objRs Is Nothing Then objRs.CloseRSet()
             Throw ex
         End Try
         Return True
@@ -310,6 +316,7 @@ Partial Public Class CargaOffLineBD
 
                                     objRs.Update()
                                     objRs.CloseRSet()
+                                    objRs = Nothing
                                 Next
                             End If
                         Next
@@ -348,12 +355,14 @@ Partial Public Class CargaOffLineBD
                             End If
                             ' The recordset is closed whether or not a row was added.
                             objRs.CloseRSet()
+                            objRs = Nothing
                         Next
                     End If
                 Next
             End If
             'FIM BLOCO ALTERAÇÃO DE HABILITAÇÃO
         Catch ex As Exception
+            If Not objRs Is Nothing Then objRs.CloseRSet()
             Throw ex
         End Try
         ' Reached only if every history row was processed without error.
