@@ -11,6 +11,7 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseProfisVinculados(ByVal fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED, ByVal nroIntProfisVincDesvinc As Integer, ByVal CredenEDWS As PRCAFLIB.FiscalizacaoWS.credenciadoED, ByVal nroIntDadosCredenciado As Integer) As Boolean
 
+        Dim rs As PRRecordSet = Nothing
         Try
 
             If Not IsNothing(CredenEDWS.profissionaisVinculados) Then
@@ -19,7 +20,7 @@ Partial Public Class CargaOffLineBD
                     ' A row found with this key is edited in place, and its fields that this pass
                     ' leaves unset keep their stored values. Rows with keys past the last one
                     ' written here are never removed.
-                    Dim rs As PRRecordSet = pMDB.OpenPRRecordSet("SELECT * FROM CAFPROFISVINCDESVINC WHERE nroIntProfisVincDesv = " & nroIntProfisVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
+                    rs = pMDB.OpenPRRecordSet("SELECT * FROM CAFPROFISVINCDESVINC WHERE nroIntProfisVincDesv = " & nroIntProfisVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
 
                     If rs.RecordCount > 0 Then
                         rs.Edit()
@@ -68,6 +69,7 @@ Partial Public Class CargaOffLineBD
 
                     rs.Update()
                     rs.CloseRSet()
+                    rs = Nothing
                     ' The counter is passed ByVal, so this increment never reaches the caller.
                     ' Rows take consecutive keys from the passed start, e.g. start 10 with three
                     ' professionals writes keys 10, 11 and 12, and the caller must work out the
@@ -77,6 +79,7 @@ Partial Public Class CargaOffLineBD
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -90,12 +93,13 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseProfisDesvinculados(ByVal fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED, ByVal nroIntProfisVincDesvinc As Integer, ByVal CredenEDWS As PRCAFLIB.FiscalizacaoWS.credenciadoED, ByVal nroIntDadosCredenciado As Integer) As Boolean
 
+        Dim rs As PRRecordSet = Nothing
         Try
 
             If Not IsNothing(CredenEDWS.profissionaisDesvinculados) Then
                 For Each profissionalEDWS As PRCAFLIB.FiscalizacaoWS.profissionalED In CredenEDWS.profissionaisDesvinculados
 
-                    Dim rs As PRRecordSet = pMDB.OpenPRRecordSet("SELECT * FROM CAFPROFISVINCDESVINC WHERE nroIntProfisVincDesv = " & nroIntProfisVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
+                    rs = pMDB.OpenPRRecordSet("SELECT * FROM CAFPROFISVINCDESVINC WHERE nroIntProfisVincDesv = " & nroIntProfisVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
 
                     If rs.RecordCount > 0 Then
                         rs.Edit()
@@ -139,6 +143,7 @@ Partial Public Class CargaOffLineBD
 
                     rs.Update()
                     rs.CloseRSet()
+                    rs = Nothing
                     ' Same ByVal counter rule as the linked list. The caller does not see how many
                     ' keys were used.
                     nroIntProfisVincDesvinc += 1
@@ -146,6 +151,7 @@ Partial Public Class CargaOffLineBD
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -161,6 +167,7 @@ Partial Public Class CargaOffLineBD
 
         Dim gruposFiscalizados As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED() = fiscalizacaoEDWS.gruposFiscalizados
 
+        Dim rs As PRRecordSet = Nothing
         Try
 
             ' gruposFiscalizados, each itensFiscalizados and each avaliacoes must be non-null,
@@ -179,7 +186,7 @@ Partial Public Class CargaOffLineBD
                             If Not IsNothing(tiposDestinoCriterio) Then
                                 For Each tipoDestinoCriterio As PRCAFLIB.FiscalizacaoWS.tipoDestinoCriterioCredenciadoED In tiposDestinoCriterio
 
-                                    Dim rs As PRRecordSet = pMDB.OpenPRRecordSet("SELECT * FROM CAFTPDESTINOCRITCRED WHERE nroIntTpDesCritCrede = " & tipoDestinoCriterio.nroIntTpDesCritCred.ToString, prTipoPRRecordset.prTipoSnapshoot)
+                                    rs = pMDB.OpenPRRecordSet("SELECT * FROM CAFTPDESTINOCRITCRED WHERE nroIntTpDesCritCrede = " & tipoDestinoCriterio.nroIntTpDesCritCred.ToString, prTipoPRRecordset.prTipoSnapshoot)
 
                                     ' The recordset is opened and closed once per destination
                                     ' type, so each row is committed by its own Update.
@@ -198,6 +205,7 @@ Partial Public Class CargaOffLineBD
 
                                     rs.Update()
                                     rs.CloseRSet()
+                                    rs = Nothing
                                 Next
                             End If
                         End If
@@ -206,6 +214,7 @@ Partial Public Class CargaOffLineBD
             Next
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -221,6 +230,7 @@ Partial Public Class CargaOffLineBD
 
         Dim gruposFiscalizados As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED() = fiscalizacaoEDWS.gruposFiscalizados
 
+        Dim rs As PRRecordSet = Nothing
         Try
 
             For Each grupoFiscalizado As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In gruposFiscalizados
@@ -236,7 +246,7 @@ Partial Public Class CargaOffLineBD
                             If Not IsNothing(tiposDestinoCriterio) Then
                                 For Each tipoDestinoCriterio As PRCAFLIB.FiscalizacaoWS.veiTipoDestinoCriterioED In tiposDestinoCriterio
 
-                                    Dim rs As PRRecordSet = pMDB.OpenPRRecordSet("SELECT * FROM VEITPDESTINOCRITERIO WHERE nroIntTpDestinoCrit = " & tipoDestinoCriterio.nroIntTipoDestinoCritVei, prTipoPRRecordset.prTipoSnapshoot)
+                                    rs = pMDB.OpenPRRecordSet("SELECT * FROM VEITPDESTINOCRITERIO WHERE nroIntTpDestinoCrit = " & tipoDestinoCriterio.nroIntTipoDestinoCritVei, prTipoPRRecordset.prTipoSnapshoot)
 
                                     If rs.RecordCount > 0 Then
                                         rs.Edit()
@@ -252,6 +262,7 @@ Partial Public Class CargaOffLineBD
                                     rs.Fields("dthDownload").Value = fiscalizacaoEDWS.dthCargaOffline
                                     rs.Update()
                                     rs.CloseRSet()
+                                    rs = Nothing
                                 Next
                             End If
                         End If
@@ -260,6 +271,7 @@ Partial Public Class CargaOffLineBD
             Next
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -272,12 +284,13 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseVeicDesvinculado(ByVal fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED, ByVal nroIntVeicVincDesvinc As Integer, ByVal CredenEDWS As PRCAFLIB.FiscalizacaoWS.credenciadoED, ByVal nroIntDadosCredenciado As Integer) As Boolean
 
+        Dim rs As PRRecordSet = Nothing
         Try
 
             If Not IsNothing(CredenEDWS.veiculosDesvinculados) Then
                 For Each veiculoEDWS As PRCAFLIB.FiscalizacaoWS.veiculoED In CredenEDWS.veiculosDesvinculados
 
-                    Dim rs As PRRecordSet = pMDB.OpenPRRecordSet("SELECT * FROM CAFVEICVINCDESVINC WHERE nroIntVeicVincDesvin = " & nroIntVeicVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
+                    rs = pMDB.OpenPRRecordSet("SELECT * FROM CAFVEICVINCDESVINC WHERE nroIntVeicVincDesvin = " & nroIntVeicVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
 
                     If rs.RecordCount > 0 Then
                         rs.Edit()
@@ -303,6 +316,7 @@ Partial Public Class CargaOffLineBD
 
                     rs.Update()
                     rs.CloseRSet()
+                    rs = Nothing
                     ' ByVal counter. The caller needs its own count of the vehicles written to
                     ' pick the next starting key.
                     nroIntVeicVincDesvinc += 1
@@ -310,6 +324,7 @@ Partial Public Class CargaOffLineBD
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
@@ -322,12 +337,13 @@ Partial Public Class CargaOffLineBD
     ''' </summary>
     Public Function PopulaBaseVeicVinculado(ByVal fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED, ByVal nroIntVeicVincDesvinc As Integer, ByVal CredenEDWS As PRCAFLIB.FiscalizacaoWS.credenciadoED, ByVal nroIntDadosCredenciado As Integer) As Boolean
 
+        Dim rs As PRRecordSet = Nothing
         Try
 
             If Not IsNothing(CredenEDWS.veiculosVinculados) Then
                 For Each veiculoEDWS As PRCAFLIB.FiscalizacaoWS.veiculoED In CredenEDWS.veiculosVinculados
 
-                    Dim rs As PRRecordSet = pMDB.OpenPRRecordSet("SELECT * FROM CAFVEICVINCDESVINC WHERE nroIntVeicVincDesvin = " & nroIntVeicVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
+                    rs = pMDB.OpenPRRecordSet("SELECT * FROM CAFVEICVINCDESVINC WHERE nroIntVeicVincDesvin = " & nroIntVeicVincDesvinc.ToString, prTipoPRRecordset.prTipoSnapshoot)
 
                     If rs.RecordCount > 0 Then
                         rs.Edit()
@@ -352,12 +368,14 @@ Partial Public Class CargaOffLineBD
 
                     rs.Update()
                     rs.CloseRSet()
+                    rs = Nothing
                     ' The increment stays local because the parameter is ByVal.
                     nroIntVeicVincDesvinc += 1
                 Next
             End If
 
         Catch ex As Exception
+            If Not rs Is Nothing Then rs.CloseRSet()
             Throw ex
         End Try
 
