@@ -61,7 +61,7 @@ Public Class ProfisVincDesvincBD
                 Throw ex
             Finally
                 'Fecha o RecordSet 
-                vRs.CloseRSet()
+                If Not vRs Is Nothing Then vRs.CloseRSet()
             End Try
         Else
             'PRConnection
@@ -163,7 +163,7 @@ Public Class ProfisVincDesvincBD
                 Throw ex
             Finally
                 'Fecha o RecordSet 
-                vRs.CloseRSet()
+                If Not vRs Is Nothing Then vRs.CloseRSet()
             End Try
         Else
             'PRConnection
@@ -252,7 +252,7 @@ Public Class ProfisVincDesvincBD
                 Throw ex
             Finally
                 'Fecha o RecordSet 
-                vRs.CloseRSet()
+                If Not vRs Is Nothing Then vRs.CloseRSet()
             End Try
         Else
             'PRConnection
@@ -337,7 +337,7 @@ Public Class ProfisVincDesvincBD
                 Throw ex
             Finally
                 'Fecha o recordSet
-                vRs.CloseRSet()
+                If Not vRs Is Nothing Then vRs.CloseRSet()
             End Try
         Else
 
@@ -412,7 +412,7 @@ Public Class ProfisVincDesvincBD
                 Throw ex
             Finally
                 'Fecha o recordSet
-                vRs.CloseRSet()
+                If Not vRs Is Nothing Then vRs.CloseRSet()
             End Try
         Else
 
