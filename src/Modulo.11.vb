@@ -464,13 +464,12 @@ Partial Module Modulo
                     End If
                 End If
 
-                ' Only the first two names reach the report. FISCAL2 is filled only when the list
-                ' holds exactly two entries. With one, three or four entries it is blank, e.g.
-                ' team plus assigned fiscal gives three entries and FISCAL2 = "".
+                ' Only the first two names reach the report. FISCAL2 is filled when the list
+                ' holds two or more entries. With one entry it is blank.
                 If lSfiEquipe.Count >= 1 Then
                     SetaFormulaRel(rptRelFiscalizacao, "FISCAL1", lSfiEquipe(0).nomeFiscal)
                 End If
-                If lSfiEquipe.Count = 2 Then
+                If lSfiEquipe.Count >= 2 Then
                     SetaFormulaRel(rptRelFiscalizacao, "FISCAL2", lSfiEquipe(1).nomeFiscal)
                 Else
                     SetaFormulaRel(rptRelFiscalizacao, "FISCAL2", "")

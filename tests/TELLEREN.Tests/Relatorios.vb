@@ -84,6 +84,31 @@ Public Class Relatorios
     End Sub
 
     <Fact>
+    Public Sub J19_RelatorioDaFiscalizacaoDeExpediente_EquipeEFiscalDistribuido()
+        Dim g As Geral = Sessao(True)
+        GaranteCatalogo()
+        ' An expedient distributed to team 1 (Ana Souza, Bruno Lima) and to inspector 3 (Carla Dias): the team's two sign first.
+        Dim nExp As Integer = NovoExpediente("2026/" & Sufixo(), 2, iFiscal:=3)
+        Dim r = Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
+            .expedientes = {New PRCAFLIB.FiscalizacaoWS.expedienteED With {.nroIntExpediente = nExp, .nroIntExpedienteSpecified = True}}})
+        ' The detailed report and the possible infractions one name both.
+        For Each t In {Tuple.Create("mnuRelatorioFiscalizacao", "FISCAL"), Tuple.Create("mnuPossiveisInfracoes", "FISCAL_")}
+            Dim f As Form = Abre(g, t.Item1)
+            Using c As New Console2, d As New Dialogos()
+                Ctl(f, "txtCodFiscalizacao").Text = CStr(Consulta(r.nroIntFiscalizacao).codAnoSeq)
+                OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                d.ColheRelatoriosAbertos()
+                Assert.False(c.Erros, c.Texto)
+                Dim sRel As String = Assert.Single(d.Relatorios)
+                Assert.Contains(t.Item2 & "1 = Ana Souza", sRel)
+                Assert.Contains(t.Item2 & "2 = Bruno Lima", sRel)
+            End Using
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub J19_ProcedimentoInterno_HistoricoDeCadaFiscalizacaoSoComPendencia()
         Dim g As Geral = Sessao(True)
         ' Two closed inspections with only a pendência: the second one read must keep its history too.
