@@ -536,9 +536,7 @@ Partial Module Modulo
                             End If
 
                             ' The distributing fiscal is appended after the team members, and the
-                            ' auxiliary fiscal only when a distributing fiscal was found. For
-                            ' example, a team of two plus the distributing fiscal gives a count of
-                            ' 3, so fiscal2 below stays empty.
+                            ' auxiliary fiscal only when a distributing fiscal was found.
                             If nNroFiscInternoLogado > 0 Then
                                 oListaFiscais.Add(oFiscalRN.Consulta(nNroFiscInternoLogado))
                                 If oFiscalizacao.NroIntFiscalAuxiliar > 0 Then
@@ -563,9 +561,9 @@ Partial Module Modulo
                 xmlRel.WriteValue(oListaFiscais.Item(0).NroMatriculaId)
                 xmlRel.WriteEndElement()
 
-                ' fiscal2 is filled only when the list has exactly two entries. One entry, or
-                ' three or more, leaves fiscal2 and mat_fiscal2 empty.
-                If oListaFiscais.Count = 2 Then
+                ' fiscal2 is filled when the list has two or more entries. One entry leaves
+                ' fiscal2 and mat_fiscal2 empty.
+                If oListaFiscais.Count >= 2 Then
                     xmlRel.WriteStartElement("fiscal2")
                     xmlRel.WriteValue(oListaFiscais.Item(1).NomeFiscal)
                     xmlRel.WriteEndElement()
