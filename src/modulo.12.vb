@@ -189,6 +189,7 @@ Partial Module Modulo
 
                                     historicoFiscalizacaoED.nroIntFiscalizacao = fiscalizacaoExpedienteED.expedienteED.nroIntFiscalizacaoOrigem
                                     historicoFiscalizacaoED.nroIntFiscalizacaoSpecified = True
+                                    historicoFiscalizacaoED.codGddTipoDestinoSpecified = False
                                     ' This first query only checks that the origin inspection has
                                     ' any history. Its rows are not written.
                                     Dim listHistoricoFiscalizacaoED As HistoricoFiscalizacaoWS.historicoFiscalizacaoED() = historicoFiscalizacaoRN.lista(historicoFiscalizacaoED, propriedadesLista)
