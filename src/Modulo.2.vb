@@ -11,6 +11,9 @@ Partial Module Modulo
     
     Public Function ResizeImage(ByVal path As String, ByVal name As String, ByVal nroIntFiscalizacao As Integer, ByVal bGirarImagem As Boolean) As String
         Dim outstr As String
+        Dim b As Bitmap = Nothing
+        Dim fsOrigem As FileStream = Nothing
+        Dim imgOrigem As Image = Nothing
 
         ' Any failure, including a Nothing bitmap from FuncaoDeResize, is passed to TrataErro and
         ' the function returns Nothing instead of a path.
@@ -21,8 +24,9 @@ Partial Module Modulo
             Dim infofolder As New DirectoryInfo(folder)
             If Not infofolder.Exists Then infofolder.Create()
 
-            Dim b As Bitmap = Nothing
-            FuncaoDeResize(b, System.Drawing.Image.FromStream(File.OpenRead(path & name)), bGirarImagem)
+            fsOrigem = File.OpenRead(path & name)
+            imgOrigem = System.Drawing.Image.FromStream(fsOrigem)
+            FuncaoDeResize(b, imgOrigem, bGirarImagem)
 
             ' Get an ImageCodecInfo object that represents the JPEG codec.
             Dim imageEncoderInfo As ImageCodecInfo()
@@ -48,6 +52,10 @@ Partial Module Modulo
             outstr = folder & name
         Catch ex As Exception
             TrataErro(ex)
+        Finally
+            If b IsNot Nothing Then b.Dispose()
+            If imgOrigem IsNot Nothing Then imgOrigem.Dispose()
+            If fsOrigem IsNot Nothing Then fsOrigem.Dispose()
         End Try
 
         Return outstr
