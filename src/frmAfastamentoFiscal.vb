@@ -266,12 +266,10 @@ Public Class frmAfastamentoFiscal
 
             End Select
 
-        Catch FaultEx As FaultException
-            ' Faults with code "alerta" are shown as warnings. The form stays open in every fault
-            ' case because Close is never reached.
-            If FaultEx.Code.Name.Equals("alerta") Then
-                goGeral.FunGen.Aviso(FaultEx.Message, Nothing)
-            End If
+        Catch FaultEx As FaultException When FaultEx.Code.Name.Equals("alerta")
+            ' Faults with code "alerta" are shown as warnings; any other fault goes to the error
+            ' below. The form stays open in every fault case because Close is never reached.
+            goGeral.FunGen.Aviso(FaultEx.Message, Nothing)
 
         Catch ex As Exception
             Dim sMsg As String
