@@ -101,15 +101,15 @@ Public Class frmAlteracaoFiscalizacao
 
                     txtCredenciado.Text = credProfissionalED.k205Nome
 
-                    txtMunicipio.Text = fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.k32NomeMunic
+                    If Not fiscalizacaoEDWS.credenciadoProfissionalED.municipioED Is Nothing Then txtMunicipio.Text = fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.k32NomeMunic
 
                     ' The seat municipality is looked up only for a positive code; otherwise the
                     ' field stays blank.
-                    If fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.codMunSedeRegiao > 0 Then
+                    If Not fiscalizacaoEDWS.credenciadoProfissionalED.municipioED Is Nothing AndAlso fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.codMunSedeRegiao > 0 Then
                         txtMunicipioSede.Text = goEndereco.DescrMunicCEP(fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.codMunSedeRegiao).NomeMunicipio
                     End If
 
-                    If fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.nroIntRegiao > 0 Then
+                    If Not fiscalizacaoEDWS.credenciadoProfissionalED.municipioED Is Nothing AndAlso fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.nroIntRegiao > 0 Then
                         txtRegiao.Text = fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.codigoRegiao & " - " & fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.descricaoRegiao
                     Else
                         txtRegiao.Text = "Município do credenciado não esta associado a nenhuma região"
@@ -118,7 +118,7 @@ Public Class frmAlteracaoFiscalizacao
                     regiaoED.nroIntRegiaoSpecified = True
                     ' When the municipality has no region this is 0, and the team list below is
                     ' still asked with region 0.
-                    regiaoED.nroIntRegiao = fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.nroIntRegiao
+                    If Not fiscalizacaoEDWS.credenciadoProfissionalED.municipioED Is Nothing Then regiaoED.nroIntRegiao = fiscalizacaoEDWS.credenciadoProfissionalED.municipioED.nroIntRegiao
 
                     municipioRegiaoEquipeED.codMunicKgid32Specified = True
                     municipioRegiaoEquipeED.codMunicKgid32 = credProfissionalED.k205CodMunic
@@ -131,20 +131,20 @@ Public Class frmAlteracaoFiscalizacao
 
                     txtCredenciado.Text = credenciadoED.k200CodCliente & " - " & credenciadoED.k200NomeAbrev
 
-                    txtMunicipio.Text = credenciadoED.municipioED.k32NomeMunic
+                    If Not credenciadoED.municipioED Is Nothing Then txtMunicipio.Text = credenciadoED.municipioED.k32NomeMunic
 
-                    If fiscalizacaoEDWS.credenciadoED.municipioED.codMunSedeRegiao > 0 Then
+                    If Not fiscalizacaoEDWS.credenciadoED.municipioED Is Nothing AndAlso fiscalizacaoEDWS.credenciadoED.municipioED.codMunSedeRegiao > 0 Then
                         txtMunicipioSede.Text = goEndereco.DescrMunicCEP(fiscalizacaoEDWS.credenciadoED.municipioED.codMunSedeRegiao).NomeMunicipio
                     End If
 
-                    If fiscalizacaoEDWS.credenciadoED.municipioED.nroIntRegiao > 0 Then
+                    If Not fiscalizacaoEDWS.credenciadoED.municipioED Is Nothing AndAlso fiscalizacaoEDWS.credenciadoED.municipioED.nroIntRegiao > 0 Then
                         txtRegiao.Text = fiscalizacaoEDWS.credenciadoED.municipioED.codigoRegiao & " - " & fiscalizacaoEDWS.credenciadoED.municipioED.descricaoRegiao
                     Else
                         txtRegiao.Text = "Município do credenciado não esta associado a nenhuma região"
                     End If
 
                     regiaoED.nroIntRegiaoSpecified = True
-                    regiaoED.nroIntRegiao = fiscalizacaoEDWS.credenciadoED.municipioED.nroIntRegiao
+                    If Not fiscalizacaoEDWS.credenciadoED.municipioED Is Nothing Then regiaoED.nroIntRegiao = fiscalizacaoEDWS.credenciadoED.municipioED.nroIntRegiao
 
                     municipioRegiaoEquipeED.codMunicKgid32Specified = True
                     municipioRegiaoEquipeED.codMunicKgid32 = credenciadoED.k200CodMunic
