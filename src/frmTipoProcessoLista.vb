@@ -149,6 +149,17 @@ Public Class frmTipoProcessoLista
   End Sub
 
   ''' <summary>
+  ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
+  ''' makes, so it is made once per image, not once per opening.
+  ''' </summary>
+  Private Shared maIcones(2) As Icon
+
+  Private Function CriaIcone(ByVal indice As Integer) As Icon
+    If maIcones(indice) Is Nothing Then maIcones(indice) = Icon.FromHandle(CType(imgIcones.Images(indice), System.Drawing.Bitmap).GetHicon)
+    Return maIcones(indice)
+  End Function
+
+  ''' <summary>
   ''' Loads the list for the given credential type and configures icon, title, columns and OK
   ''' permission. An unknown type leaves loLista Nothing, so construction fails.
   ''' </summary>
@@ -175,7 +186,7 @@ Public Class frmTipoProcessoLista
       If miTPCreden = Geral.TPCreden.eCFC Then
         ' Image 0 is TipoServicos.ico in the designer's key list; 1 is TipoProcessos.ico and 2 is
         ' TipoProcessoFPT.ico.
-        Icon = Icon.FromHandle(CType(imgIcones.Images(0), System.Drawing.Bitmap).GetHicon)
+        Icon = CriaIcone(0)
         Text = "Tipo de Serviço"
         prLista.Colunas("tipoProcesso").HeaderText = "Serviços"
 
@@ -195,7 +206,7 @@ Public Class frmTipoProcessoLista
         prLista.Colunas("qtdAberto").DataPropertyName = "k154QtdItemAberto"
 
       ElseIf miTPCreden = Geral.TPCreden.eCRVA Then
-        Icon = Icon.FromHandle(CType(imgIcones.Images(1), System.Drawing.Bitmap).GetHicon)
+        Icon = CriaIcone(1)
         Text = "Tipo de Processo CRVA"
         prLista.Colunas("tipoProcesso").HeaderText = "Processos"
 
@@ -218,7 +229,7 @@ Public Class frmTipoProcessoLista
         prLista.Colunas("qtdAberto").DataPropertyName = ""
 
       ElseIf miTPCreden = Geral.TPCreden.eFPT Then
-        Icon = Icon.FromHandle(CType(imgIcones.Images(2), System.Drawing.Bitmap).GetHicon)
+        Icon = CriaIcone(2)
         Text = "Tipo de Processo FPT"
         prLista.Colunas("tipoProcesso").HeaderText = "Processos"
 
@@ -240,7 +251,7 @@ Public Class frmTipoProcessoLista
 
       ElseIf miTPCreden = Geral.TPCreden.eCDV Then
         ' CDV reuses image 2, the same icon as FPT.
-        Icon = Icon.FromHandle(CType(imgIcones.Images(2), System.Drawing.Bitmap).GetHicon)
+        Icon = CriaIcone(2)
         Text = "Tipo de Processo CDV"
         prLista.Colunas("tipoProcesso").HeaderText = "Processos"
 
