@@ -8,6 +8,16 @@ Imports System.Drawing.Imaging
 Imports PRCAFLIB
 
 Partial Module Modulo
+
+    ''' <summary>
+    ''' The icon of image indice of imagens, kept in icones: Icon.FromHandle never destroys the
+    ''' handle GetHicon makes, so each form makes it once per image for the whole run, not once
+    ''' per opening.
+    ''' </summary>
+    Friend Function IconeDaImagem(ByVal icones() As Icon, ByVal imagens As ImageList, ByVal indice As Integer) As Icon
+        If icones(indice) Is Nothing Then icones(indice) = Icon.FromHandle(CType(imagens.Images(indice), Bitmap).GetHicon)
+        Return icones(indice)
+    End Function
     
     Public Function ResizeImage(ByVal path As String, ByVal name As String, ByVal nroIntFiscalizacao As Integer, ByVal bGirarImagem As Boolean) As String
         Dim outstr As String

@@ -34,7 +34,7 @@ Public Class frmAssociacaoCritFisc
             ' Any other iTpCreden keeps the designer texts and icon and leaves mTpAssociacao at 0.
             Select Case miTpCreden
                 Case 1 'Habilitação
-                    Me.Icon = CriaIcone(0)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = "Lista Critério Fiscalização Habilitação"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Habilitação:"
                     Me.lblTituloLista1.Text = "Tipos serviços:"
@@ -42,7 +42,7 @@ Public Class frmAssociacaoCritFisc
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "HAB-SERV", "ATS")
                     mTpAssociacao = 2
                 Case 5 'Veículos
-                    Me.Icon = CriaIcone(1)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Veículo"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Veículo:"
                     Me.lblTituloLista1.Text = "Tipos processos:"
@@ -50,7 +50,7 @@ Public Class frmAssociacaoCritFisc
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "TIPO-PROC", "ATC")
                     mTpAssociacao = 1
                 Case 10 'Depósito
-                    Me.Icon = CriaIcone(2)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 2)
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Depósito:"
                     ' sMotCRD is kept only for depots; every other type passes an empty string to
                     ' TrataCriterios.
@@ -72,7 +72,7 @@ Public Class frmAssociacaoCritFisc
                             mTpAssociacao = 3
                     End Select
                 Case 20 'Fabricante de placas
-                    Me.Icon = CriaIcone(3)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Fabricante de Placas"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização FPT:"
                     Me.lblTituloLista1.Text = "Tipos processos:"
@@ -80,7 +80,7 @@ Public Class frmAssociacaoCritFisc
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "TIPO-PROC-FPT", "ATC")
                     mTpAssociacao = 5
                 Case 24 'Desmanche
-                    Me.Icon = CriaIcone(3)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Desmanche"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Desmanche:"
                     Me.lblTituloLista1.Text = "Tipos processos:"
@@ -316,16 +316,8 @@ Public Class frmAssociacaoCritFisc
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
-    ''' makes, so it is made once per image, not once per opening.
-    ''' </summary>
+    ' The icons of imgIcones, made once per run by IconeDaImagem.
     Private Shared maIcones(3) As Icon
-
-    Private Function CriaIcone(ByVal indice As Int32) As Icon
-        If maIcones(indice) Is Nothing Then maIcones(indice) = Icon.FromHandle(CType(imgIcones.Images(indice), Bitmap).GetHicon)
-        Return maIcones(indice)
-    End Function
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
 

@@ -21,16 +21,8 @@ Public Class frmCriterioFiscalizacaoLista
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
-    ''' makes, so it is made once per image, not once per opening.
-    ''' </summary>
+    ' The icons of imgIcones, made once per run by IconeDaImagem.
     Private Shared maIcones(3) As Icon
-
-    Private Function CriaIcone(ByVal indice As Int32) As Icon
-        If maIcones(indice) Is Nothing Then maIcones(indice) = Icon.FromHandle(CType(Me.imgIcones.Images.Item(indice), Bitmap).GetHicon)
-        Return maIcones(indice)
-    End Function
 
     ''' <summary>
     ''' The credential type fixes the title, icon, permission codes and extra buttons for the life
@@ -44,7 +36,7 @@ Public Class frmCriterioFiscalizacaoLista
             Select Case Me.miTpCreden
                 Case Geral.TPCreden.eLDA
                     msTransacao = "CRIT-FISC-HAB"
-                    Me.Icon = CriaIcone(0)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = "Critério Fiscalização Habilitação"
                     btnFuncao1.Text = "Tipos de Serviço"
                     btnFuncao1.Visible = True
@@ -52,7 +44,7 @@ Public Class frmCriterioFiscalizacaoLista
                     btnFuncao2.Visible = False
                 Case Geral.TPCreden.eVEI
                     msTransacao = "CRIT-FISC-VEI"
-                    Me.Icon = CriaIcone(1)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = "Critério Fiscalização Veículo"
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True
@@ -60,7 +52,7 @@ Public Class frmCriterioFiscalizacaoLista
                     btnFuncao2.Visible = False
                 Case Geral.TPCreden.eCRD
                     msTransacao = "CRIT-FISC-CRD"
-                    Me.Icon = CriaIcone(2)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 2)
                     Me.Text = "Critério Fiscalização Depósito"
                     btnFuncao1.Text = "Motivos de Liberação"
                     btnFuncao1.Visible = True
@@ -70,7 +62,7 @@ Public Class frmCriterioFiscalizacaoLista
                     msFuncao2 = "LMR"
                 Case Geral.TPCreden.eFPT
                     msTransacao = "CRIT-FISC-FPT"
-                    Me.Icon = CriaIcone(3)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = "Critério Fiscalização Fabricante de Placas"
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True
@@ -81,7 +73,7 @@ Public Class frmCriterioFiscalizacaoLista
                 ' same permissions.
                 Case Geral.TPCreden.eDSM
                     msTransacao = "CRIT-FISC-FPT"
-                    Me.Icon = CriaIcone(3)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = "Critério Fiscalização Desmanche de Veículos"
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True

@@ -25,16 +25,8 @@ Public Class frmCriterioFiscalizacaoNovo
     ''' uncheck any of them.
     ''' </summary>
     Private m_listaDestino As New List(Of Int32)
-    ''' <summary>
-    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
-    ''' makes, so it is made once per image, not once per form.
-    ''' </summary>
+    ' The icons of imgIcones, made once per run by IconeDaImagem.
     Private Shared maIcones(3) As System.Drawing.Icon
-
-    Private Function CriaIcone(ByVal indice As Int32) As System.Drawing.Icon
-        If maIcones(indice) Is Nothing Then maIcones(indice) = System.Drawing.Icon.FromHandle(CType(imgIcones.Images(indice), Bitmap).GetHicon)
-        Return maIcones(indice)
-    End Function
 
     Private Sub FechaAoCarregar(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.Close()
@@ -210,22 +202,22 @@ Public Class frmCriterioFiscalizacaoNovo
             Select Case (miTpCreden)
                 Case 1 ' Habilitação
 
-                    Me.Icon = CriaIcone(0)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Habilitação"
 
                 Case 5 ' Veículo
 
-                    Me.Icon = CriaIcone(1)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Veículo"
 
                 Case 10 ' Depósito
 
-                    Me.Icon = CriaIcone(2)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 2)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Depósito"
 
                 Case 20 ' Fabricante de Placas
 
-                    Me.Icon = CriaIcone(3)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Fabricante de Placas"
                     ' Fabricante de placas não tem Relatório de Processo Físico
                     cmbImpRelProcFis.Visible = False
@@ -234,7 +226,7 @@ Public Class frmCriterioFiscalizacaoNovo
                 Case 24 ' Desmanche
 
                     ' Desmanche reuses the same icon as Fabricante de Placas (image 3).
-                    Me.Icon = CriaIcone(3)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Desmanche"
                     ' Desmanche não tem Relatório de Processo Físico
                     cmbImpRelProcFis.Visible = False

@@ -7,16 +7,8 @@ Public Class frmMotivosLibRet
     Private msMotCRD As String = ""
     Private miNroIntMotivo As Integer = 0
     Private mbOK As Boolean = False
-    ''' <summary>
-    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
-    ''' makes, so it is made once per image, not once per opening.
-    ''' </summary>
+    ' The icons of imgIcones, made once per run by IconeDaImagem.
     Private Shared maIcones(1) As System.Drawing.Icon
-
-    Private Function CriaIcone(ByVal indice As Integer) As System.Drawing.Icon
-        If maIcones(indice) Is Nothing Then maIcones(indice) = System.Drawing.Icon.FromHandle(DirectCast(Me.imgIcones.Images(indice), System.Drawing.Bitmap).GetHicon)
-        Return maIcones(indice)
-    End Function
 
     'SE FOR INICIADO O FORMULÁRIO PARA INCLUSÃO DE UM NOVO MOTIVO DE RET
     Public Sub New(ByVal sMotCRD As String)
@@ -29,11 +21,11 @@ Public Class frmMotivosLibRet
             ' result Nothing, and loading fails.
             Select Case msMotCRD
                 Case "L"
-                    Me.Icon = CriaIcone(0)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = "Novo Motivo de Liberação"
                     Me.lblMotivo.Text = "Motivo de Liberação"
                 Case "R"
-                    Me.Icon = CriaIcone(1)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = "Novo Motivo de Retenção"
                     Me.lblMotivo.Text = "Motivo de Retenção"
             End Select
@@ -58,7 +50,7 @@ Public Class frmMotivosLibRet
             Dim oRet As Object
             Select Case msMotCRD
                 Case "L"
-                    Me.Icon = CriaIcone(0)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = "Alteração de Motivo de Liberação"
                     Me.lblMotivo.Text = "Motivo de Liberação"
                     Dim oCrdMotivoLiberacaoWS As New CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoLiberacao"))
@@ -70,7 +62,7 @@ Public Class frmMotivosLibRet
                     oRet.nroIntMotLiberacaoCrdSpecified = True
                     oRet = oCrdMotivoLiberacaoWS.lista(oRet, oPropriedadesLista)
                 Case "R"
-                    Me.Icon = CriaIcone(1)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = "Alteração de  Motivo de Retenção"
                     Me.lblMotivo.Text = "Motivo de Retenção"
                     Dim oCrdMotivoRetencaoWS As New CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoRetencao"))

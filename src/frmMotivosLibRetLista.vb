@@ -6,16 +6,8 @@ Public Class frmMotivosLibRetLista
     Private msMotCRD As String
     Private msTrans As String = ""
 
-    ''' <summary>
-    ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
-    ''' makes, so it is made once per image, not once per opening.
-    ''' </summary>
+    ' The icons of imgIcones, made once per run by IconeDaImagem.
     Private Shared maIcones(1) As System.Drawing.Icon
-
-    Private Function CriaIcone(ByVal indice As Integer) As System.Drawing.Icon
-        If maIcones(indice) Is Nothing Then maIcones(indice) = System.Drawing.Icon.FromHandle(CType(Me.imgIcones.Images(indice), System.Drawing.Bitmap).GetHicon)
-        Return maIcones(indice)
-    End Function
 
     ''' <summary>
     ''' sMotCRD selects the mode: "L" for release reasons, "R" for retention reasons. No other value
@@ -36,7 +28,7 @@ Public Class frmMotivosLibRetLista
                     msTrans = "MOT-LIB-CRD"
                     ' Index 0 is the release icon and index 1 the retention icon, in the key order
                     ' set in the designer.
-                    Me.Icon = CriaIcone(0)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = "Motivos de Liberação"
                     Me.PrLista.Colunas.Item("Motivos").HeaderText = "Motivos de Liberação"
                     ' The hidden nroIntMotivo column has no binding in the designer. Edit and
@@ -45,7 +37,7 @@ Public Class frmMotivosLibRetLista
                     Me.PrLista.Colunas.Item("nroIntMotivo").DataPropertyName = "nroIntMotLiberacaoCrd"
                 Case "R"
                     msTrans = "MOT-RET-CRD"
-                    Me.Icon = CriaIcone(1)
+                    Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = "Motivos de Retenção"
                     Me.PrLista.Colunas.Item("Motivos").HeaderText = "Motivos de Retenção"
                     Me.PrLista.Colunas.Item("nroIntMotivo").DataPropertyName = "nroIntMotRetencaoCrd"

@@ -148,16 +148,8 @@ Public Class frmTipoProcessoLista
     End Try
   End Sub
 
-  ''' <summary>
-  ''' One icon per image for the whole run: Icon.FromHandle never destroys the handle GetHicon
-  ''' makes, so it is made once per image, not once per opening.
-  ''' </summary>
+  ' The icons of imgIcones, made once per run by IconeDaImagem.
   Private Shared maIcones(2) As Icon
-
-  Private Function CriaIcone(ByVal indice As Integer) As Icon
-    If maIcones(indice) Is Nothing Then maIcones(indice) = Icon.FromHandle(CType(imgIcones.Images(indice), System.Drawing.Bitmap).GetHicon)
-    Return maIcones(indice)
-  End Function
 
   ''' <summary>
   ''' Loads the list for the given credential type and configures icon, title, columns and OK
@@ -186,7 +178,7 @@ Public Class frmTipoProcessoLista
       If miTPCreden = Geral.TPCreden.eCFC Then
         ' Image 0 is TipoServicos.ico in the designer's key list; 1 is TipoProcessos.ico and 2 is
         ' TipoProcessoFPT.ico.
-        Icon = CriaIcone(0)
+        Icon = IconeDaImagem(maIcones, imgIcones, 0)
         Text = "Tipo de Serviço"
         prLista.Colunas("tipoProcesso").HeaderText = "Serviços"
 
@@ -206,7 +198,7 @@ Public Class frmTipoProcessoLista
         prLista.Colunas("qtdAberto").DataPropertyName = "k154QtdItemAberto"
 
       ElseIf miTPCreden = Geral.TPCreden.eCRVA Then
-        Icon = CriaIcone(1)
+        Icon = IconeDaImagem(maIcones, imgIcones, 1)
         Text = "Tipo de Processo CRVA"
         prLista.Colunas("tipoProcesso").HeaderText = "Processos"
 
@@ -229,7 +221,7 @@ Public Class frmTipoProcessoLista
         prLista.Colunas("qtdAberto").DataPropertyName = ""
 
       ElseIf miTPCreden = Geral.TPCreden.eFPT Then
-        Icon = CriaIcone(2)
+        Icon = IconeDaImagem(maIcones, imgIcones, 2)
         Text = "Tipo de Processo FPT"
         prLista.Colunas("tipoProcesso").HeaderText = "Processos"
 
@@ -251,7 +243,7 @@ Public Class frmTipoProcessoLista
 
       ElseIf miTPCreden = Geral.TPCreden.eCDV Then
         ' CDV reuses image 2, the same icon as FPT.
-        Icon = CriaIcone(2)
+        Icon = IconeDaImagem(maIcones, imgIcones, 2)
         Text = "Tipo de Processo CDV"
         prLista.Colunas("tipoProcesso").HeaderText = "Processos"
 
