@@ -799,11 +799,6 @@ Public Class frmIdentificacao
 
             If Logado() Then
 
-                Dim fiscalizacaoWS As New PRCAFLIB.FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind, GetEndpointAddress("Fiscalizacao"))
-
-                gSubSetaDadosSessao(fiscalizacaoWS)
-                FechaCliente(fiscalizacaoWS)
-
                 ' The groups come from the record loaded when the screen opened, or from the one
                 ' reloaded after a start-date change.
                 Dim gruposFiscalizados As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED() = Me.fiscalizacaoEDWS.gruposFiscalizados
