@@ -985,8 +985,6 @@ Public Class FiscalizacaoRN
         Catch ex As Exception
             Throw ex
         End Try
-
-        Return True
     End Function
     ''' <summary>
     ''' Método para excluir registros referentes à uma fiscalização.
@@ -1005,8 +1003,6 @@ Public Class FiscalizacaoRN
         Catch ex As Exception
             Throw ex
         End Try
-
-        Return True
     End Function
 
 
