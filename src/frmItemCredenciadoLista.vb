@@ -25,10 +25,9 @@ Public Class frmItemCredenciadoLista
         Try
 
             If bMais Then
-                ' miContinuacao is the offset of the page being fetched, e.g. the second "Mais"
+                ' iPrimeiro is the offset of the page being fetched, e.g. the second "Mais"
                 ' click asks from row 100.
-                miContinuacao = miContinuacao + iQTDCont
-                iPrimeiro = miContinuacao
+                iPrimeiro = miContinuacao + iQTDCont
             Else
                 Me.PrLista.LimpaLista()
 
@@ -36,7 +35,7 @@ Public Class frmItemCredenciadoLista
                 iPrimeiro = 0
             End If
 
-            prop.primeiro = miContinuacao
+            prop.primeiro = iPrimeiro
             prop.quantidade = iQTDCont
 
             ' A fixed sort on descricao keeps the offsets meaningful from one page to the next.
@@ -49,6 +48,7 @@ Public Class frmItemCredenciadoLista
             itemCredenciadoWSED = New itemCredenciadoED
 
             itemCredenciadoLista = ws.lista(itemCredenciadoWSED, prop)
+            miContinuacao = iPrimeiro
 
             If Not itemCredenciadoLista Is Nothing Then
                 Me.PrLista.AddElemento(itemCredenciadoLista, False)
@@ -56,9 +56,9 @@ Public Class frmItemCredenciadoLista
                 ' click returns nothing and then disables the button.
                 Me.PrLista.BotaoRodapeEnable = (itemCredenciadoLista.Length = iQTDCont)
             Else
-                ' The warning shows only if the button was already off. After a "Mais" click that
-                ' finds nothing, the button was on, so there is no message.
-                If Not Me.PrLista.BotaoRodapeEnable Then
+                ' The warning shows on a full load, or if the button was already off. After a "Mais"
+                ' click that finds nothing, the button was on, so there is no message.
+                If Not bMais OrElse Not Me.PrLista.BotaoRodapeEnable Then
                     PRCAFLIB.CCafGen.goGeral.FunGen.Aviso("Nenhum registro encontrado", Nothing)
                 End If
 
@@ -120,6 +120,7 @@ Public Class frmItemCredenciadoLista
             ' A row is added only when the detail form returns True.
             If formDetalhe.CarregaForm(itemEDReferencia, "I") Then
                 PrLista.AddElemento(itemEDReferencia, True)
+                habilitaBotoes()
             End If
 
         Catch ex As Exception
@@ -221,6 +222,7 @@ Public Class frmItemCredenciadoLista
                 formcrit = New frmAssociacaoItemCriterioFiscalizacao(Me.PrLista.Item("nroIntItemCreden", Me.PrLista.LinhaSelecionada()))
 
                 formcrit.ShowDialog()
+                formcrit.Dispose()
 
             Else
 
