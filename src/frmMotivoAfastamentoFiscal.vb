@@ -48,7 +48,7 @@ Public Class frmMotivoAfastamentoFiscal
         End Try
     End Function
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
-        Dim oClient As MotivoAfastamentoFiscalWS.MotivoAfastamentoFiscalRNImplClient
+        Dim oClient As MotivoAfastamentoFiscalWS.MotivoAfastamentoFiscalRNImplClient = Nothing
         Dim moMotAfastED As MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED
 
         Try
@@ -98,6 +98,8 @@ Public Class frmMotivoAfastamentoFiscal
             goGeral.FunGen.TrataErro("Não foi possível " & IIf(msOper = "I", "incluir", "alterar") & " o motivo de afastamento.", ex)
         Catch ex As Exception
             Call goGeral.FunGen.TrataErro("Não foi possível " & IIf(msOper = "I", "incluir", "alterar") & " o motivo de afastamento.", ex)
+        Finally
+            FechaCliente(oClient)
         End Try
     End Sub
     Private Function funValidaCampos() As Boolean
