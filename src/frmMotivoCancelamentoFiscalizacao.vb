@@ -99,6 +99,9 @@ Public Class frmMotivoCancelamentoFiscalizacao
                     oMotCancelEDWS.nroIntMotCancFiscalizSpecified = True
                     oMotivoCancelRNWS.altera(oMotCancelEDWS)
                     moMotivoCancelEDWS = oMotCancelEDWS
+                Case Else
+                    Me.Close()
+                    Exit Sub
             End Select
 
             ' Set only after the service call returns, so a failed save leaves mbOK False and the

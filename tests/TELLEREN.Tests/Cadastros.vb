@@ -146,6 +146,19 @@ Public Class Cadastros
     End Sub
 
     <Fact>
+    Public Sub J12_MotivoCancelamento_DetalheOKNaoAnunciaAlteracao()
+        Dim g As Geral = Sessao(True)
+        Dim objED As New MotivoCancFiscalizacaoED With {.Descricao = "Detalhe " & Sufixo(), .NroIntMotCancFiscaliz = 1}
+        Using c As New Console2
+            ' As frmMotivoCancelamentoLista opens it without the edit permission: modeless, read-only.
+            Dim f As New frmMotivoCancelamentoFiscalizacao("D", objED)
+            OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+            Assert.DoesNotContain("com sucesso", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J12_MotivoCancelamento_InclusaoPedeAtualizacaoDaTabelaLocal()
         Dim g As Geral = Sessao(True)
         g.TrataBD.TabelasAtualizar.Clear()
