@@ -101,10 +101,14 @@ Public Class frmMotivosLibRetLista
                             aExcluir(sSeq).nroIntMotLiberacaoCrd = CInt(PrLista.Item("nroIntMotivo", PrLista.LinhaSelecionada(sSeq).Index))
                         Next
 
-                        gSubSetaDadosSessao(WS)
+                        Try
+                            gSubSetaDadosSessao(WS)
 
-                        'Chamar método de deletar
-                        WS.excluiLista(aExcluir)
+                            'Chamar método de deletar
+                            WS.excluiLista(aExcluir)
+                        Finally
+                            FechaCliente(WS)
+                        End Try
                     Case "R"
                         Dim aExcluir(-1) As TELLEREN.CrdMotivoRetencaoWS.crdMotivoRetencaoED
 
@@ -118,10 +122,14 @@ Public Class frmMotivosLibRetLista
                             aExcluir(sSeq).nroIntMotRetencaoCrd = CInt(PrLista.Item("nroIntMotivo", PrLista.LinhaSelecionada(sSeq).Index))
                         Next
 
-                        gSubSetaDadosSessao(WS)
+                        Try
+                            gSubSetaDadosSessao(WS)
 
-                        'Chamar método de deletar
-                        WS.excluiLista(aExcluir)
+                            'Chamar método de deletar
+                            WS.excluiLista(aExcluir)
+                        Finally
+                            FechaCliente(WS)
+                        End Try
                 End Select
                 ' The success message counts the selection before the refresh below clears the
                 ' list.
@@ -200,10 +208,15 @@ Public Class frmMotivosLibRetLista
                     oED = New TELLEREN.CrdMotivoRetencaoWS.crdMotivoRetencaoED
             End Select
 
-            'Seta dados da sessão
-            gSubSetaDadosSessao(oRN)
+            Dim oListaRet() As Object
+            Try
+                'Seta dados da sessão
+                gSubSetaDadosSessao(oRN)
 
-            Dim oListaRet() As Object = oRN.lista(oED, oListaED)
+                oListaRet = oRN.lista(oED, oListaED)
+            Finally
+                FechaCliente(oRN)
+            End Try
 
             ' A Nothing result leaves the cleared list empty. The buttons are still re-enabled
             ' from the new row count below.
