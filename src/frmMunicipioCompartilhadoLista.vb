@@ -48,6 +48,7 @@ Public Class frmMunicipioCompartilhadoLista
         Dim frmMunicipioCompartilhadoNovo As New TELLEREN.frmMunicipioCompartilhadoNovo
         ' The list is reloaded only on OK, so cancelling keeps the current rows.
         Dim result As DialogResult = frmMunicipioCompartilhadoNovo.ShowDialog(Modulo.goGeral.MDI)
+        frmMunicipioCompartilhadoNovo.Dispose()
         If result = DialogResult.OK Then
             AtualizaLista()
         End If
@@ -78,6 +79,7 @@ Public Class frmMunicipioCompartilhadoLista
                 ' Each row is a separate service call. If one fails, rows deleted before it stay
                 ' deleted and the list is not refreshed.
                 For i As Integer = 0 To PrLista.LinhasSelecionadas.Count - 1
+                    If PrLista.Item("Ano", PrLista.LinhasSelecionadas(i).Index) IsNot Nothing AndAlso Integer.Parse(PrLista.Item("Ano", PrLista.LinhasSelecionadas(i).Index)) < Date.Now.Year Then Continue For
                     municipioCompENTRADA.nroIntMunicipioCompart = CInt(PrLista.Item("nroIntMunicipio", PrLista.LinhasSelecionadas(i).Index))
                     municipioCompENTRADA.nroIntMunicipioCompartSpecified = True
                     proxy.exclui(municipioCompENTRADA)
@@ -88,6 +90,8 @@ Public Class frmMunicipioCompartilhadoLista
             End If
         Catch ex As Exception
             Modulo.goGeral.FunGen.TrataErro("Ocorreu um erro ao excluir os registros", ex)
+        Finally
+            FechaCliente(proxy)
         End Try
     End Sub
     Private Sub AtualizaLista()
@@ -131,9 +135,10 @@ Public Class frmMunicipioCompartilhadoLista
                 Next
 
                 PrLista.AddElemento(municipios, False)
-                ' This enables delete by permission alone. The year rule is applied only in the
-                ' constructor and in SelectionChanged.
+                ' This enables delete by permission, then the year rule of SelectionChanged is
+                ' applied to the current row.
                 PrLista.ItemMenu("btnExcluir").Enabled = Modulo.PossuiPerm("CAF", "MUN-COMPART", "E")
+                PrLista_SelectionChanged(PrLista, EventArgs.Empty)
             Else
                 If Not vemDaExclusao Then
                     Modulo.goGeral.FunGen.Aviso("Não foram encontrados resultados")
@@ -144,6 +149,8 @@ Public Class frmMunicipioCompartilhadoLista
             End If
         Catch ex As Exception
             Modulo.goGeral.FunGen.TrataErro("Ocorreu um erro ao buscar os municipios compartilhados", ex)
+        Finally
+            FechaCliente(proxy)
         End Try
     End Sub
 #End Region

@@ -241,6 +241,27 @@ Public Class Tabelas
     End Sub
 
     <Fact>
+    Public Sub J15_MunicipioCompartilhado_ExcluiPoupaAnoAnterior()
+        Dim g As Geral = Sessao(True)
+        Dim ws As New MunicipioCompartilhadoWS.MunicipioCompartilhadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("MunicipioCompartilhado"))
+        Dim oAnterior = ws.inclui(New MunicipioCompartilhadoWS.municipioCompartilhadoED With {.codMunicKgid32 = 8801, .codMunicKgid32Specified = True, .anoMunicCompartilhado = CShort(Date.Now.Year - 1), .anoMunicCompartilhadoSpecified = True})
+        Dim oAtual = ws.inclui(New MunicipioCompartilhadoWS.municipioCompartilhadoED With {.codMunicKgid32 = 8801, .codMunicKgid32Specified = True, .anoMunicCompartilhado = CShort(Date.Now.Year), .anoMunicCompartilhadoSpecified = True})
+        Dim f As Form = Abre(g, "mnuMunicipioCompartilhado")
+        Dim pr As prLista = CType(Ctl(f, "PrLista"), prLista)
+        Dim linha = Function(n As Integer) Enumerable.Range(0, pr.ContaItens).Single(Function(k) CInt(pr.ItemED(k).nroIntMunicipioCompart) = n)
+        ' Both rows are selected, this year's row the current one, so delete is enabled.
+        pr.SelecionarLinha(linha(oAtual.nroIntMunicipioCompart), linha(oAnterior.nroIntMunicipioCompart))
+        Using c As New Console2, d As New Dialogos()
+            Clica(pr, "btnExcluir")
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim todos = If(ws.lista(New MunicipioCompartilhadoWS.municipioCompartilhadoED, New MunicipioCompartilhadoWS.propriedadesLista), {})
+        Assert.DoesNotContain(todos, Function(m) m.nroIntMunicipioCompart = oAtual.nroIntMunicipioCompart)
+        Assert.Contains(todos, Function(m) m.nroIntMunicipioCompart = oAnterior.nroIntMunicipioCompart)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J16_Regiao_NovaComMunicipioSede()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuRegiao")
