@@ -3,11 +3,13 @@ Imports System.ServiceModel.Channels
 Public Class frmMunicipioCompartilhadoNovo
     Private mbMontandoCombo As Boolean = False
     Private resultOK As Boolean = False
+    Private mCorRegiao As System.Drawing.Color
     Public Sub New()
         MyBase.New()
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        mCorRegiao = lblRegiao.ForeColor
         Try
             'popula combo de ano
             cmbMunicipio.Enabled = False
@@ -59,6 +61,8 @@ Public Class frmMunicipioCompartilhadoNovo
             Me.Close()
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao incluir o município", ex)
+        Finally
+            FechaCliente(Servico)
         End Try
 
 
@@ -80,6 +84,8 @@ Public Class frmMunicipioCompartilhadoNovo
         Try
 
             lblRegiao.Text = String.Empty
+            lblRegiao.ForeColor = mCorRegiao
+            lblMunicipioSede.Text = String.Empty
             If (mbMontandoCombo) Then Exit Sub
             If (cmbMunicipio.SelectedItem IsNot Nothing) And (Not cmbMunicipio.Text.Equals("")) Then
 
@@ -110,6 +116,8 @@ Public Class frmMunicipioCompartilhadoNovo
 
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao buscar o município compartilhado", ex)
+        Finally
+            FechaCliente(Servico)
         End Try
     End Sub
 
@@ -147,7 +155,8 @@ Public Class frmMunicipioCompartilhadoNovo
             'Carregando as regiões X municipios
             anoLancRFA = Short.Parse(cmbAno.Text)
             lLista = Servico.listaMunicipiosNaoCompartilhadosPorAno(lEnt, anoLancRFA)
-            cmbMunicipio.Sorted = True
+            cmbMunicipio.Sorted = False
+            If lLista IsNot Nothing Then Array.Sort(lLista, Function(a, b) String.Compare(CStr(a.k32NomeMunic), CStr(b.k32NomeMunic)))
             cmbMunicipio.DataSource = lLista
             cmbMunicipio.DisplayMember = "k32NomeMunic"
             ' No municipality is preselected, so the user must pick one explicitly before OK
@@ -156,6 +165,8 @@ Public Class frmMunicipioCompartilhadoNovo
             cmbMunicipio.Enabled = True
         Catch ex As Exception
             Call PRD1LibNET.CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(Servico)
         End Try
         ' The flag is cleared outside the Try, so it is cleared even when loading fails, since the
         ' Catch swallows the error.
