@@ -25,7 +25,7 @@ Public Class frmObservacaoEncaminhamento
         Try
 
             sFuncao = sAcao
-            oObsEncaminhamentoED = oObsEncaminhamento
+            oObsEncaminhamentoED = New ObsEncaminhamentoWS.obsEncaminhamentoED
             CFunGen.ClonarObjeto(oObsEncaminhamentoED, oObsEncaminhamento)
 
             Select Case sFuncao
@@ -71,6 +71,8 @@ Public Class frmObservacaoEncaminhamento
             Return bIncluiuRegistro
 
         Catch ex As Exception
+
+            CFunGen.TrataErro(ex)
 
             ' Any failure is reported to the caller as "not saved".
             Return False
@@ -133,7 +135,7 @@ Public Class frmObservacaoEncaminhamento
                 goGeral.FunGen.Aviso("Campo Situação é obrigatório.", cboSituacao)
                 Return False
 
-            ElseIf txtDescricao.Text = String.Empty Then
+            ElseIf txtDescricao.Text.Trim = String.Empty Then
                 goGeral.FunGen.Aviso("Campo descrição é obrigatório.", txtDescricao)
                 Return False
 
