@@ -36,7 +36,18 @@ Public Class frmParametro
                         txtValor.Text = oParametroED.valor
                     End If
 
+                    Dim oValorOriginal = oParametroED.valor
+                    Dim bValorSpecifiedOriginal = oParametroED.valorSpecified
+                    Dim sDescricaoOriginal = oParametroED.descricao
+
                     goGeral.ShowForm(Me, True)
+
+                    ' Without a successful save the caller's object keeps its original values.
+                    If Not bIncluiuRegistro Then
+                        oParametroED.valor = oValorOriginal
+                        oParametroED.valorSpecified = bValorSpecifiedOriginal
+                        oParametroED.descricao = sDescricaoOriginal
+                    End If
             End Select
 
             ' The caller's reference is replaced only after a successful save.
@@ -47,6 +58,7 @@ Public Class frmParametro
             Return bIncluiuRegistro
 
         Catch ex As Exception
+            CFunGen.TrataErro(ex)
             Return False
         End Try
     End Function
@@ -103,7 +115,7 @@ Public Class frmParametro
                 End If
             End If
 
-            If txtDescricao.Text = String.Empty Then
+            If txtDescricao.Text.Trim = String.Empty Then
                 goGeral.FunGen.Aviso("Campo descrição é obrigatório.", txtDescricao)
                 Return False
             End If
