@@ -362,6 +362,9 @@ Public Class frmProfissionais
         Catch ex As Exception
             ' As in the local constructor, the cause is kept as InnerException.
             Throw New Exception("Ocorreu um erro ao popular a lista de profissionais", ex)
+        Finally
+            FechaCliente(fiscalizacaoBridge)
+            FechaCliente(credenciadoBridge)
         End Try
 
     End Sub
