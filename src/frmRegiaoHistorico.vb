@@ -24,12 +24,17 @@ Public Class frmRegiaoHistorico
 
             Dim wsRes As TELLEREN.RegiaoWS.RegiaoRNImplClient
             wsRes = New TELLEREN.RegiaoWS.RegiaoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Regiao"))
-            ' Session data is applied before the first service call.
-            CCafGen.gSubSetaDadosSessao(wsRes)
+            Dim reg_Matriz() As TELLEREN.RegiaoWS.regiaoED
+            Try
+                ' Session data is applied before the first service call.
+                CCafGen.gSubSetaDadosSessao(wsRes)
 
-            Dim reg As New TELLEREN.RegiaoWS.regiaoED
+                Dim reg As New TELLEREN.RegiaoWS.regiaoED
 
-            Dim reg_Matriz() As TELLEREN.RegiaoWS.regiaoED = wsRes.listaHistorico(reg)
+                reg_Matriz = wsRes.listaHistorico(reg)
+            Finally
+                FechaCliente(wsRes)
+            End Try
 
             ' When the service returns Nothing, the list stays empty.
             If reg_Matriz IsNot Nothing Then
