@@ -76,39 +76,43 @@ Public Class frmRegiaoLista
                 resp = MsgBox("Deseja excluir as regiões selecionadas?", MsgBoxStyle.YesNo)
                 If resp = DialogResult.Yes Then
                     Dim oExcServ As New RegiaoWS.RegiaoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Regiao"))
-                    CCafGen.gSubSetaDadosSessao(oExcServ)
-                    Dim ExcClass As New RegiaoWS.regiaoED
-                    Dim msg As String
-                    ' Always reads LinhasSelecionadas(0). This relies on RemoveRegistro below
-                    ' taking that row out of the selection, so each pass handles the next selected
-                    ' row.
-                    For i As Integer = 0 To PrLista.LinhasSelecionadas.Count - 1
-                        ExcClass = New RegiaoWS.regiaoED
-                        ExcClass.nroIntRegiao = PrLista.Item("nroInt", PrLista.LinhasSelecionadas(0).Index)
-                        ExcClass.nroIntRegiaoSpecified = True
-                        ExcClass.anoRegiao = PrLista.Item("Ano", PrLista.LinhasSelecionadas(0).Index)
-                        ExcClass.anoRegiaoSpecified = True
-                        If ExcClass.anoRegiao = DateTime.Now.Year + 1 Then
-                            existeAnoPosterior = True
-                        End If
-                        msg = oExcServ.validaExclusao(ExcClass)
-                        ' A non-empty message is a warning the user can override. Yes goes on to
-                        ' delete this row.
-                        If Not msg.Equals("") Then
-                            Dim resposta As Windows.Forms.DialogResult
-                            resposta = MsgBox("Código: " & PrLista.Item("Código", PrLista.LinhasSelecionadas(0).Index) & " - " & msg, MsgBoxStyle.YesNo)
-                            ' No stops the whole batch. Rows already deleted stay removed, and the
-                            ' success message and the refresh below are skipped.
-                            If resposta = DialogResult.No Then
-                                Exit Sub
+                    Try
+                        CCafGen.gSubSetaDadosSessao(oExcServ)
+                        Dim ExcClass As New RegiaoWS.regiaoED
+                        Dim msg As String
+                        ' Always reads LinhasSelecionadas(0). This relies on RemoveRegistro below
+                        ' taking that row out of the selection, so each pass handles the next selected
+                        ' row.
+                        For i As Integer = 0 To PrLista.LinhasSelecionadas.Count - 1
+                            ExcClass = New RegiaoWS.regiaoED
+                            ExcClass.nroIntRegiao = PrLista.Item("nroInt", PrLista.LinhasSelecionadas(0).Index)
+                            ExcClass.nroIntRegiaoSpecified = True
+                            ExcClass.anoRegiao = PrLista.Item("Ano", PrLista.LinhasSelecionadas(0).Index)
+                            ExcClass.anoRegiaoSpecified = True
+                            If ExcClass.anoRegiao = DateTime.Now.Year + 1 Then
+                                existeAnoPosterior = True
                             End If
-                        End If
-                        ' The server delete runs before the row leaves the grid. If it throws, the
-                        ' row stays listed and the remaining rows are not processed.
-                        oExcServ.exclui(ExcClass)
-                        PrLista.RemoveRegistro(PrLista.LinhasSelecionadas(0).Index)
-                    Next
-                    MsgBox("Regiões excluídas com sucesso!")
+                            msg = oExcServ.validaExclusao(ExcClass)
+                            ' A non-empty message is a warning the user can override. Yes goes on to
+                            ' delete this row.
+                            If Not msg.Equals("") Then
+                                Dim resposta As Windows.Forms.DialogResult
+                                resposta = MsgBox("Código: " & PrLista.Item("Código", PrLista.LinhasSelecionadas(0).Index) & " - " & msg, MsgBoxStyle.YesNo)
+                                ' No stops the whole batch. Rows already deleted stay removed, and the
+                                ' success message and the refresh below are skipped.
+                                If resposta = DialogResult.No Then
+                                    Exit Sub
+                                End If
+                            End If
+                            ' The server delete runs before the row leaves the grid. If it throws, the
+                            ' row stays listed and the remaining rows are not processed.
+                            oExcServ.exclui(ExcClass)
+                            PrLista.RemoveRegistro(PrLista.LinhasSelecionadas(0).Index)
+                        Next
+                        MsgBox("Regiões excluídas com sucesso!")
+                    Finally
+                        FechaCliente(oExcServ)
+                    End Try
                 End If
                 ' Deleting a next-year row forces a full reload so m_temAnoPosterior is
                 ' recomputed. Otherwise only the button states are refreshed. This also runs when
@@ -176,32 +180,36 @@ Public Class frmRegiaoLista
             m_temAnoPosterior = False
             PrLista.LimpaLista()
             Dim rn As New RegiaoWS.RegiaoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Regiao"))
-            CCafGen.gSubSetaDadosSessao(rn)
-            Dim ed As New RegiaoWS.regiaoED
-            Dim propLista As New RegiaoWS.propriedadesLista
-            Dim eds() As RegiaoWS.regiaoED = rn.listarRegiaoAnoAtualeAnoPosterior(ed, propLista)
+            Try
+                CCafGen.gSubSetaDadosSessao(rn)
+                Dim ed As New RegiaoWS.regiaoED
+                Dim propLista As New RegiaoWS.propriedadesLista
+                Dim eds() As RegiaoWS.regiaoED = rn.listarRegiaoAnoAtualeAnoPosterior(ed, propLista)
 
-            If Not eds Is Nothing Then
-                ' The upper bound is Length - 1, so the array has exactly one slot per returned
-                ' row. An empty result gives an empty array.
-                Dim feds(eds.Length - 1) As Regiao
-                Dim i As Integer = 0
-                For Each ed In eds
-                    Dim feditaveis As New Regiao
-                    feditaveis.anoRegiao = ed.anoRegiao
-                    feditaveis.codRegiao = ed.codRegiao
-                    feditaveis.descricao = ed.descricao
-                    feditaveis.Município_Sede = CCafGen.goEndereco.DescrMunicCEP(ed.codMunicSede).NomeMunicipio
-                    feditaveis.nroIntRegiao = ed.nroIntRegiao
-                    feds(i) = feditaveis
-                    ' A row whose year equals the current year plus one sets the flag.
-                    If ed.anoRegiao = DateTime.Now.Year + 1 Then
-                        m_temAnoPosterior = True
-                    End If
-                    i += 1
-                Next
-                PrLista.AddElemento(feds, False)
-            End If
+                If Not eds Is Nothing Then
+                    ' The upper bound is Length - 1, so the array has exactly one slot per returned
+                    ' row. An empty result gives an empty array.
+                    Dim feds(eds.Length - 1) As Regiao
+                    Dim i As Integer = 0
+                    For Each ed In eds
+                        Dim feditaveis As New Regiao
+                        feditaveis.anoRegiao = ed.anoRegiao
+                        feditaveis.codRegiao = ed.codRegiao
+                        feditaveis.descricao = ed.descricao
+                        feditaveis.Município_Sede = CCafGen.goEndereco.DescrMunicCEP(ed.codMunicSede).NomeMunicipio
+                        feditaveis.nroIntRegiao = ed.nroIntRegiao
+                        feds(i) = feditaveis
+                        ' A row whose year equals the current year plus one sets the flag.
+                        If ed.anoRegiao = DateTime.Now.Year + 1 Then
+                            m_temAnoPosterior = True
+                        End If
+                        i += 1
+                    Next
+                    PrLista.AddElemento(feds, False)
+                End If
+            Finally
+                FechaCliente(rn)
+            End Try
             Call HabilitarBotoes()
         Catch ex As Exception
             CFunGen.TrataErro(ex)
