@@ -29,7 +29,11 @@ Public Class frmRegiaoNova
             Dim regiaoED = New RegiaoWS.regiaoED()
             regiaoED.nroIntRegiao = nroIntRegiao
             regiaoED.nroIntRegiaoSpecified = True
-            regiaoED = wsRn.consulta(regiaoED)
+            Try
+                regiaoED = wsRn.consulta(regiaoED)
+            Finally
+                FechaCliente(wsRn)
+            End Try
             If Not regiaoED Is Nothing Then
                 m_nroIntRegiao = nroIntRegiao
                 m_funcao = funcao
@@ -107,6 +111,9 @@ Public Class frmRegiaoNova
             ' The count is fixed before the loop. Each pass takes SelectedRows(0), because the row
             ' just moved is removed from the grid and so leaves the selection.
             For i = 0 To dgvMunicipios.SelectedRows.Count - 1
+                Dim iCod As Integer = CInt(dgvMunicipios.Item("nroIntMunicipio", dgvMunicipios.SelectedRows(0).Index).Value)
+                ' A municipality moved back is no longer sent as disassociated on OK.
+                If Not listaDesassociados Is Nothing Then listaDesassociados.RemoveAll(Function(m) m.codMunicKgid32 = iCod)
                 cont = dgvMunicipiosAssociados.Rows.Add(New Object() {dgvMunicipios.Item("nomeMunicipio", dgvMunicipios.SelectedRows(0).Index).Value, dgvMunicipios.Item("nroIntMunicipio", dgvMunicipios.SelectedRows(0).Index).Value})
                 dgvMunicipios.Rows.RemoveAt(dgvMunicipios.SelectedRows.Item(0).Index)
                 ' Only the most recently moved row stays selected in the associated grid.
@@ -128,6 +135,8 @@ Public Class frmRegiaoNova
             ' The first row is taken until the grid is empty, because each removal shifts the
             ' remaining rows up.
             While Not dgvMunicipios.Rows.Count.Equals(0)
+                Dim iCod As Integer = CInt(dgvMunicipios.Item("nroIntMunicipio", 0).Value)
+                If Not listaDesassociados Is Nothing Then listaDesassociados.RemoveAll(Function(m) m.codMunicKgid32 = iCod)
                 cont = dgvMunicipiosAssociados.Rows.Add(New Object() {dgvMunicipios.Item("nomeMunicipio", 0).Value, dgvMunicipios.Item("nroIntMunicipio", 0).Value})
                 dgvMunicipios.Rows.RemoveAt(0)
                 dgvMunicipiosAssociados.ClearSelection()
@@ -146,9 +155,9 @@ Public Class frmRegiaoNova
             Dim i As Integer
             Dim deleta_pressed As Boolean = False
             Dim valida As municipioRegiaoEquipeED = Nothing
-            ' The list is replaced on each click, so it holds only the municipalities validated in
-            ' this click. OK sends it as municipiosDesassociados.
-            listaDesassociados = New List(Of municipioRegiaoEquipeED)
+            ' The list is created on the first click and kept across later clicks, so it holds the
+            ' municipalities validated in every click. OK sends it as municipiosDesassociados.
+            If listaDesassociados Is Nothing Then listaDesassociados = New List(Of municipioRegiaoEquipeED)
             For i = 0 To dgvMunicipiosAssociados.SelectedRows.Count - 1
 
                 ' Only an existing region is checked by the service. For a new region nothing is
@@ -173,7 +182,11 @@ Public Class frmRegiaoNova
                     regiao.nroIntRegiaoSpecified = True
                     regiao.anoRegiao = CInt(cmbAno.Text)
                     regiao.anoRegiaoSpecified = True
-                    valida = ws.validaDesassociacao(valida, regiao)
+                    Try
+                        valida = ws.validaDesassociacao(valida, regiao)
+                    Finally
+                        FechaCliente(ws)
+                    End Try
                     ' Open or ongoing inspections block the removal and end the click. Rows
                     ' already moved in this click stay moved.
                     If valida.municipioFiscalizacaoAberta Then
@@ -216,7 +229,9 @@ Public Class frmRegiaoNova
             Next
             dgvMunicipiosAssociados.ClearSelection()
             ' cont is the index of the last row moved back, which is the one left selected.
-            dgvMunicipios.Rows(cont).Selected = True
+            If dgvMunicipios.Rows.Count > cont Then
+                dgvMunicipios.Rows(cont).Selected = True
+            End If
             OrdenaListas()
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao mover os municípios selecionados.", ex)
@@ -230,7 +245,7 @@ Public Class frmRegiaoNova
             Dim deleta_pressed As Boolean = False
             cont2 = 0
             i = 0
-            listaDesassociados = New List(Of municipioRegiaoEquipeED)
+            If listaDesassociados Is Nothing Then listaDesassociados = New List(Of municipioRegiaoEquipeED)
             ' The loop bound is fixed at the starting row count, so there is one pass per
             ' associated row.
             For i = 0 To dgvMunicipiosAssociados.Rows.Count - 1
@@ -257,7 +272,11 @@ Public Class frmRegiaoNova
                     regiao.nroIntRegiaoSpecified = True
                     regiao.anoRegiao = CInt(cmbAno.Text)
                     regiao.anoRegiaoSpecified = True
-                    municipioRegiaoEDWS = ws.validaDesassociacao(municipioRegiaoEDWS, regiao)
+                    Try
+                        municipioRegiaoEDWS = ws.validaDesassociacao(municipioRegiaoEDWS, regiao)
+                    Finally
+                        FechaCliente(ws)
+                    End Try
 
                     If municipioRegiaoEDWS.municipioFiscalizacaoAberta Then
                         goGeral.FunGen.Aviso("Município não pode ser desassociado pois possui fiscalizações abertas ou em andamento")
@@ -266,7 +285,7 @@ Public Class frmRegiaoNova
                         Dim perguntou As DialogResult
                         If Not deleta_pressed Then
                             perguntou = MsgBox("Município associado a uma ou mais equipes. Deseja desassociar?", MsgBoxStyle.YesNo)
-                            deleta_pressed = True
+                            deleta_pressed = (perguntou = DialogResult.Yes)
                         Else
                             perguntou = DialogResult.Yes
                         End If
@@ -278,6 +297,7 @@ Public Class frmRegiaoNova
                             dgvMunicipiosAssociados.Rows.RemoveAt(cont)
                         Else
                             cont = cont + 1
+                            Continue For
                         End If
                     Else
                         cont2 = dgvMunicipios.Rows.Add( _
@@ -299,7 +319,9 @@ Public Class frmRegiaoNova
             Next
             dgvMunicipios.ClearSelection()
             ' cont2 is the index of the last row moved back, which is the one left selected.
-            dgvMunicipios.Rows(cont2).Selected = True
+            If dgvMunicipios.Rows.Count > cont2 Then
+                dgvMunicipios.Rows(cont2).Selected = True
+            End If
             OrdenaListas()
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao mover os municípios selecionados.", ex)
@@ -404,8 +426,9 @@ Public Class frmRegiaoNova
     End Function
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim wsRn As RegiaoWS.RegiaoRNImplClient = Nothing
         Try
-            Dim wsRn = New RegiaoWS.RegiaoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Regiao"))
+            wsRn = New RegiaoWS.RegiaoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("Regiao"))
             CCafGen.gSubSetaDadosSessao(wsRn)
             Dim regiaoED = New RegiaoWS.regiaoED()
             If ValidaCampos() Then
@@ -496,9 +519,9 @@ Public Class frmRegiaoNova
                     Else
                         goGeral.FunGen.Aviso(mensagem)
                         ' Any other message is only shown. The dialog closes with OK only when
-                        ' that text is found after the first character, because the test is
-                        ' IndexOf > 0.
-                        If mensagem.IndexOf("Municípios alterados com sucesso") > 0 Then
+                        ' that text is found anywhere in the message, because the test is
+                        ' IndexOf >= 0.
+                        If mensagem.IndexOf("Municípios alterados com sucesso") >= 0 Then
                             Me.DialogResult = DialogResult.OK
                             Me.Close()
                         End If
@@ -520,6 +543,8 @@ Public Class frmRegiaoNova
             End If
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(wsRn)
         End Try
     End Sub
 
@@ -541,7 +566,11 @@ Public Class frmRegiaoNova
             ' Refresh paints the notice before the blocking service call on the UI thread.
             Me.lblAvisoCarregando.Visible = True
             Me.lblAvisoCarregando.Refresh()
-            municipios = ws.listarMunicipiosDisponiveis(regiao, lista)
+            Try
+                municipios = ws.listarMunicipiosDisponiveis(regiao, lista)
+            Finally
+                FechaCliente(ws)
+            End Try
             ' A new year discards every association made so far and the chosen seat.
             dgvMunicipios.Rows.Clear()
             dgvMunicipiosAssociados.Rows.Clear()

@@ -295,6 +295,45 @@ Public Class Tabelas
     End Sub
 
     <Fact>
+    Public Sub J16_Regiao_DesassociaEmDoisCliques()
+        Dim g As Geral = Sessao(True)
+        Dim iCodigo As Integer = 100 + CInt(Sufixo()) Mod 800
+        ' A next-year region (seat 8803) whose 8804 and 8801 belong to a team of the region.
+        Dim ws As New RegiaoWS.RegiaoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Regiao"))
+        Dim oReg = ws.inclui(New RegiaoWS.regiaoED With {.anoRegiao = Date.Now.Year + 1, .anoRegiaoSpecified = True, .codRegiao = iCodigo, .codRegiaoSpecified = True,
+            .descricao = "REGIAO " & iCodigo, .codMunicSede = 8803, .codMunicSedeSpecified = True,
+            .regiaoMunicipioList = {8803, 8804, 8801}.Select(Function(m) New RegiaoWS.regiaoMunicipioED With {.codMunicKgid32 = m, .codMunicKgid32Specified = True}).ToArray})
+        Dim iEquipe As Integer = CInt(Soap("Equipe", "inclui", "<arg0><descricao>EQUIPE REGIAO " & iCodigo & "</descricao><tpSituacao>1</tpSituacao></arg0>").Descendants("nroIntEquipe").First)
+        Dim iRegEq As Integer = CInt(Soap("RegiaoEquipe", "inclui", "<arg0><nroIntEquipe>" & iEquipe & "</nroIntEquipe><nroIntRegiao>" & oReg.nroIntRegiao & "</nroIntRegiao></arg0>").Descendants("nroIntRegiaoEquipe").First)
+        For Each m In {8804, 8801}
+            Soap("MunicipioRegiaoEquipe", "inclui", "<arg0><nroIntRegiaoEquipe>" & iRegEq & "</nroIntRegiaoEquipe><codMunicKgid32>" & m & "</codMunicKgid32></arg0>")
+        Next
+        Dim f As Form = Abre(g, "mnuRegiao")
+        Dim pr As prLista = CType(Ctl(f, "PrLista"), prLista)
+        pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Single(Function(n) CInt(pr.ItemED(n).nroIntRegiao) = oReg.nroIntRegiao))
+        Using c As New Console2, d As New Dialogos(
+                Sub(dlg)
+                    Dim dgv As DataGridView = CType(Ctl(dlg, "dgvMunicipiosAssociados"), DataGridView)
+                    ' Each municipality is removed by its own click (the team warning answered Yes;
+                    ' 8801 may stay for an open inspection of other tests).
+                    For Each m In {8804, 8801}
+                        dgv.ClearSelection()
+                        dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells("nroIntMunicipioAssociado").Value) = m).Selected = True
+                        Clica(Ctl(dlg, "Button3"))
+                    Next
+                    OK(Botoes(dlg))
+                End Sub)
+            Clica(pr, "btnEditar")
+            Assert.Contains("Registro alterado com sucesso!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim wsRE As New RegiaoEquipeWS.RegiaoEquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("RegiaoEquipe"))
+        Dim oRE = wsRE.consultaPorRegiaoEquipe(New RegiaoEquipeWS.regiaoEquipeED With {.nroIntEquipe = iEquipe, .nroIntEquipeSpecified = True, .nroIntRegiao = oReg.nroIntRegiao, .nroIntRegiaoSpecified = True})
+        Assert.DoesNotContain(If(oRE.municipioRegiaoEquipeList, {}), Function(m) m.codMunicKgid32 = 8804)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J17_Parametro_EditaValor()
         Dim g As Geral = Sessao(True)
         Dim ws As New ParametroWS.ParametroRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Parametro"))
