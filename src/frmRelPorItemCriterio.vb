@@ -44,10 +44,11 @@ Public Class frmRelPorItemCriterio
 
     Private Sub btnLocalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocalizar.Click
         Dim strMensagemErro As String = ""
+        Dim proxy As FiscalizacaoWS.FiscalizacaoRNImplClient = Nothing
         Try
             strMensagemErro = "Erro ao localizar as informações."
 
-            Dim proxy As New FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind(), GetEndpointAddress("Fiscalizacao"))
+            proxy = New FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind(), GetEndpointAddress("Fiscalizacao"))
             gSubSetaDadosSessao(proxy)
 
             Dim fisc As New FiscalizacaoWS.fiscalizacaoED
@@ -229,16 +230,19 @@ Public Class frmRelPorItemCriterio
 
         Catch ex As Exception
             goGeral.FunGen.TrataErro(strMensagemErro, ex)
+        Finally
+            FechaCliente(proxy)
         End Try
     End Sub
 
     Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
+        Dim proxy As RelatorioWS.RelatorioRNImplClient = Nothing
         Try
             If ValidaCampos() Then
 
                 Dim relat As New CrystalDecisions.CrystalReports.Engine.ReportDocument
 
-                Dim proxy As New RelatorioWS.RelatorioRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Relatorio"))
+                proxy = New RelatorioWS.RelatorioRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Relatorio"))
                 CCafGen.gSubSetaDadosSessao(proxy)
 
                 Dim relatorio As New RelatorioWS.relatorioED
@@ -357,6 +361,8 @@ Public Class frmRelPorItemCriterio
             End If
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(proxy)
         End Try
 
     End Sub
