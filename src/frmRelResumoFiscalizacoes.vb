@@ -21,6 +21,7 @@ Public Class frmRelResumoFiscalizacoes
         ' Chamada necessária ao designer.
         InitializeComponent()
 
+        Dim oRegiaoCli As RegiaoWS.RegiaoRNImplClient = Nothing
 
         Try
             miTPRel = iTPRelatorio
@@ -48,7 +49,7 @@ Public Class frmRelResumoFiscalizacoes
                     cmbRegional.Visible = True
 
                     'Recupera região
-                    Dim oRegiaoCli As New RegiaoWS.RegiaoRNImplClient(GetBind(), GetEndpointAddress("Regiao"))
+                    oRegiaoCli = New RegiaoWS.RegiaoRNImplClient(GetBind(), GetEndpointAddress("Regiao"))
                     ' Session data is set on each service client before its first call, both here
                     ' and in btnImprimir_Click.
                     gSubSetaDadosSessao(oRegiaoCli)
@@ -87,6 +88,8 @@ Public Class frmRelResumoFiscalizacoes
         Catch ex As Exception
             ' Wraps the failure with the method name so the caller sees where construction failed.
             Throw New Exception("frmRelResumoFiscalizacoes.New", ex)
+        Finally
+            FechaCliente(oRegiaoCli)
         End Try
 
     End Sub
@@ -106,13 +109,15 @@ Public Class frmRelResumoFiscalizacoes
     ''' </summary>
     Private Sub btnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
 
+        Dim oRelCli As PRCAFLIB.RelatorioWS.RelatorioRNImplClient = Nothing
+
         Try
 
             If ValidaCampos() Then
 
                 Dim objRel As New CrystalDecisions.CrystalReports.Engine.ReportDocument
 
-                Dim oRelCli As New PRCAFLIB.RelatorioWS.RelatorioRNImplClient(GetBind(), GetEndpointAddress("Relatorio"))
+                oRelCli = New PRCAFLIB.RelatorioWS.RelatorioRNImplClient(GetBind(), GetEndpointAddress("Relatorio"))
                 gSubSetaDadosSessao(oRelCli)
 
                 Dim oED As New PRCAFLIB.RelatorioWS.relatorioED
@@ -344,6 +349,8 @@ Public Class frmRelResumoFiscalizacoes
         Catch ex As Exception
             ' Errors are reported to the user here and not rethrown, so the dialog stays open.
             goGeral.FunGen.TrataErro("Ocorreu um erro durante a geração do relatório.", ex)
+        Finally
+            FechaCliente(oRelCli)
         End Try
 
     End Sub
