@@ -26,6 +26,7 @@ Public Class frmRelatorioProcesso
       If Me.ValidaCampos Then
         Dim cRELAT As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim cProxy As New PRCAFLIB.RelatorioWS.RelatorioRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Relatorio"))
+        Try
         PRCAFLIB.CCafGen.gSubSetaDadosSessao(cProxy)
         Dim infor As PRCAFLIB.RelatorioWS.relatorioED = New PRCAFLIB.RelatorioWS.relatorioED
         infor.dtEncerramentoInicial = Me.txtPeriodoInicial.TextMask
@@ -83,6 +84,9 @@ Public Class frmRelatorioProcesso
         ' The viewer opens without blocking, so this dialog stays open for another period.
         frmVisuRel.Show()
 
+        Finally
+          FechaCliente(cProxy)
+        End Try
       End If
 
     Catch ex As Exception
