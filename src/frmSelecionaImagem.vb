@@ -67,6 +67,7 @@ Public Class frmSelecionaImagem
                     ' the duplicate check of the local branch are not applied here.
                     If Logado() Then
                         Dim oFiscOnlineRN As New FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(GetBind(), GetEndpointAddress("FiscalizacaoOnline"))
+                        Try
                         gSubSetaDadosSessao(oFiscOnlineRN)
                         Dim oMidiaED_WS As New FiscalizacaoOnlineWS.midiaED()
                         oMidiaED_WS.nroIntAvaliacao = moNroIntAvaliacao
@@ -102,6 +103,9 @@ Public Class frmSelecionaImagem
 
                             End If
                         End If
+                        Finally
+                            FechaCliente(oFiscOnlineRN)
+                        End Try
 
                     Else
                         oMidiaED.NroIntMidia = oMidiaRN.ObtemProxNroInt()
@@ -126,7 +130,7 @@ Public Class frmSelecionaImagem
                         If tamanhoTotal + infoFotoG.Length > 43515904 Then
                             goGeral.FunGen.Aviso("Inclusão não permitida, excedeu o limite de 41,5 mb. Já existem " & tamanhoTotal / 1024 / 1024 & _
                                                         " mb armazenados. Tamanho da mídia:" & infoFotoG.Length / 1024 / 1024 & " mb", Nothing)
-                            File.Delete(infoFotoG.FullName)
+                            If Not infoFotoG Is foto Then File.Delete(infoFotoG.FullName)
                             Exit Sub
                         Else
                             oMidiaED.TamanhoMidia = infoFotoG.Length
@@ -195,13 +199,14 @@ Public Class frmSelecionaImagem
     End Function
 
     Private Sub AtualizarLista()
+        Dim oMidiaRNWS As PRCAFLIB.MidiaWS.MidiaRNImplClient = Nothing
         Try
             dgvMidia.Rows.Clear()
 
             Dim oMidiaRN As New MidiaRN
             Dim olstMidiaED As New List(Of MidiaED)
             Dim oTipoMidiaRN As New PRCAFLIB.GddTipoMidiaRN
-            Dim oMidiaRNWS As New PRCAFLIB.MidiaWS.MidiaRNImplClient(GetBind(), GetEndpointAddress("Midia"))
+            oMidiaRNWS = New PRCAFLIB.MidiaWS.MidiaRNImplClient(GetBind(), GetEndpointAddress("Midia"))
 
             If Logado() Then
                 gSubSetaDadosSessao(oMidiaRNWS)
@@ -290,6 +295,8 @@ Public Class frmSelecionaImagem
             mnuExcluir.Enabled = btnExcluir.Enabled
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao abrir a tela de seleção de imagem.", ex)
+        Finally
+            FechaCliente(oMidiaRNWS)
         End Try
     End Sub
 
@@ -398,7 +405,7 @@ Public Class frmSelecionaImagem
                 ' Moving the current cell to the read-only "tipo" column ends any pending edit of
                 ' a "relatorio" check box, so a tick made just before closing is committed before
                 ' AtualizaIndRelatorio compares it with the loaded value.
-                dgvMidia.CurrentCell = dgvMidia.SelectedRows(0).Cells("tipo")
+                dgvMidia.CurrentCell = dgvMidia.Rows(If(dgvMidia.SelectedRows.Count > 0, dgvMidia.SelectedRows(0).Index, 0)).Cells("tipo")
             End If
             AtualizaIndRelatorio()
         Catch ex As Exception
@@ -477,7 +484,7 @@ Public Class frmSelecionaImagem
                 oMidiaED = oMidiaRN.consulta(oMidiaED)
                 ' A result without avaliacaoED is treated as not found in the online base.
                 If Not oMidiaED.avaliacaoED Is Nothing Then
-                    bArq = System.Convert.FromBase64String(oMidiaED.blobMidiaW)
+                    If Not oMidiaED.blobMidiaW Is Nothing Then bArq = System.Convert.FromBase64String(oMidiaED.blobMidiaW)
                     If oMidiaED.codGddTipoMidia = 1 Then
                         Dim memStream As New System.IO.MemoryStream(bArq)
                         Dim imageObj As System.Drawing.Image = System.Drawing.Image.FromStream(memStream)

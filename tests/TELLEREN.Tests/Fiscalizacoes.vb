@@ -569,6 +569,28 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J04_Fotos_FechaSemLinhaSelecionadaGravaAMarcaDoRelatorio()
+        Dim g As Geral = Sessao(True)
+        Dim oFisc = NovaFiscalizacao()
+        Dim iAval As Integer = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})(0).nroIntAvaliacao
+        ServicoOnline().incluiMidiaCoordenador(New FiscalizacaoOnlineWS.midiaED With {.nroIntAvaliacao = iAval, .nroIntAvaliacaoSpecified = True,
+            .nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True, .codGddTipoMidia = 1, .codGddTipoMidiaSpecified = True,
+            .caminhoArquivo = "C:\fotos\", .nomeArquivo = "foto.jpg", .indRelatorio = "S"})
+        ' The photo's report tick taken off, no row selected, then the form closed: the change is saved.
+        Using c As New Console2
+            Dim frm As New frmSelecionaImagem(iAval, CriterioCRVA, oFisc.nroIntFiscalizacao, True)
+            frm.Show()
+            Dim dgv As DataGridView = CType(Ctl(frm, "dgvMidia"), DataGridView)
+            dgv.ClearSelection()
+            dgv.Item("relatorio", 0).Value = False
+            frm.Close()
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim wsMidia As New PRCAFLIB.MidiaWS.MidiaRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Midia"))
+        Assert.Equal("N", Assert.Single(wsMidia.lista(New PRCAFLIB.MidiaWS.midiaED With {.nroIntAvaliacao = iAval, .nroIntAvaliacaoSpecified = True}, New PRCAFLIB.MidiaWS.propriedadesLista)).indRelatorio)
+    End Sub
+
+    <Fact>
     Public Sub J03_AbreNaoProgramadaComExpedienteTipo2_UmaFiscalizacao()
         Dim sExp As String = "2026/" & Sufixo()
         NovoExpediente(sExp, 2)
