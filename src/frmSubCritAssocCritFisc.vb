@@ -39,8 +39,9 @@ Public Class frmSubCritAssocCritFisc
     End Sub
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim ws As SubCriterioFiscWS.SubCriterioFiscRNImplClient = Nothing
         Try
-            Dim ws As New SubCriterioFiscWS.SubCriterioFiscRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("SubCriterioFisc"))
+            ws = New SubCriterioFiscWS.SubCriterioFiscRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("SubCriterioFisc"))
             CCafGen.gSubSetaDadosSessao(ws)
 
             Dim ed As New SubCriterioFiscWS.subCriterioFiscED
@@ -128,13 +129,16 @@ Public Class frmSubCritAssocCritFisc
             Me.Close()
         Catch ex As Exception
             Call CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(ws)
         End Try
     End Sub
 
     Private Function PopulaListaSubCriterios(ByVal tpProcesso As Integer, ByVal nroIntCriterio As Integer, ByVal tpAssociacao As Integer) As Integer
+        Dim ws As SubCriterioFiscWS.SubCriterioFiscRNImplClient = Nothing
         Try
 
-            Dim ws As New SubCriterioFiscWS.SubCriterioFiscRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("SubCriterioFisc"))
+            ws = New SubCriterioFiscWS.SubCriterioFiscRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("SubCriterioFisc"))
             CCafGen.gSubSetaDadosSessao(ws)
 
             Dim ed As New SubCriterioFiscWS.subCriterioFiscED
@@ -173,12 +177,15 @@ Public Class frmSubCritAssocCritFisc
         Catch ex As Exception
             ' Errors go up to CarregaForm, which reports them and does not show the dialog.
             Throw ex
+        Finally
+            FechaCliente(ws)
         End Try
     End Function
 
     Private Sub PopulaComboCriterioFixo(ByVal tpCredenKgid213 As Integer, ByVal nroIntCritFixo As Integer)
+        Dim ws As CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient = Nothing
         Try
-            Dim ws As New CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("CriterioFiscalizacaoCredenciado"))
+            ws = New CriterioFiscalizacaoCredenciadoWS.CriterioFiscalizacaoCredenciadoRNImplClient(CCafGen.GetBind, CCafGen.GetEndpointAddress("CriterioFiscalizacaoCredenciado"))
             CCafGen.gSubSetaDadosSessao(ws)
 
             Dim propLista As New CriterioFiscalizacaoCredenciadoWS.propriedadesLista
@@ -204,6 +211,8 @@ Public Class frmSubCritAssocCritFisc
 
         Catch ex As Exception
             Throw ex
+        Finally
+            FechaCliente(ws)
         End Try
     End Sub
 
