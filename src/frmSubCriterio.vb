@@ -82,7 +82,7 @@ Public Class frmSubCriterio
 
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
 
-        Dim lSubCriterioClient As SubCriterioFiscWS.SubCriterioFiscRNImplClient
+        Dim lSubCriterioClient As SubCriterioFiscWS.SubCriterioFiscRNImplClient = Nothing
         Try
             'Preenche a conexão a ser utilizada pelo DAF
             lSubCriterioClient = New SubCriterioFiscWS.SubCriterioFiscRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("SubCriterioFisc"))
@@ -116,6 +116,8 @@ Public Class frmSubCriterio
             End If
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(lSubCriterioClient)
         End Try
 
     End Sub
