@@ -11,9 +11,10 @@ Public Class frmSubCriterioLista
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
 
+        Dim sc As SubCriterioFiscWS.SubCriterioFiscRNImplClient = Nothing
         Try
 
-            Dim sc As New SubCriterioFiscWS.SubCriterioFiscRNImplClient( _
+            sc = New SubCriterioFiscWS.SubCriterioFiscRNImplClient( _
                                     CCafGen.GetBind, CCafGen.GetEndpointAddress("SubCriterioFisc"))
             Dim oED As New SubCriterioFiscWS.subCriterioFiscED
             Dim oPropList As New SubCriterioFiscWS.propriedadesLista
@@ -41,6 +42,8 @@ Public Class frmSubCriterioLista
 
         Catch ex As Exception
             CFunGen.TrataErro(ex)
+        Finally
+            FechaCliente(sc)
         End Try
 
     End Sub
@@ -139,23 +142,32 @@ Public Class frmSubCriterioLista
 
                 Dim sc As New SubCriterioFiscWS.SubCriterioFiscRNImplClient( _
                      CCafGen.GetBind, CCafGen.GetEndpointAddress("SubCriterioFisc"))
-                CCafGen.gSubSetaDadosSessao(sc)
+                Dim lIndices As New List(Of Integer)
+                Try
+                    CCafGen.gSubSetaDadosSessao(sc)
 
-                Dim lSubCriteriosED As New List(Of SubCriterioFiscWS.subCriterioFiscED)
+                    Dim lSubCriteriosED As New List(Of SubCriterioFiscWS.subCriterioFiscED)
 
-                ' Monta a List com os subcritérios a serem excluidos
-                For i As Integer = 0 To Me.prListaSubCrit.LinhasSelecionadas.Count - 1
-                    ' Every selected row goes into the list by its grid index, so all of them are
-                    ' sent in one call.
-                    lSubCriteriosED.Add(CType(Me.prListaSubCrit.ItemED(Me.prListaSubCrit.LinhasSelecionadas(i).Index), SubCriterioFiscWS.subCriterioFiscED))
-                Next
-                ' Executa a exclusão
-                sc.excluiLista(lSubCriteriosED.ToArray)
+                    ' Monta a List com os subcritérios a serem excluidos
+                    For i As Integer = 0 To Me.prListaSubCrit.LinhasSelecionadas.Count - 1
+                        ' Every selected row goes into the list by its grid index, so all of them are
+                        ' sent in one call.
+                        lSubCriteriosED.Add(CType(Me.prListaSubCrit.ItemED(Me.prListaSubCrit.LinhasSelecionadas(i).Index), SubCriterioFiscWS.subCriterioFiscED))
+                        lIndices.Add(Me.prListaSubCrit.LinhasSelecionadas(i).Index)
+                    Next
+                    ' Executa a exclusão
+                    sc.excluiLista(lSubCriteriosED.ToArray)
+                Finally
+                    FechaCliente(sc)
+                End Try
 
                 ' The message and the grid update are reached only when excluiLista does not
                 ' throw.
                 Modulo.goGeral.FunGen.Aviso("Registro(s) excluído(s) com sucesso.", Nothing)
-                Me.prListaSubCrit.RemoveRegistro(Me.prListaSubCrit.LinhaSelecionada)
+                lIndices.Sort()
+                For j As Integer = lIndices.Count - 1 To 0 Step -1
+                    Me.prListaSubCrit.RemoveRegistro(lIndices(j))
+                Next
 
                 ' Habilita/Desabilita os botões conforme status
                 prListaSubCrit_HabilitaItensMenuLista()

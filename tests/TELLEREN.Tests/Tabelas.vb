@@ -152,6 +152,26 @@ Public Class Tabelas
     End Sub
 
     <Fact>
+    Public Sub J09_SubCriterio_ExcluiDoisSelecionadosSaemDaLista()
+        Dim g As Geral = Sessao(True)
+        Dim ws As New SubCriterioFiscWS.SubCriterioFiscRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("SubCriterioFisc"))
+        Dim aDesc() As String = {"Subcriterio exclui A " & Sufixo(), "Subcriterio exclui B " & Sufixo()}
+        For Each sDesc As String In aDesc
+            ws.inclui(New SubCriterioFiscWS.subCriterioFiscED With {.descricao = sDesc, .tpSituacao = 1, .tpSituacaoSpecified = True})
+        Next
+        Dim f As Form = Abre(g, "mnuSubcriterio")
+        Dim pr As prLista = CType(Ctl(f, "prListaSubCrit"), prLista)
+        pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Where(Function(n) aDesc.Contains(CStr(pr.ItemED(n).descricao))).ToArray)
+        Using c As New Console2, d As New Dialogos()
+            Clica(pr, "btnExcluir")
+            Assert.Contains("Registro(s) excluído(s) com sucesso.", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Assert.DoesNotContain(Enumerable.Range(0, pr.ContaItens), Function(n) aDesc.Contains(CStr(pr.ItemED(n).descricao)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub J10_TipoProcesso_AlteraQuantidadeNaGrade()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuTiposProcessos")
