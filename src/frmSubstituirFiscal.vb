@@ -22,10 +22,11 @@ Public Class frmSubstituirFiscal
     Public Sub New(ByVal listaNroEquipe() As Integer)
         InitializeComponent()
 
+        Dim obj As EquipeWS.EquipeRNImplClient = Nothing
         Try
             mbOK = False
 
-            Dim obj As New EquipeWS.EquipeRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Equipe"))
+            obj = New EquipeWS.EquipeRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Equipe"))
             Call Modulo.gSubSetaDadosSessao(obj)
 
             Dim objEquipe As New EquipeWS.equipeED()
@@ -110,6 +111,8 @@ Public Class frmSubstituirFiscal
 
         Catch ex As Exception
             Throw New Exception("frmSubstituirFiscal.New", ex)
+        Finally
+            Modulo.FechaCliente(obj)
         End Try
     End Sub
 
@@ -118,9 +121,10 @@ Public Class frmSubstituirFiscal
     ''' returns Nothing.
     ''' </summary>
     Private Sub PrOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim obj As EquipeWS.EquipeRNImplClient = Nothing
         Try
 
-            Dim obj As New EquipeWS.EquipeRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Equipe"))
+            obj = New EquipeWS.EquipeRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Equipe"))
             Call Modulo.gSubSetaDadosSessao(obj)
 
             Dim objRetEquipe() As EquipeWS.equipeED = funValidaCampos()
@@ -138,6 +142,8 @@ Public Class frmSubstituirFiscal
 
         Catch ex As Exception
             Modulo.goGeral.FunGen.TrataErro("Ocorreu um erro ao substituir fiscais.", ex)
+        Finally
+            Modulo.FechaCliente(obj)
         End Try
     End Sub
 
@@ -236,8 +242,9 @@ Public Class frmSubstituirFiscal
     End Function
 
     Private Sub subPopulaFiscais(ByRef Combo As ComboBox, ByVal nomeFiscal As String, ByVal nomeOutroFiscal As String)
+        Dim obj As PRCAFLIB.FiscalWS.FiscalRNImplClient = Nothing
         Try
-            Dim obj As New PRCAFLIB.FiscalWS.FiscalRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Fiscal"))
+            obj = New PRCAFLIB.FiscalWS.FiscalRNImplClient(Modulo.GetBind(), Modulo.GetEndpointAddress("Fiscal"))
             Call Modulo.gSubSetaDadosSessao(obj)
 
             Dim fiscal As New PRCAFLIB.FiscalWS.fiscalED
@@ -269,6 +276,8 @@ Public Class frmSubstituirFiscal
 
         Catch ex As Exception
             Throw New Exception("subPopulaFiscais.", ex)
+        Finally
+            Modulo.FechaCliente(obj)
         End Try
     End Sub
 
