@@ -319,6 +319,9 @@ Public Class frmVeiculos
         Catch ex As Exception
             ' Reports the failure and keeps whatever rows were added before it.
             goGeral.FunGen.TrataErro("Ocorreu um erro ao popular a lista de veículos. ", ex)
+        Finally
+            FechaCliente(FiscalizacaoRNWS)
+            FechaCliente(DadosCredenciadoRNWS)
         End Try
 
     End Sub
