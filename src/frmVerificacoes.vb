@@ -40,6 +40,7 @@ Public Class frmVerificacoes
         Dim oListaItensFiscalizadosED As New List(Of ItemFiscalizadoED)
         Dim oItemAvaliacaoCriteriosED As New ItemAvaliacaoCriteriosED
         Dim oListaSubCritCred As New List(Of Integer)
+        Dim wsFisca As FiscalizacaoWS.FiscalizacaoRNImplClient = Nothing
 
         Dim count As Integer = 0
         Try
@@ -53,7 +54,7 @@ Public Class frmVerificacoes
             ' calling MontaTela.
             If Logado() Then
                 'Aqui vem a parte para obter informações no servidor
-                Dim wsFisca As New FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind, GetEndpointAddress("Fiscalizacao"))
+                wsFisca = New FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind, GetEndpointAddress("Fiscalizacao"))
                 gSubSetaDadosSessao(wsFisca)
 
                 Dim oFiscED As New FiscalizacaoWS.fiscalizacaoED
@@ -149,7 +150,7 @@ Public Class frmVerificacoes
                             If (item.NroItemFiscalizado = novoItemFiscalizado.NroItemFiscalizado) Then
                                 oItemAvaliacaoCriteriosED = New ItemAvaliacaoCriteriosED
                                 oItemAvaliacaoCriteriosED.AvaliacaoCriterio = New ArrayList
-                                oItemAvaliacaoCriteriosED.ItemFiscalizado = oItemFiscalizadoED
+                                oItemAvaliacaoCriteriosED.ItemFiscalizado = novoItemFiscalizado
 
                                 For Each avaliacao As FiscalizacaoWS.avaliacaoED In ItemFiscalizado.avaliacoes
                                     Dim oAvaliacaoED As New AvaliacaoED
@@ -306,6 +307,8 @@ Public Class frmVerificacoes
             ' Every failure while building the panel is rethrown with this message, and the
             ' original is kept as InnerException.
             Throw New Exception("Ocorreu um erro ao montar a tela", ex)
+        Finally
+            FechaCliente(wsFisca)
         End Try
     End Sub
 
@@ -638,7 +641,7 @@ Public Class frmVerificacoes
                                 Dim tpAvalCombo As New prTipoAvaliacaoPesquisa(oCriterio)
                                 tpAvalCombo.Location = New Point(482, espContador)
 
-                                tpAvalCombo.Enabled = podeEditar And Not desabilitaTpAvaliacao
+                                tpAvalCombo.Enabled = podeEditar
 
                                 gbxVerificacoes.Controls.Add(tpAvalCombo)
 

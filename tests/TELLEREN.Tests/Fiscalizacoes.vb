@@ -294,6 +294,29 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
+    Public Sub J04_Formularios_DenunciaEditavelAposCriterioComSubcriterioAvaliado()
+        Dim g As Geral = Sessao(True)
+        Dim oFisc = NovaFiscalizacao()
+        Dim oAvals = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True}).Where(Function(a) a.nroIntCritFiscCreden > 0).ToList
+        ' The service's records of the opened inspection: an evaluated sub-criterion of each credentialed criterion, and a complaint criterion on each item after them.
+        For Each iCrit In oAvals.Select(Function(a) a.nroIntCritFiscCreden).Distinct
+            Soap("Avaliacao", "inclui", "<arg0><nroIntFiscalizacao>" & oFisc.nroIntFiscalizacao & "</nroIntFiscalizacao><nroIntCritFiscCreden>" & iCrit & "</nroIntCritFiscCreden><nroIntSubCritAssocCrit>1</nroIntSubCritAssocCrit><codGddTipoAvaliacao>1</codGddTipoAvaliacao><nroIntTipoResultado>1</nroIntTipoResultado></arg0>")
+        Next
+        For Each iItem In oAvals.Select(Function(a) a.nroIntItemFiscalizado).Distinct
+            Soap("Avaliacao", "inclui", "<arg0><nroIntFiscalizacao>" & oFisc.nroIntFiscalizacao & "</nroIntFiscalizacao><nroIntItemFiscalizado>" & iItem & "</nroIntItemFiscalizado><codGddTipoAvaliacao>3</codGddTipoAvaliacao>" &
+                 "<criterioFiscDenunciaED><nroIntCritFiscDenuncia>1</nroIntCritFiscDenuncia><descricao>Denuncia de cobranca indevida</descricao><codGddTipoAvaliacao>3</codGddTipoAvaliacao><tpSituacao>1</tpSituacao></criterioFiscDenunciaED></arg0>")
+        Next
+        Using c As New Console2
+            Dim verif As frmVerificacoes = Verificacoes(g, oFisc.nroIntFiscalizacao)
+            Assert.False(c.Erros, c.Texto)
+            Dim avals = Ctl(verif, "gbxVerificacoes").Controls.OfType(Of prTipoAvaliacaoPesquisa).ToList
+            Assert.All(avals.Where(Function(p) Campo(p, "m_itemCriterio").CriterioFiscCreden IsNot Nothing), Sub(p) Assert.False(p.Enabled))
+            Assert.True(avals.Single(Function(p) Campo(p, "m_itemCriterio").CriterioFiscDenun IsNot Nothing).Enabled, "a denúncia de uma fiscalização aberta deve ser editável")
+            verif.ParentForm.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J04_Formularios_VistoriaPropriaAbreSemAsSecoesDeGrupos()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
