@@ -363,8 +363,8 @@ Partial Module Modulo
                                         If avaliacaoFiscED.nroIntCritFiscCreden <> 0 Then
                                             descrItem = String.Concat(gruposFiscalizadosED.nomeGrupoFiscalizado, " / ", itensFiscalizadosED.descricao, " / ", avaliacaoFiscED.criterioFiscalizacaoCredenciadoED.descricao, ":" & vbNewLine)
                                         ElseIf avaliacaoFiscED.nroIntCritFiscDenuncia <> 0 Then
-                                            descrItem = String.Concat(gruposFiscalizadosED.nomeGrupoFiscalizado, " / ", itensFiscalizadosED.descricao, " / ", avaliacaoFiscED.criterioFiscDenunciaED.descricao, ":" & vbNewLine)
                                             If Not avaliacaoFiscED.criterioFiscDenunciaED Is Nothing Then
+                                                descrItem = String.Concat(gruposFiscalizadosED.nomeGrupoFiscalizado, " / ", itensFiscalizadosED.descricao, " / ", avaliacaoFiscED.criterioFiscDenunciaED.descricao, ":" & vbNewLine)
                                                 ' Only complaint criteria flagged "S" look up type-4
                                                 ' destinations of this evaluation. Text is appended
                                                 ' only when exactly one destination exists and it is
