@@ -16,6 +16,7 @@ Public Class prTipoDestino
     ''' </summary>
     Private Sub prTipoDestino_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
         Try
+            cmbTipoDestino.DataSource = Nothing
             cmbTipoDestino.Items.Clear()
             Dim lstTipoDestino As New List(Of GddTipoDestinoED)
             Dim oTipoDestinoRN As New GddTipoDestinoRN
