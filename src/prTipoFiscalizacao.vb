@@ -3,10 +3,12 @@ Public Class prTipoFiscalizacao
     Event ComboTextChange(ByVal sender As Object, ByVal e As System.EventArgs)
 
     Public Function SelectedValue() As String
-        Return cmbTipoFiscalizacao.SelectedValue
+        Dim tipoFiscED As PRCAFLIB.GddTipoFiscalizacaoED = TryCast(cmbTipoFiscalizacao.SelectedItem, PRCAFLIB.GddTipoFiscalizacaoED)
+        If tipoFiscED Is Nothing Then Return Nothing
+        Return tipoFiscED.CodGddTipoFiscalizacao.ToString()
     End Function
     Public Function SelectedText() As String
-        Return cmbTipoFiscalizacao.SelectedText
+        Return cmbTipoFiscalizacao.Text
     End Function
 
     Public Sub New()
