@@ -14,6 +14,7 @@ Public Class prTipoGrau
     ''' </summary>
     Private Sub prTipoGrau_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
         Try
+            cmbTipoGrau.DataSource = Nothing
             cmbTipoGrau.Items.Clear()
             Dim lstTipoGrau As New List(Of TipoGrauED)
             Dim oTipoGrauRN As New TipoGrauRN
