@@ -21,9 +21,9 @@ Public Class prTipoSituacaoFiscal
 
     Private Sub cmbTipoSituacaoFiscal_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoSituacaoFiscal.TextChanged
         Try
-            If Me.cmbTipoSituacaoFiscal.Text.Equals(1) Then
+            If Me.cmbTipoSituacaoFiscal.Text.Equals("1") Then
                 Me.cmbTipoSituacaoFiscal.SelectedIndex = 0
-            ElseIf Me.cmbTipoSituacaoFiscal.Text.Equals(2) Then
+            ElseIf Me.cmbTipoSituacaoFiscal.Text.Equals("2") Then
                 Me.cmbTipoSituacaoFiscal.SelectedIndex = 1
             End If
         Catch ex As Exception
