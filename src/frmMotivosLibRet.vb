@@ -40,6 +40,8 @@ Public Class frmMotivosLibRet
 
     'SE FOR INICIADO O FORMULÁRIO PARA EDICAO DE UM MOTIVO DE RET
     Public Sub New(ByVal sMotCRD As String, ByVal iNroIntMotivo As Integer)
+        Dim oCrdMotivoLiberacaoWS As CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient = Nothing
+        Dim oCrdMotivoRetencaoWS As CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient = Nothing
         Try
             ' Esta chamada é exigida pelo Windows Form Designer.
             InitializeComponent()
@@ -53,7 +55,7 @@ Public Class frmMotivosLibRet
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = "Alteração de Motivo de Liberação"
                     Me.lblMotivo.Text = "Motivo de Liberação"
-                    Dim oCrdMotivoLiberacaoWS As New CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoLiberacao"))
+                    oCrdMotivoLiberacaoWS = New CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoLiberacao"))
                     Dim oPropriedadesLista As New CrdMotivoLiberacaoWS.propriedadesLista
                     Call gSubSetaDadosSessao(oCrdMotivoLiberacaoWS)
                     oRet = New CrdMotivoLiberacaoWS.crdMotivoLiberacaoED
@@ -65,7 +67,7 @@ Public Class frmMotivosLibRet
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = "Alteração de  Motivo de Retenção"
                     Me.lblMotivo.Text = "Motivo de Retenção"
-                    Dim oCrdMotivoRetencaoWS As New CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoRetencao"))
+                    oCrdMotivoRetencaoWS = New CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoRetencao"))
                     Dim oPropriedadesLista As New CrdMotivoRetencaoWS.propriedadesLista
                     Call gSubSetaDadosSessao(oCrdMotivoRetencaoWS)
                     oRet = New CrdMotivoRetencaoWS.crdMotivoRetencaoED
@@ -95,6 +97,9 @@ Public Class frmMotivosLibRet
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao iniciar o formulário de edição de motivo de " & _
                                 IIf(msMotCRD = "L", "liberação", "retenção"), ex)
+        Finally
+            FechaCliente(oCrdMotivoLiberacaoWS)
+            FechaCliente(oCrdMotivoRetencaoWS)
         End Try
     End Sub
 
@@ -103,6 +108,8 @@ Public Class frmMotivosLibRet
     ''' returns Nothing.
     ''' </summary>
     Private Sub PopulaCombo()
+        Dim oCrdMotivoLiberacaoWS As CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient = Nothing
+        Dim oCrdMotivoRetencaoWS As CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient = Nothing
         Try
             Dim oRet() As Object
             Me.cmbMotivo.DataSource = Nothing
@@ -110,12 +117,12 @@ Public Class frmMotivosLibRet
 
             Select Case msMotCRD
                 Case "L"
-                    Dim oCrdMotivoLiberacaoWS As New CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoLiberacao"))
+                    oCrdMotivoLiberacaoWS = New CrdMotivoLiberacaoWS.CrdMotivoLiberacaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoLiberacao"))
                     Call gSubSetaDadosSessao(oCrdMotivoLiberacaoWS)
                     Dim oCrdMotivoLiberacaoED As New CrdMotivoLiberacaoWS.crdMotivoLiberacaoED
                     oRet = oCrdMotivoLiberacaoWS.listaGddMotivosLiberacao(oCrdMotivoLiberacaoED)
                 Case "R"
-                    Dim oCrdMotivoRetencaoWS As New CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoRetencao"))
+                    oCrdMotivoRetencaoWS = New CrdMotivoRetencaoWS.CrdMotivoRetencaoRNImplClient(GetBind, GetEndpointAddress("CrdMotivoRetencao"))
                     Call gSubSetaDadosSessao(oCrdMotivoRetencaoWS)
                     Dim oCrdMotivoRetencaoED As New CrdMotivoRetencaoWS.crdMotivoRetencaoED
                     oRet = oCrdMotivoRetencaoWS.listaGddMotivosRetencao(oCrdMotivoRetencaoED)
@@ -133,10 +140,14 @@ Public Class frmMotivosLibRet
 
         Catch ex As Exception
             Throw New Exception("Ocorreu um erro ao popular o caixa de seleção de motivo.", ex)
+        Finally
+            FechaCliente(oCrdMotivoLiberacaoWS)
+            FechaCliente(oCrdMotivoRetencaoWS)
         End Try
     End Sub
 
     Private Sub PrOkCancelarAjuda1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
+        Dim oCrdMotivoWS As Object = Nothing
         Try
             ' Reset first so that a failed save leaves the dialog reporting Cancel.
             Me.mbOK = False
@@ -148,7 +159,6 @@ Public Class frmMotivosLibRet
 
             Dim oRet As Object
             Dim sMsg As String = ""
-            Dim oCrdMotivoWS As Object
 
             Select Case Me.msMotCRD
                 Case "L"
@@ -200,6 +210,8 @@ Public Class frmMotivosLibRet
             Me.Dispose()
         Catch ex As Exception
             goGeral.FunGen.TrataErro("Ocorreu um erro ao salvar o motivo de " & IIf(msMotCRD = "L", "liberação", "retenção"), ex)
+        Finally
+            FechaCliente(oCrdMotivoWS)
         End Try
     End Sub
 
