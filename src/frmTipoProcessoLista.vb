@@ -145,6 +145,11 @@ Public Class frmTipoProcessoLista
       ' A failed conversion or service call stops the loop here. Rows already sent stay saved and
       ' the window stays open.
       TrataErro(ex)
+    Finally
+      FechaCliente(loServiceTipoProcClient)
+      FechaCliente(loServiceTipoProcFptClient)
+      FechaCliente(loServiceTipoProcCdvClient)
+      FechaCliente(loServiceClient)
     End Try
   End Sub
 
@@ -161,14 +166,14 @@ Public Class frmTipoProcessoLista
     InitializeComponent()
 
     ' Add any initialization after the InitializeComponent() call.
+    Dim loServiceServico As HabServicoWS.HabServicoRNImplClient = Nothing
+    Dim loServiceTipoProcesso As TipoProcessoWS.TipoProcessoRNImplClient = Nothing
+    Dim loServiceTipoProcessoFpt As TipoProcessoFptWS.TipoProcessoFptRNImplClient = Nothing
+    Dim loServiceTipoProcessoCdv As TipoProcessoCdvWS.TipoProcessoCdvRNImplClient = Nothing
     Try
 
       miTPCreden = iTpCreden
 
-      Dim loServiceServico As HabServicoWS.HabServicoRNImplClient
-      Dim loServiceTipoProcesso As TipoProcessoWS.TipoProcessoRNImplClient
-      Dim loServiceTipoProcessoFpt As TipoProcessoFptWS.TipoProcessoFptRNImplClient
-      Dim loServiceTipoProcessoCdv As TipoProcessoCdvWS.TipoProcessoCdvRNImplClient
       Dim loServico As HabServicoWS.habServicoED
       Dim loTipoProc As TipoProcessoWS.tipoProcessoED
       Dim loTipoProcFpt As TipoProcessoFptWS.tipoProcessoED
@@ -277,6 +282,11 @@ Public Class frmTipoProcessoLista
       ' Rewrapped with the same message and the original as inner exception, so callers can show
       ' the text directly.
       Throw New Exception(ex.Message, ex)
+    Finally
+      FechaCliente(loServiceServico)
+      FechaCliente(loServiceTipoProcesso)
+      FechaCliente(loServiceTipoProcessoFpt)
+      FechaCliente(loServiceTipoProcessoCdv)
     End Try
   End Sub
 End Class
