@@ -15,15 +15,6 @@ Public Class frmMunicipioCompartilhadoLista
             PrLista.ItemMenu("btnEditar").Visible = False
             PrLista.ItemMenu("btnImprimir").Visible = False
             AtualizaLista()
-            If PrLista.LinhaSelecionada > -1 Then
-                If PrLista.Item("Ano", PrLista.LinhaSelecionada) IsNot Nothing Then
-                    If Integer.Parse(PrLista.Item("Ano", PrLista.LinhaSelecionada)) < Date.Now.Year Then
-                        PrLista.ItemMenu("btnExcluir").Enabled = False
-                    Else
-                        PrLista.ItemMenu("btnExcluir").Enabled = Modulo.PossuiPerm("CAF", "MUN-COMPART", "E")
-                    End If
-                End If
-            End If
         Catch ex As Exception
             PRD1LibNET.CFunGen.TrataErro(ex)
         End Try
