@@ -13,7 +13,9 @@ Public Class frmParametro
     Public Function CarregaForm(ByRef oParametro As ParametroWS.parametroED, ByVal sAcao As String) As Boolean
         Try
             sFuncao = sAcao
-            oParametroED = oParametro
+            ' The form edits a copy, so a failed save leaves the caller's object as it was.
+            oParametroED = New ParametroWS.parametroED
+            CFunGen.ClonarObjeto(oParametroED, oParametro)
             Select Case sFuncao
                 Case "A", "C"
                     txtDescricao.Text = oParametroED.descricao
@@ -36,18 +38,7 @@ Public Class frmParametro
                         txtValor.Text = oParametroED.valor
                     End If
 
-                    Dim oValorOriginal = oParametroED.valor
-                    Dim bValorSpecifiedOriginal = oParametroED.valorSpecified
-                    Dim sDescricaoOriginal = oParametroED.descricao
-
                     goGeral.ShowForm(Me, True)
-
-                    ' Without a successful save the caller's object keeps its original values.
-                    If Not bIncluiuRegistro Then
-                        oParametroED.valor = oValorOriginal
-                        oParametroED.valorSpecified = bValorSpecifiedOriginal
-                        oParametroED.descricao = sDescricaoOriginal
-                    End If
             End Select
 
             ' The caller's reference is replaced only after a successful save.
