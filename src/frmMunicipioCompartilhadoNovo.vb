@@ -3,13 +3,11 @@ Imports System.ServiceModel.Channels
 Public Class frmMunicipioCompartilhadoNovo
     Private mbMontandoCombo As Boolean = False
     Private resultOK As Boolean = False
-    Private mCorRegiao As System.Drawing.Color
     Public Sub New()
         MyBase.New()
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
-        mCorRegiao = lblRegiao.ForeColor
         Try
             'popula combo de ano
             cmbMunicipio.Enabled = False
@@ -84,7 +82,7 @@ Public Class frmMunicipioCompartilhadoNovo
         Try
 
             lblRegiao.Text = String.Empty
-            lblRegiao.ForeColor = mCorRegiao
+            lblRegiao.ResetForeColor()
             lblMunicipioSede.Text = String.Empty
             If (mbMontandoCombo) Then Exit Sub
             If (cmbMunicipio.SelectedItem IsNot Nothing) And (Not cmbMunicipio.Text.Equals("")) Then
