@@ -1,7 +1,7 @@
 Imports PRD1LibNET
 Imports TELLEREN
 
-''' <summary>Job 1 (start, logon, menu) and the plain registers: jobs 2, 12, 13, 14.</summary>
+''' <summary>Start, logon and menu, and the plain registers: inspectors and their absences, cancellation, absence and release/retention reasons.</summary>
 Public Class Cadastros
 
     Public Shared ReadOnly MenusComTela() As String = {"mnuFiscais", "mnuFiscalizacao", "mnuListaEquipes", "mnuNovaEquipe",
@@ -17,7 +17,7 @@ Public Class Cadastros
         "mnuObsEncaminhamento", "mnuRelConclusaoFiscalizacao"}
 
     <Fact>
-    Public Sub J01_SemLogon_HabilitaSoOsItensDaListaOffline()
+    Public Sub SemLogon_HabilitaSoOsItensDaListaOffline()
         Dim g As Geral = Sessao(False)
         Dim esperados() As String = {"mnuFiscais", "mnuListaEquipes", "mnuMotivoCancelFisc", "mnuProcedimentoInternoFiscalizacao",
                                      "mnuRelatorioFiscalizacao", "mnuPossiveisInfracoes", "mnuRelConclusaoFiscalizacao"}
@@ -29,11 +29,11 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J01_Logon_HabilitaTudoEMenuClicadoDaUmaTelaPorItem()
+    Public Sub Logon_HabilitaTudoEMenuClicadoDaUmaTelaPorItem()
         Dim g As Geral = Sessao(True)
         Assert.True(PRCAFLIB.CCafGen.Logado())
         Using c As New Console2
-            ' mnuAtualizacaoOnline reads the local base when it opens (job 26), so it is left out here.
+            ' mnuAtualizacaoOnline reads the local base when it opens, so it is left out here.
             For Each s As String In MenusComTela.Where(Function(m) m <> "mnuAtualizacaoOnline")
                 Assert.True(g.HabilitarItemMenu(s), s)
                 Dim f As Form = TryCast(g.MenuClicado(s), Form)
@@ -46,7 +46,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J02_Fiscais_IncluiPelaTelaEAchaNaPesquisa()
+    Public Sub Fiscais_IncluiPelaTelaEAchaNaPesquisa()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuFiscais")
         Dim sNome As String = "Teste Fiscal " & Chr(65 + CInt(Sufixo()) Mod 26) & "novo"
@@ -74,7 +74,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J02_FiscalNovo_CamposObrigatoriosAvisamENaoGravam()
+    Public Sub FiscalNovo_CamposObrigatoriosAvisamENaoGravam()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuFiscais")
         Dim avisos As New List(Of String)
@@ -101,7 +101,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J12_MotivoCancelamento_IncluiPelaLista()
+    Public Sub MotivoCancelamento_IncluiPelaLista()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMotivoCancelFisc")
         Dim sDesc As String = "Motivo cancelamento " & Sufixo()
@@ -120,7 +120,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J12_MotivoCancelamento_EditaPelaLista()
+    Public Sub MotivoCancelamento_EditaPelaLista()
         Dim g As Geral = Sessao(True)
         Dim oRN As New MotivoCancFiscalizacaoRN
         Dim oNovo = oRN.inclui(New MotivoCancelamentoFiscalizacaoWS.motivoCancelamentoFiscalizacaoED With {.descricao = "Antes " & Sufixo()})
@@ -146,7 +146,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J12_MotivoCancelamento_DetalheOKNaoAnunciaAlteracao()
+    Public Sub MotivoCancelamento_DetalheOKNaoAnunciaAlteracao()
         Dim g As Geral = Sessao(True)
         Dim objED As New MotivoCancFiscalizacaoED With {.Descricao = "Detalhe " & Sufixo(), .NroIntMotCancFiscaliz = 1}
         Using c As New Console2
@@ -159,7 +159,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J12_MotivoCancelamento_InclusaoPedeAtualizacaoDaTabelaLocal()
+    Public Sub MotivoCancelamento_InclusaoPedeAtualizacaoDaTabelaLocal()
         Dim g As Geral = Sessao(True)
         g.TrataBD.TabelasAtualizar.Clear()
         Call New MotivoCancFiscalizacaoRN().inclui(New MotivoCancelamentoFiscalizacaoWS.motivoCancelamentoFiscalizacaoED With {.descricao = "Novo " & Sufixo()})
@@ -167,7 +167,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J13_MotivoAfastamento_IncluiComDataFinalObrigatoria()
+    Public Sub MotivoAfastamento_IncluiComDataFinalObrigatoria()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMotivoAfastFiscal")
         Dim sDesc As String = "Motivo afastamento " & Sufixo()
@@ -192,7 +192,7 @@ Public Class Cadastros
     <Theory>
     <InlineData("mnuMotivoLiberacao", "L")>
     <InlineData("mnuMotivoRetencao", "R")>
-    Public Sub J14_MotivoLiberacaoRetencao_IncluiComQuantidade(ByVal sMenu As String, ByVal sTipo As String)
+    Public Sub MotivoLiberacaoRetencao_IncluiComQuantidade(ByVal sMenu As String, ByVal sTipo As String)
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, sMenu)
         Dim iQtd As Integer = 100 + CInt(Sufixo()) Mod 800
@@ -221,7 +221,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J12_MotivoCancelamento_PrimeiroNovoHabilitaEditarEExcluir()
+    Public Sub MotivoCancelamento_PrimeiroNovoHabilitaEditarEExcluir()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMotivoCancelFisc")
         Dim lista As prLista = CType(Ctl(f, "PrLista"), prLista)
@@ -244,7 +244,7 @@ Public Class Cadastros
     End Sub
 
     <Fact>
-    Public Sub J13_Afastamento_EditaMantemOFiscal()
+    Public Sub Afastamento_EditaMantemOFiscal()
         Dim g As Geral = Sessao(True)
         Dim wsMot As New MotivoAfastamentoFiscalWS.MotivoAfastamentoFiscalRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("MotivoAfastamentoFiscal"))
         Dim oMot = wsMot.inclui(New MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED With {.descricao = "Licenca " & Sufixo(), .indObrigaDthFim = "S"})

@@ -150,11 +150,11 @@ Public Module Dados
     End Function
 End Module
 
-''' <summary>Inspections (job 3) and their forms (job 4).</summary>
+''' <summary>Inspections and their forms.</summary>
 Public Class Fiscalizacoes
 
     <Fact>
-    Public Sub J03_AbreFiscalizacaoProgramadaPelaTela()
+    Public Sub AbreFiscalizacaoProgramadaPelaTela()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
         Dim iAntes As Integer = DoCredenciado(CRVA).Length
@@ -188,7 +188,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J03_AbreFiscalizacaoSemItensDoTipo_RecusadaComAviso()
+    Public Sub AbreFiscalizacaoSemItensDoTipo_RecusadaComAviso()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuFiscalizacao")
         Using c As New Console2, d As New Dialogos(
@@ -212,7 +212,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J03_PesquisaPorMunicipio_AchaFiscalizacaoDeProfissional()
+    Public Sub PesquisaPorMunicipio_AchaFiscalizacaoDeProfissional()
         Dim g As Geral = Sessao(True)
         ' The seed's professional HELENA MARTINS (type 14, in PORTO ALEGRE) opened while an item of type 14 exists (removed after: the test above needs none).
         Dim wsItem As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
@@ -230,7 +230,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J03_PesquisaNaoProgramadaSemDistribuicao_SelecionadaHabilitaEditar()
+    Public Sub PesquisaNaoProgramadaSemDistribuicao_SelecionadaHabilitaEditar()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
         ' An unprogrammed inspection (type 2) opened with no expedient: its row has no team, the cell is empty.
@@ -249,7 +249,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J03_CancelaFiscalizacao_ExigeMotivoEDescricao()
+    Public Sub CancelaFiscalizacao_ExigeMotivoEDescricao()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim oMotivo = New MotivoCancFiscalizacaoRN().inclui(New MotivoCancelamentoFiscalizacaoWS.motivoCancelamentoFiscalizacaoED With {.descricao = "Motivo p/ cancelar " & Sufixo()})
@@ -275,7 +275,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Formularios_AvaliaCriterioEGravaAoFechar()
+    Public Sub Formularios_AvaliaCriterioEGravaAoFechar()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Using c As New Console2
@@ -294,7 +294,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Formularios_DenunciaEditavelAposCriterioComSubcriterioAvaliado()
+    Public Sub Formularios_DenunciaEditavelAposCriterioComSubcriterioAvaliado()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim oAvals = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True}).Where(Function(a) a.nroIntCritFiscCreden > 0).ToList
@@ -317,7 +317,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Formularios_VistoriaPropriaAbreSemAsSecoesDeGrupos()
+    Public Sub Formularios_VistoriaPropriaAbreSemAsSecoesDeGrupos()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
         CriterioDeProcesso()
@@ -335,7 +335,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Identificacao_EncerraComResponsavel()
+    Public Sub Identificacao_EncerraComResponsavel()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         AvaliaTudo(oFisc.nroIntFiscalizacao)
@@ -369,7 +369,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Identificacao_EncerraComSubcriteriosAvaliados()
+    Public Sub Identificacao_EncerraComSubcriteriosAvaliados()
         Dim g As Geral = Sessao(True)
         CriterioDeProcesso()
         Dim oFisc = NovaFiscalizacao()
@@ -388,7 +388,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Processos_SubcriterioQueVoltaAAtenderTiraONaoAtende()
+    Public Sub Processos_SubcriterioQueVoltaAAtenderTiraONaoAtende()
         Dim g As Geral = Sessao(True)
         CriterioDeProcesso()
         Dim oFisc = NovaFiscalizacao()
@@ -413,7 +413,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Destino_ApontamentoDoCriterio()
+    Public Sub Destino_ApontamentoDoCriterio()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim sTexto As String = "Apontamento " & Sufixo()
@@ -447,7 +447,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Historico_MostraItemGrupoECriterioDoApontamento()
+    Public Sub Historico_MostraItemGrupoECriterioDoApontamento()
         Dim g As Geral = Sessao(True)
         Dim sTexto As String = "Apontamento anterior " & Sufixo()
         FiscalizacaoEncerrada(sApontamento:=sTexto)
@@ -466,7 +466,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_HistoricoDaOrigem_BotaoHECopiaDoExpedienteTipo4()
+    Public Sub HistoricoDaOrigem_BotaoHECopiaDoExpedienteTipo4()
         Dim g As Geral = Sessao(True)
         Dim sTexto As String = "Apontamento da origem " & Sufixo()
         Dim sExp As String = "2026/" & Sufixo()
@@ -495,7 +495,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_ExpedienteTipo4_RecusadoEnquantoPendenciaDaOrigemAVencer()
+    Public Sub ExpedienteTipo4_RecusadoEnquantoPendenciaDaOrigemAVencer()
         Dim g As Geral = Sessao(True)
         Dim sExp As String = "2026/" & Sufixo()
         Dim oOrigem = FiscalizacaoEncerrada(sApontamento:="Pendência da origem", dLimite:=Date.Today.AddDays(30))
@@ -510,7 +510,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J03_AlteraEquipeDaFiscalizacao()
+    Public Sub AlteraEquipeDaFiscalizacao()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
         Dim wsEq As New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe"))
@@ -538,7 +538,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J03_Conclusao_ExigeSPDEGrava()
+    Public Sub Conclusao_ExigeSPDEGrava()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim sSpd As String = Sufixo()
@@ -569,7 +569,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Veiculos_DoCredenciadoComKmAtual()
+    Public Sub Veiculos_DoCredenciadoComKmAtual()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo(1)
         Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {
@@ -592,7 +592,7 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J04_Fotos_FechaSemLinhaSelecionadaGravaAMarcaDoRelatorio()
+    Public Sub Fotos_FechaSemLinhaSelecionadaGravaAMarcaDoRelatorio()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim iAval As Integer = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})(0).nroIntAvaliacao
@@ -614,14 +614,14 @@ Public Class Fiscalizacoes
     End Sub
 
     <Fact>
-    Public Sub J03_AbreNaoProgramadaComExpedienteTipo2_UmaFiscalizacao()
+    Public Sub AbreNaoProgramadaComExpedienteTipo2_UmaFiscalizacao()
         Dim sExp As String = "2026/" & Sufixo()
         NovoExpediente(sExp, 2)
         Assert.Equal(2, CInt(AbreComExpediente(Sessao(True), sExp).codGddTipoFiscalizacao))
     End Sub
 
     <Fact>
-    Public Sub J03_AbreProgramada_PerguntaSeHaExpedienteComplementarDistribuido()
+    Public Sub AbreProgramada_PerguntaSeHaExpedienteComplementarDistribuido()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
         Dim f As Form = Abre(g, "mnuFiscalizacao")

@@ -8,11 +8,11 @@ Public Module Apoio4
     End Sub
 End Module
 
-''' <summary>The offline start (job 1) and the local-base jobs 25-27: complete and joined up to the first OleDb call.</summary>
+''' <summary>The offline start and the local-base jobs (load, send, clear): complete and joined up to the first OleDb call.</summary>
 Public Class Offline
 
     <Fact>
-    Public Sub J01_SemLogon_ListaDeFiscaisLeABaseLocal()
+    Public Sub SemLogon_ListaDeFiscaisLeABaseLocal()
         Dim g As Geral = Sessao(False)
         Assert.False(PRCAFLIB.CCafGen.Logado())
         Dim f As Form = Abre(g, "mnuFiscais")
@@ -27,7 +27,7 @@ Public Class Offline
     End Sub
 
     <Fact>
-    Public Sub J25_CargaOffline_ListaAsAbertasEGravaNaBaseLocal()
+    Public Sub CargaOffline_ListaAsAbertasEGravaNaBaseLocal()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim f As Form = Abre(g, "mnuAtualizacaoBaseOffline")
@@ -47,7 +47,7 @@ Public Class Offline
     End Sub
 
     <Fact>
-    Public Sub J26_CargaOnline_LeAsFiscalizacoesDaBaseLocal()
+    Public Sub CargaOnline_LeAsFiscalizacoesDaBaseLocal()
         Dim g As Geral = Sessao(True)
         Using c As New Console2
             Dim f As Form = CType(g.MenuClicado("mnuAtualizacaoOnline"), Form)
@@ -58,7 +58,7 @@ Public Class Offline
     End Sub
 
     <Fact>
-    Public Sub J27_LimparBaseOffline_ConfirmaELimpaABaseLocal()
+    Public Sub LimparBaseOffline_ConfirmaELimpaABaseLocal()
         Dim g As Geral = Sessao(True)
         Using c As New Console2, d As New Dialogos()
             Assert.Null(g.MenuClicado("mnuLimparBaseOff"))

@@ -36,11 +36,11 @@ Public Module DadosEncerrados
     End Function
 End Module
 
-''' <summary>Reports (jobs 19-22) and the actions behind menu items (23, 24).</summary>
+''' <summary>Reports and the actions behind the menu items that update destination types and show the domain tables.</summary>
 Public Class Relatorios
 
     <Fact>
-    Public Sub J19_RelatorioDeUmaFiscalizacao_PeloCodigo()
+    Public Sub RelatorioDeUmaFiscalizacao_PeloCodigo()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim f As Form = Abre(g, "mnuRelatorioFiscalizacao")
@@ -63,7 +63,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J19_RelatorioDaFiscalizacaoDeExpediente_TextoDoTipo()
+    Public Sub RelatorioDaFiscalizacaoDeExpediente_TextoDoTipo()
         Dim g As Geral = Sessao(True)
         Dim oOrigem = FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelatorioFiscalizacao")
@@ -84,7 +84,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J19_RelatorioDaFiscalizacaoDeExpediente_EquipeEFiscalDistribuido()
+    Public Sub RelatorioDaFiscalizacaoDeExpediente_EquipeEFiscalDistribuido()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
         ' An expedient distributed to team 1 (Ana Souza, Bruno Lima) and to inspector 3 (Carla Dias): the team's two sign first.
@@ -109,7 +109,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J19_ProcedimentoInterno_HistoricoDeCadaFiscalizacaoSoComPendencia()
+    Public Sub ProcedimentoInterno_HistoricoDeCadaFiscalizacaoSoComPendencia()
         Dim g As Geral = Sessao(True)
         ' Two closed inspections with only a pendência: the second one read must keep its history too.
         Dim sPend() As String = {"Pendencia A " & Sufixo(), "Pendencia B " & Sufixo()}
@@ -132,7 +132,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J20_ResumoGeral_ContaAsEncerradasDoAno()
+    Public Sub ResumoGeral_ContaAsEncerradasDoAno()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelResumoGeralFisc")
@@ -153,7 +153,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J20_TotalPorTrimestreERegiao_PelaRegiaoDoMunicipio()
+    Public Sub TotalPorTrimestreERegiao_PelaRegiaoDoMunicipio()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelTotalFiscTriRegiao")
@@ -170,7 +170,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J20_PorCredenciado_ProfissionalNaSuaRegionalComSeuCodigoENome()
+    Public Sub PorCredenciado_ProfissionalNaSuaRegionalComSeuCodigoENome()
         Dim g As Geral = Sessao(True)
         ' A professional of type 14 in CANOAS (regional 1), opened while an item of type 14 exists.
         Dim sDoc As String = Sufixo()
@@ -196,7 +196,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J21_RelatorioPorItemCriterio_DoCriterioEscolhido()
+    Public Sub RelatorioPorItemCriterio_DoCriterioEscolhido()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelPorItemCriterio")
@@ -219,7 +219,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J21_RelatorioPorItemCriterio_ContaOsProcessos()
+    Public Sub RelatorioPorItemCriterio_ContaOsProcessos()
         Dim g As Geral = Sessao(True)
         Dim sCrit As String = CriterioDeProcesso()
         FiscalizacaoEncerrada()
@@ -240,7 +240,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J22_ProcessosExaminados_ValidaPeriodoEConsulta()
+    Public Sub ProcessosExaminados_ValidaPeriodoEConsulta()
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuProcessosExaminados")
@@ -260,7 +260,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J22_ProcessosNaoLocalizados_NaoVerificadoNoCriterioFisico()
+    Public Sub ProcessosNaoLocalizados_NaoVerificadoNoCriterioFisico()
         Dim g As Geral = Sessao(True)
         Dim sCrit As String = "Processo fisico localizado " & Sufixo()
         Dim tc As New TrataCriterios(Geral.TPCreden.VEICULO)
@@ -286,7 +286,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J23_AtualizarTiposDestino_ChegaNaBaseLocal()
+    Public Sub AtualizarTiposDestino_ChegaNaBaseLocal()
         Dim g As Geral = Sessao(True)
         Using c As New Console2, d As New Dialogos()
             Assert.Null(g.MenuClicado("mnuAtualizarTiposDestino"))
@@ -295,7 +295,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub J24_Dominios_MostraAsTabelas()
+    Public Sub Dominios_MostraAsTabelas()
         Dim g As Geral = Sessao(True)
         Dim iDominios As Integer = -1
         Using c As New Console2, d As New Dialogos(

@@ -1,7 +1,7 @@
 Imports PRD1LibNET
 Imports TELLEREN
 
-''' <summary>Teams, items, criteria, sub-criteria, process types, query, municipalities, regions, parameters, remarks: jobs 5-11, 15-18.</summary>
+''' <summary>Teams, items, criteria, sub-criteria, process types, query, municipalities, regions, parameters, remarks.</summary>
 Public Class Tabelas
 
     Private Shared Function Botoes(ByVal f As Object, Optional ByVal sNome As String = "PrOkCancelarAjuda1") As prOkCancelarAjuda
@@ -9,7 +9,7 @@ Public Class Tabelas
     End Function
 
     <Fact>
-    Public Sub J05_NovaEquipe_ComDoisFiscais()
+    Public Sub NovaEquipe_ComDoisFiscais()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuNovaEquipe")
         Dim sNome As String = "EQUIPE TESTE " & Sufixo()
@@ -33,7 +33,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J05_EditarEquipe_ComUmSoFiscal()
+    Public Sub EditarEquipe_ComUmSoFiscal()
         Dim g As Geral = Sessao(True)
         Dim sNome As String = "EQUIPE UM FISCAL " & Sufixo()
         Dim ws As New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe"))
@@ -55,7 +55,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J06_ItemCredenciado_Inclui()
+    Public Sub ItemCredenciado_Inclui()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuItemCredenciado")
         Dim sDesc As String = "Item teste " & Sufixo()
@@ -79,7 +79,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J07_CriterioFiscalizacaoCredenciado_Inclui()
+    Public Sub CriterioFiscalizacaoCredenciado_Inclui()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoCred")
         Dim sDesc As String = "Criterio credenciado " & Sufixo()
@@ -109,7 +109,7 @@ Public Class Tabelas
     <InlineData("mnuCriterioFiscalizacaoHab")>
     <InlineData("mnuCriterioFiscalizacaoFPT")>
     <InlineData("mnuCriterioFiscalizacaoCDV")>
-    Public Sub J08_CriterioPorTipo_IncluiEApareceNaLista(ByVal sMenu As String)
+    Public Sub CriterioPorTipo_IncluiEApareceNaLista(ByVal sMenu As String)
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, sMenu)
         Dim sDesc As String = "Criterio " & sMenu.Substring(22) & " " & Sufixo()
@@ -130,7 +130,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J09_SubCriterio_Inclui()
+    Public Sub SubCriterio_Inclui()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuSubcriterio")
         Dim sDesc As String = "Subcriterio " & Sufixo()
@@ -152,7 +152,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J09_SubCriterio_ExcluiDoisSelecionadosSaemDaLista()
+    Public Sub SubCriterio_ExcluiDoisSelecionadosSaemDaLista()
         Dim g As Geral = Sessao(True)
         Dim ws As New SubCriterioFiscWS.SubCriterioFiscRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("SubCriterioFisc"))
         Dim aDesc() As String = {"Subcriterio exclui A " & Sufixo(), "Subcriterio exclui B " & Sufixo()}
@@ -172,7 +172,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J10_TipoProcesso_AlteraQuantidadeNaGrade()
+    Public Sub TipoProcesso_AlteraQuantidadeNaGrade()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuTiposProcessos")
         Dim pr As prLista = CType(Ctl(f, "prLista"), prLista)
@@ -193,7 +193,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J11_ConsultaGrupoItemCriterio_MostraOItemDoTipo()
+    Public Sub ConsultaGrupoItemCriterio_MostraOItemDoTipo()
         Dim g As Geral = Sessao(True)
         Dim sItem As String = "Item consulta " & Sufixo()
         Dim ws As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
@@ -212,7 +212,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J11_ConsultaGrupoItemCriterio_ProcessosEAjudaDaAssociacao()
+    Public Sub ConsultaGrupoItemCriterio_ProcessosEAjudaDaAssociacao()
         Dim g As Geral = Sessao(True)
         Dim sProc As String = CriterioDeProcesso()
         ' an item with a criterion associated with help of its own, as frmAssociacaoItemCriterioFiscalizacao's OK sends it
@@ -237,7 +237,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J15_MunicipioCompartilhado_Inclui()
+    Public Sub MunicipioCompartilhado_Inclui()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMunicipioCompartilhado")
         Dim iCodMunic As Integer = 0
@@ -261,7 +261,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J15_MunicipioCompartilhado_ExcluiPoupaAnoAnterior()
+    Public Sub MunicipioCompartilhado_ExcluiPoupaAnoAnterior()
         Dim g As Geral = Sessao(True)
         Dim ws As New MunicipioCompartilhadoWS.MunicipioCompartilhadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("MunicipioCompartilhado"))
         Dim oAnterior = ws.inclui(New MunicipioCompartilhadoWS.municipioCompartilhadoED With {.codMunicKgid32 = 8801, .codMunicKgid32Specified = True, .anoMunicCompartilhado = CShort(Date.Now.Year - 1), .anoMunicCompartilhadoSpecified = True})
@@ -282,7 +282,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J16_Regiao_NovaComMunicipioSede()
+    Public Sub Regiao_NovaComMunicipioSede()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuRegiao")
         Dim iCodigo As Integer = 100 + CInt(Sufixo()) Mod 800
@@ -315,7 +315,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J16_Regiao_DesassociaEmDoisCliques()
+    Public Sub Regiao_DesassociaEmDoisCliques()
         Dim g As Geral = Sessao(True)
         Dim iCodigo As Integer = 100 + CInt(Sufixo()) Mod 800
         ' A next-year region (seat 8803) whose 8804 and 8801 belong to a team of the region.
@@ -354,7 +354,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J17_Parametro_EditaValor()
+    Public Sub Parametro_EditaValor()
         Dim g As Geral = Sessao(True)
         Dim ws As New ParametroWS.ParametroRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Parametro"))
         Dim oPar = ws.inclui(New ParametroWS.parametroED With {.descricao = "Parametro teste " & Sufixo(), .valor = 10, .valorSpecified = True})
@@ -379,7 +379,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J18_ObservacaoEncaminhamento_Inclui()
+    Public Sub ObservacaoEncaminhamento_Inclui()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuObsEncaminhamento")
         Dim sDesc As String = "Observacao " & Sufixo()
@@ -402,7 +402,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J07_CriterioFiscalizacaoCredenciado_GravaANaturezaDaInfracao()
+    Public Sub CriterioFiscalizacaoCredenciado_GravaANaturezaDaInfracao()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoCred")
         Dim sDesc As String = "Criterio natureza " & Sufixo()
@@ -429,7 +429,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J08_AssociacaoCriterio_AssociadoSelecionadoMostraSuaAjuda()
+    Public Sub AssociacaoCriterio_AssociadoSelecionadoMostraSuaAjuda()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoVeiculo")
         Dim sDesc As String = "Criterio associacao " & Sufixo()
@@ -460,7 +460,7 @@ Public Class Tabelas
     End Sub
 
     <Fact>
-    Public Sub J08_SubCriterios_MarcaSoOsDoCriterioETipo()
+    Public Sub SubCriterios_MarcaSoOsDoCriterioETipo()
         Dim g As Geral = Sessao(True)
         ' a sub-criterion linked to another criterion on process type 10, and this criterion on type 10 too
         Dim sOutro As String = CriterioDeProcesso()
