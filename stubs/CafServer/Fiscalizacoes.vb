@@ -1,6 +1,6 @@
 ' Stand-in for the CAF web services: an inspection's structure (groups, items, criteria and their
 ' evaluations), its validation before closing, its closing and the history it leaves, as the callers
-' in src/ (frmSelGrupoItemCrit, frmGeral, frmIdentificacao, frmListarResponsavel, Modulo.9) use them.
+' in src/ (frmSelGrupoItemCrit, frmGeral, frmIdentificacao, frmListarResponsavel, Modulo.HistoricoFiscalizacao) use them.
 
 Public Module Fiscalizacoes
 
@@ -19,7 +19,8 @@ Public Module Fiscalizacoes
                          (tpProfis <> 0 AndAlso Numero(i, "tpProfisKgid206") = tpProfis)))
         For Each item In itens
             ' provider items are inspected in the group "Verificações" (the item's own generic group is a
-            ' category; the reports take any other group for a process group, Modulo.5/6/7/8)
+            ' category; the reports take any other group for a process group, Modulo.RelatorioProcIntOnLine, Modulo.ItemFiscalizacao,
+            ' Modulo.RelatorioPossiveisInfracoesOff and Modulo.RelatorioPossiveisInfracoesOn)
             Dim nomeGrupo As String = "Verificações"
             Dim selItem As XElement = Nothing
             If selecao IsNot Nothing AndAlso selecao.Elements("gruposFiscalizados").Any() Then
