@@ -133,7 +133,7 @@ Public Module Especiais
                 If r Is Nothing Then r = hs.FirstOrDefault(Function(h) Numero(h, AVALIACAO) = 0)
                 If r IsNot Nothing Then res.Add(r)
             Case "listaHistFiscalizacao"
-                ' as the offline twin (HistoricoFiscalizacaoBD.9 BuscaHistoricoSuspensoPendencia): the history that the origin
+                ' as the offline twin (HistoricoFiscalizacaoBD.SuspensoPendenciaEncerramento BuscaHistoricoSuspensoPendencia): the history that the origin
                 ' inspection of each of the inspection's expedients of type 3 or 4 left on the asked evaluation's criterion
                 Dim origens = Fiscalizacao(a0).Elements("fiscalizacaoExpedienteED").Elements("expedienteED").Where(Function(x) {3L, 4L}.Contains(Numero(x, "codGddTipoExpediente"))).Select(Function(x) Numero(x, "nroIntFiscalizacaoOrigem")).ToList()
                 Dim av As XElement = Busca(AVALIACAO, Numero(a0, AVALIACAO))
