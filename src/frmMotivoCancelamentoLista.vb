@@ -32,7 +32,7 @@ Public Class frmMotivoCancelamentoLista
         Try
             Dim temRegs As Boolean = False
             ' Delete needs at least one row and a logged-in user as well as the "E" permission.
-            temRegs = CBool(Me.PrLista.DgvListaNroRegistros > 0) And Logado()
+            temRegs = Me.PrLista.DgvListaNroRegistros > 0 And Logado()
 
             Me.PrLista.ItemMenu("btnNovo").Enabled = Logado() And PossuiPerm("CAF", "MOT-CAN-FISC", "I")
             Me.PrLista.ItemMenu("btnExcluir").Enabled = temRegs And PossuiPerm("CAF", "MOT-CAN-FISC", "E")
