@@ -54,9 +54,9 @@ Public Class frmSubCriterioLista
     ''' </summary>
     Private Sub prListaSubCrit_HabilitaItensMenuLista() Handles prListaSubCrit.HabilitaItensMenuLista
         Try
-            prListaSubCrit.ItemMenu("btnDetalhes").Enabled = CBool(prListaSubCrit.DgvListaNroRegistros() > 0)
-            prListaSubCrit.ItemMenu("btnEditar").Enabled = CBool(prListaSubCrit.DgvListaNroRegistros() > 0)
-            prListaSubCrit.ItemMenu("btnExcluir").Enabled = CBool(prListaSubCrit.DgvListaNroRegistros() > 0)
+            prListaSubCrit.ItemMenu("btnDetalhes").Enabled = prListaSubCrit.DgvListaNroRegistros() > 0
+            prListaSubCrit.ItemMenu("btnEditar").Enabled = prListaSubCrit.DgvListaNroRegistros() > 0
+            prListaSubCrit.ItemMenu("btnExcluir").Enabled = prListaSubCrit.DgvListaNroRegistros() > 0
         Catch ex As Exception
             CFunGen.TrataErro(ex)
         End Try
