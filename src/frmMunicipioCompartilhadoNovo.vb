@@ -154,7 +154,7 @@ Public Class frmMunicipioCompartilhadoNovo
             anoLancRFA = Short.Parse(cmbAno.Text)
             lLista = Servico.listaMunicipiosNaoCompartilhadosPorAno(lEnt, anoLancRFA)
             cmbMunicipio.Sorted = False
-            If lLista IsNot Nothing Then Array.Sort(lLista, Function(a, b) String.Compare(CStr(a.k32NomeMunic), CStr(b.k32NomeMunic)))
+            If lLista IsNot Nothing Then Array.Sort(lLista, Function(a, b) String.Compare(a.k32NomeMunic, b.k32NomeMunic))
             cmbMunicipio.DataSource = lLista
             cmbMunicipio.DisplayMember = "k32NomeMunic"
             ' No municipality is preselected, so the user must pick one explicitly before OK
