@@ -463,8 +463,7 @@ Public Class frmRegiaoNova
                             ' "01:30" gives 1 and 30. Today's date only carries the time of day.
                             ' Hours above 23 or minutes above 59 make the Date constructor throw,
                             ' and the catch below reports it.
-                            Dim hsDeslocDentroRegiao = New Date(Today.Year, Today.Month, Today.Day, Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 1, 2)), Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 4, 2)), 0)
-                            regiaoED.hsDeslocDentroRegiao = hsDeslocDentroRegiao
+                            regiaoED.hsDeslocDentroRegiao = New Date(Today.Year, Today.Month, Today.Day, Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 1, 2)), Integer.Parse(Mid(Trim(Me.txtDeslocamentoRegiao.TextMask), 4, 2)), 0)
                             regiaoED.hsDeslocDentroRegiaoSpecified = True
                         Else
                             goGeral.FunGen.Aviso("O campo Horas Deslocamento Dentro da Região contém caracteres inválidos")
