@@ -134,16 +134,15 @@ Public Class frmRegiaoLista
 
     Private Sub HabilitarBotoes()
         Try
-            ' This is true when the list has any rows, not only when a row is selected.
-            Dim itemSelecionado As Boolean = (PrLista.DgvListaNroRegistros > 0)
+            Dim existemRegistros As Boolean = (PrLista.DgvListaNroRegistros > 0)
 
             Me.PrLista.ItemMenu("btnNovo").Enabled = PossuiPerm("CAF", "REGIAO", "I")
-            Me.PrLista.ItemMenu("btnEditar").Enabled = itemSelecionado And (PossuiPerm("CAF", "REGIAO", "A") Or PossuiPerm("CAF", "REGIAO", "C"))
-            Me.PrLista.ItemMenu("btnExcluir").Enabled = itemSelecionado And PossuiPerm("CAF", "REGIAO", "E")
-            Me.PrLista.ItemMenu("btnHistorico").Enabled = itemSelecionado And PossuiPerm("CAF", "REGIAO", "LH")
+            Me.PrLista.ItemMenu("btnEditar").Enabled = existemRegistros And (PossuiPerm("CAF", "REGIAO", "A") Or PossuiPerm("CAF", "REGIAO", "C"))
+            Me.PrLista.ItemMenu("btnExcluir").Enabled = existemRegistros And PossuiPerm("CAF", "REGIAO", "E")
+            Me.PrLista.ItemMenu("btnHistorico").Enabled = existemRegistros And PossuiPerm("CAF", "REGIAO", "LH")
             ' Region generation stays off while the list holds any row for the year after the
             ' current one.
-            Me.PrLista.ItemMenu("btnGerarRegioes").Enabled = itemSelecionado And PossuiPerm("CAF", "REGIAO", "GR") And Not m_temAnoPosterior
+            Me.PrLista.ItemMenu("btnGerarRegioes").Enabled = existemRegistros And PossuiPerm("CAF", "REGIAO", "GR") And Not m_temAnoPosterior
 
 
         Catch ex As Exception
