@@ -100,10 +100,10 @@ Public Class frmMunicipioCompartilhadoLista
             PrLista.LimpaLista()
             municipioCompSAIDA = proxy.lista(municipioCompENTRADA, _propriedades)
 
-            Dim contCriticas As Integer = 0
+            Dim contMunicipios As Integer = 0
             If municipioCompSAIDA IsNot Nothing Then
 
-                ' The array has exactly one slot per returned item; contCriticas fills the slots
+                ' The array has exactly one slot per returned item; contMunicipios fills the slots
                 ' in order.
                 Dim municipios(municipioCompSAIDA.Length - 1) As municipioCompartilhadoED
 
@@ -120,9 +120,9 @@ Public Class frmMunicipioCompartilhadoLista
                         municipio.MunicipioSede = PRCAFLIB.CCafGen.goEndereco.DescrMunicCEP(municipioCS.municipioED.codMunSedeRegiao).NomeMunicipio()
                     End If
 
-                    municipios(contCriticas) = municipio
+                    municipios(contMunicipios) = municipio
 
-                    contCriticas = contCriticas + 1
+                    contMunicipios = contMunicipios + 1
                 Next
 
                 PrLista.AddElemento(municipios, False)
