@@ -353,15 +353,15 @@ Public Class frmSelecionaImagem
 
     Private Function VerificaLista(ByVal midiaED As MidiaED) As Boolean
         Try
-            Dim mididEDAux As MidiaED
+            Dim midiaEDAux As MidiaED
             Dim i As Integer
             For i = 0 To dgvMidia.Rows.Count - 1
-                mididEDAux = New MidiaED
-                mididEDAux.CaminhoArquivo = dgvMidia.Item("midia", dgvMidia.Rows(i).Index).Value
+                midiaEDAux = New MidiaED
+                midiaEDAux.CaminhoArquivo = dgvMidia.Item("midia", dgvMidia.Rows(i).Index).Value
                 ' The "midia" cell holds CaminhoArquivo & NomeArquivo as loaded, so a match means
                 ' the same full path string is already listed. On an error the function reports it
                 ' and returns False.
-                If (midiaED.CaminhoArquivo & midiaED.NomeArquivo = mididEDAux.CaminhoArquivo) Then
+                If (midiaED.CaminhoArquivo & midiaED.NomeArquivo = midiaEDAux.CaminhoArquivo) Then
                     Return True
                 End If
             Next i
