@@ -49,7 +49,7 @@ Public Class frmMotivoAfastamentoFiscal
     End Function
     Private Sub PrOkCancelarAjuda1_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda1.OKClick
         Dim oClient As MotivoAfastamentoFiscalWS.MotivoAfastamentoFiscalRNImplClient = Nothing
-        Dim moMotAfastED As MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED
+        Dim oMotAfastED As MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED
 
         Try
             ' In read-only mode OK just closes, and mbOK stays False.
@@ -61,35 +61,33 @@ Public Class frmMotivoAfastamentoFiscal
                 Exit Sub
             End If
             oClient = New MotivoAfastamentoFiscalWS.MotivoAfastamentoFiscalRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("MotivoAfastamentoFiscal"))
-            moMotAfastED = New MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED
+            oMotAfastED = New MotivoAfastamentoFiscalWS.motivoAfastamentoFiscalED
             Modulo.gSubSetaDadosSessao(oClient)
 
             Select Case msOper
                 Case "I"
-                    moMotAfastED.descricao = txtDescricao.Text
+                    oMotAfastED.descricao = txtDescricao.Text
                     If optSim.Checked Then
-                        moMotAfastED.indObrigaDthFim = "S"
+                        oMotAfastED.indObrigaDthFim = "S"
                     Else
-                        moMotAfastED.indObrigaDthFim = "N"
+                        oMotAfastED.indObrigaDthFim = "N"
                     End If
-                    Me.moMotAfastED = oClient.inclui(moMotAfastED)
+                    Me.moMotAfastED = oClient.inclui(oMotAfastED)
                     mbOK = True
                     Call goGeral.FunGen.Aviso("Motivo de afastamento de fiscal incluído com sucesso!")
                     Me.Close()
                 Case "A"
-                    moMotAfastED.descricao = txtDescricao.Text
+                    oMotAfastED.descricao = txtDescricao.Text
                     If optSim.Checked Then
-                        moMotAfastED.indObrigaDthFim = "S"
+                        oMotAfastED.indObrigaDthFim = "S"
                     Else
-                        moMotAfastED.indObrigaDthFim = "N"
+                        oMotAfastED.indObrigaDthFim = "N"
                     End If
-                    moMotAfastED.nroIntMotAfastFiscal = Me.mlNroIntMotAfastFiscal
+                    oMotAfastED.nroIntMotAfastFiscal = Me.mlNroIntMotAfastFiscal
                     ' Without this flag the generated proxy leaves the id out of the request.
-                    moMotAfastED.nroIntMotAfastFiscalSpecified = True
-                    oClient.altera(moMotAfastED)
-                    ' Me. is needed because the local moMotAfastED hides the field that
-                    ' CarregaForm hands back.
-                    Me.moMotAfastED = moMotAfastED
+                    oMotAfastED.nroIntMotAfastFiscalSpecified = True
+                    oClient.altera(oMotAfastED)
+                    Me.moMotAfastED = oMotAfastED
                     mbOK = True
                     Call goGeral.FunGen.Aviso("Motivo de afastamento de fiscal alterado com sucesso!")
                     Me.Close()
