@@ -8,7 +8,7 @@ Public Class frmPossiveisInfracoes
         ' Add any initialization after the InitializeComponent() call.
         Try
             ' Errors building the embedded list are reported and leave this window empty.
-            Dim Apontamentos As New frmApontamentos(nroIntFisc, 3)
+            Dim Apontamentos As New frmApontamentos(nroIntFisc, ApontamentoEnum.Infracao)
             Me.Controls.Add(Apontamentos)
             Apontamentos.Show()
         Catch ex As Exception
