@@ -66,7 +66,7 @@ Public Class frmSelGrupoItemCrit
                 ' Code 14 is sent in tpProfisKgid206 and every other code in tpCredenKgid213. The
                 ' matching ...Specified flag must be True, or the XmlSerializer-based WCF proxy
                 ' omits the value from the request.
-                If prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = 14 Then
+                If prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = Geral.TPCreden.eDespachante Then
                     fiscalizacao.tpProfisKgid206 = CShort(prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado)
                     fiscalizacao.tpProfisKgid206Specified = True
                 Else
@@ -221,17 +221,17 @@ Public Class frmSelGrupoItemCrit
     ''' </summary>
     Public Sub New(ByVal tpCreden As Integer)
         InitializeComponent()
-        If tpCreden = 1 Then
+        If tpCreden = Geral.TPCreden.eCFC Then
             prTpCreden.cmbTipoCredenciado.SelectedIndex = 1
-        ElseIf tpCreden = 5 Then
+        ElseIf tpCreden = Geral.TPCreden.eCRVA Then
             prTpCreden.cmbTipoCredenciado.SelectedIndex = 2
-        ElseIf tpCreden = 10 Then
+        ElseIf tpCreden = Geral.TPCreden.eCRD Then
             prTpCreden.cmbTipoCredenciado.SelectedIndex = 3
-        ElseIf tpCreden = 20 Then
+        ElseIf tpCreden = Geral.TPCreden.eFPT Then
             prTpCreden.cmbTipoCredenciado.SelectedIndex = 4
-        ElseIf tpCreden = 14 Then
+        ElseIf tpCreden = Geral.TPCreden.eDespachante Then
             prTpCreden.cmbTipoCredenciado.SelectedIndex = 5
-        ElseIf tpCreden = 24 Then
+        ElseIf tpCreden = Geral.TPCreden.eCDV Then
             prTpCreden.cmbTipoCredenciado.SelectedIndex = 6
         Else
             prTpCreden.cmbTipoCredenciado.SelectedIndex = -1
