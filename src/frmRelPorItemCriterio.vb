@@ -59,7 +59,7 @@ Public Class frmRelPorItemCriterio
             Else
                 ' Code 14 travels in tpProfisKgid206 and every other code in tpCredenKgid213. Only
                 ' the matching Specified flag is set, so only that field is sent.
-                If prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = 14 Then
+                If prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = Geral.TPCreden.eDespachante Then
                     fisc.tpProfisKgid206 = prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado
                     fisc.tpProfisKgid206Specified = True
                 Else
@@ -129,20 +129,20 @@ Public Class frmRelPorItemCriterio
                     ' Codes 1, 5/10 and 20 get one root node for their process items. Code 14 has
                     ' no such root, so its tree is finished here.
                     Select Case prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado
-                        Case 1 '- RENACH
+                        Case Geral.TPCreden.eCFC '- RENACH
 
                             Me.treeEstrutura.Nodes.Add("RENACHs", "RENACHs")
                             strNivelExpandido = "RENACHs"
 
-                        Case 5, 10 '- Credenciado RVA - CRVA
+                        Case Geral.TPCreden.eCRVA, Geral.TPCreden.eCRD '- Credenciado RVA - CRVA
 
                             Me.treeEstrutura.Nodes.Add("Processos", "Processos")
                             strNivelExpandido = "Processos"
 
-                        Case 20 '- Credenciado Papel de Segurança
+                        Case Geral.TPCreden.eFPT '- Credenciado Papel de Segurança
                             Me.treeEstrutura.Nodes.Add("Autorizações", "Autorizações")
                             strNivelExpandido = "Autorizações"
-                        Case 14
+                        Case Geral.TPCreden.eDespachante
                             Me.treeEstrutura.ExpandAll()
                             Me.treeEstrutura.SelectedNode = Me.treeEstrutura.Nodes(0)
                             btnImprimir.Enabled = True
@@ -284,7 +284,7 @@ Public Class frmRelPorItemCriterio
 
                     ' The same "Processos" root stands for CRVA under code 5 and CRD under code
                     ' 10, so the type code decides the item.
-                    If aTemp(0) = "Processos" And prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = 5 Then
+                    If aTemp(0) = "Processos" And prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = Geral.TPCreden.eCRVA Then
 
                         determinar = True
                         relatorio.descricaoItemFiscalizado = "Processo - CRVA"
@@ -295,7 +295,7 @@ Public Class frmRelPorItemCriterio
 
                     End If
 
-                    If aTemp(0) = "Processos" And prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = 10 Then
+                    If aTemp(0) = "Processos" And prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = Geral.TPCreden.eCRD Then
 
                         determinar = True
                         relatorio.descricaoItemFiscalizado = "Processo - CRD"
@@ -306,7 +306,7 @@ Public Class frmRelPorItemCriterio
 
                     End If
 
-                    If aTemp(0) = "Autorizações" And prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = 20 Then
+                    If aTemp(0) = "Autorizações" And prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado = Geral.TPCreden.eFPT Then
 
                         determinar = True
                         relatorio.descricaoItemFiscalizado = "Autorizações - FPT"
