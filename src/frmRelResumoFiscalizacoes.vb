@@ -30,7 +30,7 @@ Public Class frmRelResumoFiscalizacoes
             lblRegional.Visible = False
             cmbRegional.Visible = False
             prTpFisc.cmbTipoFiscalizacao.Enabled = True
-            prTpCreden.cmbTipoCredenciado.Items.Add(New TipoCredenciadoED(99, "Todos"))
+            prTpCreden.cmbTipoCredenciado.Items.Add(New TipoCredenciadoED(Geral.TPCreden.eTodos, "Todos"))
 
             ' The year defaults to the current year.
             txtAno.Text = Year(Now)
@@ -128,7 +128,7 @@ Public Class frmRelResumoFiscalizacoes
                 oED.tipoFiscalizacao = prTpFisc.cmbTipoFiscalizacao.SelectedItem.CodGddTipoFiscalizacao
                 oED.tipoFiscalizacaoSpecified = True
 
-                If prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado <> 99 Then
+                If prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado <> Geral.TPCreden.eTodos Then
                     oED.tipoCredenciado = prTpCreden.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado
                     oED.tipoCredenciadoSpecified = True
                 End If
