@@ -27,7 +27,7 @@ Public Class frmVeiculos
             Dim linha As Integer = 0
             ' The mileage column shows only when TpCredenKgid213 is 1. Its cells are still filled
             ' for every linked row even when hidden.
-            dgvVinculados.Columns("KmAtual").Visible = (fiscalizacaoED.TpCredenKgid213 = 1)
+            dgvVinculados.Columns("KmAtual").Visible = (fiscalizacaoED.TpCredenKgid213 = Geral.TPCreden.eCFC)
             ' Equals is called on the flag itself, so a flag of Nothing throws and lands in the
             ' Catch below.
             If fiscalizacaoED.IndVeicVinc.Equals("S") Then
@@ -127,7 +127,7 @@ Public Class frmVeiculos
             gSubSetaDadosSessao(FiscalizacaoRNWS)
             gSubSetaDadosSessao(DadosCredenciadoRNWS)
 
-            dgvVinculados.Columns("KmAtual").Visible = (fiscalizacaoEDWS.tpCredenKgid213 = 1)
+            dgvVinculados.Columns("KmAtual").Visible = (fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eCFC)
 
             ' Only when tpProfisKgid206 is 0 is anything loaded. Otherwise both grids stay empty.
             If fiscalizacaoEDWS.tpProfisKgid206 = 0 Then
