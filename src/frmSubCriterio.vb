@@ -136,7 +136,7 @@ Public Class frmSubCriterio
                 mSubCritFiscED.tpSituacao = cboSituacao.Value
                 mSubCritFiscED.tpSituacaoSpecified = True
             ElseIf mAcao = "I" Then
-                mSubCritFiscED.tpSituacao = 1
+                mSubCritFiscED.tpSituacao = Geral.Situacao.Ativo
                 mSubCritFiscED.tpSituacaoSpecified = True
             Else
                 goGeral.FunGen.Aviso("Informe uma situação.", Nothing)
