@@ -9,8 +9,8 @@ Public Class prTipoSituacaoFiscal
         Try
             ' Items are added in code order, so index 0 holds code 1 ("Ativo") and index 1 holds
             ' code 2 ("Inativo"). The TextChanged handler selects entries by these indexes.
-            Me.cmbTipoSituacaoFiscal.Items.Add(New TipoSituacaoFiscalED(1, "Ativo"))
-            Me.cmbTipoSituacaoFiscal.Items.Add(New TipoSituacaoFiscalED(2, "Inativo"))
+            Me.cmbTipoSituacaoFiscal.Items.Add(New TipoSituacaoFiscalED(Geral.Situacao.Ativo, "Ativo"))
+            Me.cmbTipoSituacaoFiscal.Items.Add(New TipoSituacaoFiscalED(Geral.Situacao.Inativo, "Inativo"))
 
 
         Catch ex As Exception
