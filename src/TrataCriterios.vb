@@ -829,7 +829,7 @@ Public Class TrataCriterios
                 Case Geral.TPCreden.HABITUALIDADE
 
                     Dim vetEntrada() As ItemAssociativoED
-                    Dim vetListaAssociados() As HabServicoWS.habServicoED
+                    Dim vetListaDisponiveis() As HabServicoWS.habServicoED
 
                     ws = New HabServicoWS.HabServicoRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("HabServico"))
                     Modulo.gSubSetaDadosSessao(ws)
@@ -839,16 +839,16 @@ Public Class TrataCriterios
                     criterioEDWS = New HabServicoWS.habServicoCriterioED
                     criterioEDWS.nroIntCritFiscHabSpecified = True
                     criterioEDWS.nroIntCritFiscHab = nroIntCritFisc
-                    vetListaAssociados = ws.listaTipoServicoDisponiveis(criterioEDWS)
+                    vetListaDisponiveis = ws.listaTipoServicoDisponiveis(criterioEDWS)
 
-                    If Not vetListaAssociados Is Nothing Then
+                    If Not vetListaDisponiveis Is Nothing Then
 
-                        For vCont As Integer = 0 To vetListaAssociados.Length - 1
+                        For vCont As Integer = 0 To vetListaDisponiveis.Length - 1
                             ReDim Preserve vetEntrada(vCont)
                             vetEntrada(vCont) = New ItemAssociativoED
-                            vetEntrada(vCont).descricao = vetListaAssociados(vCont).k154Desc
-                            vetEntrada(vCont).nroInt = vetListaAssociados(vCont).k154CodServ
-                            vetEntrada(vCont).ajuda = vetListaAssociados(vCont).ajuda
+                            vetEntrada(vCont).descricao = vetListaDisponiveis(vCont).k154Desc
+                            vetEntrada(vCont).nroInt = vetListaDisponiveis(vCont).k154CodServ
+                            vetEntrada(vCont).ajuda = vetListaDisponiveis(vCont).ajuda
                         Next
                         Return vetEntrada
                     Else
@@ -858,7 +858,7 @@ Public Class TrataCriterios
                 Case Geral.TPCreden.VEICULO
 
                     Dim vetEntrada() As ItemAssociativoED
-                    Dim vetListaAssociados() As TipoProcessoWS.tipoProcessoED
+                    Dim vetListaDisponiveis() As TipoProcessoWS.tipoProcessoED
 
                     ws = New TipoProcessoWS.TipoProcessoRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("TipoProcesso"))
                     Modulo.gSubSetaDadosSessao(ws)
@@ -866,15 +866,15 @@ Public Class TrataCriterios
                     criterioEDWS.nroIntCritFiscVeiSpecified = True
                     criterioEDWS.nroIntCritFiscVei = nroIntCritFisc
 
-                    vetListaAssociados = ws.listaTipoProcessoDisponiveis(criterioEDWS)
-                    If Not vetListaAssociados Is Nothing Then
+                    vetListaDisponiveis = ws.listaTipoProcessoDisponiveis(criterioEDWS)
+                    If Not vetListaDisponiveis Is Nothing Then
 
-                        For vCont As Integer = 0 To vetListaAssociados.Length - 1
+                        For vCont As Integer = 0 To vetListaDisponiveis.Length - 1
                             ReDim Preserve vetEntrada(vCont)
                             vetEntrada(vCont) = New ItemAssociativoED
-                            vetEntrada(vCont).descricao = vetListaAssociados(vCont).k83Descricao
-                            vetEntrada(vCont).nroInt = vetListaAssociados(vCont).k83TipoProcesso
-                            vetEntrada(vCont).ajuda = vetListaAssociados(vCont).ajuda
+                            vetEntrada(vCont).descricao = vetListaDisponiveis(vCont).k83Descricao
+                            vetEntrada(vCont).nroInt = vetListaDisponiveis(vCont).k83TipoProcesso
+                            vetEntrada(vCont).ajuda = vetListaDisponiveis(vCont).ajuda
                         Next
                         Return vetEntrada
                     Else
@@ -887,22 +887,22 @@ Public Class TrataCriterios
                     Modulo.gSubSetaDadosSessao(ws)
                     Select Case msMotCRD
                         Case "L"
-                            Dim vetListaAssociados() As CafCriterioFiscalizacaoCrdWS.crdMotivoLiberacaoED
+                            Dim vetListaDisponiveis() As CafCriterioFiscalizacaoCrdWS.crdMotivoLiberacaoED
 
                             criterioEDWS = New CafCriterioFiscalizacaoCrdWS.crdMotivoLiberacaoCriterioED
                             criterioEDWS.nroIntCritFiscCrd = nroIntCritFisc
                             criterioEDWS.nroIntCritFiscCrdSpecified = True
-                            vetListaAssociados = ws.listaMotivoLiberacaoDisponivel(criterioEDWS)
+                            vetListaDisponiveis = ws.listaMotivoLiberacaoDisponivel(criterioEDWS)
 
 
-                            If Not vetListaAssociados Is Nothing Then
+                            If Not vetListaDisponiveis Is Nothing Then
 
-                                For vCont As Integer = 0 To vetListaAssociados.Length - 1
+                                For vCont As Integer = 0 To vetListaDisponiveis.Length - 1
                                     ReDim Preserve vetEntrada(vCont)
                                     vetEntrada(vCont) = New ItemAssociativoED
-                                    vetEntrada(vCont).descricao = vetListaAssociados(vCont).descricao
-                                    vetEntrada(vCont).nroInt = vetListaAssociados(vCont).nroIntMotLiberacaoCrd
-                                    vetEntrada(vCont).ajuda = vetListaAssociados(vCont).ajuda
+                                    vetEntrada(vCont).descricao = vetListaDisponiveis(vCont).descricao
+                                    vetEntrada(vCont).nroInt = vetListaDisponiveis(vCont).nroIntMotLiberacaoCrd
+                                    vetEntrada(vCont).ajuda = vetListaDisponiveis(vCont).ajuda
                                 Next
                                 Return vetEntrada
 
@@ -911,22 +911,22 @@ Public Class TrataCriterios
 
                             End If
                         Case "R"
-                            Dim vetListaAssociados() As CafCriterioFiscalizacaoCrdWS.crdMotivoRetencaoED
+                            Dim vetListaDisponiveis() As CafCriterioFiscalizacaoCrdWS.crdMotivoRetencaoED
 
                             criterioEDWS = New CafCriterioFiscalizacaoCrdWS.crdMotivoRetencaoCriterioED
                             criterioEDWS.nroIntCritFiscCrd = nroIntCritFisc
                             criterioEDWS.nroIntCritFiscCrdSpecified = True
 
-                            vetListaAssociados = ws.listaMotivoRetencaoDisponivel(criterioEDWS)
+                            vetListaDisponiveis = ws.listaMotivoRetencaoDisponivel(criterioEDWS)
 
-                            If Not vetListaAssociados Is Nothing Then
+                            If Not vetListaDisponiveis Is Nothing Then
 
-                                For vCont As Integer = 0 To vetListaAssociados.Length - 1
+                                For vCont As Integer = 0 To vetListaDisponiveis.Length - 1
                                     ReDim Preserve vetEntrada(vCont)
                                     vetEntrada(vCont) = New ItemAssociativoED
-                                    vetEntrada(vCont).descricao = vetListaAssociados(vCont).descricao
-                                    vetEntrada(vCont).nroInt = vetListaAssociados(vCont).nroIntMotRetencaoCrd
-                                    vetEntrada(vCont).ajuda = vetListaAssociados(vCont).ajuda
+                                    vetEntrada(vCont).descricao = vetListaDisponiveis(vCont).descricao
+                                    vetEntrada(vCont).nroInt = vetListaDisponiveis(vCont).nroIntMotRetencaoCrd
+                                    vetEntrada(vCont).ajuda = vetListaDisponiveis(vCont).ajuda
                                 Next
                                 Return vetEntrada
                             Else
@@ -942,7 +942,7 @@ Public Class TrataCriterios
 
                 Case Geral.TPCreden.FPT
                     Dim vetEntrada() As ItemAssociativoED
-                    Dim vetListaAssociados() As TipoProcessoFptWS.tipoProcessoED
+                    Dim vetListaDisponiveis() As TipoProcessoFptWS.tipoProcessoED
 
                     ws = New TipoProcessoFptWS.TipoProcessoFptRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("TipoProcessoFpt"))
                     Modulo.gSubSetaDadosSessao(ws)
@@ -951,15 +951,15 @@ Public Class TrataCriterios
                     criterioEDWS.nroIntCritFiscFpt = nroIntCritFisc
                     ' The FPT and CDV proxies add a suffix to this operation's name, and the
                     ' late-bound call has to use that exact name.
-                    vetListaAssociados = ws.listaTipoProcessoDisponiveisFPT(criterioEDWS)
-                    If Not vetListaAssociados Is Nothing Then
+                    vetListaDisponiveis = ws.listaTipoProcessoDisponiveisFPT(criterioEDWS)
+                    If Not vetListaDisponiveis Is Nothing Then
 
-                        For vCont As Integer = 0 To vetListaAssociados.Length - 1
+                        For vCont As Integer = 0 To vetListaDisponiveis.Length - 1
                             ReDim Preserve vetEntrada(vCont)
                             vetEntrada(vCont) = New ItemAssociativoED
-                            vetEntrada(vCont).descricao = vetListaAssociados(vCont).k83Descricao
-                            vetEntrada(vCont).nroInt = vetListaAssociados(vCont).k83TipoProcesso
-                            vetEntrada(vCont).ajuda = vetListaAssociados(vCont).ajuda
+                            vetEntrada(vCont).descricao = vetListaDisponiveis(vCont).k83Descricao
+                            vetEntrada(vCont).nroInt = vetListaDisponiveis(vCont).k83TipoProcesso
+                            vetEntrada(vCont).ajuda = vetListaDisponiveis(vCont).ajuda
                         Next
                         Return vetEntrada
 
@@ -970,22 +970,22 @@ Public Class TrataCriterios
 
                 Case Geral.TPCreden.CDV
                     Dim vetEntrada() As ItemAssociativoED
-                    Dim vetListaAssociados() As TipoProcessoCdvWS.tipoProcessoED
+                    Dim vetListaDisponiveis() As TipoProcessoCdvWS.tipoProcessoED
 
                     ws = New TipoProcessoCdvWS.TipoProcessoCdvRNImplClient(Modulo.GetBind, Modulo.GetEndpointAddress("TipoProcessoCdv"))
                     Modulo.gSubSetaDadosSessao(ws)
                     criterioEDWS = New TipoProcessoCdvWS.tipoProcessoCriterioCdvED
                     criterioEDWS.nroIntCritFiscCdvSpecified = True
                     criterioEDWS.nroIntCritFiscCdv = nroIntCritFisc
-                    vetListaAssociados = ws.listaTipoProcessoDisponiveisCdv(criterioEDWS)
-                    If Not vetListaAssociados Is Nothing Then
+                    vetListaDisponiveis = ws.listaTipoProcessoDisponiveisCdv(criterioEDWS)
+                    If Not vetListaDisponiveis Is Nothing Then
 
-                        For vCont As Integer = 0 To vetListaAssociados.Length - 1
+                        For vCont As Integer = 0 To vetListaDisponiveis.Length - 1
                             ReDim Preserve vetEntrada(vCont)
                             vetEntrada(vCont) = New ItemAssociativoED
-                            vetEntrada(vCont).descricao = vetListaAssociados(vCont).k83Descricao
-                            vetEntrada(vCont).nroInt = vetListaAssociados(vCont).k83TipoProcesso
-                            vetEntrada(vCont).ajuda = vetListaAssociados(vCont).ajuda
+                            vetEntrada(vCont).descricao = vetListaDisponiveis(vCont).k83Descricao
+                            vetEntrada(vCont).nroInt = vetListaDisponiveis(vCont).k83TipoProcesso
+                            vetEntrada(vCont).ajuda = vetListaDisponiveis(vCont).ajuda
                         Next
                         Return vetEntrada
 
