@@ -28,9 +28,9 @@ Public Class TipoDestinoCritDenunciaRN
     End Function
 
     Public Function LimpaBaseTipoDestinoCritDenuncia(ByVal conn As OleDbConnection, ByVal transaction As OleDbTransaction) As Boolean
-        Dim tpDestinoCritCredenBD As New TipoDestinoCritDenunciaBD
+        Dim tpDestinoCritDenunciaBD As New TipoDestinoCritDenunciaBD
         Try
-            Return tpDestinoCritCredenBD.LimpaBaseTipoDestinoCritDenuncia(conn, transaction)
+            Return tpDestinoCritDenunciaBD.LimpaBaseTipoDestinoCritDenuncia(conn, transaction)
         Catch ex As Exception
             Throw ex
         End Try
