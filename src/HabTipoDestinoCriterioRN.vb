@@ -46,8 +46,8 @@ Public Class HabTipoDestinoCriterioRN
     Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS As CafCriterioFiscalizacaoHabWS.habTipoDestinoCriterioED(), ByVal conexao As OleDb.OleDbConnection, ByVal transacao As OleDb.OleDbTransaction) As Boolean
         Dim isSalvou As Boolean = False
         Try
-            Dim objRN As New HabTipoDestinoCriterioBD()
-            isSalvou = objRN.AtualizaBaseTipoDestino(lstTpDestinoEDWS, conexao, transacao)
+            Dim objBD As New HabTipoDestinoCriterioBD()
+            isSalvou = objBD.AtualizaBaseTipoDestino(lstTpDestinoEDWS, conexao, transacao)
         Catch ex As Exception
             ' The exception is dropped here, so its message never reaches the caller.
             isSalvou = False
