@@ -99,9 +99,8 @@ Public Class CriterioFiscCredenRN
     ''' <returns>Valor boolean</returns>
     ''' <remarks></remarks>
     Public Function VerificaNatureza(listaPendencias As List(Of DestinoED), listaApontamentos As List(Of DestinoED), nroIntFiscalizacao As Long, codGddNaturezaInfr As Integer) As Boolean
-        ' Despite its name, this is a CriterioFiscCredenBD. It is used only on the path taken
-        ' when Logado() is False.
-        Dim criterioFiscCdvBD As New CriterioFiscCredenBD()
+        ' Used only on the path taken when Logado() is False.
+        Dim criterioFiscCredenBD As New CriterioFiscCredenBD()
         Dim avaliacao As PRCAFLIB.FiscalizacaoWS.avaliacaoED
         Dim criterioFiscCrd As CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED
         Dim fiscalizacao As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
@@ -194,13 +193,13 @@ Public Class CriterioFiscCredenRN
                     ' Findings are checked before pending items here, the reverse of the
                     ' logged-in order. Since the first non-light nature returns False, the
                     ' result is the same either way.
-                    If Not criterioFiscCdvBD.VerificaNaturezaLeve(dstApont.NroIntAvaliacao) Then
+                    If Not criterioFiscCredenBD.VerificaNaturezaLeve(dstApont.NroIntAvaliacao) Then
                         Return False
                     End If
                 Next
 
                 For Each dstPend As DestinoED In listaPendencias
-                    If Not criterioFiscCdvBD.VerificaNaturezaLeve(dstPend.NroIntAvaliacao) Then
+                    If Not criterioFiscCredenBD.VerificaNaturezaLeve(dstPend.NroIntAvaliacao) Then
                         Return False
                     End If
                 Next
