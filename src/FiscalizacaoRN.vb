@@ -60,7 +60,7 @@ Public Class FiscalizacaoRN
 
         Dim nroIntFiscalizacao As Integer
 
-        Dim cafFiscalizacaoRN As New FiscalizacaoBD
+        Dim cafFiscalizacaoBD As New FiscalizacaoBD
         Dim DestinoRN As New DestinoRN
         Dim AvaliacaoRN As New AvaliacaoRN
         Dim midiaRN As New MidiaRN
@@ -152,13 +152,13 @@ Public Class FiscalizacaoRN
             If Not lstModificada Is Nothing Then
 
                 If lstModificada.Count > 0 Then
-                    If Not cafFiscalizacaoRN.AtualizaFiscalizacao(nroIntFiscalizacao) Then
+                    If Not cafFiscalizacaoBD.AtualizaFiscalizacao(nroIntFiscalizacao) Then
                         Throw New Exception("Erro ao atualizar CAFFISCALIZACAO")
                     End If
                 Else
                     If Not lstSubCritModificada Is Nothing Then
                         If lstSubCritModificada.Count > 0 Then
-                            If Not cafFiscalizacaoRN.AtualizaFiscalizacao(nroIntFiscalizacao) Then
+                            If Not cafFiscalizacaoBD.AtualizaFiscalizacao(nroIntFiscalizacao) Then
                                 Throw New Exception("Erro ao atualizar CAFFISCALIZACAO")
                             End If
                         End If
