@@ -77,8 +77,8 @@ Public Class ProfisVincDesvincRN
             ' below Integer.MinValue.
             ConsultaCredenciadoExistente = profisVincDesvincBD.ConsultaCredenciadoExistente(CInt(nroIntFiscalizacao))
 
-        Catch excptPenalidadeRN As Exception
-            Throw excptPenalidadeRN
+        Catch excptProfisVincDesvincRN As Exception
+            Throw excptProfisVincDesvincRN
         End Try
     End Function
 
@@ -113,8 +113,8 @@ Public Class ProfisVincDesvincRN
         Try
             AtualizarProfissionalResponsavel = profisVincDesvincBD.AtualizarProfissionalResponsavel(nroIntProfisVincDesv, conn, transaction)
 
-        Catch excptPenalidadeRN As Exception
-            Throw excptPenalidadeRN
+        Catch excptProfisVincDesvincRN As Exception
+            Throw excptProfisVincDesvincRN
         End Try
     End Function
 
