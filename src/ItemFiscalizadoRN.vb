@@ -22,9 +22,9 @@ Public Class ItemFiscalizadoRN
     ''' back with the rest of the caller's work. Nothing here commits.
     ''' </summary>
     Public Function LimpaBaseItemFiscalizado(ByVal conn As OleDbConnection, ByVal transaction As OleDbTransaction) As Boolean
-        Dim IteitemFiscalizadoBD As New ItemFiscalizadoBD
+        Dim itemFiscalizadoBD As New ItemFiscalizadoBD
         Try
-            LimpaBaseItemFiscalizado = IteitemFiscalizadoBD.LimpaBaseItemFiscalizado(conn, transaction)
+            LimpaBaseItemFiscalizado = itemFiscalizadoBD.LimpaBaseItemFiscalizado(conn, transaction)
         Catch ex As Exception
             Throw ex
         End Try
@@ -34,9 +34,9 @@ Public Class ItemFiscalizadoRN
     ''' Same contract as LimpaBaseItemFiscalizado, limited to the records of one inspection.
     ''' </summary>
     Public Function LimpaRegistroItemFiscalizado(ByVal nroIntFiscaliz As Integer, ByVal conn As OleDbConnection, ByVal transaction As OleDbTransaction) As Boolean
-        Dim ltemFiscalizadoBD As New ItemFiscalizadoBD
+        Dim itemFiscalizadoBD As New ItemFiscalizadoBD
         Try
-            LimpaRegistroItemFiscalizado = ltemFiscalizadoBD.LimpaRegistroItemFiscalizado(nroIntFiscaliz, conn, transaction)
+            LimpaRegistroItemFiscalizado = itemFiscalizadoBD.LimpaRegistroItemFiscalizado(nroIntFiscaliz, conn, transaction)
         Catch ex As Exception
             Throw ex
         End Try
