@@ -96,9 +96,9 @@ Public Class DadosCredenciadoRN
             For Each credenciado As DadosCredenciadoED In listaCred
                 Try
                     Dim fiscalizacao As New FiscalizacaoED()
-                    Dim fiscalizaocRN As New FiscalizacaoRN()
+                    Dim fiscalizacaoRN As New FiscalizacaoRN()
 
-                    fiscalizacao = fiscalizaocRN.ConsultaFiscalizacao(credenciado.NroIntFiscalizacao)
+                    fiscalizacao = fiscalizacaoRN.ConsultaFiscalizacao(credenciado.NroIntFiscalizacao)
                     ' When TpProfisKgid206 is Nothing, the code is built as "client code -
                     ' trade name". For example, client 123 with trade name ABC gives "123 -
                     ' ABC".
