@@ -49,10 +49,9 @@ Public Class ExpedienteED
     Private m_codGddTpProtocolo As Integer
 
     ''' <summary>
-    ''' The backing field is spelled m_nroProtoloco, while the property is NroProtocolo. It is a
-    ''' Long, unlike the Integer codes around it.
+    ''' A Long, unlike the Integer codes around it.
     ''' </summary>
-    Private m_nroProtoloco As Long
+    Private m_nroProtocolo As Long
 
     Private m_nroFolhas As Integer
 
@@ -212,10 +211,10 @@ Public Class ExpedienteED
     End Property
     Public Property NroProtocolo() As Long
         Get
-            Return m_nroProtoloco
+            Return m_nroProtocolo
         End Get
         Set(value As Long)
-            m_nroProtoloco = value
+            m_nroProtocolo = value
         End Set
     End Property
     Public Property NroFolhas() As Integer
