@@ -121,15 +121,15 @@ Public Class HistoricoFiscalizacaoRN
     Public Function BuscaNroFiscalizacoesHistorico(ByVal codClienteKgid200 As String) As List(Of Integer)
 
         Dim objHistoricoFiscalizacaoBD As New HistoricoFiscalizacaoBD()
-        Dim objListHistoricoFiscalizacaoED As New List(Of Integer)
+        Dim objListNroIntFiscalizacao As New List(Of Integer)
 
         Try
-            objListHistoricoFiscalizacaoED = objHistoricoFiscalizacaoBD.BuscaNroFiscalizacoesHistorico(codClienteKgid200)
+            objListNroIntFiscalizacao = objHistoricoFiscalizacaoBD.BuscaNroFiscalizacoesHistorico(codClienteKgid200)
         Catch ex As Exception
             Throw ex
         End Try
 
-        Return objListHistoricoFiscalizacaoED
+        Return objListNroIntFiscalizacao
     End Function
 
     ''' <summary>
@@ -138,15 +138,15 @@ Public Class HistoricoFiscalizacaoRN
     Public Function BuscaNroFiscalizacoesHistorico(ByVal ufDocIdentKgid205 As String, ByVal docIdentKgid205 As String) As List(Of Integer)
 
         Dim objHistoricoFiscalizacaoBD As New HistoricoFiscalizacaoBD()
-        Dim objListHistoricoFiscalizacaoED As New List(Of Integer)
+        Dim objListNroIntFiscalizacao As New List(Of Integer)
 
         Try
-            objListHistoricoFiscalizacaoED = objHistoricoFiscalizacaoBD.BuscaNroFiscalizacoesHistorico(ufDocIdentKgid205, docIdentKgid205)
+            objListNroIntFiscalizacao = objHistoricoFiscalizacaoBD.BuscaNroFiscalizacoesHistorico(ufDocIdentKgid205, docIdentKgid205)
         Catch ex As Exception
             Throw ex
         End Try
 
-        Return objListHistoricoFiscalizacaoED
+        Return objListNroIntFiscalizacao
     End Function
 
     Public Function BuscaHistoricoPorDestino(ByVal codClienteKgid200 As String, ByVal nroIntFiscaliz As Integer, ByVal codGddTipoDestino As Integer) As List(Of HistoricoFiscalizacaoED)
