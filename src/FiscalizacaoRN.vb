@@ -980,8 +980,7 @@ Public Class FiscalizacaoRN
         Dim cafFiscalizacaoBD As New FiscalizacaoBD
 
         Try
-            Dim ret As Boolean = cafFiscalizacaoBD.LimpaBaseFiscalizacao(conn, transaction)
-            Return ret
+            Return cafFiscalizacaoBD.LimpaBaseFiscalizacao(conn, transaction)
         Catch ex As Exception
             Throw ex
         End Try
@@ -998,8 +997,7 @@ Public Class FiscalizacaoRN
         Dim cafFiscalizacaoBD As New FiscalizacaoBD
 
         Try
-            Dim ret As Boolean = cafFiscalizacaoBD.LimpaRegistroFiscalizacao(nroIntFiscaliz, conn, transaction)
-            Return ret
+            Return cafFiscalizacaoBD.LimpaRegistroFiscalizacao(nroIntFiscaliz, conn, transaction)
         Catch ex As Exception
             Throw ex
         End Try
