@@ -616,8 +616,6 @@ Public Class FiscalizacaoRN
     ''' it produces and registers the PDF reports. Any failure rolls everything back and rethrows.
     ''' </summary>
     Public Function EncerrarFiscalizacao(ByVal nroIntFiscalizacao As Long, ByVal nomeResponsavel As String, ByVal funcaoResponsavel As String, ByVal nroIntProfisVincDesv As Integer, ByVal respPresente As Char, ByVal tipoEncaminhamento As Integer, ByVal obsEncaminhamento As Integer) As Boolean
-        Dim retorno As Boolean
-
         Dim cafFiscalizacaoBD As New FiscalizacaoBD
         Dim cafFiscalizacaoRN As New FiscalizacaoRN
         Dim grupoFiscalizadoRN As New GrupoFiscalizadoRN
@@ -970,8 +968,7 @@ Public Class FiscalizacaoRN
             conexao.Close()
         End Try
 
-        retorno = True
-        Return retorno
+        Return True
 
     End Function
 
