@@ -726,7 +726,7 @@ Public Class FiscalizacaoRN
 
                                 ' A destination with Nothing or blank text produces no history row
                                 ' and does not count toward temPossivelInfracao.
-                                If Not IsNothing(destinoED.Descricao) And Not Trim(destinoED.Descricao).ToString() = "" Then
+                                If Not IsNothing(destinoED.Descricao) And Not Trim(destinoED.Descricao) = "" Then
                                     nroIntHist = histFiscalizacaoRN.ObtemProxNroInt()
                                     historicoED.NroIntHistoricoFisc = nroIntHist
                                     historicoED.Descricao = destinoED.Descricao
