@@ -133,9 +133,9 @@ Public Class MidiaRN
     Public Function ConverteTipoSituacaoMidia(ByVal situacaoMidia As String) As Integer
         Select Case situacaoMidia
             Case "Ativo"
-                Return 1
+                Return Geral.Situacao.Ativo
             Case "Inativo"
-                Return 2
+                Return Geral.Situacao.Inativo
 
         End Select
     End Function
@@ -146,9 +146,9 @@ Public Class MidiaRN
     Public Function ConverteTipoSituacaoMidia(ByVal intSituacaoMidia As Integer) As String
         Select Case intSituacaoMidia
 
-            Case 1
+            Case Geral.Situacao.Ativo
                 Return "Ativo"
-            Case 2
+            Case Geral.Situacao.Inativo
                 Return "Inativo"
 
         End Select
