@@ -34,7 +34,7 @@ Public Class EncaminhamentoRN
                     ' to roll back. An empty or Nothing list changes nothing and still returns
                     ' True.
                     For Each oEncaminhamentoED In oListaENCAMINHAMENTOED
-                        oEncaminhamentoED.tpSituacao = 2
+                        oEncaminhamentoED.tpSituacao = Geral.Situacao.Inativo
 
                         If Not oBD.AtualizaEncaminhamento(oEncaminhamentoED, conn, transaction) Then
                             Throw New Exception("Erro ao inativar aviso. CAFENCAMINHAMENTO - " & oEncaminhamentoED.nroIntEncaminhamento)
@@ -130,7 +130,7 @@ Public Class EncaminhamentoRN
                         If Not oFiscalizacaoWS.encaminhamentos Is Nothing Then
                             For Each oEncaminhamentoWS As PRCAFLIB.FiscalizacaoWS.encaminhamentoED In oFiscalizacaoWS.encaminhamentos
                                 'Somente Apontamento 1 e Status 1
-                                If oEncaminhamentoWS.codGddTipoEncaminhamento = 1 And oEncaminhamentoWS.tpSituacao = 1 Then
+                                If oEncaminhamentoWS.codGddTipoEncaminhamento = 1 And oEncaminhamentoWS.tpSituacao = Geral.Situacao.Ativo Then
                                     Dim oEncaminhamento As New EncaminhamentoED
                                     oEncaminhamento.codGddTipoEncamin = oEncaminhamentoWS.codGddTipoEncaminhamento
                                     oEncaminhamento.nroIntEncaminhamento = oEncaminhamentoWS.nroIntEncaminhamento
