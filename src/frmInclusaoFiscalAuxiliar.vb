@@ -43,7 +43,6 @@ Public Class frmInclusaoFiscalAuxiliar
                         Exit Sub
                     End If
                 End If
-                'Card #376
                 m_fiscalizacaoEDWS.indProfisDesvinc = IIf(chkProfisDesvinc.Checked = True, "S", "N")
                 ' The service receives these flags as "S" or "N", never as Boolean.
                 m_fiscalizacaoEDWS.indProfisVinc = IIf(chkProfisVinc.Checked = True, "S", "N")
@@ -123,7 +122,6 @@ Public Class frmInclusaoFiscalAuxiliar
                 CCafGen.gSubSetaDadosSessao(oCafWSExpediente)
 
                 For Each m_fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED In m_listaFiscalizacoes
-                    '   Card #376
                     m_fiscalizacaoEDWS.indProfisDesvinc = IIf(chkProfisDesvinc.Checked = True, "S", "N")
                     m_fiscalizacaoEDWS.indProfisVinc = IIf(chkProfisVinc.Checked = True, "S", "N")
                     m_fiscalizacaoEDWS.indVeicDesvinc = IIf(chkVeicDesvinc.Checked = True, "S", "N")
