@@ -871,7 +871,7 @@ Public Class frmFiscalizacao
             ' re-querying the inspection.
             If ocancfisc.DialogResult = Windows.Forms.DialogResult.OK Then
                 prLista.LinhasSelecionadas.Item(0).Cells("tpSituacao").Value = 4
-                prLista.LinhasSelecionadas.Item(0).Cells("situacao").Value = goTrataBD.DescrDominio("SITUACAO_FISCALIZ", CInt(4))
+                prLista.LinhasSelecionadas.Item(0).Cells("situacao").Value = goTrataBD.DescrDominio("SITUACAO_FISCALIZ", 4)
                 HabilitaBotoes()
             End If
 
@@ -1032,7 +1032,7 @@ Public Class frmFiscalizacao
             If Not Me.prTipoFiscalizacao.cmbTipoFiscalizacao.SelectedItem Is Nothing And Not Me.prTipoFiscalizacao.cmbTipoFiscalizacao.Text.Equals("") Then
                 ' A type 1 inspection is filtered by team, not by fiscal, so any chosen fiscal is
                 ' cleared.
-                If Me.prTipoFiscalizacao.cmbTipoFiscalizacao.SelectedItem.CodGddTipoFiscalizacao = CInt(1) Then
+                If Me.prTipoFiscalizacao.cmbTipoFiscalizacao.SelectedItem.CodGddTipoFiscalizacao = 1 Then
                     Me.PrSelecionaFiscal1.cmbFiscal1.SelectedIndex = -1
                 End If
             End If
