@@ -150,7 +150,7 @@ Public Class frmFiscalizacao
                     Dim tipoC As Integer = prTipoCredenciado.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado
                     ' Type code 14 is filtered through the professional field tpProfisKgid206;
                     ' every other code uses tpCredenKgid213.
-                    If tipoC = 14 Then
+                    If tipoC = Geral.TPCreden.eDespachante Then
                         oCriterios.Add(New CriteriosBusca("tpProfisKgid206", tipoC))     'Tipo de credenciado
                     Else
                         oCriterios.Add(New CriteriosBusca("tpCredenKgid213", tipoC))     'Tipo de credenciado
@@ -341,7 +341,7 @@ Public Class frmFiscalizacao
                 Dim tipoC As Integer = prTipoCredenciado.cmbTipoCredenciado.SelectedItem.CodigoTpCredenciado
                 ' Same split as offline: code 14 goes to the professional field, others to the
                 ' company type field.
-                If tipoC = 14 Then
+                If tipoC = Geral.TPCreden.eDespachante Then
                     ed.tpProfisKgid206 = tipoC
                     ed.tpProfisKgid206Specified = True
                 Else
