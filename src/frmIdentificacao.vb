@@ -13,8 +13,8 @@ Public Class frmIdentificacao
     Dim fiscalizacaoEDWS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
     ''' <summary>
     ''' miTpCreden picks the button caption, the fields filled for each item and the report
-    ''' template. The cases 1, 5, 10 and 20 in both constructors and in btnImprimirProcessos_Click
-    ''' must stay the same set.
+    ''' template. The cases eCFC, eCRVA, eCRD and eFPT (1, 5, 10 and 20) in both constructors and in
+    ''' btnImprimirProcessos_Click must stay the same set.
     ''' </summary>
     Dim miTpCreden As Integer = 0
     Dim m_tpSituacao As Integer = 0
@@ -273,13 +273,13 @@ Public Class frmIdentificacao
 
             Select Case miTpCreden
 
-                Case 1
+                Case Geral.TPCreden.eCFC
                     btnImprimirProcessos.Text = "Imprimir RENACHs"
 
-                Case 5, 10
+                Case Geral.TPCreden.eCRVA, Geral.TPCreden.eCRD
                     btnImprimirProcessos.Text = "Imprimir Processos"
 
-                Case 20
+                Case Geral.TPCreden.eFPT
                     btnImprimirProcessos.Text = "Imprimir Autorizações"
 
                 Case Else
@@ -447,13 +447,13 @@ Public Class frmIdentificacao
 
             Select Case miTpCreden
 
-                Case 1
+                Case Geral.TPCreden.eCFC
                     btnImprimirProcessos.Text = "Imprimir RENACHs"
 
-                Case 5, 10
+                Case Geral.TPCreden.eCRVA, Geral.TPCreden.eCRD
                     btnImprimirProcessos.Text = "Imprimir Processos"
 
-                Case 20
+                Case Geral.TPCreden.eFPT
                     btnImprimirProcessos.Text = "Imprimir Autorizações"
 
                 Case Else
@@ -826,7 +826,7 @@ Public Class frmIdentificacao
 
                                 Select Case miTpCreden
 
-                                    Case 1
+                                    Case Geral.TPCreden.eCFC
 
                                         relProcSortedList.Campo1 = itemFiscalizadoED.nomeCandidatoCfc
                                         relProcSortedList.Campo2 = itemFiscalizadoED.formRenachKgid161Cfc
@@ -849,7 +849,7 @@ Public Class frmIdentificacao
                                             End If
                                         Next
 
-                                    Case 5
+                                    Case Geral.TPCreden.eCRVA
 
                                         relProcSortedList.Campo1 = itemFiscalizadoED.placaCrva
                                         relProcSortedList.Campo2 = itemFiscalizadoED.nroProcessoKvin80Crva
@@ -867,7 +867,7 @@ Public Class frmIdentificacao
                                         Next
                                         oRelProcessosED.Add(relProcSortedList)
 
-                                    Case 10
+                                    Case Geral.TPCreden.eCRD
 
                                         relProcSortedList.Campo1 = itemFiscalizadoED.placaCrd
                                         relProcSortedList.Campo2 = itemFiscalizadoED.nsuKcrd100Crd
@@ -879,7 +879,7 @@ Public Class frmIdentificacao
                                             End If
                                         Next
                                         oRelProcessosED.Add(relProcSortedList)
-                                    Case 20
+                                    Case Geral.TPCreden.eFPT
                                         relProcSortedList.Campo1 = itemFiscalizadoED.placaFpt
                                         relProcSortedList.Campo2 = itemFiscalizadoED.nroProcessoFpt
                                         relProcSortedList.Campo3 = itemFiscalizadoED.dtFabrFpt.ToString("dd/MM/yyyy")
@@ -913,16 +913,16 @@ Public Class frmIdentificacao
                     If oRelProcessosED.Count > 0 Then
                         Select Case miTpCreden
 
-                            Case 1
+                            Case Geral.TPCreden.eCFC
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcCFC.rpt")
 
-                            Case 5
+                            Case Geral.TPCreden.eCRVA
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcCRVA.rpt")
 
-                            Case 10
+                            Case Geral.TPCreden.eCRD
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcCRD.rpt")
 
-                            Case 20
+                            Case Geral.TPCreden.eFPT
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcFPT.rpt")
 
                         End Select
@@ -987,7 +987,7 @@ Public Class frmIdentificacao
                         relProcessoED = New RelProcessosED
                         Select Case miTpCreden
 
-                            Case 1
+                            Case Geral.TPCreden.eCFC
 
                                 relProcessoED.Campo1 = oItemAvaliacaoCriteriosED.ItemFiscalizado.NomeCandidatoCfc
                                 relProcessoED.Campo2 = oItemAvaliacaoCriteriosED.ItemFiscalizado.FormRenachKgid161Cfc
@@ -1001,7 +1001,7 @@ Public Class frmIdentificacao
                                     End If
                                 Next
 
-                            Case 5
+                            Case Geral.TPCreden.eCRVA
                                 relProcessoED.Campo1 = oItemAvaliacaoCriteriosED.ItemFiscalizado.PlacaCrva
                                 relProcessoED.Campo2 = oItemAvaliacaoCriteriosED.ItemFiscalizado.NroProcessoKvin80Crva
                                 If Not oItemAvaliacaoCriteriosED.ItemFiscalizado.DtProcessoCrva.Year = 1 Then
@@ -1016,7 +1016,7 @@ Public Class frmIdentificacao
                                     End If
                                 Next
 
-                            Case 10
+                            Case Geral.TPCreden.eCRD
 
                                 relProcessoED.Campo1 = oItemAvaliacaoCriteriosED.ItemFiscalizado.PlacaCrd
                                 relProcessoED.Campo2 = oItemAvaliacaoCriteriosED.ItemFiscalizado.NsuKcrd100Crd
@@ -1026,7 +1026,7 @@ Public Class frmIdentificacao
                                         olistaCriterios.Add(oAvaliacaoCriterioED.CriterioFiscCrd.Descricao)
                                     End If
                                 Next
-                            Case 20
+                            Case Geral.TPCreden.eFPT
                                 relProcessoED.Campo1 = oItemAvaliacaoCriteriosED.ItemFiscalizado.PlacaFPT
                                 relProcessoED.Campo2 = oItemAvaliacaoCriteriosED.ItemFiscalizado.NroProcessoFPT
                                 relProcessoED.Campo3 = oItemAvaliacaoCriteriosED.ItemFiscalizado.DtFabrFPT.ToString("dd/MM/yyyy")
@@ -1052,16 +1052,16 @@ Public Class frmIdentificacao
                         'Carrega os dados do formulário
                         Select Case miTpCreden
 
-                            Case 1
+                            Case Geral.TPCreden.eCFC
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcCFC.rpt")
 
-                            Case 5
+                            Case Geral.TPCreden.eCRVA
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcCRVA.rpt")
 
-                            Case 10
+                            Case Geral.TPCreden.eCRD
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcCRD.rpt")
 
-                            Case 20
+                            Case Geral.TPCreden.eFPT
                                 SetaCaminhoRel(oCrystalReportRenach, "CAFRelProcFPT.rpt")
 
                         End Select
@@ -1142,7 +1142,7 @@ Public Class frmIdentificacao
             ' -----------------------------------------------------------------
             ' Imprime o extrato dos RENACHs no SCO
             ' -----------------------------------------------------------------
-            If Logado() And miTpCreden = 1 Then
+            If Logado() And miTpCreden = Geral.TPCreden.eCFC Then
                 ' This is a late-bound COM object, so subExtratoRenach's name and arguments are
                 ' only checked at run time.
                 Dim oGIDLib As Object = CreateObject("PRGIDLIB.CGIDFUNCOES")
