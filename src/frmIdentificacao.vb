@@ -805,7 +805,7 @@ Public Class frmIdentificacao
 
                 Dim listaRenach As SortedList = New SortedList
 
-                Dim relProcSortedList As RelProcessosED
+                Dim relProcessoED As RelProcessosED
 
                 For Each grupoFiscalizadoED As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In gruposFiscalizados
 
@@ -822,23 +822,23 @@ Public Class frmIdentificacao
                         If Not grupoFiscalizadoED.itensFiscalizados Is Nothing Then
                             For Each itemFiscalizadoED As PRCAFLIB.FiscalizacaoWS.itemFiscalizadoED In grupoFiscalizadoED.itensFiscalizados
 
-                                relProcSortedList = New RelProcessosED
+                                relProcessoED = New RelProcessosED
 
                                 Select Case miTpCreden
 
                                     Case Geral.TPCreden.eCFC
 
-                                        relProcSortedList.Campo1 = itemFiscalizadoED.nomeCandidatoCfc
-                                        relProcSortedList.Campo2 = itemFiscalizadoED.formRenachKgid161Cfc
+                                        relProcessoED.Campo1 = itemFiscalizadoED.nomeCandidatoCfc
+                                        relProcessoED.Campo2 = itemFiscalizadoED.formRenachKgid161Cfc
                                         If Not itemFiscalizadoED.dtConclusaoCfc.Year = 1 Then
-                                            relProcSortedList.Campo3 = itemFiscalizadoED.dtConclusaoCfc.ToString("dd/MM/yyyy")
+                                            relProcessoED.Campo3 = itemFiscalizadoED.dtConclusaoCfc.ToString("dd/MM/yyyy")
                                         End If
-                                        relProcSortedList.Campo4 = itemFiscalizadoED.codIndivCfc.ToString
+                                        relProcessoED.Campo4 = itemFiscalizadoED.codIndivCfc.ToString
                                         ' Only type 1 goes through listaRenach. Types 5, 10 and 20
                                         ' add each item straight to oRelProcessosED, in the order
                                         ' the service returned them.
                                         If Not listaRenach.ContainsKey(itemFiscalizadoED.nomeCandidatoCfc) Then
-                                            listaRenach.Add(itemFiscalizadoED.nomeCandidatoCfc, relProcSortedList)
+                                            listaRenach.Add(itemFiscalizadoED.nomeCandidatoCfc, relProcessoED)
                                         End If
 
                                         ' Criteria are still collected from items that the name
@@ -851,13 +851,13 @@ Public Class frmIdentificacao
 
                                     Case Geral.TPCreden.eCRVA
 
-                                        relProcSortedList.Campo1 = itemFiscalizadoED.placaCrva
-                                        relProcSortedList.Campo2 = itemFiscalizadoED.nroProcessoKvin80Crva
+                                        relProcessoED.Campo1 = itemFiscalizadoED.placaCrva
+                                        relProcessoED.Campo2 = itemFiscalizadoED.nroProcessoKvin80Crva
                                         If Not itemFiscalizadoED.dtProcessoCrva.Year = 1 Then
-                                            relProcSortedList.Campo3 = itemFiscalizadoED.dtProcessoCrva.ToString("dd/MM/yyyy")
+                                            relProcessoED.Campo3 = itemFiscalizadoED.dtProcessoCrva.ToString("dd/MM/yyyy")
                                         End If
                                         If Not itemFiscalizadoED.dtAberturaProcesso.Year = 1 Then
-                                            relProcSortedList.Campo5 = itemFiscalizadoED.dtAberturaProcesso.ToString("dd/MM/yyyy")
+                                            relProcessoED.Campo5 = itemFiscalizadoED.dtAberturaProcesso.ToString("dd/MM/yyyy")
                                         End If
 
                                         For Each avaliacaoED As PRCAFLIB.FiscalizacaoWS.avaliacaoED In itemFiscalizadoED.avaliacoes
@@ -865,27 +865,27 @@ Public Class frmIdentificacao
                                                 olistaCriterios.Add(avaliacaoED.veiCriterioFiscalizacaoED.descricao)
                                             End If
                                         Next
-                                        oRelProcessosED.Add(relProcSortedList)
+                                        oRelProcessosED.Add(relProcessoED)
 
                                     Case Geral.TPCreden.eCRD
 
-                                        relProcSortedList.Campo1 = itemFiscalizadoED.placaCrd
-                                        relProcSortedList.Campo2 = itemFiscalizadoED.nsuKcrd100Crd
-                                        relProcSortedList.Campo3 = itemFiscalizadoED.dtProcessoCrd.ToString("dd/MM/yyyy")
+                                        relProcessoED.Campo1 = itemFiscalizadoED.placaCrd
+                                        relProcessoED.Campo2 = itemFiscalizadoED.nsuKcrd100Crd
+                                        relProcessoED.Campo3 = itemFiscalizadoED.dtProcessoCrd.ToString("dd/MM/yyyy")
 
                                         For Each avaliacaoED As PRCAFLIB.FiscalizacaoWS.avaliacaoED In itemFiscalizadoED.avaliacoes
                                             If Not olistaCriterios.Contains(avaliacaoED.crdCriterioFiscalizacaoED.descricao) Then
                                                 olistaCriterios.Add(avaliacaoED.crdCriterioFiscalizacaoED.descricao)
                                             End If
                                         Next
-                                        oRelProcessosED.Add(relProcSortedList)
+                                        oRelProcessosED.Add(relProcessoED)
                                     Case Geral.TPCreden.eFPT
-                                        relProcSortedList.Campo1 = itemFiscalizadoED.placaFpt
-                                        relProcSortedList.Campo2 = itemFiscalizadoED.nroProcessoFpt
-                                        relProcSortedList.Campo3 = itemFiscalizadoED.dtFabrFpt.ToString("dd/MM/yyyy")
-                                        relProcSortedList.Campo4 = itemFiscalizadoED.nroAutorizaKvin245Fpt
+                                        relProcessoED.Campo1 = itemFiscalizadoED.placaFpt
+                                        relProcessoED.Campo2 = itemFiscalizadoED.nroProcessoFpt
+                                        relProcessoED.Campo3 = itemFiscalizadoED.dtFabrFpt.ToString("dd/MM/yyyy")
+                                        relProcessoED.Campo4 = itemFiscalizadoED.nroAutorizaKvin245Fpt
                                         If itemFiscalizadoED.dtAberturaProcesso.Year > 1 Then
-                                            relProcSortedList.Campo5 = itemFiscalizadoED.dtAberturaProcesso.ToString("dd/MM/yyyy")
+                                            relProcessoED.Campo5 = itemFiscalizadoED.dtAberturaProcesso.ToString("dd/MM/yyyy")
                                         End If
                                         If Not itemFiscalizadoED.avaliacoes Is Nothing Then
                                             For Each avaliacaoED As PRCAFLIB.FiscalizacaoWS.avaliacaoED In itemFiscalizadoED.avaliacoes
@@ -894,7 +894,7 @@ Public Class frmIdentificacao
                                                 End If
                                             Next
                                         End If
-                                        oRelProcessosED.Add(relProcSortedList)
+                                        oRelProcessosED.Add(relProcessoED)
 
                                 End Select
                             Next
@@ -928,8 +928,8 @@ Public Class frmIdentificacao
                         End Select
 
                         If oRelProcessosED.Count = 0 Then
-                            relProcSortedList = New RelProcessosED
-                            oRelProcessosED.Add(relProcSortedList)
+                            relProcessoED = New RelProcessosED
+                            oRelProcessosED.Add(relProcessoED)
                         End If
 
                         SetaDataSourceRel(oCrystalReportRenach, "TELLEREN_RelProcessosED", oRelProcessosED)
