@@ -37,19 +37,19 @@ Public Class frmItemCredenciado
                     ' and 99 both select entry 5. Any code not listed leaves the selection
                     ' unchanged.
                     Select Case m_itemCredenciadoED.tpCredenKgid213
-                        Case 1
+                        Case Geral.TPCreden.eCFC
                             Me.PrTipoCredenciado.cmbTipoCredenciado.SelectedIndex = 1
-                        Case 5
+                        Case Geral.TPCreden.eCRVA
                             Me.PrTipoCredenciado.cmbTipoCredenciado.SelectedIndex = 2
-                        Case 10
+                        Case Geral.TPCreden.eCRD
                             Me.PrTipoCredenciado.cmbTipoCredenciado.SelectedIndex = 3
-                        Case 20
+                        Case Geral.TPCreden.eFPT
                             Me.PrTipoCredenciado.cmbTipoCredenciado.SelectedIndex = 4
-                        Case 14
+                        Case Geral.TPCreden.eDespachante
                             Me.PrTipoCredenciado.cmbTipoCredenciado.SelectedIndex = 5
-                        Case 24
+                        Case Geral.TPCreden.eCDV
                             Me.PrTipoCredenciado.cmbTipoCredenciado.SelectedIndex = 6
-                        Case 99
+                        Case Geral.TPCreden.eTodos
                             Me.PrTipoCredenciado.cmbTipoCredenciado.SelectedIndex = 5
                     End Select
 
