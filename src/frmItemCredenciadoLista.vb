@@ -264,9 +264,9 @@ Public Class frmItemCredenciadoLista
             End If
 
             If Me.PrLista.Item("Situacao", Me.PrLista.LinhaSelecionada()).Equals("Ativo") Then
-                itemEDReferencia.tpSituacao = 1
+                itemEDReferencia.tpSituacao = Geral.Situacao.Ativo
             Else
-                itemEDReferencia.tpSituacao = 2
+                itemEDReferencia.tpSituacao = Geral.Situacao.Inativo
             End If
 
             Dim formDetalhe = New frmItemCredenciado
