@@ -34,8 +34,7 @@ Public Class frmGeral
                 ' flag is True. Without this line the number would not reach the service.
                 fiscON.nroIntFiscalizacaoSpecified = True
                 fiscON = irn.consulta(fiscON)
-                Dim isitfisc As SByte = fiscON.codGddSituacaoFiscaliz
-                mSitFiscaliz = isitfisc
+                mSitFiscaliz = fiscON.codGddSituacaoFiscaliz
 
                 itemListaON = New ArrayList
                 podeEditar = VerificaPermissaoPreencherFormularioOnLine(fiscON)
@@ -370,8 +369,7 @@ Public Class frmGeral
 
                 Dim fiscED As FiscalizacaoED = New FiscalizacaoED
                 fiscED = fiscRN.ConsultaFiscalizacao(nroIntFiscalizacao)
-                Dim isitfisc As SByte = fiscED.CodGddSituacaoFiscaliz
-                mSitFiscaliz = isitfisc
+                mSitFiscaliz = fiscED.CodGddSituacaoFiscaliz
 
                 ' Offline, situations 4, 3 and 6 block editing, and podeVisualizar stays True.
                 If (fiscED.CodGddSituacaoFiscaliz = 4) Or (fiscED.CodGddSituacaoFiscaliz = 3) Or (fiscED.CodGddSituacaoFiscaliz = 6) Then
