@@ -862,17 +862,17 @@ Public Class frmGeral
         Try
             ' The destination button receives the item, credential type, expediente type and edit
             ' permission. It is enabled on the same terms as the image button.
-            Dim btnAjuda As New prDestino(moNroFiscalizacao, avaliacao)
+            Dim btnDestino As New prDestino(moNroFiscalizacao, avaliacao)
 
-            btnAjuda.ItemAvalicaoCritED = itemAvaliacaoCrit
-            btnAjuda.Location = New Point(610, y)
-            btnAjuda.TpCreden = mTpCreden
-            btnAjuda.Criterio = descCriterio
-            btnAjuda.PodeEditar = podeEditar
-            btnAjuda.TpExpediente = iTpExpediente
-            btnAjuda.Enabled = podeVisualizar And avaliacao.SubCritAssocCritLista.Count = 0
+            btnDestino.ItemAvalicaoCritED = itemAvaliacaoCrit
+            btnDestino.Location = New Point(610, y)
+            btnDestino.TpCreden = mTpCreden
+            btnDestino.Criterio = descCriterio
+            btnDestino.PodeEditar = podeEditar
+            btnDestino.TpExpediente = iTpExpediente
+            btnDestino.Enabled = podeVisualizar And avaliacao.SubCritAssocCritLista.Count = 0
 
-            gbxGeral.Controls.Add(btnAjuda)
+            gbxGeral.Controls.Add(btnDestino)
         Catch ex As Exception
             Throw ex
         End Try
