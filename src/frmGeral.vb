@@ -122,7 +122,7 @@ Public Class frmGeral
                                 itemAvalCrit.AvaliacaoCriterio = New ArrayList
                                 itemAvalCrit.ItemFiscalizado = itemFiscED
                                 Dim arrAvalONED As CAF.avaliacaoED() = itemONED.avaliacoes
-                                Dim arrAvalED As New List(Of Integer)
+                                Dim criteriosAgrupados As New List(Of Integer)
                                 Dim listSubCritAssocCritED As New List(Of SubCritAssocCritED)
                                 Dim avalED As New AvaliacaoED
                                 Dim criterioFiscalizacaoED As New AvaliacaoCriterioED
@@ -159,9 +159,9 @@ Public Class frmGeral
                                                 nrointCriterio = avalONED.nroIntCritFiscVei
                                             End If
 
-                                            ' arrAvalED holds the numbers of criteria grouped in
-                                            ' earlier passes, and those are skipped.
-                                            If arrAvalED.Contains(nrointCriterio) Then
+                                            ' criteriosAgrupados holds the numbers of criteria grouped
+                                            ' in earlier passes, and those are skipped.
+                                            If criteriosAgrupados.Contains(nrointCriterio) Then
                                                 Continue For
                                             End If
 
@@ -342,7 +342,7 @@ Public Class frmGeral
 
                                         ' The header number is recorded so that later passes skip
                                         ' this criterion.
-                                        arrAvalED.Add(nrointCriterioCabecalho)
+                                        criteriosAgrupados.Add(nrointCriterioCabecalho)
                                     End While
 
                                     itemAvalCrit.AvaliacaoCriterio.Sort(New SimpleComparer)
