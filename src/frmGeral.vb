@@ -751,11 +751,11 @@ Public Class frmGeral
                     iLblPlaca.AutoSize = True
                     gbxGeral.Controls.Add(iLblPlaca)
 
-                    Dim iLblDtAbertura As New Label
-                    iLblDtAbertura.Text = itemAvalicaoCritED.ItemFiscalizado.DtFabrFPT.ToString("dd/MM/yyyy")
-                    iLblDtAbertura.Location = New Point(235, iyPosicao)
-                    iLblDtAbertura.AutoSize = True
-                    gbxGeral.Controls.Add(iLblDtAbertura)
+                    Dim iLblDtFabric As New Label
+                    iLblDtFabric.Text = itemAvalicaoCritED.ItemFiscalizado.DtFabrFPT.ToString("dd/MM/yyyy")
+                    iLblDtFabric.Location = New Point(235, iyPosicao)
+                    iLblDtFabric.AutoSize = True
+                    gbxGeral.Controls.Add(iLblDtFabric)
 
                     Dim iLblProcesso As New Label
                     iLblProcesso.Text = itemAvalicaoCritED.ItemFiscalizado.NroProcessoFPT
