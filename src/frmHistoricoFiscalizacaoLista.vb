@@ -24,8 +24,8 @@ Public Class frmHistoricoFiscalizacaoLista
 
             ' Fixed pixel offsets: 10 is the x of each group box and 6 the x of labels inside it;
             ' value labels sit at x 145.
-            Dim alturaObjetos As Integer = 10
-            Dim larguraObjetos As Integer = 6
+            Dim posXGrupos As Integer = 10
+            Dim posXRotulos As Integer = 6
             ' incAlturaAvaliacao is the y of the next group box, advanced by 150 per entry: 10,
             ' 160, 310 and so on.
             Dim incAlturaAvaliacao As Integer = 10
@@ -69,13 +69,13 @@ Public Class frmHistoricoFiscalizacaoLista
 
                         Dim grbAvaliacao As GroupBox = New GroupBox
                         grbAvaliacao.AutoSize = True
-                        grbAvaliacao.Location = New Point(alturaObjetos, incAlturaAvaliacao)
+                        grbAvaliacao.Location = New Point(posXGrupos, incAlturaAvaliacao)
                         Me.Controls.Add(grbAvaliacao)
 
                         Dim lblCodFiscalizacao As Label = New Label
                         lblCodFiscalizacao.Text = "Cód. Fiscalização Origem: "
                         lblCodFiscalizacao.AutoSize = True
-                        lblCodFiscalizacao.Location = New Point(larguraObjetos, incValoresAlturaObjetos)
+                        lblCodFiscalizacao.Location = New Point(posXRotulos, incValoresAlturaObjetos)
                         grbAvaliacao.Controls.Add(lblCodFiscalizacao)
 
                         Dim txtCodFiscalizacao As Label = New Label
@@ -92,7 +92,7 @@ Public Class frmHistoricoFiscalizacaoLista
                             Dim lblDthAviso As Label = New Label
                             lblDthAviso.Text = "Data Limite Pendência: "
                             lblDthAviso.AutoSize = True
-                            lblDthAviso.Location = New Point(larguraObjetos, incValoresAlturaObjetos)
+                            lblDthAviso.Location = New Point(posXRotulos, incValoresAlturaObjetos)
                             grbAvaliacao.Controls.Add(lblDthAviso)
 
                             Dim txtDthAviso As Label = New Label
@@ -107,7 +107,7 @@ Public Class frmHistoricoFiscalizacaoLista
                         Dim lblDescricao As Label = New Label
                         lblDescricao.Text = "Descrição: "
                         lblDescricao.AutoSize = True
-                        lblDescricao.Location = New Point(larguraObjetos, incValoresAlturaObjetos)
+                        lblDescricao.Location = New Point(posXRotulos, incValoresAlturaObjetos)
                         grbAvaliacao.Controls.Add(lblDescricao)
 
                         Dim txtDescricao As TextBox = New TextBox
@@ -167,13 +167,13 @@ Public Class frmHistoricoFiscalizacaoLista
 
                                     Dim grbAvaliacao As GroupBox = New GroupBox
                                     grbAvaliacao.AutoSize = True
-                                    grbAvaliacao.Location = New Point(alturaObjetos, incAlturaAvaliacao)
+                                    grbAvaliacao.Location = New Point(posXGrupos, incAlturaAvaliacao)
                                     Me.Controls.Add(grbAvaliacao)
 
                                     Dim lblCodFiscalizacao As Label = New Label
                                     lblCodFiscalizacao.Text = "Cód. Fiscalização Origem: "
                                     lblCodFiscalizacao.AutoSize = True
-                                    lblCodFiscalizacao.Location = New Point(larguraObjetos, incValoresAlturaObjetos)
+                                    lblCodFiscalizacao.Location = New Point(posXRotulos, incValoresAlturaObjetos)
                                     grbAvaliacao.Controls.Add(lblCodFiscalizacao)
 
                                     Dim txtCodFiscalizacao As Label = New Label
@@ -190,7 +190,7 @@ Public Class frmHistoricoFiscalizacaoLista
                                         Dim lblDthAviso As Label = New Label
                                         lblDthAviso.Text = "Data Limite Pendência: "
                                         lblDthAviso.AutoSize = True
-                                        lblDthAviso.Location = New Point(larguraObjetos, incValoresAlturaObjetos)
+                                        lblDthAviso.Location = New Point(posXRotulos, incValoresAlturaObjetos)
                                         grbAvaliacao.Controls.Add(lblDthAviso)
 
                                         Dim txtDthAviso As Label = New Label
@@ -205,7 +205,7 @@ Public Class frmHistoricoFiscalizacaoLista
                                     Dim lblDescricao As Label = New Label
                                     lblDescricao.Text = "Descrição: "
                                     lblDescricao.AutoSize = True
-                                    lblDescricao.Location = New Point(larguraObjetos, incValoresAlturaObjetos)
+                                    lblDescricao.Location = New Point(posXRotulos, incValoresAlturaObjetos)
                                     grbAvaliacao.Controls.Add(lblDescricao)
 
                                     Dim txtDescricao As TextBox = New TextBox
