@@ -17,13 +17,13 @@ Public Class frmFiscalNovo
         Try
             ' Testa Se e Email Válido
 
-            Dim strTestEmail As Boolean
+            Dim bEmailValido As Boolean
 
-            strTestEmail = CCafGen.EmailAddressCheck(txtEmail.Text)
+            bEmailValido = CCafGen.EmailAddressCheck(txtEmail.Text)
 
             ' An invalid e-mail is cleared on leaving the field. VerificaCampos does not check
             ' e-mail, so a record can be saved with it empty.
-            If strTestEmail = False Then
+            If bEmailValido = False Then
                 MsgBox("E-mail inválido")
                 txtEmail.Text = String.Empty
             End If
