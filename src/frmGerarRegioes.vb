@@ -27,10 +27,10 @@ Public Class frmGerarRegioes
             CCafGen.gSubSetaDadosSessao(regiaoRN)
             Dim regiaoED As New RegiaoWS.regiaoED
 
-            Dim arrregiaoED() As Integer
+            Dim arrAnoReferencia() As Integer
 
-            arrregiaoED = regiaoRN.listaAnoReferencia(regiaoED)
-            If Not arrregiaoED Is Nothing Then
+            arrAnoReferencia = regiaoRN.listaAnoReferencia(regiaoED)
+            If Not arrAnoReferencia Is Nothing Then
                 cmbAnoReferencia.Sorted = True
                 cmbAnoReferencia.DataSource = regiaoRN.listaAnoReferencia(regiaoED)
                 ' No year is preselected, so the user must pick one; the OK handler rejects an
