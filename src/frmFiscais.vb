@@ -91,9 +91,9 @@ Public Class frmFiscais
             frmFiscal.txtSiglaClienteSCA.Text = siglaCliente
             ' Only a 10-digit number is split: "1199998888" gives DDD "11" and number "99998888".
             ' Any other length leaves both fields empty.
-            If celular.ToString.Length = 10 Then
-                frmFiscal.txtDDD.Text = celular.ToString.Substring(0, 2)
-                frmFiscal.txtCelular.Text = celular.ToString.Substring(2)
+            If celular.Length = 10 Then
+                frmFiscal.txtDDD.Text = celular.Substring(0, 2)
+                frmFiscal.txtCelular.Text = celular.Substring(2)
             End If
             frmFiscal.txtEmail.Text = email
             frmFiscal.txtCPF.Text = cpf
