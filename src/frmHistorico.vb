@@ -137,7 +137,7 @@ Public Class frmHistorico
                 temp.Controls.Add(labelNroFisc)
 
                 Dim labelValueNroFisc = New Label()
-                Dim seqCodFisc As String = oHistFiscED.SeqCodFisc.ToString()
+                Dim seqCodFisc As String = oHistFiscED.SeqCodFisc
                 ' Left-pads the sequence to six digits, so 42 becomes 000042.
                 While seqCodFisc.Length < 6
                     seqCodFisc = "0" & seqCodFisc
