@@ -89,7 +89,7 @@ Partial Public Class CargaOffLineBD
         Dim grupoFiscalizado As FiscalizacaoWS.grupoFiscalizadoED
         Dim avaliacoes As FiscalizacaoWS.avaliacaoED()
         Dim itemFiscalizado As FiscalizacaoWS.itemFiscalizadoED
-        Dim crticFptED As FiscalizacaoWS.criterioFiscCdvED
+        Dim crticCdvED As FiscalizacaoWS.criterioFiscCdvED
         Dim avaliacao As FiscalizacaoWS.avaliacaoED
         Dim destCritCdvED As FiscalizacaoWS.tipoDestinoCritCdvED()
         Dim destCritFiscCdv As FiscalizacaoWS.tipoDestinoCritCdvED
@@ -100,9 +100,9 @@ Partial Public Class CargaOffLineBD
                 For Each itemFiscalizado In itens
                     avaliacoes = itemFiscalizado.avaliacoes
                     For Each avaliacao In avaliacoes
-                        crticFptED = New FiscalizacaoWS.criterioFiscCdvED
-                        crticFptED = avaliacao.criterioFiscCdvED
-                        If Not IsNothing(crticFptED) Then
+                        crticCdvED = New FiscalizacaoWS.criterioFiscCdvED
+                        crticCdvED = avaliacao.criterioFiscCdvED
+                        If Not IsNothing(crticCdvED) Then
                             destCritCdvED = avaliacao.criterioFiscCdvED.tipoDestinoCritCdvED
                             If Not IsNothing(destCritCdvED) Then
                                 For Each destCritFiscCdv In destCritCdvED
