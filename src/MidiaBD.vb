@@ -298,19 +298,19 @@ Public Class MidiaBD
     Public Function VerificaExistencia(ByVal caminhoMidia As String, ByVal nomeMidia As String) As Boolean
         Dim strNome As String = String.Empty
 
-        Dim teste1() As String
+        Dim aNome() As String
         ' Quotes are doubled only for the literal in strSQL, which only the library branch uses.
         ' The local branch binds the raw values. A Nothing name throws here.
         If nomeMidia.Contains("'") Then
-            teste1 = nomeMidia.Split("'")
+            aNome = nomeMidia.Split("'")
             Dim prim As Boolean = True
 
-            For Each teste As String In teste1
+            For Each nome As String In aNome
                 If prim Then
-                    strNome = teste
+                    strNome = nome
                     prim = False
                 Else
-                    strNome &= "''" & teste
+                    strNome &= "''" & nome
                 End If
             Next
         Else
@@ -375,17 +375,17 @@ Public Class MidiaBD
         Dim strNome As String = String.Empty
         Dim dr As OleDb.OleDbDataReader
 
-        Dim teste1() As String
+        Dim aNome() As String
         If nomeMidia.Contains("'") Then
-            teste1 = nomeMidia.Split("'")
+            aNome = nomeMidia.Split("'")
             Dim prim As Boolean = True
 
-            For Each teste As String In teste1
+            For Each nome As String In aNome
                 If prim Then
-                    strNome = teste
+                    strNome = nome
                     prim = False
                 Else
-                    strNome &= "''" & teste
+                    strNome &= "''" & nome
                 End If
             Next
         Else
