@@ -216,50 +216,50 @@ Public Class VeicVincDesvincBD
             Try
                 pRs = pMDB.OpenPRRecordSet(sSQL, PRD1LibC.prTipoPRRecordset.prOpenDynaset)
                 While Not pRs.EOF
-                    Dim veicvinculados As VeicVincDesvincED
-                    veicvinculados = New VeicVincDesvincED
+                    Dim veicdesvinculados As VeicVincDesvincED
+                    veicdesvinculados = New VeicVincDesvincED
 
                     If pRs.Fields("nroPlaca").Value IsNot DBNull.Value Then
-                        veicvinculados.NroPlaca = pRs.Fields("nroPlaca").Value
+                        veicdesvinculados.NroPlaca = pRs.Fields("nroPlaca").Value
                     End If
 
                     If pRs.Fields("txtK230TpVeiculo").Value IsNot DBNull.Value Then
-                        veicvinculados.TxtK203TpVeiculo = pRs.Fields("txtK230TpVeiculo").Value
+                        veicdesvinculados.TxtK203TpVeiculo = pRs.Fields("txtK230TpVeiculo").Value
                     End If
 
                     If pRs.Fields("ano").Value IsNot DBNull.Value Then
-                        veicvinculados.Ano = pRs.Fields("ano").Value
+                        veicdesvinculados.Ano = pRs.Fields("ano").Value
                     End If
 
                     If pRs.Fields("txtCategoria").Value IsNot DBNull.Value Then
-                        veicvinculados.TxtCategoria = pRs.Fields("txtCategoria").Value
+                        veicdesvinculados.TxtCategoria = pRs.Fields("txtCategoria").Value
                     End If
 
                     If pRs.Fields("txtEnsinaCnh").Value IsNot DBNull.Value Then
-                        veicvinculados.TxtEnsinaCnh = pRs.Fields("txtEnsinaCnh").Value
+                        veicdesvinculados.TxtEnsinaCnh = pRs.Fields("txtEnsinaCnh").Value
                     End If
 
                     If pRs.Fields("dthVenctoLicenc").Value IsNot DBNull.Value Then
-                        veicvinculados.DthVenctoLicenc = pRs.Fields("dthVenctoLicenc").Value
+                        veicdesvinculados.DthVenctoLicenc = pRs.Fields("dthVenctoLicenc").Value
                     End If
 
                     If pRs.Fields("txtVinculacao").Value IsNot DBNull.Value Then
-                        veicvinculados.TxtVinculacao = pRs.Fields("txtVinculacao").Value
+                        veicdesvinculados.TxtVinculacao = pRs.Fields("txtVinculacao").Value
                     End If
 
                     If pRs.Fields("dthDesvinculacao").Value IsNot DBNull.Value Then
-                        veicvinculados.DthDesvinculacao = pRs.Fields("dthDesvinculacao").Value
+                        veicdesvinculados.DthDesvinculacao = pRs.Fields("dthDesvinculacao").Value
                     End If
 
                     If pRs.Fields("dthVinculacao").Value IsNot DBNull.Value Then
-                        veicvinculados.DthVinculacao = pRs.Fields("dthVinculacao").Value
+                        veicdesvinculados.DthVinculacao = pRs.Fields("dthVinculacao").Value
                     End If
 
                     If pRs.Fields("txtMarca").Value IsNot DBNull.Value Then
-                        veicvinculados.TxtMarca = pRs.Fields("txtMarca").Value
+                        veicdesvinculados.TxtMarca = pRs.Fields("txtMarca").Value
                     End If
 
-                    listRet.Add(veicvinculados)
+                    listRet.Add(veicdesvinculados)
 
                     pRs.MoveNext()
 
@@ -282,50 +282,50 @@ Public Class VeicVincDesvincBD
 
                 dr = cmPRD1.ExecuteReader
                 While dr.Read()
-                    Dim veicvinculados As VeicVincDesvincED
-                    veicvinculados = New VeicVincDesvincED
+                    Dim veicdesvinculados As VeicVincDesvincED
+                    veicdesvinculados = New VeicVincDesvincED
 
                     If dr("nroPlaca") IsNot DBNull.Value Then
-                        veicvinculados.NroPlaca = dr("nroPlaca")
+                        veicdesvinculados.NroPlaca = dr("nroPlaca")
                     End If
 
                     If dr("txtK230TpVeiculo") IsNot DBNull.Value Then
-                        veicvinculados.TxtK203TpVeiculo = dr("txtK230TpVeiculo")
+                        veicdesvinculados.TxtK203TpVeiculo = dr("txtK230TpVeiculo")
                     End If
 
                     If dr("ano") IsNot DBNull.Value Then
-                        veicvinculados.Ano = dr("ano")
+                        veicdesvinculados.Ano = dr("ano")
                     End If
 
                     If dr("txtCategoria") IsNot DBNull.Value Then
-                        veicvinculados.TxtCategoria = dr("txtCategoria")
+                        veicdesvinculados.TxtCategoria = dr("txtCategoria")
                     End If
 
                     If dr("txtEnsinaCnh") IsNot DBNull.Value Then
-                        veicvinculados.TxtEnsinaCnh = dr("txtEnsinaCnh")
+                        veicdesvinculados.TxtEnsinaCnh = dr("txtEnsinaCnh")
                     End If
 
                     If dr("dthVenctoLicenc") IsNot DBNull.Value Then
-                        veicvinculados.DthVenctoLicenc = dr("dthVenctoLicenc")
+                        veicdesvinculados.DthVenctoLicenc = dr("dthVenctoLicenc")
                     End If
 
                     If dr("txtVinculacao") IsNot DBNull.Value Then
-                        veicvinculados.TxtVinculacao = dr("txtVinculacao")
+                        veicdesvinculados.TxtVinculacao = dr("txtVinculacao")
                     End If
 
                     If dr("dthDesvinculacao") IsNot DBNull.Value Then
-                        veicvinculados.DthDesvinculacao = dr("dthDesvinculacao")
+                        veicdesvinculados.DthDesvinculacao = dr("dthDesvinculacao")
                     End If
 
                     If dr("dthVinculacao") IsNot DBNull.Value Then
-                        veicvinculados.DthVinculacao = dr("dthVinculacao")
+                        veicdesvinculados.DthVinculacao = dr("dthVinculacao")
                     End If
 
                     If dr("txtMarca") IsNot DBNull.Value Then
-                        veicvinculados.TxtMarca = dr("txtMarca")
+                        veicdesvinculados.TxtMarca = dr("txtMarca")
                     End If
 
-                    listRet.Add(veicvinculados)
+                    listRet.Add(veicdesvinculados)
 
                 End While
 
