@@ -870,7 +870,7 @@ Public Class DestinoBD
 
     Public Function ObtemProxNroInt() As Integer
 
-        Dim bProxNroInt As Integer = 0
+        Dim nProxNroInt As Integer = 0
 
         Dim sSql As String = " SELECT * " & _
                              " FROM CAFDESTINO   D " & _
@@ -885,9 +885,9 @@ Public Class DestinoBD
                 rs = pMDB().OpenPRRecordSet(sSql, prTipoPRRecordset.prPRRSetTipoForwardOnly)
 
                 If rs.RecordCount > 0 Then
-                    bProxNroInt = rs.Fields("NroIntDestino").Value
+                    nProxNroInt = rs.Fields("NroIntDestino").Value
                 Else
-                    bProxNroInt = 0
+                    nProxNroInt = 0
                 End If
 
 
@@ -911,9 +911,9 @@ Public Class DestinoBD
                 sqlReader = oCmd.ExecuteReader
 
                 If sqlReader.Read Then
-                    bProxNroInt = sqlReader("NroIntDestino")
+                    nProxNroInt = sqlReader("NroIntDestino")
                 Else
-                    bProxNroInt = 0
+                    nProxNroInt = 0
                 End If
 
             Catch ex As Exception
@@ -925,7 +925,7 @@ Public Class DestinoBD
 
         End If
 
-        Return bProxNroInt
+        Return nProxNroInt
 
     End Function
 
