@@ -367,7 +367,7 @@ Public Class DestinoBD
 
             sSql = "UPDATE CAFDESTINO SET descricao = '" & descricaoTratada & "'"
 
-            If destinoED.CodGddTipoDestino = 1 Then _
+            If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then _
                sSql += ", DthLimitePendencia = '" & destinoED.DthLimitePendencia & "'"
 
             sSql += " WHERE nroIntDestino = " & destinoED.NroIntDestino.ToString()
@@ -456,7 +456,7 @@ Public Class DestinoBD
                 rs.Edit()
                 rs.Fields("descricao").Value = destinoED.Descricao
 
-                If destinoED.CodGddTipoDestino = 1 Then _
+                If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then _
                    rs.Fields("DthLimitePendencia").Value = destinoED.DthLimitePendencia
 
                 rs.Update()
@@ -495,7 +495,7 @@ Public Class DestinoBD
 
                 sSql = "UPDATE CAFDESTINO SET descricao = '" & descricaoTratada & "'"
 
-                If destinoED.CodGddTipoDestino = 1 Then _
+                If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then _
                    sSql += ", DthLimitePendencia = '" & destinoED.DthLimitePendencia & "'"
 
                 sSql += " WHERE nroIntDestino = " & destinoED.NroIntDestino.ToString()
@@ -588,14 +588,14 @@ Public Class DestinoBD
             End If
 
             sSql = "INSERT INTO CAFDESTINO (NroIntDestino, NroIntAvaliacao, CodGddTipoDestino, descricao"
-            If destinoED.CodGddTipoDestino = 1 Then
+            If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                 sSql += ", DthLimitePendencia)"
             Else
                 sSql += ")"
             End If
             sSql += " VALUES('" & destinoED.NroIntDestino & "', '" & destinoED.NroIntAvaliacao & "', '" & destinoED.CodGddTipoDestino & "', '" & descricaoTratada & "'"
 
-            If destinoED.CodGddTipoDestino = 1 Then
+            If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                 sSql += ", '" & destinoED.DthLimitePendencia & "')"
             Else
                 sSql += ")"
@@ -649,14 +649,14 @@ Public Class DestinoBD
             End If
 
             sSql = "INSERT INTO CAFDESTINO (NroIntDestino, NroIntAvaliacao, CodGddTipoDestino, descricao"
-            If destinoED.CodGddTipoDestino = 1 Then
+            If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                 sSql += ", DthLimitePendencia)"
             Else
                 sSql += ")"
             End If
             sSql += " VALUES('" & destinoED.NroIntDestino & "', '" & destinoED.NroIntAvaliacao & "', '" & destinoED.CodGddTipoDestino & "', '" & descricaoTratada & "'"
 
-            If destinoED.CodGddTipoDestino = 1 Then
+            If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                 sSql += ", '" & destinoED.DthLimitePendencia & "')"
             Else
                 sSql += ")"
@@ -695,7 +695,7 @@ Public Class DestinoBD
                 rs.Fields("CodGddTipoDestino").Value = destinoED.CodGddTipoDestino
                 rs.Fields("descricao").Value = destinoED.Descricao
 
-                If destinoED.CodGddTipoDestino = 1 Then _
+                If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then _
                    rs.Fields("DthLimitePendencia").Value = destinoED.DthLimitePendencia
 
                 rs.Update()
@@ -733,14 +733,14 @@ Public Class DestinoBD
                 End If
 
                 sSql = "INSERT INTO CAFDESTINO (NroIntDestino, NroIntAvaliacao, CodGddTipoDestino, descricao"
-                If destinoED.CodGddTipoDestino = 1 Then
+                If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                     sSql += ", DthLimitePendencia)"
                 Else
                     sSql += ")"
                 End If
                 sSql += " VALUES('" & destinoED.NroIntDestino & "', '" & destinoED.NroIntAvaliacao & "', '" & destinoED.CodGddTipoDestino & "', '" & descricaoTratada & "'"
 
-                If destinoED.CodGddTipoDestino = 1 Then
+                If destinoED.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                     sSql += ", '" & destinoED.DthLimitePendencia & "')"
                 Else
                     sSql += ")"
