@@ -134,13 +134,13 @@ Public Class ProfisVincDesvincBD
         ' Each accreditation type admits only the listed tpProfisKgid206 codes. Any type not
         ' handled here adds no filter, so every linked professional of the inspection is returned.
         Select Case tpCredenKgid213
-            Case 1
+            Case Geral.TPCreden.eCFC
                 comando &= " AND (tpProfisKgid206 = 5 OR tpProfisKgid206 = 26 OR tpProfisKgid206 = 27 OR tpProfisKgid206 = 6)"
-            Case 5
+            Case Geral.TPCreden.eCRVA
                 comando &= " AND (tpProfisKgid206 = 19 OR tpProfisKgid206 = 20)"
-            Case 10
+            Case Geral.TPCreden.eCRD
                 comando &= " AND tpProfisKgid206 = 21"
-            Case 20
+            Case Geral.TPCreden.eFPT
                 comando &= " AND (tpProfisKgid206 = 46 OR tpProfisKgid206 = 48)"
         End Select
 
