@@ -42,14 +42,11 @@ Public Class ObsEncaminhamentoBD
             Dim prodReader As OleDb.OleDbDataReader
             Dim cnReader As New OleDb.OleDbConnection
             Dim cmd As New OleDb.OleDbCommand
-            Dim strSQL As String
-
-            strSQL = prSQL
 
             Try
                 cnReader.ConnectionString = GetStringConexao()
 
-                cmd.CommandText = strSQL
+                cmd.CommandText = prSQL
 
                 cnReader.Open()
 
