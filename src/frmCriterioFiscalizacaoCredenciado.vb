@@ -359,7 +359,7 @@ Public Class frmCriterioFiscalizacaoCredenciado
                     Case "A"
                         ' Seta o criterio de Fiscalização a ser alterado.
                         If (miTpCreden = 14) Then
-                            ' TFS 26192 - Tela de Critério de Fiscalização. Ajustar a tela para carregar corretamente o campo tipo de credenciado para Despachante de Trânsito
+                            ' Despachante de Trânsito: the type goes in tpProfisKgid206.
                             Me.m_critFiscCredenED.tpProfisKgid206Specified = True
                             Me.m_critFiscCredenED.tpProfisKgid206 = miTpCreden
                             ' consulta may return both type fields, so the unused one is turned
