@@ -67,7 +67,7 @@ Public Class frmCriterioFiscalizacaoLista
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True
                     msFuncao1 = "LDA"
-                    'RQM217841 - Mensagem de Erro no sistema FAB
+                    ' Fabricante de placas não tem Relatório de Processo Físico
                     dgvCriterioFisc.Columns.Item("impProcFisc").Visible = False
                 ' eDSM uses the same transaction code and icon index as eFPT, so it also gets the
                 ' same permissions.
@@ -78,7 +78,7 @@ Public Class frmCriterioFiscalizacaoLista
                     btnFuncao1.Text = "Tipos de Processo"
                     btnFuncao1.Visible = True
                     msFuncao1 = "LDA"
-                    'RQM217841 - Mensagem de Erro no sistema FAB
+                    ' Desmanche não tem Relatório de Processo Físico
                     dgvCriterioFisc.Columns.Item("impProcFisc").Visible = False
             End Select
 
