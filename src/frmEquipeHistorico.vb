@@ -70,7 +70,7 @@ Public Class frmEquipeHistorico
                 group2.Controls.Add(txtFiscal1)
 
                 txtDataInicio1 = New Label()
-                txtDataInicio1.Text = CType(equipeHistoricoED.EquipeFiscal1.DthInicioVigencia, Date)
+                txtDataInicio1.Text = equipeHistoricoED.EquipeFiscal1.DthInicioVigencia
                 txtDataInicio1.Location = New System.Drawing.Point(300, 10)
                 txtDataInicio1.AutoSize = True
                 group2.Controls.Add(txtDataInicio1)
@@ -79,7 +79,7 @@ Public Class frmEquipeHistorico
                 ' An unset Date has year 1, so that value means the assignment has no end date and
                 ' is shown as current.
                 If equipeHistoricoED.EquipeFiscal1.DthFinalVigencia.Year <> 1 Then
-                    txtDataFim1.Text = CType(equipeHistoricoED.EquipeFiscal1.DthFinalVigencia, Date)
+                    txtDataFim1.Text = equipeHistoricoED.EquipeFiscal1.DthFinalVigencia
                 Else
                     txtDataFim1.Text = "Vigente"
                 End If
@@ -96,14 +96,14 @@ Public Class frmEquipeHistorico
                 group2.Controls.Add(txtFiscal2)
 
                 txtDataInicio2 = New Label()
-                txtDataInicio2.Text = CType(equipeHistoricoED.EquipeFiscal2.DthInicioVigencia, Date)
+                txtDataInicio2.Text = equipeHistoricoED.EquipeFiscal2.DthInicioVigencia
                 txtDataInicio2.Location = New System.Drawing.Point(300, 35)
                 txtDataInicio2.AutoSize = True
                 group2.Controls.Add(txtDataInicio2)
 
                 txtDataFim2 = New Label()
                 If equipeHistoricoED.EquipeFiscal2.DthFinalVigencia.Year <> 1 Then
-                    txtDataFim2.Text = CType(equipeHistoricoED.EquipeFiscal2.DthFinalVigencia, Date)
+                    txtDataFim2.Text = equipeHistoricoED.EquipeFiscal2.DthFinalVigencia
                 Else
                     txtDataFim2.Text = "Vigente"
                 End If
