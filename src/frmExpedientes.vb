@@ -68,7 +68,7 @@ Public Class frmExpedientes
                         Dim lblDtInc As New Label()
                         lblDtInc.Location = New Point(120, dy)
                         If Not fiscalizacaoExpediente.expedienteED.dthInclusao.Year = 1 Then
-                            lblDtInc.Text = CDate(fiscalizacaoExpediente.expedienteED.dthInclusao).ToString("dd/MM/yyyy")
+                            lblDtInc.Text = fiscalizacaoExpediente.expedienteED.dthInclusao.ToString("dd/MM/yyyy")
                         End If
                         GroupBox.Controls.Add(lblDtInc)
 
@@ -85,7 +85,7 @@ Public Class frmExpedientes
                         ' date. The label is then left empty. If distribuicaoExpedienteDevolNull
                         ' is Nothing, this throws and the catch below ends the loop.
                         If Not fiscalizacaoExpediente.expedienteED.distribuicaoExpedienteDevolNull.dthRecebimentoDistribuicao.Year = 1 Then
-                            lblDtRec.Text = CDate(fiscalizacaoExpediente.expedienteED.distribuicaoExpedienteDevolNull.dthRecebimentoDistribuicao).ToString("dd/MM/yyyy")
+                            lblDtRec.Text = fiscalizacaoExpediente.expedienteED.distribuicaoExpedienteDevolNull.dthRecebimentoDistribuicao.ToString("dd/MM/yyyy")
                         End If
                         GroupBox.Controls.Add(lblDtRec)
 
@@ -134,7 +134,7 @@ Public Class frmExpedientes
                             Dim lblDtFato As New Label()
                             lblDtFato.Location = New Point(120, dy)
                             If Not fiscalizacaoExpediente.expedienteED.dthFato.Year = 1 Then
-                                lblDtFato.Text = CDate(fiscalizacaoExpediente.expedienteED.dthFato).ToString("dd/MM/yyyy")
+                                lblDtFato.Text = fiscalizacaoExpediente.expedienteED.dthFato.ToString("dd/MM/yyyy")
                             End If
                             GroupBox.Controls.Add(lblDtFato)
 
@@ -175,7 +175,7 @@ Public Class frmExpedientes
                             Dim lblDtPrev As New Label()
                             lblDtPrev.Location = New Point(120, dy)
                             If Not fiscalizacaoExpediente.expedienteED.dthPrevFiscalizCompl.Year = 1 Then
-                                lblDtPrev.Text = CDate(fiscalizacaoExpediente.expedienteED.dthPrevFiscalizCompl).ToString("dd/MM/yyyy")
+                                lblDtPrev.Text = fiscalizacaoExpediente.expedienteED.dthPrevFiscalizCompl.ToString("dd/MM/yyyy")
                             End If
                             GroupBox.Controls.Add(lblDtPrev)
 
