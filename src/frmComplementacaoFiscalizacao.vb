@@ -178,14 +178,14 @@ Public Class frmComplementacaoFiscalizacao
                             fiscED.nroIntFiscalizacao = moNroIntFiscalizacao
                             ' The variable holds the whole inspection record; only codAnoSeq is
                             ' used from it.
-                            Dim nroIntFiscalizacao = fiscWS.consulta(fiscED)
+                            Dim retFiscED = fiscWS.consulta(fiscED)
                             fiscWS.Close()
 
                             Dim pdfED = New FiscalizacaoPdfWS.fiscalizacaoPdfED
                             pdfED.nroIntFiscPdfSpecified = True
                             pdfED.nroIntFiscPdf = itemPdf.nroIntFiscPdf
                             loFiscalizacaoPdfWS.exclui(pdfED)
-                            Modulo.MontaRelatorioComplementacao(moNroIntFiscalizacao, nroIntFiscalizacao.codAnoSeq, False)
+                            Modulo.MontaRelatorioComplementacao(moNroIntFiscalizacao, retFiscED.codAnoSeq, False)
                             Exit For
                         End If
                     Next
