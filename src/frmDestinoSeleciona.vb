@@ -181,13 +181,13 @@ Public Class frmDestinoSeleciona
                     oCritED.nroIntCritFiscFptSpecified = True
                     oCritED = oCrit.consulta(oCritED)
                     If Not oCritED Is Nothing AndAlso Not oCritED.tipoDestinoCritFptED Is Nothing Then
-                        For Each objHabTipoDestinoWS As CriterioFiscFptWS.tipoDestinoCritFptED In oCritED.tipoDestinoCritFptED
-                            Dim oVeiTipoDestino As New TipoDestinoCritFptED
-                            oVeiTipoDestino.CodGddTipodestino = objHabTipoDestinoWS.codGddTipoDestino
-                            oVeiTipoDestino.NroIntCritFiscFpt = objHabTipoDestinoWS.nroIntCritFiscFpt
-                            oVeiTipoDestino.NroIntTipoDestinoCritFpt = objHabTipoDestinoWS.nroIntTpDestCritFpt
-                            cmbTipoDestino.Items.Add(oVeiTipoDestino)
-                            If oVeiTipoDestino.CodGddTipodestino = 4 Then
+                        For Each objFptTipoDestinoWS As CriterioFiscFptWS.tipoDestinoCritFptED In oCritED.tipoDestinoCritFptED
+                            Dim oFptTipoDestino As New TipoDestinoCritFptED
+                            oFptTipoDestino.CodGddTipodestino = objFptTipoDestinoWS.codGddTipoDestino
+                            oFptTipoDestino.NroIntCritFiscFpt = objFptTipoDestinoWS.nroIntCritFiscFpt
+                            oFptTipoDestino.NroIntTipoDestinoCritFpt = objFptTipoDestinoWS.nroIntTpDestCritFpt
+                            cmbTipoDestino.Items.Add(oFptTipoDestino)
+                            If oFptTipoDestino.CodGddTipodestino = 4 Then
                                 posDestinoLista = cmbTipoDestino.Items.Count - 1
                             End If
                         Next
@@ -205,13 +205,13 @@ Public Class frmDestinoSeleciona
                     oCritED.nroIntCritFiscDenunciaSpecified = True
                     oCritED = oCrit.consulta(oCritED)
                     If Not oCritED Is Nothing AndAlso Not oCritED.tipoDestinoCritDenunciaED Is Nothing Then
-                        For Each objHabTipoDestinoWS As PRCAFLIB.CriterioFiscDenunciaWS.tipoDestinoCritDenunciaED In oCritED.tipoDestinoCritDenunciaED
-                            Dim oVeiTipoDestino As New TipoDestinoCritDenunciaED
-                            oVeiTipoDestino.CodGddTipoDestino = objHabTipoDestinoWS.codGddTipoDestino
-                            oVeiTipoDestino.NroIntCritFiscDenun = objHabTipoDestinoWS.nroIntCritFiscDenuncia
-                            oVeiTipoDestino.NroIntTpDesCritDenu = objHabTipoDestinoWS.nroIntTpDesCritDenu
-                            cmbTipoDestino.Items.Add(oVeiTipoDestino)
-                            If oVeiTipoDestino.CodGddTipoDestino = 4 Then
+                        For Each objDenunTipoDestinoWS As PRCAFLIB.CriterioFiscDenunciaWS.tipoDestinoCritDenunciaED In oCritED.tipoDestinoCritDenunciaED
+                            Dim oDenunTipoDestino As New TipoDestinoCritDenunciaED
+                            oDenunTipoDestino.CodGddTipoDestino = objDenunTipoDestinoWS.codGddTipoDestino
+                            oDenunTipoDestino.NroIntCritFiscDenun = objDenunTipoDestinoWS.nroIntCritFiscDenuncia
+                            oDenunTipoDestino.NroIntTpDesCritDenu = objDenunTipoDestinoWS.nroIntTpDesCritDenu
+                            cmbTipoDestino.Items.Add(oDenunTipoDestino)
+                            If oDenunTipoDestino.CodGddTipoDestino = 4 Then
                                 posDestinoLista = cmbTipoDestino.Items.Count - 1
                             End If
                         Next
