@@ -398,7 +398,7 @@ Public Class frmCriterioFiscalizacaoNovo
     ''' <summary>
     ''' Any close other than a successful save, including the title-bar button, reports Cancel.
     ''' </summary>
-    Private Sub frmCriterioFiscalizacaoVeiculoNovo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmCriterioFiscalizacaoNovo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             If (m_OK) Then
                 Me.DialogResult = Windows.Forms.DialogResult.OK
