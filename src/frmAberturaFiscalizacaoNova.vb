@@ -490,7 +490,7 @@ Public Class frmAberturaFiscalizacaoNova
         Dim lFiscalizacao As New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED
         Dim listFiscalizacao As New List(Of PRCAFLIB.FiscalizacaoWS.fiscalizacaoED)
         Dim listFiscalizacaoRetorno As New List(Of PRCAFLIB.FiscalizacaoWS.fiscalizacaoED)
-        Dim liConta As Integer
+        Dim liTpCreden As Integer
 
         Try
 
@@ -512,22 +512,22 @@ Public Class frmAberturaFiscalizacaoNova
                 lFiscalizacao.nroIntEquipe = cmbEquipe.SelectedItem.nroIntEquipe
                 lFiscalizacao.nroIntEquipeSpecified = True
 
-                ' The cell value is converted implicitly. After the loop, liConta holds the type
+                ' The cell value is converted implicitly. After the loop, liTpCreden holds the type
                 ' of the last row, which the single-row branch passes to frmSelGrupoItemCrit.
-                liConta = linha.Cells("tpCredenAbrir").Value
+                liTpCreden = linha.Cells("tpCredenAbrir").Value
 
                 ' Type 14 sends document number, state and profession type. Every other value
                 ' sends the client code with the credenciado type.
-                If liConta = 14 Then
+                If liTpCreden = 14 Then
 
                     lFiscalizacao.docIdentKgid205 = linha.Cells("docIdentAbrir").Value
                     lFiscalizacao.ufDocIdentKgid205 = linha.Cells("ufDocIdentAbrir").Value
-                    lFiscalizacao.tpProfisKgid206 = liConta
+                    lFiscalizacao.tpProfisKgid206 = liTpCreden
                     lFiscalizacao.tpProfisKgid206Specified = True
 
                 Else
 
-                    lFiscalizacao.tpCredenKgid213 = liConta
+                    lFiscalizacao.tpCredenKgid213 = liTpCreden
                     lFiscalizacao.tpCredenKgid213Specified = True
                     lFiscalizacao.codClienteKgid200 = linha.Cells("nroIntCredenciadoAbrir").Value
 
@@ -545,7 +545,7 @@ Public Class frmAberturaFiscalizacaoNova
 
             ElseIf dgvAbrirFiscalizacoes.RowCount = 1 Then
 
-                Dim lgrupoItemCriterioForm As New frmSelGrupoItemCrit(liConta)
+                Dim lgrupoItemCriterioForm As New frmSelGrupoItemCrit(liTpCreden)
                 lgrupoItemCriterioForm.ShowDialog()
 
                 ' If the criteria dialog is not confirmed, listFiscalizacaoRetorno stays empty and
