@@ -286,13 +286,13 @@ Public Class frmAberturaNaoProgComExpediente
                     ' Type 2 asks for a criteria group. The group is filtered by the professional
                     ' code (14) or, for a licensed party, by its credential type.
                     If tpExpediente = 2 Then
-                        Dim tpFase As Integer
+                        Dim tpCreden As Integer
                         If ED_SALVAR.tpProfisKgid206 = 14 Then
-                            tpFase = ED_SALVAR.tpProfisKgid206
+                            tpCreden = ED_SALVAR.tpProfisKgid206
                         Else
-                            tpFase = ED_SALVAR.tpCredenKgid213
+                            tpCreden = ED_SALVAR.tpCredenKgid213
                         End If
-                        Dim frm1 As New frmSelGrupoItemCrit(tpFase)
+                        Dim frm1 As New frmSelGrupoItemCrit(tpCreden)
                         frm1.ShowDialog()
 
                         If frm1.DialogResult = DialogResult.OK Then
