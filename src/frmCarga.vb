@@ -10,8 +10,8 @@ Public Class frmCarga
         'A chamada a InitializeComponent é exigida pelo Windows Form Designer.
         InitializeComponent()
 
-        Dim loUsuario As EquipeWS.EquipeRNImplClient = New EquipeWS.EquipeRNImplClient(GetBind, GetEndpointAddress("Equipe"))
-        gSubSetaDadosSessao(loUsuario)
+        Dim loEquipeRN As EquipeWS.EquipeRNImplClient = New EquipeWS.EquipeRNImplClient(GetBind, GetEndpointAddress("Equipe"))
+        gSubSetaDadosSessao(loEquipeRN)
         Dim loEquipeED As EquipeWS.equipeED
         Dim loPropLista As EquipeWS.propriedadesLista
         Dim loEquipeEDListado() As EquipeWS.equipeED
@@ -19,8 +19,8 @@ Public Class frmCarga
         loEquipeED = New EquipeWS.equipeED()
         loPropLista = New EquipeWS.propriedadesLista
 
-        Dim loUsuarioFiscal As FiscalWS.FiscalRNImplClient = New FiscalWS.FiscalRNImplClient(GetBind, GetEndpointAddress("Fiscal"))
-        gSubSetaDadosSessao(loUsuarioFiscal)
+        Dim loFiscalRN As FiscalWS.FiscalRNImplClient = New FiscalWS.FiscalRNImplClient(GetBind, GetEndpointAddress("Fiscal"))
+        gSubSetaDadosSessao(loFiscalRN)
         Dim loFiscalED As FiscalWS.fiscalED
         Dim loEquipeFiscalED As FiscalWS.equipeED
         Dim loFiscalEDListado() As FiscalWS.fiscalED
@@ -37,7 +37,7 @@ Public Class frmCarga
 
             loEquipeED.tpSituacao = 1
             loEquipeED.tpSituacaoSpecified = True
-            loEquipeEDListado = loUsuario.lista(loEquipeED, loPropLista)
+            loEquipeEDListado = loEquipeRN.lista(loEquipeED, loPropLista)
             loEquipeED.descricao = ""
 
             ' The array grows by one and the query object itself is added as the last entry. For
@@ -52,7 +52,7 @@ Public Class frmCarga
             ' and leaves Text empty, which the search treats as "no criterion".
             cmbEquipeFiscais.SelectedIndex = -1
 
-            loFiscalEDListado = loUsuarioFiscal.lista(loFiscalED, loFiscalPropLista)
+            loFiscalEDListado = loFiscalRN.lista(loFiscalED, loFiscalPropLista)
             loFiscalED.nomeFiscal = ""
 
             ' Same as for teams: the filter object is added as one extra item.
@@ -80,14 +80,14 @@ Public Class frmCarga
 
                 'verifica se é fiscal e coloca nome da equipe no combo
 
-                loEquipeFiscalED = loUsuarioFiscal.getEquipeED(loFiscalED)
+                loEquipeFiscalED = loFiscalRN.getEquipeED(loFiscalED)
                 If Not loEquipeFiscalED Is Nothing Then
                     cmbEquipeFiscais.Text = loEquipeFiscalED.descricao
                 End If
 
                 ' This second query reuses loFiscalED, now filled with the operator's code and
                 ' client, and shows only its first result.
-                loFiscalEDListado = loUsuarioFiscal.lista(loFiscalED, loFiscalPropLista)
+                loFiscalEDListado = loFiscalRN.lista(loFiscalED, loFiscalPropLista)
                 If Not loFiscalEDListado Is Nothing Then
 
                     cmbFiscais.Text = loFiscalEDListado(0).nomeFiscal
@@ -107,8 +107,8 @@ Public Class frmCarga
             goGeral.FunGen.TrataErro("Ocorreu um erro ao carregar a tela de carga", ex)
 
         Finally
-            FechaCliente(loUsuario)
-            FechaCliente(loUsuarioFiscal)
+            FechaCliente(loEquipeRN)
+            FechaCliente(loFiscalRN)
         End Try
 
     End Sub
