@@ -1086,17 +1086,17 @@ Public Class frmDestinoSeleciona
         Try
 
             Dim frmIrreg As New frmIrregularidade
-            Dim ads As String = Nothing
+            Dim sIrregularidade As String = Nothing
 
-            frmIrreg.CarregaForm(tpCreden, ads)
+            frmIrreg.CarregaForm(tpCreden, sIrregularidade)
 
-            If Not ads Is Nothing Then
-                If Not ads.Equals("") Then
+            If Not sIrregularidade Is Nothing Then
+                If Not sIrregularidade.Equals("") Then
                     ' The limit of 4000 matches txtTexto.MaxLenght, and the 1 counts the
                     ' separating space. With 3990 characters present, a 10-character irregularity
                     ' gives 4001 and is refused whole.
-                    If (ads.Length + txtTexto.Text.Length + 1) <= 4000 Then
-                        txtTexto.Text = txtTexto.Text + " " + ads
+                    If (sIrregularidade.Length + txtTexto.Text.Length + 1) <= 4000 Then
+                        txtTexto.Text = txtTexto.Text + " " + sIrregularidade
                     Else
                         goGeral.FunGen.Aviso("Não foi possível copiar a irregularidade. A cópia excedeu o tamanho máximo permitido.")
                     End If
