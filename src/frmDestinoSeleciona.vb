@@ -1116,15 +1116,15 @@ Public Class frmDestinoSeleciona
 
         Dim textoDest As String
 
-        Dim lstHistFiscED As List(Of ExpedienteED)
+        Dim lstExpedienteED As List(Of ExpedienteED)
 
         Try
 
             If Not Logado() Then
 
-                lstHistFiscED = expedienteRN.BuscaExpedientesDaFiscalizacao(m_nroIntFiscaliz)
-                If Not lstHistFiscED Is Nothing Then
-                    For Each expedienteED In lstHistFiscED
+                lstExpedienteED = expedienteRN.BuscaExpedientesDaFiscalizacao(m_nroIntFiscaliz)
+                If Not lstExpedienteED Is Nothing Then
+                    For Each expedienteED In lstExpedienteED
                         ' Every expediente of type 3 or 4 is copied in turn, and the message
                         ' appears once for each one that yields no text.
                         If expedienteED.CodGddTpExpediente = 3 Or expedienteED.CodGddTpExpediente = 4 Then
