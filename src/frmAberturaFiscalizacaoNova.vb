@@ -38,7 +38,7 @@ Public Class frmAberturaFiscalizacaoNova
             Dim lFiscalListaED As PRCAFLIB.FiscalWS.fiscalED()
             Dim lPropListaFiscal As New PRCAFLIB.FiscalWS.propriedadesLista
 
-            lEquipeED.tpSituacao = 1
+            lEquipeED.tpSituacao = Geral.Situacao.Ativo
             lEquipeED.tpSituacaoSpecified = True
 
             lEquipeListaED = lEquipeClient.lista(lEquipeED, lPropLista)
@@ -518,7 +518,7 @@ Public Class frmAberturaFiscalizacaoNova
 
                 ' Type 14 sends document number, state and profession type. Every other value
                 ' sends the client code with the credenciado type.
-                If liTpCreden = 14 Then
+                If liTpCreden = Geral.TPCreden.eDespachante Then
 
                     lFiscalizacao.docIdentKgid205 = linha.Cells("docIdentAbrir").Value
                     lFiscalizacao.ufDocIdentKgid205 = linha.Cells("ufDocIdentAbrir").Value
