@@ -152,7 +152,7 @@ Public Class frmAberturaNaoProgComExpediente
                 If Me.prLista.Item("selecionado", lContador) Then
                     oED = Me.prLista.ItemED(lContador)
                     ' verifica qual o tipo que fará a seleçao do credenciado. NULO caso seja profissional e preenchido caso seja credenciado.
-                    If oED.tpProfisKgid206 = 14 Then
+                    If oED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                         ED_SALVAR.docIdentKgid205 = oED.docIdentKgid205
                         ED_SALVAR.ufDocIdentKgid205 = oED.ufDocIdentKgid205
                         ED_SALVAR.tpProfisKgid206 = oED.tpProfisKgid206
@@ -173,7 +173,7 @@ Public Class frmAberturaNaoProgComExpediente
                         tpExpediente = oED.codGddTipoExpediente
                         ED_SALVAR.expedientes(0).codGddTipoExpediente = tpExpediente
                         ED_SALVAR.expedientes(0).codGddTipoExpedienteSpecified = True
-                        If oED.tpProfisKgid206 = 14 Then
+                        If oED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                             codCliente = oED.credenciadoProfissionalED.k205CodIndiv
                         Else
                             codCliente = oED.credenciadoED.k200CodCliente
@@ -238,7 +238,7 @@ Public Class frmAberturaNaoProgComExpediente
                             End If
                         End If
 
-                        If oED.tpProfisKgid206 = 14 Then 'se não tiver credenciado codigo interno do credenciado vai ser o documento de identificação do profissional                                   
+                        If oED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then 'se não tiver credenciado codigo interno do credenciado vai ser o documento de identificação do profissional                                   
                             If codCliente <> oED.credenciadoProfissionalED.k205CodIndiv Then
                                 goGeral.FunGen.Aviso("Os expedientes selecionados devem ser do mesmo credenciado.")
                                 Return
@@ -287,7 +287,7 @@ Public Class frmAberturaNaoProgComExpediente
                     ' code (14) or, for a licensed party, by its credential type.
                     If tpExpediente = 2 Then
                         Dim tpCreden As Integer
-                        If ED_SALVAR.tpProfisKgid206 = 14 Then
+                        If ED_SALVAR.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                             tpCreden = ED_SALVAR.tpProfisKgid206
                         Else
                             tpCreden = ED_SALVAR.tpCredenKgid213
