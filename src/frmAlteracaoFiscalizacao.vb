@@ -91,7 +91,7 @@ Public Class frmAlteracaoFiscalizacao
 
                 ' Type 14 is the professional path. The name comes from the professional service
                 ' keyed by document and UF, and there is no client code prefix.
-                If fiscalizacaoEDWS.tpProfisKgid206 = 14 Then 'Se as fiscalizacoes forem de credenciados profissionais, insere em edtCredenciado.Text o nome (Codigo e Razao Social) do credenciado Profissional
+                If fiscalizacaoEDWS.tpProfisKgid206 = Geral.TPCreden.eDespachante Then 'Se as fiscalizacoes forem de credenciados profissionais, insere em edtCredenciado.Text o nome (Codigo e Razao Social) do credenciado Profissional
 
                     credProfissionalED.k205DocIdent = fiscalizacaoEDWS.docIdentKgid205 '  Guarda o numero do CPF para a consulta que ira retornar o nome do credenciado
 
@@ -350,7 +350,7 @@ Public Class frmAlteracaoFiscalizacao
 
                                 ' A tpSituacao of 1 shows "Ativo"; any other value shows
                                 ' "Inativo".
-                                prTextSituacao.Text = IIf(fiscalizacaoEDWS.encaminhamentos(0).tpSituacao = 1, "Ativo", "Inativo")
+                                prTextSituacao.Text = IIf(fiscalizacaoEDWS.encaminhamentos(0).tpSituacao = Geral.Situacao.Ativo, "Ativo", "Inativo")
                             Else
                                 prTextSituacao.Visible = False
                                 ' With the situation row hidden the panel loses that 20-pixel row,
@@ -489,7 +489,7 @@ Public Class frmAlteracaoFiscalizacao
 
                 lblCodCreden.Text = fiscalizacao.CodClienteKgid200
 
-                If fiscalizacao.TpProfisKgid206 = 14 Then
+                If fiscalizacao.TpProfisKgid206 = Geral.TPCreden.eDespachante Then
                     txtCredenciado.Text = credenciadoED.Nome
                     prUF.Text = fiscalizacao.UfDocIdentKgid205
                 Else
@@ -543,7 +543,7 @@ Public Class frmAlteracaoFiscalizacao
 
                         If encaminhamento.codGddTipoEncamin = 1 Or encaminhamento.codGddTipoEncamin = 3 Then 'Verifica o tipo de encaminhamento
 
-                            prTextSituacao.Text = IIf(listaEncaminhamentoED(0).tpSituacao = 1, "Ativo", "Inativo")
+                            prTextSituacao.Text = IIf(listaEncaminhamentoED(0).tpSituacao = Geral.Situacao.Ativo, "Ativo", "Inativo")
                             prTextSituacao.Visible = True
 
                         Else
