@@ -74,13 +74,13 @@ Public Class frmApontamentos
 
                 ' Codes outside 1 to 4 set no text, so the label is added empty.
                 Select Case iCodDestino
-                    Case 1
+                    Case ApontamentoEnum.Pendencia
                         srtMensagem = "Fiscalização Aberta: não constam informações para Pendências."
-                    Case 2
+                    Case ApontamentoEnum.Apontamento
                         srtMensagem = "Fiscalização Aberta: não constam informações para Apontamentos."
-                    Case 3
+                    Case ApontamentoEnum.Infracao
                         srtMensagem = "Fiscalização Aberta: não constam informações para Infrações."
-                    Case 4
+                    Case ApontamentoEnum.Relatorio
                         srtMensagem = "Fiscalização Aberta: não constam informações para Relatórios."
                 End Select
                 lblItem.Text = srtMensagem
@@ -175,7 +175,7 @@ Public Class frmApontamentos
                         Me.Controls.Add(lblAvaliacao)
 
                         ' A deadline is shown only for destination type 1, the pending items.
-                        If oDestino.codGddTipoDestino = 1 Then
+                        If oDestino.codGddTipoDestino = ApontamentoEnum.Pendencia Then
                             lblDataLimite = New Label
                             sDataLimite = oDestino.dthLimitePendencia.ToString("dd/MM/yyyy")
                             lblDataLimite.Text = "Data Limite:  " + sDataLimite
@@ -221,13 +221,13 @@ Public Class frmApontamentos
                     lblItemSemapontamentos = New Label
 
                     Select Case iCodDestino
-                        Case 1
+                        Case ApontamentoEnum.Pendencia
                             srtMensagem = "Nenhuma Pendência encontrada."
-                        Case 2
+                        Case ApontamentoEnum.Apontamento
                             srtMensagem = "Nenhum Apontamento encontrado."
-                        Case 3
+                        Case ApontamentoEnum.Infracao
                             srtMensagem = "Nenhuma Infração encontrada."
-                        Case 4
+                        Case ApontamentoEnum.Relatorio
                             srtMensagem = "Nenhum Relatório encontrado."
                     End Select
                     lblItemSemapontamentos.Text = srtMensagem
@@ -388,7 +388,7 @@ Public Class frmApontamentos
                                     lblAvaliacao.AutoSize = True
                                     Me.Controls.Add(lblAvaliacao)
                                     'data Limite
-                                    If dsitem.CodGddTipoDestino = 1 Then
+                                    If dsitem.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                                         lblDataLimite = New Label
                                         ' The value is assigned without a format. Its text
                                         ' therefore follows the default conversion instead of the
@@ -532,7 +532,7 @@ Public Class frmApontamentos
                                     lblAvaliacao.AutoSize = True
                                     Me.Controls.Add(lblAvaliacao)
 
-                                    If dsitem.CodGddTipoDestino = 1 Then
+                                    If dsitem.CodGddTipoDestino = ApontamentoEnum.Pendencia Then
                                         lblDataLimite = New Label
                                         sDataLimite = dsitem.DthLimitePendencia
                                         lblDataLimite.Text = "Data Limite:  " + sDataLimite
@@ -584,13 +584,13 @@ Public Class frmApontamentos
                 lblItemSemapontamentos = New Label
 
                 Select Case iCodDestino
-                    Case 1
+                    Case ApontamentoEnum.Pendencia
                         sMensagemApontamento = "Nenhuma Pendência encontrada."
-                    Case 2
+                    Case ApontamentoEnum.Apontamento
                         sMensagemApontamento = "Nenhum Apontamento encontrado."
-                    Case 3
+                    Case ApontamentoEnum.Infracao
                         sMensagemApontamento = "Nenhuma Infração encontrada."
-                    Case 4
+                    Case ApontamentoEnum.Relatorio
                         sMensagemApontamento = "Nenhum Relatório encontrado."
                 End Select
                 lblItemSemapontamentos.Text = sMensagemApontamento
