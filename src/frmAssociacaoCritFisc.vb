@@ -33,7 +33,7 @@ Public Class frmAssociacaoCritFisc
 
             ' Any other iTpCreden keeps the designer texts and icon and leaves mTpAssociacao at 0.
             Select Case miTpCreden
-                Case 1 'Habilitação
+                Case Geral.TPCreden.eLDA 'Habilitação
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = "Lista Critério Fiscalização Habilitação"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Habilitação:"
@@ -41,7 +41,7 @@ Public Class frmAssociacaoCritFisc
                     Me.lblTituloLista2.Text = "Tipos serviços associados:"
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "HAB-SERV", "ATS")
                     mTpAssociacao = 2
-                Case 5 'Veículos
+                Case Geral.TPCreden.eVEI 'Veículos
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Veículo"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Veículo:"
@@ -49,7 +49,7 @@ Public Class frmAssociacaoCritFisc
                     Me.lblTituloLista2.Text = "Tipos processos associados:"
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "TIPO-PROC", "ATC")
                     mTpAssociacao = 1
-                Case 10 'Depósito
+                Case Geral.TPCreden.eCRD 'Depósito
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 2)
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Depósito:"
                     ' sMotCRD is kept only for depots; every other type passes an empty string to
@@ -71,7 +71,7 @@ Public Class frmAssociacaoCritFisc
                             Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "CRIT-FISC-CRD", "AMR")
                             mTpAssociacao = 3
                     End Select
-                Case 20 'Fabricante de placas
+                Case Geral.TPCreden.eFPT 'Fabricante de placas
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Fabricante de Placas"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização FPT:"
@@ -79,7 +79,7 @@ Public Class frmAssociacaoCritFisc
                     Me.lblTituloLista2.Text = "Tipos processos associados:"
                     Me.PrOkCancelarAjuda1.OKEnabled = PossuiPerm("CAF", "TIPO-PROC-FPT", "ATC")
                     mTpAssociacao = 5
-                Case 24 'Desmanche
+                Case Geral.TPCreden.eDSM 'Desmanche
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = "Associação de Tipo Processo X Critério Fiscalização Desmanche"
                     Me.lblTituloCriterio.Text = "Critério Fiscalização Desmanche:"
