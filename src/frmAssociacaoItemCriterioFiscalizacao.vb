@@ -146,12 +146,12 @@ Public Class frmAssociacaoItemCriterioFiscalizacao
             dgvDisponiveis.Rows.Clear()
             ' Type 14 filters by tpProfisKgid206, type 99 sends no type filter, and any other type
             ' filters by tpCredenKgid213.
-            If itemCredenciadoWSED.codTipoCredenciado = 14 Then
+            If itemCredenciadoWSED.codTipoCredenciado = Geral.TPCreden.eDespachante Then
                 ' WCF's XmlSerializer leaves out a value-type field unless its Specified flag is
                 ' True, so the flag must be set along with the value.
                 critFiscCred.tpProfisKgid206Specified = True
                 critFiscCred.tpProfisKgid206 = itemCredenciadoWSED.codTipoCredenciado
-            ElseIf Not itemCredenciadoWSED.codTipoCredenciado = 14 And Not itemCredenciadoWSED.codTipoCredenciado = 99 Then
+            ElseIf Not itemCredenciadoWSED.codTipoCredenciado = Geral.TPCreden.eDespachante And Not itemCredenciadoWSED.codTipoCredenciado = Geral.TPCreden.eTodos Then
                 critFiscCred.tpCredenKgid213Specified = True
                 critFiscCred.tpCredenKgid213 = itemCredenciadoWSED.codTipoCredenciado
 
@@ -174,7 +174,7 @@ Public Class frmAssociacaoItemCriterioFiscalizacao
                         dgvDisponiveis.Item("ajuda", indice).Value = listaCriterios(indice).ajuda
                     End If
                     ' Only tpSituacao 1 shows as "Ativo"; any other value shows "Inativo".
-                    dgvDisponiveis.Item("situacao", indice).Value = IIf(listaCriterios(indice).tpSituacao = 1, "Ativo", "Inativo")
+                    dgvDisponiveis.Item("situacao", indice).Value = IIf(listaCriterios(indice).tpSituacao = Geral.Situacao.Ativo, "Ativo", "Inativo")
 
                 Next
             End If
@@ -201,7 +201,7 @@ Public Class frmAssociacaoItemCriterioFiscalizacao
                     If Not listaCriterios(indice).ajuda Is Nothing Then
                         dgvAssociados.Item("ajudaAssociado", indice).Value = listaCriterios(indice).ajuda
                     End If
-                    dgvAssociados.Item("SituacaoAssociado", indice).Value = IIf(listaCriterios(indice).tpSituacao = 1, "Ativo", "Inativo")
+                    dgvAssociados.Item("SituacaoAssociado", indice).Value = IIf(listaCriterios(indice).tpSituacao = Geral.Situacao.Ativo, "Ativo", "Inativo")
                     ' This flag decides whether the row can later be moved back to the available
                     ' list.
                     dgvAssociados.Item("temAvaliacao", indice).Value = listaCriterios(indice).temAvaliacao
