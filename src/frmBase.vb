@@ -295,9 +295,9 @@ Public Class frmBase
                 If listaDeGruposWS Is Nothing Then listaDeGruposWS = New PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED() {}
                 ' Code 1 renames Processos to RENACHs and code 20 renames it to Autorizações.
                 ' AfterSelect depends on these exact texts.
-                If fiscalizacaoEDWS.tpCredenKgid213 = 1 Then
+                If fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eCFC Then
                     treeMenu.Nodes.Item("nodoProcessos").Text = "RENACHs"
-                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 20 Then
+                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eFPT Then
                     treeMenu.Nodes.Item("nodoProcessos").Text = "Autorizações"
                 End If
 
@@ -443,18 +443,18 @@ Public Class frmBase
                 ' The first matching test sets the label. tpProfisKgid206 = 14 is checked only
                 ' when tpCredenKgid213 is not 1, 5 or 10. For example, credential 20 with
                 ' profession 14 shows DESPACHANTE and removes Processos, not FPT.
-                If fiscalizacaoEDWS.tpCredenKgid213 = 1 Then
+                If fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eCFC Then
                     lblTPCredenciado.Text = "CFC"
-                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 5 Then
+                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eCRVA Then
                     lblTPCredenciado.Text = "CRVA"
-                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 10 Then
+                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eCRD Then
                     lblTPCredenciado.Text = "CRD"
-                ElseIf fiscalizacaoEDWS.tpProfisKgid206 = 14 Then
+                ElseIf fiscalizacaoEDWS.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                     lblTPCredenciado.Text = "DESPACHANTE"
                     If Not treeMenu.Nodes.Item("nodoProcessos") Is Nothing Then treeMenu.Nodes("nodoProcessos").Remove()
-                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 20 Then
+                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eFPT Then
                     lblTPCredenciado.Text = "FPT"
-                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 24 Then
+                ElseIf fiscalizacaoEDWS.tpCredenKgid213 = Geral.TPCreden.eCDV Then
                     lblTPCredenciado.Text = "CDV"
                 End If
 
