@@ -35,7 +35,7 @@ Public Class frmCarga
             btnOK.Enabled = False
             btnLocalizar.Enabled = False
 
-            loEquipeED.tpSituacao = 1
+            loEquipeED.tpSituacao = Geral.Situacao.Ativo
             loEquipeED.tpSituacaoSpecified = True
             loEquipeEDListado = loEquipeRN.lista(loEquipeED, loPropLista)
             loEquipeED.descricao = ""
@@ -231,7 +231,7 @@ Public Class frmCarga
                             ' are shown. Otherwise the column shows the client code and
                             ' abbreviated name, such as "123 - ABC", and the municipality comes
                             ' from the CEP lookup.
-                            If loFiscalizacaoED.tpProfisKgid206 = 14 Then
+                            If loFiscalizacaoED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                                 dgvFiscalizacoesAbertas("credenciadoAberta", liLinha).Value = loFiscalizacaoED.credenciadoProfissionalED.k205Nome
                                 dgvFiscalizacoesAbertas("municipioAberta", liLinha).Value = loFiscalizacaoED.credenciadoProfissionalED.municipioED.nomeMunicipioSede
                             Else
