@@ -170,7 +170,7 @@ Public Class frmComplementacaoFiscalizacao
                 ' again, then the loop stops.
                 If listaPDF.Length > 0 Then
                     For Each itemPdf In listaPDF
-                        If itemPdf.tpRelatorio = 7 Then
+                        If itemPdf.tpRelatorio = enTipoRelatorio.Complementacao Then
                             Dim fiscWS As New FiscalizacaoWS.FiscalizacaoRNImplClient(GetBind, GetEndpointAddress("Fiscalizacao"))
                             gSubSetaDadosSessao(fiscWS)
                             Dim fiscED = New FiscalizacaoWS.fiscalizacaoED
@@ -270,7 +270,7 @@ Public Class frmComplementacaoFiscalizacao
                     ' Only the first forwarding is checked. The checkbox appears only when it is
                     ' type 3 with status 1, and only for users with the IC permission.
                     If fiscED.encaminhamentos(0).codGddTipoEncaminhamento = 3 Then
-                        If fiscED.encaminhamentos(0).tpSituacao = 1 Then
+                        If fiscED.encaminhamentos(0).tpSituacao = Geral.Situacao.Ativo Then
                             Me.chkDesabilitarCorregedoria.Visible = True
                         End If
                     End If
