@@ -262,9 +262,9 @@ Public Class frmCriterioFiscalizacaoCredenciado
     ''' </summary>
     Private Function descrSituacao(ByVal codSituacao As Integer) As String
         Try
-            If codSituacao = 1 Then
+            If codSituacao = Geral.Situacao.Ativo Then
                 Return "Ativo"
-            ElseIf codSituacao = 2 Then
+            ElseIf codSituacao = Geral.Situacao.Inativo Then
                 Return "Inativo"
             End If
         Catch ex As Exception
@@ -333,7 +333,7 @@ Public Class frmCriterioFiscalizacaoCredenciado
                             Me.m_critFiscCredenED.codGddTipoAvaliacaoSpecified = True
 
                             Me.m_critFiscCredenED.tpSituacaoSpecified = True
-                            Me.m_critFiscCredenED.tpSituacao = 1
+                            Me.m_critFiscCredenED.tpSituacao = Geral.Situacao.Ativo
                             Me.m_critFiscCredenED.indIncNaoProgramada = Me.prIncAutomatica.Value
                             Me.m_critFiscCredenED.codGddNaturezaInfr = Me.prNaturezaInfr.Value
                             Me.m_critFiscCredenED.codGddNaturezaInfrSpecified = True
