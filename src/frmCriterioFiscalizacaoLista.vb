@@ -119,7 +119,7 @@ Public Class frmCriterioFiscalizacaoLista
                     ' windows read from the selected row.
                     dgvCriterioFisc.Item("nroInt", liRow).Value = oCrit.nroIntCritFisc
                     ' Only tpSituacao 1 shows as active; any other value shows as inactive.
-                    dgvCriterioFisc.Item("situacao", liRow).Value = IIf(oCrit.tpSituacao = 1, "Ativo", "Inativo")
+                    dgvCriterioFisc.Item("situacao", liRow).Value = IIf(oCrit.tpSituacao = Geral.Situacao.Ativo, "Ativo", "Inativo")
                     ' Only "S" shows "Sim"; any other value shows "Não".
                     dgvCriterioFisc.Item("impProcFisc", liRow).Value = IIf(oCrit.indRelatorioProcessoFisico = "S", "Sim", "Não")
                     dgvCriterioFisc.Item("naturezaInfr", liRow).Value = goTrataBD.DescrDominio("NATUREZA_INFR", oCrit.naturezaInfracao)
