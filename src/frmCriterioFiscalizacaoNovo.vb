@@ -115,7 +115,7 @@ Public Class frmCriterioFiscalizacaoNovo
             cmbSituacao.Items.Add("Inativo")
             ' A tpSituacao of 1 shows Ativo and any other value shows Inativo. On save, Inativo is
             ' written back as 2.
-            If m_critFisc.tpSituacao = 1 Then
+            If m_critFisc.tpSituacao = Geral.Situacao.Ativo Then
                 cmbSituacao.SelectedIndex = 0
             Else
                 cmbSituacao.SelectedIndex = 1
@@ -200,22 +200,22 @@ Public Class frmCriterioFiscalizacaoNovo
             ' Only codes 1, 5, 10, 20 and 24 are handled. Any other value keeps the designer icon
             ' and title.
             Select Case (miTpCreden)
-                Case 1 ' Habilitação
+                Case Geral.TPCreden.eLDA ' Habilitação
 
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 0)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Habilitação"
 
-                Case 5 ' Veículo
+                Case Geral.TPCreden.eVEI ' Veículo
 
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 1)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Veículo"
 
-                Case 10 ' Depósito
+                Case Geral.TPCreden.eCRD ' Depósito
 
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 2)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Depósito"
 
-                Case 20 ' Fabricante de Placas
+                Case Geral.TPCreden.eFPT ' Fabricante de Placas
 
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
                     Me.Text = IIf(mNroIntCritFisc = 0, "Novo", "Edição de") & " Critério Fiscalização Fabricante de Placas"
@@ -223,7 +223,7 @@ Public Class frmCriterioFiscalizacaoNovo
                     cmbImpRelProcFis.Visible = False
                     lblImpRelProcFisc.Visible = False
 
-                Case 24 ' Desmanche
+                Case Geral.TPCreden.eDSM ' Desmanche
 
                     ' Desmanche reuses the same icon as Fabricante de Placas (image 3).
                     Me.Icon = IconeDaImagem(maIcones, imgIcones, 3)
@@ -255,9 +255,9 @@ Public Class frmCriterioFiscalizacaoNovo
                     ' already copied stay in m_critFisc.
                     If (Not cmbSituacao.Text.Equals("")) Then
                         If cmbSituacao.Text.Equals("Ativo") Then
-                            m_critFisc.tpSituacao = 1
+                            m_critFisc.tpSituacao = Geral.Situacao.Ativo
                         Else
-                            m_critFisc.tpSituacao = 2
+                            m_critFisc.tpSituacao = Geral.Situacao.Inativo
                         End If
                     Else
                         Call goGeral.FunGen.Aviso("Selecione uma situação", Nothing)
@@ -348,7 +348,7 @@ Public Class frmCriterioFiscalizacaoNovo
 
                     ' New criteria always start active, which is why the Situação combo stays
                     ' hidden in insert mode.
-                    m_critFisc.tpSituacao = 1 ' ativo
+                    m_critFisc.tpSituacao = Geral.Situacao.Ativo ' ativo
 
                     If Not cmbTipoAvaliacao.SelectedItem Is Nothing Then
                         m_critFisc.codGddTipoAvaliacao = cmbTipoAvaliacao.Value
