@@ -165,7 +165,7 @@ Public Class frmEquipeListas
 
                 ' tpSituacao 1 is shown as Ativa and any other value as Inativa, matching the grid
                 ' domain "1=Ativa|2=Inativa".
-                If poED.tpSituacao = 1 Then
+                If poED.tpSituacao = Geral.Situacao.Ativo Then
                     poForm.lblTpSituacao.Text = "Ativa"
                 Else
                     poForm.lblTpSituacao.Text = "Inativa"
@@ -201,7 +201,7 @@ Public Class frmEquipeListas
                     End If
                 End If
 
-                If poEquipeED.TpSituacao = 1 Then
+                If poEquipeED.TpSituacao = Geral.Situacao.Ativo Then
                     poForm.lblTpSituacao.Text = "Ativa"
                 Else
                     poForm.lblTpSituacao.Text = "Inativa"
@@ -410,7 +410,7 @@ Public Class frmEquipeListas
 
                 ' A single inactive team stops the whole replacement before any dialog opens or
                 ' anything is changed.
-                If poED.tpSituacao = 2 Then
+                If poED.tpSituacao = Geral.Situacao.Inativo Then
                     goGeral.FunGen.Aviso("A equipe " & poED.descricao & " está inativa. Substituição de fiscais não pode ser feita", Nothing)
                     Exit Sub
                 End If
