@@ -25,7 +25,7 @@ Partial Module Modulo
         Dim oFiscalRN As New PRCAFLIB.FiscalRN
         Dim bOk As Boolean
         Dim sTituloEquipe As String = ""
-        Dim nTpExpediente As Integer
+        Dim nNroIntEquipe As Integer
         Dim oEquipeRN As New PRCAFLIB.EquipeRN
         Dim oDadosCredenciado As New DadosCredenciadoED
         Dim oDadosCredenciadoRN As New DadosCredenciadoRN
@@ -529,10 +529,10 @@ Partial Module Modulo
                             nNroFiscInternoLogado = oDistribuicaoExpedienteRN.BuscaNroIntFiscal(oExpedientes.Item(0).NroIntExpediente)
                             ' The result is used as a team number. Zero skips the team lookup, so
                             ' the list holds only what is added below.
-                            nTpExpediente = oDistribuicaoExpedienteRN.BuscaNroIntEquipe(oExpedientes.Item(0).NroIntExpediente)
-                            If nTpExpediente > 0 Then
-                                sTituloEquipe = oEquipeRN.BuscaNomeEquipe(nTpExpediente)
-                                oListaFiscais = oEquipeRN.BuscaNomeFiscaisPorEquipe(nTpExpediente)
+                            nNroIntEquipe = oDistribuicaoExpedienteRN.BuscaNroIntEquipe(oExpedientes.Item(0).NroIntExpediente)
+                            If nNroIntEquipe > 0 Then
+                                sTituloEquipe = oEquipeRN.BuscaNomeEquipe(nNroIntEquipe)
+                                oListaFiscais = oEquipeRN.BuscaNomeFiscaisPorEquipe(nNroIntEquipe)
                             End If
 
                             ' The distributing fiscal is appended after the team members, and the
