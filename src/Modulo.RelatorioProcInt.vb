@@ -637,7 +637,7 @@ Partial Module Modulo
 
                         xmlRel.WriteStartElement("tipo_penalidade")
                         If Not IsNothing(oPenalidadeED.Descricao) Then
-                            xmlRel.WriteValue(oPenalidadeED.Descricao.ToString)
+                            xmlRel.WriteValue(oPenalidadeED.Descricao)
                         End If
                         xmlRel.WriteEndElement()
 
