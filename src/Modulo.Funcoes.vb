@@ -654,7 +654,7 @@ Partial Module Modulo
                 If PossuiPerm("CAF", "FISCALIZACAO", "PFC") Then
                     formularioOnlineRN.alteraListaTipoGrauTipoResultadoCoordenador(avalsEDWS)
                 ElseIf PossuiPerm("CAF", "FISCALIZACAO", "PFF") Then
-                    Dim rt As FiscalizacaoOnlineWS.retornoAlteraListaTipoGrauTipoResultadoFiscalED = formularioOnlineRN.alteraListaTipoGrauTipoResultadoFiscal(avalsEDWS)
+                    formularioOnlineRN.alteraListaTipoGrauTipoResultadoFiscal(avalsEDWS)
                 End If
             End If
         Catch ex As Exception
