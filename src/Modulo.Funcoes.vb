@@ -327,19 +327,19 @@ Partial Module Modulo
 
     Public Function TextoTipoCredenciado(ByVal cod As Integer) As String
         Select Case cod
-            Case 1
+            Case Geral.TPCreden.eCFC
                 Return "CFC Centro de Formação de Condutores"
-            Case 5
+            Case Geral.TPCreden.eCRVA
                 Return "CRVA Centro de Reg de Veic Automotores"
-            Case 10
+            Case Geral.TPCreden.eCRD
                 Return "CRD Centro de Remoção e Depósito"
-            Case 20
+            Case Geral.TPCreden.eFPT
                 Return "FPT Fábrica de Placas e Tarjetas"
-            Case 14
+            Case Geral.TPCreden.eDespachante
                 Return "Despachante de Trânsito"
-            Case 24
+            Case Geral.TPCreden.eCDV
                 Return "CDV Centro de Desmanche de Veículos"
-            Case 99
+            Case Geral.TPCreden.eTodos
                 Return "Todos"
         End Select
         ' Codes not listed return Nothing; 99 stands for all types.
