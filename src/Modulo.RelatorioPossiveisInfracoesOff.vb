@@ -26,7 +26,7 @@ Partial Module Modulo
         Dim ReportDoc As New ReportDocument
         Dim viewerCriado As Boolean = False
         Try
-            Dim numProcRelatorio As String
+            Dim nomeEquipe As String
 
             Dim parcelaPreencher As String
             Dim Exptpexped As ExpedienteED
@@ -269,7 +269,7 @@ Partial Module Modulo
             ' team Nothing, so FISCAL_1 and EQUIPE stay unset.
             If fiscalizacaoED.CodGddTipoFiscaliz = 1 Then
                 listaFiscais = fiscalRN.BuscaFiscaisDaFiscalizacao(nroIntFisc)
-                numProcRelatorio = equipeRN.BuscaNomeEquipe(fiscalizacaoED.NroIntEquipe)
+                nomeEquipe = equipeRN.BuscaNomeEquipe(fiscalizacaoED.NroIntEquipe)
             ElseIf fiscalizacaoED.CodGddTipoFiscaliz = 2 Then
                 Dim distribuicaoRN As New DistribuicaoExpedienteRN
                 Dim nroIntEquipe As Integer
@@ -281,7 +281,7 @@ Partial Module Modulo
                     ' auxiliary are then appended after them. Without a team, they are appended to
                     ' the empty list created at the start.
                     If nroIntEquipe > 0 Then
-                        numProcRelatorio = equipeRN.BuscaNomeEquipe(nroIntEquipe)
+                        nomeEquipe = equipeRN.BuscaNomeEquipe(nroIntEquipe)
                         'Instanciando lista de fiscais
                         listaFiscais = equipeRN.BuscaNomeFiscaisPorEquipe(nroIntEquipe)
                     End If
@@ -303,7 +303,7 @@ Partial Module Modulo
                 SetaFormulaRel(ReportDoc, "FISCAL_2", "")
             End If
 
-            If Not numProcRelatorio Is Nothing Then SetaFormulaRel(ReportDoc, "EQUIPE", numProcRelatorio)
+            If Not nomeEquipe Is Nothing Then SetaFormulaRel(ReportDoc, "EQUIPE", nomeEquipe)
 
             If Not nomeResponsavel Is Nothing Then
                 SetaFormulaRel(ReportDoc, "TITULAR", nomeResponsavel)
