@@ -31,7 +31,7 @@ Partial Module Modulo
             Dim parcelaPreencher As String
             Dim Exptpexped As ExpedienteED
             Dim avalRN As AvaliacaoRN
-            Dim critDestinoVeiED As CriterioFiscCredenED
+            Dim critCREDEN As CriterioFiscCredenED
             Dim avalVei As CafCriterioFiscalizacaoVeiRN
             Dim avalCRD As CafCriterioFiscalizacaoCrdRN
             Dim avalHAB As CafCriterioFiscalizacaoHabRN
@@ -40,7 +40,7 @@ Partial Module Modulo
             Dim critCRD As CriterioFiscalizacaoCrdED
             Dim critHAB As criterioFiscalizacaoHabED
             Dim critVEI As criterioFiscalizacaoVeiED
-            Dim critDestinoCRD As CriterioFiscCredenRN
+            Dim avalCREDEN As CriterioFiscCredenRN
             Dim critEXT As CriterioFiscDenunED
             Dim avalEXT As CriterioFiscDenunRN
             Dim destinoRN As DestinoRN
@@ -83,8 +83,8 @@ Partial Module Modulo
             destinoRN = New DestinoRN()
             listaDestino = New List(Of DestinoED)
 
-            critDestinoCRD = New CriterioFiscCredenRN
-            critDestinoVeiED = New CriterioFiscCredenED
+            avalCREDEN = New CriterioFiscCredenRN
+            critCREDEN = New CriterioFiscCredenED
             avalVei = New CafCriterioFiscalizacaoVeiRN
             critVEI = New criterioFiscalizacaoVeiED
             avalCRD = New CafCriterioFiscalizacaoCrdRN
@@ -142,8 +142,8 @@ Partial Module Modulo
                                     Desc = "PROCESSO: " & itemFiscalizado.NroProcessoKvin80Crva
 
                                 ElseIf avaliacao.NroIntCritFiscCreden <> 0 Then 'CREDENCIADO
-                                    critDestinoVeiED = critDestinoCRD.Consulta(avaliacao.NroIntCritFiscCreden)
-                                    Crit = " / " & critDestinoVeiED.Descricao
+                                    critCREDEN = avalCREDEN.Consulta(avaliacao.NroIntCritFiscCreden)
+                                    Crit = " / " & critCREDEN.Descricao
                                     Desc = itemFiscalizado.Descricao
 
                                 ElseIf avaliacao.NroIntCritFiscCrd <> 0 Then 'CREDITADOS
@@ -191,10 +191,10 @@ Partial Module Modulo
                         For Each avaliacao As AvaliacaoED In listaAvaliacao
                             If (avaliacao.CodGddTipoAvaliacao = 3 And (avaliacao.NroIntTipoResultado <> 0 Or avaliacao.NroIntTipoGrau <> 0)) Then
                                 listaDestino = destinoRN.ListaAvaliacaoTipo(avaliacao.NroIntAvaliacao, 3)
-                                critDestinoVeiED = critDestinoCRD.Consulta(avaliacao.NroIntCritFiscCreden)
+                                critCREDEN = avalCREDEN.Consulta(avaliacao.NroIntCritFiscCreden)
                                 For Each destino As DestinoED In listaDestino
                                     relProcessosED = New RelProcessosED
-                                    relProcessosED.Campo1 = grupoFiscalizado.NomeGrupoFiscalizado & " / " & itemFiscalizado.Descricao & " / " & critDestinoVeiED.Descricao
+                                    relProcessosED.Campo1 = grupoFiscalizado.NomeGrupoFiscalizado & " / " & itemFiscalizado.Descricao & " / " & critCREDEN.Descricao
                                     relProcessosED.Campo2 = destino.Descricao
                                     relProcessosED.Campo4 = "N"
                                     listaOcorrencia.Add(relProcessosED)
