@@ -47,7 +47,7 @@ Partial Module Modulo
         Dim vCredRN As PRCAFLIB.CredenciadoWS.CredenciadoRNImplClient
         Dim vCredProfED As PRCAFLIB.CredenciadoProfissionalWS.credenciadoProfissionalED
         Dim vCredProfRN As PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient
-        Dim ind, vIntNroIntFisc As Integer
+        Dim vIntNroIntEquipe, vIntNroIntFisc As Integer
         Dim vEquipeED As EquipeWS.equipeED
         Dim vEquipeRN As EquipeWS.EquipeRNImplClient
         Dim vFiscalAux, vFiscalAux2 As PRCAFLIB.FiscalizacaoWS.fiscalED
@@ -254,8 +254,8 @@ Partial Module Modulo
             ElseIf vFiscalizacaoED.codGddTipoFiscalizacao = 2 Then
                 If vOrdServED IsNot Nothing Then
                     vIntNroIntFisc = vOrdServEDAux.nroIntFiscal
-                    ind = vOrdServEDAux.nroIntEquipe
-                    If ind > 0 Then
+                    vIntNroIntEquipe = vOrdServEDAux.nroIntEquipe
+                    If vIntNroIntEquipe > 0 Then
                         If vOrdServEDAux.equipeED IsNot Nothing Then
                             vTxEquipe = vOrdServEDAux.equipeED.descricao
                             vListaFiscaisED.Add(vOrdServEDAux.equipeED.equipeFiscal(0).fiscalED)
