@@ -124,8 +124,8 @@ Partial Module Modulo
                 Dim objDestinoRN As New DestinoRN()
                 ' * criando objeto de lista genérica de entidade de domínio de destino
                 Dim lstDestino As New List(Of DestinoED)()
-                ' * criando objeto de lista genérica de entidade de domínio de pendência
-                Dim lstPendencia As New List(Of DestinoED)()
+                ' * criando objeto de lista genérica de entidade de domínio de apontamento
+                Dim lstApontamento As New List(Of DestinoED)()
                 ' * guarda o código de grupo
                 Dim codGrupo As Integer = 1
                 ' * variável de controle de contador
@@ -218,7 +218,7 @@ Partial Module Modulo
 
                                         ' *criando e buscando destino
                                         lstDestino = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 1)
-                                        lstPendencia = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 2)
+                                        lstApontamento = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 2)
                                         ' *Verifica se não tem apontamento sem registro
                                         If apontamentoSemRegistro = False Then
                                             ' Once this is True it stays True, and further type-3
@@ -236,10 +236,8 @@ Partial Module Modulo
                                             ' * vendo se tem no minimo um destino pendência e sub pendencia ou conclusao
                                             existeConclusaoEncerramento = True
                                             ' Records from type 1 (lstDestino) are labelled
-                                            ' "Pendências" and records from type 2 (lstPendencia)
-                                            ' are labelled "Apontamentos". The variable names are
-                                            ' crossed relative to the labels, so keep the type
-                                            ' numbers and the labels paired when editing.
+                                            ' "Pendências" and records from type 2
+                                            ' (lstApontamento) are labelled "Apontamentos".
                                             objXmlWriter.WriteStartElement("registro")
                                             objXmlWriter.WriteStartElement("tipo_destino")
                                             objXmlWriter.WriteValue("Pendências")
@@ -269,8 +267,8 @@ Partial Module Modulo
                                             codGrupo += 1
                                         Next
 
-                                        ' * filtrando pendencias
-                                        For Each pendencia As DestinoED In lstPendencia
+                                        ' * filtrando apontamentos
+                                        For Each apontamento As DestinoED In lstApontamento
                                             boolApontamentoImpresso = True
                                             ' * vendo se tem no minimo um destino pendência e sub pendencia ou conclusao
                                             existeConclusaoEncerramento = True
@@ -290,7 +288,7 @@ Partial Module Modulo
 
                                             ' *Descrição do destino
                                             objXmlWriter.WriteStartElement("descricao")
-                                            objXmlWriter.WriteValue(strCriterio & pendencia.Descricao)
+                                            objXmlWriter.WriteValue(strCriterio & apontamento.Descricao)
                                             objXmlWriter.WriteEndElement()
                                             objXmlWriter.WriteEndElement()
                                             contadorItem += 1
