@@ -58,7 +58,7 @@ Partial Module Modulo
             'Variaveis utilizadas para composição do XML (Memory Stream) que será usado como fonte de dados
             Dim sAssinaturas As String = ""
             Dim bTem_Apontamento As Boolean = False 'Variável que armazena se na Fiscalização possui Apontamento 
-            Dim bTem_Ressalva As Boolean = False
+            Dim bTem_Pendencia As Boolean = False
             Dim iContdr As Integer = 0
 
             Dim rptRelFiscalizacao As ReportDocument = New ReportDocument
@@ -204,7 +204,7 @@ Partial Module Modulo
                                                 If Not lstDestino Is Nothing Then
                                                     iNumAvaliacoes = iNumAvaliacoes + 1
                                                     For Each oDestino In lstDestino
-                                                        bTem_Ressalva = True
+                                                        bTem_Pendencia = True
                                                         bExisteDestino = True
 
                                                         writer.WriteStartElement("registro")
