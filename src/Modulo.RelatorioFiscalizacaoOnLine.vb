@@ -402,7 +402,7 @@ Partial Module Modulo
                     If oExpediente IsNot Nothing Then
                         ' oExpediente is only set when oDistribuicao is not Nothing, so
                         ' oDistribuicao can be read here.
-                        Dim nroIntFiscAux As Integer = oDistribuicao.nroIntFiscal
+                        Dim nroIntFiscal As Integer = oDistribuicao.nroIntFiscal
                         Dim nroIntEquipe As Integer = oDistribuicao.nroIntEquipe
                         If nroIntEquipe > 0 Then
                             If oDistribuicao.equipeED IsNot Nothing Then
@@ -442,7 +442,7 @@ Partial Module Modulo
                         End If
                         ' A single assigned fiscal and the auxiliary fiscal are appended after any
                         ' team members. The list can reach four entries.
-                        If nroIntFiscAux > 0 Then
+                        If nroIntFiscal > 0 Then
                             Dim oFiscal As PRCAFLIB.FiscalED = New PRCAFLIB.FiscalRN().Consulta(oDistribuicao.nroIntFiscal)
 
                             Dim oSup As New PRCAFLIB.FiscalizacaoWS.fiscalED()
