@@ -252,8 +252,8 @@ Partial Module Modulo
 
         Dim expedSUS As PRCAFLIB.FiscalizacaoWS.fiscalizacaoExpedienteED
 
-        Dim iArray As Integer
-        Dim iIndice As Integer
+        Dim iCountPendencias As Integer
+        Dim iCountApontamentos As Integer
         Dim ipendencia As Integer
 
         Dim strItemFisc As String
@@ -280,8 +280,8 @@ Partial Module Modulo
                         ' Numbering restarts for each case file, so each case file's pending items
                         ' and findings start again at 01. In MontaDestinoFiscalizacaoON the
                         ' counters instead run across the whole inspection.
-                        iArray = 0
-                        iIndice = 0
+                        iCountPendencias = 0
+                        iCountApontamentos = 0
 
                         destinoEDWS.nroIntFiscalizacao = expedSUS.expedienteED.nroIntFiscalizacaoOrigem
                         destinoEDWS.nroIntFiscalizacaoSpecified = True
@@ -353,12 +353,12 @@ Partial Module Modulo
                                             writer.WriteEndElement()
                                             writer.WriteStartElement("nroIntItemOrdem")
                                             If destinoRetorno.codGddTipoDestino = 1 Then
-                                                iArray += 1
-                                                writer.WriteValue(iArray.ToString("00"))
+                                                iCountPendencias += 1
+                                                writer.WriteValue(iCountPendencias.ToString("00"))
                                             Else
                                                 If destinoRetorno.codGddTipoDestino = 2 Then
-                                                    iIndice += 1
-                                                    writer.WriteValue(iIndice.ToString("00"))
+                                                    iCountApontamentos += 1
+                                                    writer.WriteValue(iCountApontamentos.ToString("00"))
                                                 End If
                                             End If
                                             writer.WriteEndElement()
