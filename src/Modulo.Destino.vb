@@ -254,7 +254,7 @@ Partial Module Modulo
 
         Dim iCountPendencias As Integer
         Dim iCountApontamentos As Integer
-        Dim ipendencia As Integer
+        Dim iTipoDestino As Integer
 
         Dim strItemFisc As String
 
@@ -296,9 +296,9 @@ Partial Module Modulo
 
                             ' Querying type 1 before type 2 puts all records of the first type for
                             ' a case file ahead of those of the second in the XML.
-                            For ipendencia = 1 To 2
+                            For iTipoDestino = 1 To 2
 
-                                destinoEDWS.codGddTipoDestino = ipendencia
+                                destinoEDWS.codGddTipoDestino = iTipoDestino
                                 ' Both the type and the inspection are set again on every pass
                                 ' because the shared filter object is reused.
                                 destinoEDWS.codGddTipoDestinoSpecified = True
