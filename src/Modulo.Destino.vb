@@ -21,20 +21,20 @@ Partial Module Modulo
                                         ByRef iCountApontamentos As Integer,
                                         ByVal descricao As String)
 
-        Dim expesOffLine As New DestinoED
-        Dim expesOffBD As New DestinoRN
-        Dim expesOffList As New List(Of DestinoED)
+        Dim destinoOffLine As New DestinoED
+        Dim destinoOffBD As New DestinoRN
+        Dim destinoOffList As New List(Of DestinoED)
 
         Try
 
-            expesOffList = expesOffBD.Lista(nroIntAvaliacao)
+            destinoOffList = destinoOffBD.Lista(nroIntAvaliacao)
 
-            If expesOffList IsNot Nothing Then
+            If destinoOffList IsNot Nothing Then
 
-                For Each expesOffLine In expesOffList
+                For Each destinoOffLine In destinoOffList
 
                     ' Other destination types write nothing and leave both counters untouched.
-                    If expesOffLine.CodGddTipoDestino = 1 Or expesOffLine.CodGddTipoDestino = 2 Then
+                    If destinoOffLine.CodGddTipoDestino = 1 Or destinoOffLine.CodGddTipoDestino = 2 Then
 
                         writer.WriteStartElement("registros")
                         writer.WriteStartElement("nroIntFiscalizacao")
@@ -78,33 +78,33 @@ Partial Module Modulo
                         ' Type 1 advances the pending counter and type 2 the findings counter. The
                         ' filter above guarantees one of the two runs, so nroIntItemOrdem is never
                         ' left empty.
-                        If expesOffLine.CodGddTipoDestino = 1 Then
+                        If destinoOffLine.CodGddTipoDestino = 1 Then
                             iCountPendencias += 1
                             ' "00" pads to two digits: 3 gives "03", while 100 gives "100" without
                             ' truncation.
                             writer.WriteValue(iCountPendencias.ToString("00"))
                         Else
-                            If expesOffLine.CodGddTipoDestino = 2 Then
+                            If destinoOffLine.CodGddTipoDestino = 2 Then
                                 iCountApontamentos += 1
                                 writer.WriteValue(iCountApontamentos.ToString("00"))
                             End If
                         End If
                         writer.WriteEndElement()
                         writer.WriteStartElement("codGddTipoDestino")
-                        writer.WriteValue(expesOffLine.CodGddTipoDestino)
+                        writer.WriteValue(destinoOffLine.CodGddTipoDestino)
                         writer.WriteEndElement()
                         writer.WriteStartElement("descrTipoDestino")
-                        writer.WriteValue(goTrataBD.DescrDominio("TIPO_DESTINO", expesOffLine.CodGddTipoDestino))
+                        writer.WriteValue(goTrataBD.DescrDominio("TIPO_DESTINO", destinoOffLine.CodGddTipoDestino))
                         writer.WriteEndElement()
                         writer.WriteStartElement("descrItem")
                         writer.WriteValue(descricao)
                         writer.WriteEndElement()
                         writer.WriteStartElement("descrItemObs")
-                        If expesOffLine.CodGddTipoDestino = 1 Then
-                            writer.WriteValue("Data Limite: " & expesOffLine.DthLimitePendencia.ToString & " - " & expesOffLine.Descricao)
+                        If destinoOffLine.CodGddTipoDestino = 1 Then
+                            writer.WriteValue("Data Limite: " & destinoOffLine.DthLimitePendencia.ToString & " - " & destinoOffLine.Descricao)
                         Else
-                            If expesOffLine.CodGddTipoDestino = 2 Then
-                                writer.WriteValue(expesOffLine.Descricao)
+                            If destinoOffLine.CodGddTipoDestino = 2 Then
+                                writer.WriteValue(destinoOffLine.Descricao)
                             End If
                         End If
                         writer.WriteEndElement()
