@@ -195,12 +195,12 @@ Partial Module Modulo
                 'TIPO MDF-e...
                 If fiscED.distribuicaoExpedienteEDOrigemFiscalizacao IsNot Nothing Then
                     Dim distExpEDOrig As FiscalizacaoWS.distribuicaoExpedienteED = fiscED.distribuicaoExpedienteEDOrigemFiscalizacao
-                    Dim nroIntEquipeFisc As Integer = distExpEDOrig.nroIntFiscal
-                    Dim nroIntEquipeEquipe As Integer = distExpEDOrig.nroIntEquipe
+                    Dim nroIntFiscal As Integer = distExpEDOrig.nroIntFiscal
+                    Dim nroIntEquipe As Integer = distExpEDOrig.nroIntEquipe
 
                     ' A team and an individual inspector are checked separately, so both can add
                     ' names. A team plus a main and an auxiliary inspector gives four entries.
-                    If nroIntEquipeEquipe > 0 Then
+                    If nroIntEquipe > 0 Then
                         'Se tiver Equipe...
                         If distExpEDOrig.equipeED IsNot Nothing Then
                             nomeEquipe = distExpEDOrig.equipeED.descricao
@@ -232,7 +232,7 @@ Partial Module Modulo
                         End If
                     End If
 
-                    If nroIntEquipeFisc > 0 Then
+                    If nroIntFiscal > 0 Then
                         ' For this client the individual inspector is not looked up at all, and
                         ' both names are blanked further down.
                         If goGeral.MTM.pMTM.Cliente.Equals("OBTATO") Then
