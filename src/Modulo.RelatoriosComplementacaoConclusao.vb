@@ -123,7 +123,7 @@ Partial Module Modulo
             pdfED.nroIntFiscalizacaoSpecified = True
             ' 7 tags this upload as the additions report. The conclusion report uses 8 for the
             ' same inspection.
-            pdfED.tpRelatorio = 7
+            pdfED.tpRelatorio = enTipoRelatorio.Complementacao
             pdfED.tpRelatorioSpecified = True
             pdfED.nomeArquivo = "CAFRelComplementacao-" & nroIntFiscalizacao & ".pdf"
             ' The stored path is the bare file name, with no folder.
