@@ -28,7 +28,7 @@ Partial Module Modulo
         Dim listaNroIntFiscalizacao As New List(Of Integer)
         Dim historicoFiscalizacaoED As New HistoricoFiscalizacaoED
         Dim grupoFiscalizadoRN As New GrupoFiscalizadoRN
-        Dim existeGrupoFixo As Boolean = False
+        Dim existeItemHist As Boolean = False
 
         Try
 
@@ -50,7 +50,7 @@ Partial Module Modulo
             Dim grupoApontamento As String
 
             For Each nroFiscalizacao As Integer In listaNroIntFiscalizacao
-                existeGrupoFixo = False
+                existeItemHist = False
 
                 historicoFiscalizacaoED = historicoFiscalizacaoRN.BuscaDadosFiscalizacao(fiscalizacaoED.codClienteKgid200, nroFiscalizacao)
 
@@ -93,7 +93,7 @@ Partial Module Modulo
 
                     For Each historicoFiscalizacaoED In historicoFiscalizacaoListED
                         ' Items without a group name are skipped entirely. They do not set
-                        ' existeGrupoFixo, so an inspection whose items all lack a group still
+                        ' existeItemHist, so an inspection whose items all lack a group still
                         ' gets the empty placeholder.
                         If historicoFiscalizacaoED.DescricaoNomeGrupo IsNot Nothing Then
                             writer.WriteStartElement("item_hist")   ' ----------------------------------------   inicia component item_hist
@@ -164,7 +164,7 @@ Partial Module Modulo
                             writer.WriteEndElement()    ' ---------------------------------   finaliza o component item_hist
                             ' Set once any pendência or apontamento has been written, so the empty
                             ' placeholder at 208 is left out for this inspection.
-                            existeGrupoFixo = True
+                            existeItemHist = True
                         End If
                     Next
 
@@ -233,12 +233,12 @@ Partial Module Modulo
                             writer.WriteEndElement()
 
                             writer.WriteEndElement()   ' ----------------------------------   finaliza o component item_hist
-                            existeGrupoFixo = True
+                            existeItemHist = True
                         End If
                     Next
                     ' Keeps every historico_fisc with at least one item_hist carrying the full set
                     ' of children, so the consumer always finds the same shape.
-                    If existeGrupoFixo = False Then
+                    If existeItemHist = False Then
                         writer.WriteStartElement("item_hist")
                         writer.WriteStartElement("tipo")
                         writer.WriteValue("")
@@ -340,7 +340,7 @@ Partial Module Modulo
         Dim propriedadesLista As New PRCAFLIB.HistoricoFiscalizacaoWS.propriedadesLista
         Dim historicoFiscalizacaoED As New PRCAFLIB.HistoricoFiscalizacaoWS.historicoFiscalizacaoED
         Dim grupoFiscalizadoRN As New GrupoFiscalizadoRN
-        Dim existeGrupoFixo As Boolean = False
+        Dim existeItemHist As Boolean = False
 
         ' Runs outside the Try, so a failure here reaches the caller instead of returning False.
         gSubSetaDadosSessao(wsHistFisc)
@@ -364,7 +364,7 @@ Partial Module Modulo
 
             If Not IsNothing(listaNroIntFiscalizacao) Then
                 For Each nroFiscalizacao As Integer In listaNroIntFiscalizacao
-                    existeGrupoFixo = False
+                    existeItemHist = False
 
                     ' The generated WCF proxy leaves a value-type field out of the request unless
                     ' its matching Specified flag is True, so each numeric filter set on this
@@ -428,14 +428,14 @@ Partial Module Modulo
 
 
                         ' When the service returns Nothing for pendências, this section is
-                        ' skipped. If apontamentos are also absent, existeGrupoFixo stays False
+                        ' skipped. If apontamentos are also absent, existeItemHist stays False
                         ' and the placeholder is written.
                         If Not historicoPendenciasLista Is Nothing Then
                             For Each pendenciaED As PRCAFLIB.HistoricoFiscalizacaoWS.historicoFiscalizacaoED In historicoPendenciasLista
                                 ' Unlike the local path, every returned item is written, including
                                 ' items with no group name. When the name is Nothing, & treats it
                                 ' as "" and the group text ends in " / ".
-                                existeGrupoFixo = True
+                                existeItemHist = True
                                 writer.WriteStartElement("item_hist")   ' ----------------------------------------   inicia component item_hist
                                 writer.WriteStartElement("tipo")
                                 writer.WriteValue("Pendências")
@@ -495,7 +495,7 @@ Partial Module Modulo
                         If Not historicoApontamentosLista Is Nothing Then
 
                             For Each apontamentoED As PRCAFLIB.HistoricoFiscalizacaoWS.historicoFiscalizacaoED In historicoApontamentosLista
-                                existeGrupoFixo = True
+                                existeItemHist = True
                                 writer.WriteStartElement("item_hist")   ' -----------------------------------------  inicia component item_hist
                                 writer.WriteStartElement("tipo")
                                 writer.WriteValue("Apontamentos")
@@ -557,7 +557,7 @@ Partial Module Modulo
 
                         ' Same placeholder rule as the local path: one empty item_hist when
                         ' neither list produced an item.
-                        If existeGrupoFixo = False Then
+                        If existeItemHist = False Then
                             writer.WriteStartElement("item_hist")
                             writer.WriteStartElement("tipo")
                             writer.WriteValue("")
