@@ -105,7 +105,7 @@ Partial Module Modulo
         Dim oCrdTipoDestinoCriterioRN As New CrdTipoDestinoCriterioRN
         Dim oCafCriterioFiscalizacaoCrdRN As New CafCriterioFiscalizacaoCrdRN
 
-        Dim fiscExpRN As New DistribuicaoExpedienteRN
+        Dim oDistribuicaoExpedienteRN As New DistribuicaoExpedienteRN
         Dim oFisExpRN As New FiscalizacaoExpedienteRN
         Dim oExpedienteRN As New ExpedienteRN
 
@@ -289,7 +289,7 @@ Partial Module Modulo
             End If
             ' ******************************************************************************************************************* 
 
-            bRetorno = fiscExpRN.LimpaBaseDistribuicaoExpediente(oConexao, oTransacao)
+            bRetorno = oDistribuicaoExpedienteRN.LimpaBaseDistribuicaoExpediente(oConexao, oTransacao)
             If bRetorno = False Then
                 Throw New Exception("Erro ao excluir dados de CAFDISTRIBUICAOEXPED")
             End If
