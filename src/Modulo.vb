@@ -113,7 +113,7 @@ Partial Module Modulo
         Dim oCafCriterioFiscDenunRN As New CriterioFiscDenunRN
 
         Dim oCafCriterioFiscFptRN As New CriterioFiscFptRN
-        Dim oTipoDestinoCritFptFptRN As New TipoDestinoCritFptRN
+        Dim oTipoDestinoCritFptRN As New TipoDestinoCritFptRN
         Dim oCriterioFiscCdvRN As New CriterioFiscCdvRN
         Dim oTipoDestinoCritCdvRN As New TipoDestinoCritCdvRN
 
@@ -186,7 +186,7 @@ Partial Module Modulo
             End If
 
 
-            bRetorno = oTipoDestinoCritFptFptRN.LimpaBaseTipoDestinoCritFpt(oConexao, oTransacao)
+            bRetorno = oTipoDestinoCritFptRN.LimpaBaseTipoDestinoCritFpt(oConexao, oTransacao)
             If bRetorno = False Then
                 Throw New Exception("Erro ao excluir dados de CAFTPDESTINOFPT")
             End If
