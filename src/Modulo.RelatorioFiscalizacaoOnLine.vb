@@ -535,7 +535,6 @@ Partial Module Modulo
                 If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.ordinaria Or bFiscAcomp Then
                     'Setando o primeiro parágrafo
                     If oFiscalizacaoED.tpCredenKgid213 > 0 Then
-                        'FGO-371
                         If oFiscalizacaoED.tpCredenKgid213 = 24 Then
                             ' Credenciado type 24 omits the sentence about randomly selected
                             ' process documentation.
@@ -622,7 +621,6 @@ Partial Module Modulo
                 'Determinando os demais parágrafos para denúncias/aguardando fiscalização
                 'Determinando o texto do parágrafo principal
                 If Not bExisteDestino Then
-                    'Motivo 1 - FGO-371
                     If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.ordinaria Or bFiscAcomp Then
                         sTextoConclusao4 = "Encerrada"
                         If oFiscalizacaoED.codGddSituacaoFiscaliz = enumGddSituacaoFiscaliz.concParcialPend Then
@@ -720,7 +718,7 @@ Partial Module Modulo
                             ' leaves texts 4 and 5 empty; this is only reached when the
                             ' fiscalização type is not denúncia, since the denúncia case sets
                             ' bFiscAcomp.
-                            Case enumGddTipoDistribuicao.fiscalizAcompanhada 'FGO-675
+                            Case enumGddTipoDistribuicao.fiscalizAcompanhada
                             Case enumGddTipoDistribuicao.apontamentos
                                 sTextoConclusao5 = "CONCLUSÃO"
                                 sTextoConclusao4 = "Os Apontamentos foram examinados de acordo com o que constava"
@@ -745,7 +743,6 @@ Partial Module Modulo
                 Else
 
                     If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.ordinaria Or bFiscAcomp Then
-                        'FGO-664
                         sTextoConclusao4 = "Encerrada"
 
                         If oFiscalizacaoED.codGddSituacaoFiscaliz = enumGddSituacaoFiscaliz.concParcialPend Then
@@ -783,7 +780,7 @@ Partial Module Modulo
                                     sTextoConclusao4 = "As Pendências/Apontamentos foram examinados de acordo com o que constava"
                                 Case enumGddTipoDistribuicao.pendencia
                                     sTextoConclusao4 = "As Pendências foram examinadas de acordo com o que constava"
-                                Case enumGddTipoDistribuicao.fiscalizAcompanhada 'FGO-675
+                                Case enumGddTipoDistribuicao.fiscalizAcompanhada
                                 ' As above, no fall-through. Only apontamentos gets the report
                                 ' reference and the closing phrase.
                                 Case enumGddTipoDistribuicao.apontamentos
