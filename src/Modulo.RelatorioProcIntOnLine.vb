@@ -35,11 +35,9 @@ Partial Module Modulo
     ''' <param name="sDataEncerramento"></param>
     ''' <returns></returns>
     ''' <remarks>
-    ''' Void: 98445
     '''       09/12/2012: carga de midias dos itens
     '''       28/01/2013: ternário para o campo ''origem inspeção''
     '''       21/03/2013: se o profissional é CNH, busca como tipo_profissional 14-Credenciado Profissional
-    ''' Void: 116421. 30029.
     '''       03/10/2013: Relatorio de procedimento interno de fiscalizaçao novo
     ''' </remarks>
     Public Function MontaRelatorioProcIntOnLine(ByVal nroIntFiscalizacao As Integer, Optional ByVal sArquivoPDF As String = "", _
@@ -1515,7 +1513,6 @@ Partial Module Modulo
                             strGrauUsado = ""
 
                             'consulta o resultado OK/Não OK ou grau
-                            'Card 2553 - somente relatório
                             If itemV.Avaliacao.CodGddTipoAvaliacao = 1 Then
                                 If Not itemV.Avaliacao.NroIntTipoResultado = 0 Then
                                     strGrauUsado = (New TipoResultadoRN).Consulta(itemV.Avaliacao.NroIntTipoResultado).Descricao
@@ -1525,7 +1522,6 @@ Partial Module Modulo
                                     strGrauUsado = (New TipoGrauRN).Consulta(itemV.Avaliacao.NroIntTipoGrau).Descricao
                                 End If
                             End If
-                            'Card 2553
 
                             boMontouItem = True
                             strHeader = " "
@@ -1738,7 +1734,7 @@ Partial Module Modulo
                                     midED.nroIntAvaliacaoSpecified = True
                                     ' Only media flagged for the report are listed, for both
                                     ' subcriteria and evaluations.
-                                    midED.indRelatorio = "S" 'CARD 2553
+                                    midED.indRelatorio = "S"
                                     Dim midiasSC As PRCAFLIB.MidiaWS.midiaED()
                                     ' The list gives only identifiers. Each media item is loaded
                                     ' again by nroIntMidia to get its file name and base64
@@ -1985,7 +1981,7 @@ Partial Module Modulo
                             ' the one above uses each subcriterion's evaluation.
                             midedAval.nroIntAvaliacao = itemV.Avaliacao.NroIntAvaliacao
                             midedAval.nroIntAvaliacaoSpecified = True
-                            midedAval.indRelatorio = "S" 'CARD 2553
+                            midedAval.indRelatorio = "S"
                             Dim midiasAval As PRCAFLIB.MidiaWS.midiaED()
                             midiasAval = midiaRN.lista(midedAval, New PRCAFLIB.MidiaWS.propriedadesLista)
 
@@ -2182,7 +2178,7 @@ Partial Module Modulo
             Call SetaCaminhoRel(report, "CAFRelProcIntFisc.rpt")
 
             '#### SETA VALOR DA FORMULA
-            '88167: INICIO: condicao para TIPO_RELATORIO
+            'condicao para TIPO_RELATORIO
             Call SetaFormulaRel(report, "TP_EXP_DENUN", tipoDenunOuExped)
             ' The credential type drives formulas in two subreports. The processes subreport gets
             ' the same value that chose the columns above.
