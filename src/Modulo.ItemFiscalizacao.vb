@@ -8,6 +8,7 @@ Imports System.Windows.Forms
 
 
 Imports TELLEREN.CodigosCAF
+Imports PRD1LibC._GDDtrataBD
 
 
 Partial Module Modulo
@@ -137,7 +138,7 @@ Partial Module Modulo
                             ' destination type codes map to these labels: 4 Relatório, 1
                             ' Pendência, 2 Apontamento, 3 Infração. They are queried in that
                             ' order, which fixes the order of the "D" records.
-                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, 4)
+                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Relatorio)
                             For Each destinoItem As DestinoED In listaDestinoED
                                 bTemDestino = True
                                 ' Every destino_midia carries the same five children in the same
@@ -166,7 +167,7 @@ Partial Module Modulo
                             Next
 
                             'destino pendencia
-                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, 1)
+                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Pendencia)
                             For Each destinoItem As DestinoED In listaDestinoED
                                 bTemDestino = True
                                 writer.WriteStartElement("destino_midia")
@@ -196,7 +197,7 @@ Partial Module Modulo
                             Next
 
                             'destino apontamento
-                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, 2)
+                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Apontamento)
                             For Each destinoItem As DestinoED In listaDestinoED
                                 bTemDestino = True
                                 writer.WriteStartElement("destino_midia")
@@ -222,7 +223,7 @@ Partial Module Modulo
                             Next
 
                             'destino infracao
-                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, 3)
+                            listaDestinoED = destinoBD.ListaAvaliacaoTipo(avaliacaoItem.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Infracao)
                             For Each destinoItem As DestinoED In listaDestinoED
                                 bTemDestino = True
                                 writer.WriteStartElement("destino_midia")
@@ -457,11 +458,11 @@ Partial Module Modulo
                                 ' result type, 2 the grade, and any other code leaves the legend
                                 ' empty. Both descriptions are looked up through the local
                                 ' TipoResultadoRN and TipoGrauRN, not through a service.
-                                If oAvaliacaoED.codGddTipoAvaliacao = 1 Then
+                                If oAvaliacaoED.codGddTipoAvaliacao = _GDDConstantesMTM.GDDTpAvaliacao.RESULTADO Then
                                     If Not oAvaliacaoED.nroIntTipoResultado = 0 Then
                                         sDescricao = (New TipoResultadoRN).Consulta(oAvaliacaoED.nroIntTipoResultado).Descricao
                                     End If
-                                ElseIf oAvaliacaoED.codGddTipoAvaliacao = 2 Then
+                                ElseIf oAvaliacaoED.codGddTipoAvaliacao = _GDDConstantesMTM.GDDTpAvaliacao.GRAU Then
                                     If Not oAvaliacaoED.nroIntTipoGrau = 0 Then
                                         sDescricao = (New TipoGrauRN).Consulta(oAvaliacaoED.nroIntTipoGrau).Descricao
                                     End If
@@ -482,7 +483,7 @@ Partial Module Modulo
                                 ' Specified flag is True. Without these flags the evaluation and
                                 ' destination-type filters would be left out of the request.
                                 oDestino.nroIntAvaliacaoSpecified = True
-                                oDestino.codGddTipoDestino = 4
+                                oDestino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Relatorio
                                 oDestino.codGddTipoDestinoSpecified = True
                                 oDestinoED = oDestinoWS.lista(oDestino, New TELLEREN.DestinoWS.propriedadesLista)
                                 ' A Nothing reply and an empty array both leave bTemDestino
@@ -513,7 +514,7 @@ Partial Module Modulo
                                     Next
                                 End If
                                 'destino pendencia
-                                oDestino.codGddTipoDestino = 1
+                                oDestino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia
                                 oDestinoED = oDestinoWS.lista(oDestino, New TELLEREN.DestinoWS.propriedadesLista)
                                 If Not oDestinoED Is Nothing Then
                                     For Each oDestinoED2 As TELLEREN.DestinoWS.destinoED In oDestinoED
@@ -544,7 +545,7 @@ Partial Module Modulo
                                 End If
 
                                 'destino apontamento
-                                oDestino.codGddTipoDestino = 2
+                                oDestino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento
                                 oDestinoED = oDestinoWS.lista(oDestino, New TELLEREN.DestinoWS.propriedadesLista)
                                 If Not oDestinoED Is Nothing Then
                                     For Each oDestinoED2 As TELLEREN.DestinoWS.destinoED In oDestinoED
@@ -573,7 +574,7 @@ Partial Module Modulo
                                 End If
 
                                 'destino infracao
-                                oDestino.codGddTipoDestino = 3
+                                oDestino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Infracao
                                 oDestinoED = oDestinoWS.lista(oDestino, New TELLEREN.DestinoWS.propriedadesLista)
                                 If Not oDestinoED Is Nothing Then
                                     For Each oDestinoED2 As TELLEREN.DestinoWS.destinoED In oDestinoED
