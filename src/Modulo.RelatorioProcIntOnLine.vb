@@ -19,6 +19,7 @@ Imports TELLEREN.DestinoWS
 Imports PRCAFLIB.FiscalWS
 Imports PRCAFLIB.MidiaWS
 Imports PRCAFLIB.TipoDenunciaWS
+Imports PRD1LibC._GDDtrataBD
 
 Partial Module Modulo
 
@@ -1513,11 +1514,11 @@ Partial Module Modulo
                             strGrauUsado = ""
 
                             'consulta o resultado OK/Não OK ou grau
-                            If itemV.Avaliacao.CodGddTipoAvaliacao = 1 Then
+                            If itemV.Avaliacao.CodGddTipoAvaliacao = _GDDConstantesMTM.GDDTpAvaliacao.RESULTADO Then
                                 If Not itemV.Avaliacao.NroIntTipoResultado = 0 Then
                                     strGrauUsado = (New TipoResultadoRN).Consulta(itemV.Avaliacao.NroIntTipoResultado).Descricao
                                 End If
-                            ElseIf itemV.Avaliacao.CodGddTipoAvaliacao = 2 Then
+                            ElseIf itemV.Avaliacao.CodGddTipoAvaliacao = _GDDConstantesMTM.GDDTpAvaliacao.GRAU Then
                                 If Not itemV.Avaliacao.NroIntTipoGrau = 0 Then
                                     strGrauUsado = (New TipoGrauRN).Consulta(itemV.Avaliacao.NroIntTipoGrau).Descricao
                                 End If
@@ -1802,7 +1803,7 @@ Partial Module Modulo
                             destino.nroIntAvaliacaoSpecified = True
 
                             'ponto de vista da geração - BLOCO: DESTINOS DE RELATORIO
-                            destino.codGddTipoDestino = 4
+                            destino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Relatorio
                             destino.codGddTipoDestinoSpecified = True
                             Dim destinosConsulta As TELLEREN.DestinoWS.destinoED() = destinoRN.lista(destino, New TELLEREN.DestinoWS.propriedadesLista)
 
@@ -1839,7 +1840,7 @@ Partial Module Modulo
 
 
                             'BLOCO: TIPO NOTIFICAÇÃO (DESTINOS)
-                            destino.codGddTipoDestino = 1
+                            destino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia
                             destinosConsulta = destinoRN.lista(destino, New TELLEREN.DestinoWS.propriedadesLista)
 
                             If Not destinosConsulta Is Nothing Then
@@ -1878,7 +1879,7 @@ Partial Module Modulo
                             End If
 
                             'BLOCO: TIPO APONTAMENTO (DESTINOS)
-                            destino.codGddTipoDestino = 2
+                            destino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento
                             destinosConsulta = destinoRN.lista(destino, New TELLEREN.DestinoWS.propriedadesLista)
 
                             If Not destinosConsulta Is Nothing Then
@@ -1915,7 +1916,7 @@ Partial Module Modulo
 
 
                             'BLOCO: TIPO INFRAÇÃO (DESTINOS)
-                            destino.codGddTipoDestino = 3
+                            destino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Infracao
                             destinosConsulta = destinoRN.lista(destino, New TELLEREN.DestinoWS.propriedadesLista)
 
                             If Not destinosConsulta Is Nothing Then
