@@ -11,6 +11,7 @@ Imports PRD1LibNET
 Imports PRD1LibRpt
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
+Imports PRD1LibC._GDDtrataBD
 
 
 Partial Module Modulo
@@ -129,7 +130,7 @@ Partial Module Modulo
                             ' Only evaluations of type 3 that carry a result or a degree produce
                             ' rows. The destination lookup uses the same type 3.
                             If (avaliacao.CodGddTipoAvaliacao = 3 And (avaliacao.NroIntTipoResultado <> 0 Or avaliacao.NroIntTipoGrau <> 0)) Then
-                                listaDestino = destinoRN.ListaAvaliacaoTipo(avaliacao.NroIntAvaliacao, 3)
+                                listaDestino = destinoRN.ListaAvaliacaoTipo(avaliacao.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Infracao)
                                 Dim Crit As String = ""
                                 Dim Desc As String = ""
 
@@ -190,7 +191,7 @@ Partial Module Modulo
                         listaAvaliacao = avalRN.ListaAvaliacao(itemFiscalizado.NroItemFiscalizado)
                         For Each avaliacao As AvaliacaoED In listaAvaliacao
                             If (avaliacao.CodGddTipoAvaliacao = 3 And (avaliacao.NroIntTipoResultado <> 0 Or avaliacao.NroIntTipoGrau <> 0)) Then
-                                listaDestino = destinoRN.ListaAvaliacaoTipo(avaliacao.NroIntAvaliacao, 3)
+                                listaDestino = destinoRN.ListaAvaliacaoTipo(avaliacao.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Infracao)
                                 critCREDEN = avalCREDEN.Consulta(avaliacao.NroIntCritFiscCreden)
                                 For Each destino As DestinoED In listaDestino
                                     relProcessosED = New RelProcessosED
@@ -241,7 +242,7 @@ Partial Module Modulo
                 SetaFormulaRel(ReportDoc, "COD_CREDEN", strNomeCred)
                 ' The substitution note needs all three conditions: entity type 1, responsible
                 ' present "S", and this exact role text.
-                If fiscalizacaoED.TpCredenKgid213 = 1 And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
+                If fiscalizacaoED.TpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Cfc And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
                     SetaFormulaRel(ReportDoc, "SUBSTITUINDO", "Substituindo o Diretor Geral")
                 End If
             Else ' credenciado físico
