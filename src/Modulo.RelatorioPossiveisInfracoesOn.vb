@@ -5,6 +5,7 @@ Imports TELLEREN.DestinoWS
 Imports TELLEREN.EquipeWS
 Imports System.ServiceModel.Channels
 Imports System.ServiceModel
+Imports PRD1LibC._GDDtrataBD
 
 Partial Module Modulo
 
@@ -90,7 +91,7 @@ Partial Module Modulo
                 vFiscalizacaoED2.tpCredenKgid213 = vFiscalizacaoED.tpCredenKgid213
                 vFiscalizacaoED2.tpCredenKgid213Specified = True
             End If
-            vDestinoED.codGddTipoDestino = 3 ' possiveis infracoes
+            vDestinoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Infracao ' possiveis infracoes
             vDestinoED.codGddTipoDestinoSpecified = True
             vListaDestinoED = vDestinoRN.listaPorFiscalizacao(vDestinoED, vFiscalizacaoED2)
 
@@ -221,7 +222,7 @@ Partial Module Modulo
                     End If
                     ' The substitution note is printed only for type 1, with the responsible
                     ' person present and acting as "Diretor de Ensino CFC".
-                    If vFiscalizacaoED.tpCredenKgid213 = 1 And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
+                    If vFiscalizacaoED.tpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Cfc And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
                         SetaFormulaRel(mRelCreds, "SUBSTITUINDO", "Substituindo o Diretor Geral")
                     End If
                 Else
