@@ -11,6 +11,7 @@ Imports PRD1LibNET.PRD1NET
 Imports TELLEREN.AexXMLDatabaseRN
 Imports TELLEREN.PontuacaoED
 Imports System.ServiceModel
+Imports PRD1LibC._GDDtrataBD
 
 Partial Module Modulo
 
@@ -86,9 +87,9 @@ Partial Module Modulo
                     writer.WriteEndElement()
 
                     If fiscalizacaoED.TpProfisKgid206 = 14 Then
-                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.ufDocIdentKgid205, fiscalizacaoED.docIdentKgid205, nroFiscalizacao, 1)
+                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.ufDocIdentKgid205, fiscalizacaoED.docIdentKgid205, nroFiscalizacao, _GDDConstantesMTM.GDDTpDestinos.Pendencia)
                     Else
-                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.codClienteKgid200, nroFiscalizacao, 1)
+                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.codClienteKgid200, nroFiscalizacao, _GDDConstantesMTM.GDDTpDestinos.Pendencia)
                     End If
 
                     For Each historicoFiscalizacaoED In historicoFiscalizacaoListED
@@ -169,9 +170,9 @@ Partial Module Modulo
                     Next
 
                     If fiscalizacaoED.TpProfisKgid206 = 14 Then
-                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.ufDocIdentKgid205, fiscalizacaoED.docIdentKgid205, nroFiscalizacao, 2)
+                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.ufDocIdentKgid205, fiscalizacaoED.docIdentKgid205, nroFiscalizacao, _GDDConstantesMTM.GDDTpDestinos.Apontamento)
                     Else
-                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.codClienteKgid200, nroFiscalizacao, 2)
+                        historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoPorDestino(fiscalizacaoED.codClienteKgid200, nroFiscalizacao, _GDDConstantesMTM.GDDTpDestinos.Apontamento)
                     End If
 
                     For Each historicoFiscalizacaoED In historicoFiscalizacaoListED
@@ -384,7 +385,7 @@ Partial Module Modulo
                     If Not temAposFinalLista Is Nothing Then
                         ' Destination 1 selects pendências. Both item queries are issued before
                         ' any XML for this inspection is written.
-                        historicoFiscalizacaoED.codGddTipoDestino = 1
+                        historicoFiscalizacaoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia
                         historicoFiscalizacaoED.codGddTipoDestinoSpecified = True
                         historicoFiscalizacaoED.nroIntFiscalizacao = nroFiscalizacao
                         historicoFiscalizacaoED.nroIntFiscalizacaoSpecified = True
@@ -395,7 +396,7 @@ Partial Module Modulo
                         Dim historicoApontamentosLista() As PRCAFLIB.HistoricoFiscalizacaoWS.historicoFiscalizacaoED
                         ' Destination 2 selects apontamentos. It overwrites the destination set
                         ' for the pendência query on the same filter object.
-                        historicoFiscalizacaoED.codGddTipoDestino = 2
+                        historicoFiscalizacaoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento
                         historicoFiscalizacaoED.codGddTipoDestinoSpecified = True
                         historicoFiscalizacaoED.nroIntFiscalizacao = nroFiscalizacao
                         historicoFiscalizacaoED.nroIntFiscalizacaoSpecified = True
