@@ -10,6 +10,7 @@ Imports PRCAFLIB.InterfaceOrgaos.WebServiceSISCAF
 Imports System.ServiceModel
 Imports PRD1LibRpt
 Imports System.Xml
+Imports PRD1LibC._GDDtrataBD
 
 
 Partial Module Modulo
@@ -165,10 +166,10 @@ Partial Module Modulo
                                             ' Each text is appended with a leading CrLf, so
                                             ' strAtendimentoAdiciona42 starts with a line break.
                                             ' It ends up after textoNegrito in TEXTO2.
-                                            If Not objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 4) Is Nothing Then
-                                                If objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 4).Count = 1 Then
-                                                    If objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 4)(0).Descricao <> "" Then
-                                                        strAtendimentoAdiciona42 += ControlChars.CrLf & objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 4)(0).Descricao
+                                            If Not objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Relatorio) Is Nothing Then
+                                                If objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Relatorio).Count = 1 Then
+                                                    If objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Relatorio)(0).Descricao <> "" Then
+                                                        strAtendimentoAdiciona42 += ControlChars.CrLf & objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Relatorio)(0).Descricao
                                                     End If
                                                 End If
                                             End If
@@ -217,8 +218,8 @@ Partial Module Modulo
                                         End If
 
                                         ' *criando e buscando destino
-                                        lstDestino = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 1)
-                                        lstApontamento = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 2)
+                                        lstDestino = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Pendencia)
+                                        lstApontamento = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Apontamento)
                                         ' *Verifica se não tem apontamento sem registro
                                         If apontamentoSemRegistro = False Then
                                             ' Once this is True it stays True, and further type-3
@@ -226,7 +227,7 @@ Partial Module Modulo
                                             ' type-3 destino anywhere in the inspection is enough
                                             ' to switch the conclusion to the "descumprimento"
                                             ' wording and to set SEM_PEND_APO_COM_INF to "S".
-                                            apontamentoSemRegistro = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, 3).Count > 0
+                                            apontamentoSemRegistro = objDestinoRN.ListaAvaliacaoTipo(objAvaliacaoED.NroIntAvaliacao, _GDDConstantesMTM.GDDTpDestinos.Infracao).Count > 0
                                         End If
 
 
@@ -364,7 +365,7 @@ Partial Module Modulo
                     ' * setando municipio
                     SetaFormulaRel(cr, "MUNIC_CREDEN", credenciadoED.TxtMunicipio)
                     'v.2417
-                    If objFiscalizacaoED.TpCredenKgid213 = 1 And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
+                    If objFiscalizacaoED.TpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Cfc And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
                         ' The check is an exact string match on the function name and needs
                         ' TpCredenKgid213 = 1 and respPresente "S". In all other cases
                         ' SUBSTITUINDO is left as the report defines it.
@@ -504,7 +505,7 @@ Partial Module Modulo
                     If objFiscalizacaoED.TpCredenKgid213 > 0 Then
                         ' Credenciado type 24 gets a text without the clause about randomly
                         ' selected process documentation.
-                        If objFiscalizacaoED.TpCredenKgid213 = 24 Then
+                        If objFiscalizacaoED.TpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Cdv Then
                             analise = "Examinamos as instalações do " & objFiscalizacaoED.CodClienteKgid200 & _
                                 ", os procedimentos técnicos de seus profissionais e a procedência ou não " & _
                                 "de outros expedientes envolvendo o " & objFiscalizacaoED.CodClienteKgid200 & _
