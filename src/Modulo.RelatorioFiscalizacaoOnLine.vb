@@ -12,6 +12,7 @@ Imports TELLEREN.EquipeWS
 Imports PRCAFLIB.FiscalizacaoWS
 Imports PRCAFLIB.CredenciadoWS
 Imports PRCAFLIB.CredenciadoProfissionalWS
+Imports PRD1LibC._GDDtrataBD
 
 Partial Module Modulo
 
@@ -355,7 +356,7 @@ Partial Module Modulo
                         ' The substitution line is printed only for credenciado type 1 with the
                         ' responsible present and this exact function text. The comparison is
                         ' case-sensitive. Otherwise the formula is left unset.
-                        If oFiscalizacaoED.tpCredenKgid213 = 1 And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
+                        If oFiscalizacaoED.tpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Cfc And respPresente = "S" And funcaoResponsavel = "Diretor de Ensino CFC" Then
                             SetaFormulaRel(rptRelFiscalizacao, "SUBSTITUINDO", "Substituindo o Diretor Geral")
                         End If
                     Else
@@ -535,7 +536,7 @@ Partial Module Modulo
                 If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.ordinaria Or bFiscAcomp Then
                     'Setando o primeiro parágrafo
                     If oFiscalizacaoED.tpCredenKgid213 > 0 Then
-                        If oFiscalizacaoED.tpCredenKgid213 = 24 Then
+                        If oFiscalizacaoED.tpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Cdv Then
                             ' Credenciado type 24 omits the sentence about randomly selected
                             ' process documentation.
                             sTextoConclusao1 = "Examinamos as instalações do " & oFiscalizacaoED.codClienteKgid200 & ", os procedimentos técnicos de seus profissionais e a procedência ou não" &
