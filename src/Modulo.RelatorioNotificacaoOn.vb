@@ -4,6 +4,7 @@ Imports System.Text
 Imports System.Xml
 Imports System.IO
 Imports PRCAFLIB
+Imports PRD1LibC._GDDtrataBD
 
 Partial Module Modulo
 
@@ -64,16 +65,16 @@ Partial Module Modulo
                     ' Maps provider type to the professional type of its responsible person: 1→5,
                     ' 5→20, 10→21, 20→46. Any other positive type leaves nTomCod at 0 and
                     ' TIPO_CREDENCIADO unset, so no professional matches below.
-                    If fiscalizacaoEDWS.tpCredenKgid213 = 1 Then
+                    If fiscalizacaoEDWS.tpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Cfc Then
                         nTomCod = 5
                         SetaFormulaRel(rptDocument, "TIPO_CREDENCIADO", "Centro")
-                    ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 5 Then
+                    ElseIf fiscalizacaoEDWS.tpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Crva Then
                         nTomCod = 20
                         SetaFormulaRel(rptDocument, "TIPO_CREDENCIADO", "Centro")
-                    ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 10 Then
+                    ElseIf fiscalizacaoEDWS.tpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Crd Then
                         nTomCod = 21
                         SetaFormulaRel(rptDocument, "TIPO_CREDENCIADO", "Centro")
-                    ElseIf fiscalizacaoEDWS.tpCredenKgid213 = 20 Then
+                    ElseIf fiscalizacaoEDWS.tpCredenKgid213 = _GDDConstantesMTM.GDDTpCreden.Fpt Then
                         nTomCod = 46
                         SetaFormulaRel(rptDocument, "TIPO_CREDENCIADO", "FPT")
                     End If
@@ -253,10 +254,10 @@ Partial Module Modulo
                                                         writer.WriteStartElement("nroIntItemOrdem")
                                                         ' A type other than 1 or 2 leaves nroIntItemOrdem
                                                         ' empty and uses no counter.
-                                                        If histFiscalizacaoED.codGddTipoDestino = 1 Then
+                                                        If histFiscalizacaoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                                                             nSeqOrgao += 1
                                                             writer.WriteValue(nSeqOrgao.ToString("00"))
-                                                        ElseIf histFiscalizacaoED.codGddTipoDestino = 2 Then
+                                                        ElseIf histFiscalizacaoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                                             nSeqIPEM += 1
                                                             writer.WriteValue(nSeqIPEM.ToString("00"))
                                                         End If
@@ -300,9 +301,9 @@ Partial Module Modulo
                                                         writer.WriteStartElement("descrItemObs")
                                                         ' Nonconformities also show the deadline.
                                                         ' Informative items show only the description.
-                                                        If histFiscalizacaoED.codGddTipoDestino = 1 Then
+                                                        If histFiscalizacaoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                                                             writer.WriteValue("Data Limite: " + histFiscalizacaoED.dthLimitePendencia.ToString("dd/MM/yyyy") + " - " + histFiscalizacaoED.descricao)
-                                                        ElseIf histFiscalizacaoED.codGddTipoDestino = 2 Then
+                                                        ElseIf histFiscalizacaoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                                             writer.WriteValue(histFiscalizacaoED.descricao)
                                                         End If
                                                         writer.WriteEndElement()
@@ -371,7 +372,7 @@ Partial Module Modulo
                                                 ' not empty; zero or several add nothing.
                                                 If avaliacaoFiscED.criterioFiscDenunciaED.indRelatorioFiscalizacao = "S" Then
                                                     Dim destinoED = New DestinoWS.destinoED()
-                                                    destinoED.codGddTipoDestino = 4
+                                                    destinoED.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Relatorio
                                                     destinoED.codGddTipoDestinoSpecified = True
                                                     destinoED.nroIntAvaliacao = avaliacaoFiscED.nroIntAvaliacao
                                                     destinoED.nroIntAvaliacaoSpecified = True
