@@ -2,6 +2,7 @@ Imports System.Xml
 Imports PRD1LibC
 Imports PRCAFLIB.FiscalizacaoWS
 Imports System.ServiceModel
+Imports PRD1LibC._GDDtrataBD
 Partial Module Modulo
 
 
@@ -34,7 +35,7 @@ Partial Module Modulo
                 For Each destinoOffLine In destinoOffList
 
                     ' Other destination types write nothing and leave both counters untouched.
-                    If destinoOffLine.CodGddTipoDestino = 1 Or destinoOffLine.CodGddTipoDestino = 2 Then
+                    If destinoOffLine.CodGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Or destinoOffLine.CodGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
 
                         writer.WriteStartElement("registros")
                         writer.WriteStartElement("nroIntFiscalizacao")
@@ -78,13 +79,13 @@ Partial Module Modulo
                         ' Type 1 advances the pending counter and type 2 the findings counter. The
                         ' filter above guarantees one of the two runs, so nroIntItemOrdem is never
                         ' left empty.
-                        If destinoOffLine.CodGddTipoDestino = 1 Then
+                        If destinoOffLine.CodGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                             iCountPendencias += 1
                             ' "00" pads to two digits: 3 gives "03", while 100 gives "100" without
                             ' truncation.
                             writer.WriteValue(iCountPendencias.ToString("00"))
                         Else
-                            If destinoOffLine.CodGddTipoDestino = 2 Then
+                            If destinoOffLine.CodGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                 iCountApontamentos += 1
                                 writer.WriteValue(iCountApontamentos.ToString("00"))
                             End If
@@ -100,10 +101,10 @@ Partial Module Modulo
                         writer.WriteValue(descricao)
                         writer.WriteEndElement()
                         writer.WriteStartElement("descrItemObs")
-                        If destinoOffLine.CodGddTipoDestino = 1 Then
+                        If destinoOffLine.CodGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                             writer.WriteValue("Data Limite: " & destinoOffLine.DthLimitePendencia.ToString & " - " & destinoOffLine.Descricao)
                         Else
-                            If destinoOffLine.CodGddTipoDestino = 2 Then
+                            If destinoOffLine.CodGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                 writer.WriteValue(destinoOffLine.Descricao)
                             End If
                         End If
@@ -158,7 +159,7 @@ Partial Module Modulo
             If Not destinoWSLista Is Nothing Then
                 For Each destinoWS In destinoWSLista
 
-                    If destinoWS.codGddTipoDestino = 1 Or destinoWS.codGddTipoDestino = 2 Then
+                    If destinoWS.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Or destinoWS.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
 
                         writer.WriteStartElement("registros")
                         writer.WriteStartElement("nroIntFiscalizacao")
@@ -192,11 +193,11 @@ Partial Module Modulo
                         writer.WriteValue(itemEDWS.nroIntItemFiscalizado)
                         writer.WriteEndElement()
                         writer.WriteStartElement("nroIntItemOrdem")
-                        If destinoWS.codGddTipoDestino = 1 Then
+                        If destinoWS.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                             iCountPendencias += 1
                             writer.WriteValue(iCountPendencias.ToString("00"))
                         Else
-                            If destinoWS.codGddTipoDestino = 2 Then
+                            If destinoWS.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                 iCountApontamentos += 1
                                 writer.WriteValue(iCountApontamentos.ToString("00"))
                             End If
@@ -212,10 +213,10 @@ Partial Module Modulo
                         writer.WriteValue(descricao)
                         writer.WriteEndElement()
                         writer.WriteStartElement("descrItemObs")
-                        If destinoWS.codGddTipoDestino = 1 Then
+                        If destinoWS.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                             writer.WriteValue("Data Limite: " & destinoWS.dthLimitePendencia.ToString("dd/MM/yyyy") & " - " & destinoWS.descricao)
                         Else
-                            If destinoWS.codGddTipoDestino = 2 Then
+                            If destinoWS.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                 writer.WriteValue(destinoWS.descricao)
                             End If
                         End If
@@ -352,11 +353,11 @@ Partial Module Modulo
                                             writer.WriteValue(destinoRetorno.nroIntItemFiscalizado)
                                             writer.WriteEndElement()
                                             writer.WriteStartElement("nroIntItemOrdem")
-                                            If destinoRetorno.codGddTipoDestino = 1 Then
+                                            If destinoRetorno.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                                                 iCountPendencias += 1
                                                 writer.WriteValue(iCountPendencias.ToString("00"))
                                             Else
-                                                If destinoRetorno.codGddTipoDestino = 2 Then
+                                                If destinoRetorno.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                                     iCountApontamentos += 1
                                                     writer.WriteValue(iCountApontamentos.ToString("00"))
                                                 End If
@@ -400,10 +401,10 @@ Partial Module Modulo
                                             writer.WriteValue(strItemFisc)
                                             writer.WriteEndElement()
                                             writer.WriteStartElement("descrItemObs")
-                                            If destinoRetorno.codGddTipoDestino = 1 Then
+                                            If destinoRetorno.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Pendencia Then
                                                 writer.WriteValue("Data Limite: " & destinoRetorno.dthLimitePendencia.ToString("dd/MM/yyyy") & " - " & destinoRetorno.descricao)
                                             Else
-                                                If destinoRetorno.codGddTipoDestino = 2 Then
+                                                If destinoRetorno.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Apontamento Then
                                                     writer.WriteValue(destinoRetorno.descricao)
                                                 End If
                                             End If
@@ -493,7 +494,7 @@ Partial Module Modulo
                                         ' A fresh filter object for each query, so no field from
                                         ' an earlier query is sent with this one.
                                         destino = New DestinoWS.destinoED
-                                        destino.codGddTipoDestino = 4
+                                        destino.codGddTipoDestino = _GDDConstantesMTM.GDDTpDestinos.Relatorio
                                         destino.codGddTipoDestinoSpecified = True
                                         destino.nroIntAvaliacao = avaliacao.nroIntAvaliacao
                                         destino.nroIntAvaliacaoSpecified = True
