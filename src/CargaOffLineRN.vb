@@ -162,7 +162,7 @@ Public Class CargaOffLineRN
             ' is set to Nothing. Otherwise only credenciadoWS is filled. Exactly one of the two
             ' reaches the Popula calls, and every method below receiving credenciadoWS must accept
             ' Nothing.
-            If fiscalizacaoED.tpProfisKgid206 = 14 Then
+            If fiscalizacaoED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                 Dim proxy As New PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(GetBind, GetEndpointAddress("CredenciadoProfissional"))
                 Try
                     Dim iProxy As Object = proxy
@@ -483,7 +483,7 @@ Public Class CargaOffLineRN
 
             ' As in the full load, only one of credenciadoWS and credenciadoEDProf is filled,
             ' depending on the professional type.
-            If fiscalizacaoED.tpProfisKgid206 = 14 Then
+            If fiscalizacaoED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                 Dim proxy As New PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(GetBind, GetEndpointAddress("CredenciadoProfissional"))
                 Try
                     Dim iProxy As Object = proxy

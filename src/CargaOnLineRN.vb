@@ -158,7 +158,7 @@ Public Class CargaOnLineRN
             If ws_FiscalizacaoEDCS.tpProfisKgid206 = 0 Then
                 nomeCrenciado = ws_FiscalizacaoEDCS.codClienteKgid200.ToString
             ElseIf ws_FiscalizacaoEDCS.tpCredenKgid213 = 0 Then
-                If ws_FiscalizacaoEDCS.tpProfisKgid206 = 14 Then
+                If ws_FiscalizacaoEDCS.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                     gSubSetaDadosSessao(wsCredenciadoProfissional)
                     ws_CredenciadoProfissionaleED.k205UfDocIdent = ws_FiscalizacaoEDCS.ufDocIdentKgid205
                     ws_CredenciadoProfissionaleED.k205DocIdent = ws_FiscalizacaoEDCS.docIdentKgid205

@@ -36,7 +36,7 @@ Partial Module Modulo
 
             ' The two lookups take document and state in opposite argument orders. Any change must
             ' keep each call's order as it stands.
-            If fiscalizacaoED.tpProfisKgid206 = 14 Then
+            If fiscalizacaoED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                 historicoFiscalizacaoListED = historicoFiscalizacaoRN.BuscaHistoricoFiscalizacao(fiscalizacaoED.docIdentKgid205, fiscalizacaoED.ufDocIdentKgid205)
                 listaNroIntFiscalizacao = historicoFiscalizacaoRN.BuscaNroFiscalizacoesHistorico(fiscalizacaoED.ufDocIdentKgid205, fiscalizacaoED.docIdentKgid205)
 

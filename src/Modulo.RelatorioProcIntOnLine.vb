@@ -97,7 +97,7 @@ Partial Module Modulo
                 w.WriteStartElement("identificacao")
 
                 'TESTAR SE É CREDENCIADO PROFISSION CNH
-                If fiscalizacaoED.tpProfisKgid206 = 14 Then
+                If fiscalizacaoED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                     Dim profissionalRN As CredenciadoProfissionalRNImplClient = _
                   New CredenciadoProfissionalRNImplClient(GetBind, GetEndpointAddress("CredenciadoProfissional"))
                     gSubSetaDadosSessao(profissionalRN)
@@ -876,7 +876,7 @@ Partial Module Modulo
 
                 ' Type 14 penalties are listed by document and state, and all others by client
                 ' code.
-                If fiscalizacaoED.tpProfisKgid206 = 14 Then
+                If fiscalizacaoED.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
 
                     Dim profissionalED As New ProfissionalWS.credenciadoProfissionalED
                     profissionalED.k205DocIdent = fiscalizacaoED.docIdentKgid205

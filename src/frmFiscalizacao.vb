@@ -420,7 +420,7 @@ Public Class frmFiscalizacao
                         End If
                     Else
                         If ed.tpCredenKgid213 = 0 Then 'Profis. Vig
-                            If ed.tpProfisKgid206 = 14 Then
+                            If ed.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                                 If Not ed.credenciadoProfissionalED Is Nothing Then
                                     ss(1, i) = ed.credenciadoProfissionalED.k205Nome
                                 End If
@@ -492,7 +492,7 @@ Public Class frmFiscalizacao
                     If Not ed.dthEncerramento.Year.Equals(1) Then ss(9, i) = ed.dthEncerramento
                     ss(13, i) = ed.tpCredenKgid213
                     ss(14, i) = ""
-                    If ed.tpProfisKgid206 = 14 Then
+                    If ed.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                         If Not ed.credenciadoProfissionalED Is Nothing AndAlso Not ed.credenciadoProfissionalED.municipioED Is Nothing Then
                             ss(14, i) = ed.credenciadoProfissionalED.municipioED.nomeMunicipioSede & " - " & ed.credenciadoProfissionalED.municipioED.codigoRegiao
                         End If

@@ -126,7 +126,7 @@ Public Class frmIdentificacao
                         ' and UF. Their value labels move to 35, 25 and 25 pixels right of the
                         ' shorter captions. The offline constructor relabels for any value other
                         ' than 0.
-                        If fiscalizacaoEDWS.tpProfisKgid206 = 14 Then
+                        If fiscalizacaoEDWS.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                             Label1.Text = "Nome: "
                             lblCodCredenciado.Text = oDadosCredenciadoWS.nome
                             lblCodCredenciado.Location = New System.Drawing.Point(Label1.Location.X + 35, Label1.Location.Y)
@@ -161,7 +161,7 @@ Public Class frmIdentificacao
                     End If
                 End If
             Else
-                If fiscalizacaoEDWS.tpProfisKgid206 = 14 Then
+                If fiscalizacaoEDWS.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                     credProfissionalRNImplClient = New PRCAFLIB.CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(GetBind, GetEndpointAddress("CredenciadoProfissional"))
 
                     gSubSetaDadosSessao(credProfissionalRNImplClient)
