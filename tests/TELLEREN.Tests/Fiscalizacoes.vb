@@ -182,8 +182,8 @@ Public Class Fiscalizacoes
         End Using
         Dim oNova = DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Last
         Assert.Equal(iAntes + 1, DoCredenciado(CRVA).Length)
-        Assert.Equal(1, CInt(oNova.codGddSituacaoFiscaliz))
-        Assert.Equal(1, CInt(oNova.nroIntEquipe))
+        Assert.Equal(1, oNova.codGddSituacaoFiscaliz)
+        Assert.Equal(1, oNova.nroIntEquipe)
         f.Close()
     End Sub
 
@@ -264,14 +264,14 @@ Public Class Fiscalizacoes
                     OK(botoes)
                 End Sub)
             ' As frmFiscalizacao's Cancelar does for the selected row.
-            frm = New frmCancelaFiscalizacao(oFisc.nroIntFiscalizacao, CStr(oFisc.codAnoSeq))
+            frm = New frmCancelaFiscalizacao(oFisc.nroIntFiscalizacao, oFisc.codAnoSeq)
             Assert.Contains("É obrigatório escolher um motivo", c.Texto)
             Assert.Contains("Descrição dever ser informada.", c.Texto)
             Assert.Contains("Fiscalização cancelada com sucesso!", c.Texto)
             Assert.False(c.Erros, c.Texto)
         End Using
         Assert.Equal(DialogResult.OK, frm.DialogResult)
-        Assert.Equal(4, CInt(Consulta(oFisc.nroIntFiscalizacao).codGddSituacaoFiscaliz))
+        Assert.Equal(4, Consulta(oFisc.nroIntFiscalizacao).codGddSituacaoFiscaliz)
     End Sub
 
     <Fact>
@@ -289,7 +289,7 @@ Public Class Fiscalizacoes
             Clica(Ctl(verif, "btnFechar"))
             Assert.False(c.Erros, c.Texto)
             Dim avals = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})
-            Assert.Contains(avals, Function(a) CInt(a.nroIntTipoResultado) = iResultado)
+            Assert.Contains(avals, Function(a) a.nroIntTipoResultado = iResultado)
         End Using
     End Sub
 
@@ -364,7 +364,7 @@ Public Class Fiscalizacoes
         Dim wsDestino As New DestinoWS.DestinoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Destino"))
         Assert.Equal({3, 3}, wsDestino.lista(New DestinoWS.destinoED With {.nroIntAvaliacao = iAval, .nroIntAvaliacaoSpecified = True}, New DestinoWS.propriedadesLista).Select(Function(x) CInt(x.codGddTipoDestino)))
         Dim oFim = Consulta(oFisc.nroIntFiscalizacao)
-        Assert.Contains(CInt(oFim.codGddSituacaoFiscaliz), {3, 6})
+        Assert.Contains(oFim.codGddSituacaoFiscaliz, {3, 6})
         Assert.Equal(Date.Today, oFim.dthInicio.Date)
     End Sub
 
@@ -384,7 +384,7 @@ Public Class Fiscalizacoes
             Assert.False(c.Erros, c.Texto)
             Assert.Contains("Fiscalização encerrada com sucesso!", c.Texto)
         End Using
-        Assert.Contains(CInt(Consulta(oFisc.nroIntFiscalizacao).codGddSituacaoFiscaliz), {3, 6})
+        Assert.Contains(Consulta(oFisc.nroIntFiscalizacao).codGddSituacaoFiscaliz, {3, 6})
     End Sub
 
     <Fact>
@@ -409,7 +409,7 @@ Public Class Fiscalizacoes
         Next
         ' No sub-criterion fails any more: no evaluation is left at Não Atende.
         Dim avals = Servico().listaAvaliacoes(New FWS.fiscalizacaoED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True})
-        Assert.DoesNotContain(avals, Function(a) CInt(a.nroIntTipoResultado) = 2)
+        Assert.DoesNotContain(avals, Function(a) a.nroIntTipoResultado = 2)
     End Sub
 
     <Fact>
@@ -534,7 +534,7 @@ Public Class Fiscalizacoes
             Assert.Contains("Fiscalização alterada com sucesso.", d.Mensagens)
             Assert.False(c.Erros, c.Texto)
         End Using
-        Assert.Equal(1, CInt(Consulta(r.nroIntFiscalizacao).nroIntEquipe))
+        Assert.Equal(1, Consulta(r.nroIntFiscalizacao).nroIntEquipe)
     End Sub
 
     <Fact>
@@ -559,7 +559,7 @@ Public Class Fiscalizacoes
             ' As frmFiscalizacao's Conclusão does for the selected row; opened again, it shows what was saved.
             For i As Integer = 1 To 2
                 Dim frm As New frmConclusao
-                frm.CarregaForm(oFisc.nroIntFiscalizacao, CStr(oFisc.codAnoSeq), CRVA, "PORTO ALEGRE")
+                frm.CarregaForm(oFisc.nroIntFiscalizacao, oFisc.codAnoSeq, CRVA, "PORTO ALEGRE")
             Next
             Assert.Contains("Número do SPD é obrigatório.", c.Texto)
             Assert.Contains("Conclusão Salva com Sucesso.", c.Texto)
@@ -617,7 +617,7 @@ Public Class Fiscalizacoes
     Public Sub AbreNaoProgramadaComExpedienteTipo2_UmaFiscalizacao()
         Dim sExp As String = "2026/" & Sufixo()
         NovoExpediente(sExp, 2)
-        Assert.Equal(2, CInt(AbreComExpediente(Sessao(True), sExp).codGddTipoFiscalizacao))
+        Assert.Equal(2, AbreComExpediente(Sessao(True), sExp).codGddTipoFiscalizacao)
     End Sub
 
     <Fact>

@@ -37,7 +37,7 @@ Public Class Offline
             Escolhe(CType(Ctl(f, "cmbEquipeFiscais"), ComboBox), "EQUIPE METRO")
             Clica(Ctl(f, "btnLocalizar"))
             Dim abertas As DataGridView = CType(Ctl(f, "dgvFiscalizacoesAbertas"), DataGridView)
-            Assert.Contains(abertas.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("codAnoSeqAberta").Value) = CStr(oFisc.codAnoSeq))
+            Assert.Contains(abertas.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("codAnoSeqAberta").Value) = oFisc.codAnoSeq)
             Clica(Ctl(f, "Button4"))
             Assert.True(CType(Ctl(f, "dgvCarregarFiscalizacoes"), DataGridView).Rows.Count > 0)
             Clica(Ctl(f, "btnOK"))

@@ -51,12 +51,12 @@ Public Class Relatorios
             Ctl(f, "txtCodFiscalizacao").Text = "999999999"
             OK(botoes)
             Assert.Contains("Fiscalização 999999999 não encontrada.", c.Texto)
-            Ctl(f, "txtCodFiscalizacao").Text = CStr(oFisc.codAnoSeq)
+            Ctl(f, "txtCodFiscalizacao").Text = oFisc.codAnoSeq
             OK(botoes)
             d.ColheRelatoriosAbertos()
             Assert.False(c.Erros, c.Texto)
             Dim sRel As String = Assert.Single(d.Relatorios)
-            Assert.Contains(CStr(oFisc.codAnoSeq), sRel)
+            Assert.Contains(oFisc.codAnoSeq, sRel)
             Assert.Contains("CRVA001 - CRVA CENTRO", sRel)
         End Using
         f.Close()
@@ -73,7 +73,7 @@ Public Class Relatorios
             NovoExpediente(sExp, t.Item1, If(t.Item1 = 4, oOrigem, Nothing))
             Dim oFisc = AbreComExpediente(g, sExp)
             Using c As New Console2, d As New Dialogos()
-                Ctl(f, "txtCodFiscalizacao").Text = CStr(oFisc.codAnoSeq)
+                Ctl(f, "txtCodFiscalizacao").Text = oFisc.codAnoSeq
                 OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
                 d.ColheRelatoriosAbertos()
                 Assert.False(c.Erros, c.Texto)
@@ -96,7 +96,7 @@ Public Class Relatorios
         For Each t In {Tuple.Create("mnuRelatorioFiscalizacao", "FISCAL"), Tuple.Create("mnuPossiveisInfracoes", "FISCAL_")}
             Dim f As Form = Abre(g, t.Item1)
             Using c As New Console2, d As New Dialogos()
-                Ctl(f, "txtCodFiscalizacao").Text = CStr(Consulta(r.nroIntFiscalizacao).codAnoSeq)
+                Ctl(f, "txtCodFiscalizacao").Text = Consulta(r.nroIntFiscalizacao).codAnoSeq
                 OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
                 d.ColheRelatoriosAbertos()
                 Assert.False(c.Erros, c.Texto)
@@ -119,7 +119,7 @@ Public Class Relatorios
         Dim oFisc = NovaFiscalizacao()
         Dim f As Form = Abre(g, "mnuProcedimentoInternoFiscalizacao")
         Using c As New Console2, d As New Dialogos()
-            Ctl(f, "txtCodFiscalizacao").Text = CStr(oFisc.codAnoSeq)
+            Ctl(f, "txtCodFiscalizacao").Text = oFisc.codAnoSeq
             OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
             d.ColheRelatoriosAbertos()
             Assert.False(c.Erros, c.Texto)
