@@ -8,7 +8,7 @@ Public Module Apoio4
     End Sub
 End Module
 
-''' <summary>The offline start and the local-base jobs (load, send, clear): complete and joined up to the first OleDb call.</summary>
+''' <summary>The offline start and the local-base menu items (load, send, clear): complete and joined up to the first OleDb call.</summary>
 Public Class Offline
 
     <Fact>
