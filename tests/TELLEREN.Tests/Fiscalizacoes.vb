@@ -43,7 +43,6 @@ Public Module Dados
         Return sCrit
     End Function
 
-    ''' <summary>An open inspection of CRVA001 by team 1 (needs a logged-on Geral).</summary>
     ''' <summary>The inspection's forms (Geral.AbrirFormBase) showing the base item's criteria, chosen in the tree as a click does.</summary>
     Public Function Verificacoes(ByVal g As Geral, ByVal nroIntFiscalizacao As Integer) As frmVerificacoes
         g.AbrirFormBase(nroIntFiscalizacao)
@@ -68,6 +67,7 @@ Public Module Dados
         Clica(Ctl(dlg, "btnOK"))
     End Sub
 
+    ''' <summary>An open inspection of CRVA001 by team 1 (needs a logged-on Geral).</summary>
     Public Function NovaFiscalizacao() As FWS.fiscalizacaoED
         GaranteCatalogo()
         Dim ws = Servico()
