@@ -77,7 +77,7 @@ Public Class Cadastros
     Public Sub FiscalNovo_CamposObrigatoriosAvisamENaoGravam()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuFiscais")
-        Dim avisos As New List(Of String)
+        Dim visivel As New List(Of String)
         Using c As New Console2, d As New Dialogos(
                 Sub(dlg)
                     Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
@@ -88,14 +88,14 @@ Public Class Cadastros
                     Ctl(dlg, "txtSiglaClienteSCA").Text = "CAF"
                     Ctl(dlg, "txtCPF").Text = "12345678900"
                     OK(botoes)
-                    avisos.Add(CStr(dlg.Visible))
+                    visivel.Add(CStr(dlg.Visible))
                     dlg.Close()
                 End Sub)
             Clica(CType(Ctl(f, "prLista"), prLista), "btnNovo")
             Assert.Contains("O campo ID deve ser informado", c.Texto)
             Assert.Contains("CPF inválido", c.Texto)
             Assert.DoesNotContain("Fiscal incluído", c.Texto)
-            Assert.Equal({"True"}, avisos)
+            Assert.Equal({"True"}, visivel)
         End Using
         f.Close()
     End Sub
