@@ -204,7 +204,7 @@ Public Class Console2
     End Sub
 End Class
 
-Public Module Apoio2
+Public Module ApoioNomes
     ''' <summary>A (Friend) control of a form by name.</summary>
     Public Function Ctl(ByVal f As Object, ByVal sNome As String) As Control
         Return CType(Campo(f, sNome), Control)
@@ -215,7 +215,7 @@ Public Module Apoio2
     End Function
 End Module
 
-Public Module Apoio3
+Public Module ApoioEscolhas
     ''' <summary>
     ''' The user picking the first non-empty entry of every visible, enabled, still empty list on a
     ''' form (combos, prCombos) and the first entry of every checked list with nothing checked.

@@ -1,7 +1,7 @@
 Imports PRD1LibNET
 Imports TELLEREN
 
-Public Module Apoio4
+Public Module ApoioOleDb
     ''' <summary>The step ran up to its first OleDb call (the local Access base) and stopped there: Mono has no OleDb.</summary>
     Public Sub ParouNoOleDb(ByVal c As Console2)
         Assert.Contains("OleDb is not implemented", c.Texto)
