@@ -176,7 +176,7 @@ Public Class Dialogos
 End Class
 
 ''' <summary>What the module writes to the console (TrataErro/Aviso under TELLEREN_SEM_MSGBOX=1) while it lives.</summary>
-Public Class Console2
+Public Class SaidaConsole
     Implements IDisposable
 
     Private ReadOnly moAntes As TextWriter = Console.Out

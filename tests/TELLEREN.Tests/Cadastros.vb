@@ -32,7 +32,7 @@ Public Class Cadastros
     Public Sub Logon_HabilitaTudoEMenuClicadoDaUmaTelaPorItem()
         Dim g As Geral = Sessao(True)
         Assert.True(PRCAFLIB.CCafGen.Logado())
-        Using c As New Console2
+        Using c As New SaidaConsole
             ' mnuAtualizacaoOnline reads the local base when it opens, so it is left out here.
             For Each s As String In MenusComTela.Where(Function(m) m <> "mnuAtualizacaoOnline")
                 Assert.True(g.HabilitarItemMenu(s), s)
@@ -51,7 +51,7 @@ Public Class Cadastros
         Dim f As Form = Abre(g, "mnuFiscais")
         Dim sNome As String = "Teste Fiscal " & Chr(65 + CInt(Sufixo()) Mod 26) & "novo"
         Dim sId As String = Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtID").Text = sId
                     Ctl(dlg, "txtNome").Text = sNome
@@ -78,7 +78,7 @@ Public Class Cadastros
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuFiscais")
         Dim visivel As New List(Of String)
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
                     OK(botoes)
@@ -105,7 +105,7 @@ Public Class Cadastros
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMotivoCancelFisc")
         Dim sDesc As String = "Motivo cancelamento " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
@@ -133,7 +133,7 @@ Public Class Cadastros
         Assert.True(iLinha >= 0)
         lista.SelecionarLinha(iLinha)
         Dim sDesc As String = "Depois " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
@@ -149,7 +149,7 @@ Public Class Cadastros
     Public Sub MotivoCancelamento_DetalheOKNaoAnunciaAlteracao()
         Dim g As Geral = Sessao(True)
         Dim objED As New MotivoCancFiscalizacaoED With {.Descricao = "Detalhe " & Sufixo(), .NroIntMotCancFiscaliz = 1}
-        Using c As New Console2
+        Using c As New SaidaConsole
             ' As frmMotivoCancelamentoLista opens it without the edit permission: modeless, read-only.
             Dim f As New frmMotivoCancelamentoFiscalizacao("D", objED)
             OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
@@ -171,7 +171,7 @@ Public Class Cadastros
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMotivoAfastFiscal")
         Dim sDesc As String = "Motivo afastamento " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
@@ -197,7 +197,7 @@ Public Class Cadastros
         Dim f As Form = Abre(g, sMenu)
         Dim iQtd As Integer = 100 + CInt(Sufixo()) Mod 800
         Dim sMotivo As String = Nothing
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtQTD").Text = CStr(iQtd)
                     OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
@@ -229,7 +229,7 @@ Public Class Cadastros
         lista.LimpaLista()
         Chama(f, "habilitaBotoes")
         Assert.False(lista.ItemMenu("btnEditar").Enabled)
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = "Primeiro motivo " & Sufixo()
                     OK(CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
@@ -257,7 +257,7 @@ Public Class Cadastros
         Ctl(f, "txtNome").Text = "Carla Dias"
         Localiza(lista)
         lista.SelecionarLinha(0)
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmAfastamentoFiscalLista: the inspector's absence, Editar.
                     Dim pr As prLista = CType(Ctl(dlg, "prLista"), prLista)

@@ -118,7 +118,7 @@ Public Module Dados
         GaranteCatalogo()
         Dim iAntes As Integer = DoCredenciado(CRVA).Length
         Dim f As Form = Abre(g, "mnuFiscalizacao")
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmAberturaNaoProgComExpediente: the team's expedients, the new one checked, OK.
                     Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
@@ -159,7 +159,7 @@ Public Class Fiscalizacoes
         GaranteCatalogo()
         Dim iAntes As Integer = DoCredenciado(CRVA).Length
         Dim f As Form = Abre(g, "mnuFiscalizacao")
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmAberturaFiscalizacaoNova: team, region, municipality, search, one provider, OK.
                     AbreComUm(dlg, "nroIntCredenciado", CRVA)
@@ -191,7 +191,7 @@ Public Class Fiscalizacoes
     Public Sub AbreFiscalizacaoSemItensDoTipo_RecusadaComAviso()
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuFiscalizacao")
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmAberturaFiscalizacaoNova: the seed's professional (type 14, no items of that type), OK.
                     AbreComUm(dlg, "credenciadoAberta", "HELENA MARTINS")
@@ -239,7 +239,7 @@ Public Class Fiscalizacoes
         Dim f As Form = Abre(g, "mnuFiscalizacao")
         Escolhe(Combo(Ctl(f, "prTipoCredenciado")), "CRVA")
         Dim lista As prLista = CType(Ctl(f, "prLista"), prLista)
-        Using c As New Console2
+        Using c As New SaidaConsole
             Localiza(lista)
             lista.SelecionarLinha(Enumerable.Range(0, lista.ContaItens).Single(Function(i) CInt(lista.ItemED(i).nroIntFiscalizacao) = r.nroIntFiscalizacao))
             Assert.False(c.Erros, c.Texto)
@@ -254,7 +254,7 @@ Public Class Fiscalizacoes
         Dim oFisc = NovaFiscalizacao()
         Dim oMotivo = New MotivoCancFiscalizacaoRN().inclui(New MotivoCancelamentoFiscalizacaoWS.motivoCancelamentoFiscalizacaoED With {.descricao = "Motivo p/ cancelar " & Sufixo()})
         Dim frm As frmCancelaFiscalizacao = Nothing
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
                     OK(botoes)
@@ -278,7 +278,7 @@ Public Class Fiscalizacoes
     Public Sub Formularios_AvaliaCriterioEGravaAoFechar()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
-        Using c As New Console2
+        Using c As New SaidaConsole
             Dim verif As frmVerificacoes = Verificacoes(g, oFisc.nroIntFiscalizacao)
             Assert.False(c.Erros, c.Texto)
             Dim aval As prTipoAvaliacaoPesquisa = Ctl(verif, "gbxVerificacoes").Controls.OfType(Of prTipoAvaliacaoPesquisa).First
@@ -306,7 +306,7 @@ Public Class Fiscalizacoes
             Soap("Avaliacao", "inclui", "<arg0><nroIntFiscalizacao>" & oFisc.nroIntFiscalizacao & "</nroIntFiscalizacao><nroIntItemFiscalizado>" & iItem & "</nroIntItemFiscalizado><codGddTipoAvaliacao>3</codGddTipoAvaliacao>" &
                  "<criterioFiscDenunciaED><nroIntCritFiscDenuncia>1</nroIntCritFiscDenuncia><descricao>Denuncia de cobranca indevida</descricao><codGddTipoAvaliacao>3</codGddTipoAvaliacao><tpSituacao>1</tpSituacao></criterioFiscDenunciaED></arg0>")
         Next
-        Using c As New Console2
+        Using c As New SaidaConsole
             Dim verif As frmVerificacoes = Verificacoes(g, oFisc.nroIntFiscalizacao)
             Assert.False(c.Erros, c.Texto)
             Dim avals = Ctl(verif, "gbxVerificacoes").Controls.OfType(Of prTipoAvaliacaoPesquisa).ToList
@@ -325,7 +325,7 @@ Public Class Fiscalizacoes
         Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
             .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
             .expedientes = {New FWS.expedienteED With {.nroIntExpediente = nExp, .nroIntExpedienteSpecified = True}}})
-        Using c As New Console2
+        Using c As New SaidaConsole
             g.AbrirFormBase(r.nroIntFiscalizacao)
             Assert.False(c.Erros, c.Texto)
         End Using
@@ -344,7 +344,7 @@ Public Class Fiscalizacoes
         For Each iTipo As Short In {3, 1}
             ServicoOnline().incluiDestinoCoordenador(New FiscalizacaoOnlineWS.destinoED With {.nroIntAvaliacao = iAval, .nroIntAvaliacaoSpecified = True, .codGddTipoDestino = iTipo, .codGddTipoDestinoSpecified = True, .descricao = "Destino " & iTipo})
         Next
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmListarResponsavel: name and function are required.
                     Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
@@ -374,7 +374,7 @@ Public Class Fiscalizacoes
         CriterioDeProcesso()
         Dim oFisc = NovaFiscalizacao()
         AvaliaTudo(oFisc.nroIntFiscalizacao)
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtNome").Text = "RESPONSAVEL PRESENTE"
                     Ctl(dlg, "txtFuncao").Text = "GERENTE"
@@ -394,7 +394,7 @@ Public Class Fiscalizacoes
         Dim oFisc = NovaFiscalizacao()
         ' A process's sub-criterion answered Não Atende (2), then Atende (1); each time the user goes on to Histórico, which saves the group.
         For Each iResultado As Integer In {2, 1}
-            Using c As New Console2
+            Using c As New SaidaConsole
                 g.AbrirFormBase(oFisc.nroIntFiscalizacao)
                 Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
                 Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
@@ -418,7 +418,7 @@ Public Class Fiscalizacoes
         Dim oFisc = NovaFiscalizacao()
         Dim sTexto As String = "Apontamento " & Sufixo()
         Dim lidos As New List(Of String)
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmDestinoSeleciona: a description and a destination type are required.
                     Dim botoes = CType(Ctl(dlg, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
@@ -452,7 +452,7 @@ Public Class Fiscalizacoes
         Dim sTexto As String = "Apontamento anterior " & Sufixo()
         FiscalizacaoEncerrada(sApontamento:=sTexto)
         Dim oFisc = NovaFiscalizacao()
-        Using c As New Console2
+        Using c As New SaidaConsole
             g.AbrirFormBase(oFisc.nroIntFiscalizacao)
             Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
             Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
@@ -474,7 +474,7 @@ Public Class Fiscalizacoes
         ' The second inspection opened from the expedient through the forms.
         Dim n As Integer = AbreComExpediente(g, sExp).nroIntFiscalizacao
         Dim lidos As New List(Of String)
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmHistoricoFiscalizacaoLista (H): the origin's destinations of the criterion.
                     lidos.AddRange(dlg.Controls.OfType(Of GroupBox).SelectMany(Function(b) b.Controls.OfType(Of TextBox)).Select(Function(t) t.Text))
@@ -500,7 +500,7 @@ Public Class Fiscalizacoes
         Dim sExp As String = "2026/" & Sufixo()
         Dim oOrigem = FiscalizacaoEncerrada(sApontamento:="Pendência da origem", dLimite:=Date.Today.AddDays(30))
         Dim nExp As Integer = NovoExpediente(sExp, 4, oOrigem)
-        Using c As New Console2
+        Using c As New SaidaConsole
             Assert.Null(AbreComExpediente(g, sExp))
             Assert.Contains("porque a data limite da pendência da fiscalização " & oOrigem.codAnoSeq & " é maior que a data atual.", c.Texto)
         End Using
@@ -519,7 +519,7 @@ Public Class Fiscalizacoes
             .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
             .nroIntEquipe = oEquipe.nroIntEquipe, .nroIntEquipeSpecified = True,
             .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' The blank entry is no team: the form warns and saves nothing.
                     Dim cmb As ComboBox = CType(Ctl(dlg, "cmbEquipeFiscais"), ComboBox)
@@ -543,7 +543,7 @@ Public Class Fiscalizacoes
         Dim oFisc = NovaFiscalizacao()
         Dim sSpd As String = Sufixo()
         Dim lidos As New List(Of String)
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Clica(Ctl(dlg, "btnSalvar"))
                     Ctl(dlg, "prSPD").Text = sSpd
@@ -576,7 +576,7 @@ Public Class Fiscalizacoes
             .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
             .nroIntEquipe = 1, .nroIntEquipeSpecified = True,
             .tpCredenKgid213 = 1, .tpCredenKgid213Specified = True, .codClienteKgid200 = "CFC003"})
-        Using c As New Console2
+        Using c As New SaidaConsole
             g.AbrirFormBase(r.nroIntFiscalizacao)
             Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
             Dim tree As TreeView = CType(Ctl(fb, "treeMenu"), TreeView)
@@ -600,7 +600,7 @@ Public Class Fiscalizacoes
             .nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True, .codGddTipoMidia = 1, .codGddTipoMidiaSpecified = True,
             .caminhoArquivo = "C:\fotos\", .nomeArquivo = "foto.jpg", .indRelatorio = "S"})
         ' The photo's report tick taken off, no row selected, then the form closed: the change is saved.
-        Using c As New Console2
+        Using c As New SaidaConsole
             Dim frm As New frmSelecionaImagem(iAval, CriterioCRVA, oFisc.nroIntFiscalizacao, True)
             frm.Show()
             Dim dgv As DataGridView = CType(Ctl(frm, "dgvMidia"), DataGridView)

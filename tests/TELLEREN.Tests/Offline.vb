@@ -3,7 +3,7 @@ Imports TELLEREN
 
 Public Module ApoioOleDb
     ''' <summary>The step ran up to its first OleDb call (the local Access base) and stopped there: Mono has no OleDb.</summary>
-    Public Sub ParouNoOleDb(ByVal c As Console2)
+    Public Sub ParouNoOleDb(ByVal c As SaidaConsole)
         Assert.Contains("OleDb is not implemented", c.Texto)
     End Sub
 End Module
@@ -18,7 +18,7 @@ Public Class Offline
         Dim f As Form = Abre(g, "mnuFiscais")
         Dim lista As prLista = CType(Ctl(f, "prLista"), prLista)
         Assert.False(lista.ItemMenu("btnNovo").Visible)
-        Using c As New Console2
+        Using c As New SaidaConsole
             Ctl(f, "txtNome").Text = "Ana Souza"
             Localiza(lista)
             ParouNoOleDb(c)
@@ -31,7 +31,7 @@ Public Class Offline
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
         Dim f As Form = Abre(g, "mnuAtualizacaoBaseOffline")
-        Using c As New Console2
+        Using c As New SaidaConsole
             Clica(Ctl(f, "btnLocalizar"))
             Assert.Contains("É obrigatório informar no mínimo um critério de pesquisa", c.Texto)
             Escolhe(CType(Ctl(f, "cmbEquipeFiscais"), ComboBox), "EQUIPE METRO")
@@ -49,7 +49,7 @@ Public Class Offline
     <Fact>
     Public Sub CargaOnline_LeAsFiscalizacoesDaBaseLocal()
         Dim g As Geral = Sessao(True)
-        Using c As New Console2
+        Using c As New SaidaConsole
             Dim f As Form = CType(g.MenuClicado("mnuAtualizacaoOnline"), Form)
             Assert.NotNull(f)
             ParouNoOleDb(c)
@@ -60,7 +60,7 @@ Public Class Offline
     <Fact>
     Public Sub LimparBaseOffline_ConfirmaELimpaABaseLocal()
         Dim g As Geral = Sessao(True)
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Assert.Null(g.MenuClicado("mnuLimparBaseOff"))
             Assert.Equal({"Você deseja excluir os registros da base off-line?"}, d.Mensagens)
             ParouNoOleDb(c)

@@ -45,7 +45,7 @@ Public Class Relatorios
         Dim oFisc = NovaFiscalizacao()
         Dim f As Form = Abre(g, "mnuRelatorioFiscalizacao")
         Dim botoes = CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             OK(botoes)
             Assert.Contains("Informe o código da fiscalização.", c.Texto)
             Ctl(f, "txtCodFiscalizacao").Text = "999999999"
@@ -72,7 +72,7 @@ Public Class Relatorios
             Dim sExp As String = "2026/" & Sufixo()
             NovoExpediente(sExp, t.Item1, If(t.Item1 = 4, oOrigem, Nothing))
             Dim oFisc = AbreComExpediente(g, sExp)
-            Using c As New Console2, d As New Dialogos()
+            Using c As New SaidaConsole, d As New Dialogos()
                 Ctl(f, "txtCodFiscalizacao").Text = oFisc.codAnoSeq
                 OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
                 d.ColheRelatoriosAbertos()
@@ -95,7 +95,7 @@ Public Class Relatorios
         ' The detailed report and the possible infractions one name both.
         For Each t In {Tuple.Create("mnuRelatorioFiscalizacao", "FISCAL"), Tuple.Create("mnuPossiveisInfracoes", "FISCAL_")}
             Dim f As Form = Abre(g, t.Item1)
-            Using c As New Console2, d As New Dialogos()
+            Using c As New SaidaConsole, d As New Dialogos()
                 Ctl(f, "txtCodFiscalizacao").Text = Consulta(r.nroIntFiscalizacao).codAnoSeq
                 OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
                 d.ColheRelatoriosAbertos()
@@ -118,7 +118,7 @@ Public Class Relatorios
         Next
         Dim oFisc = NovaFiscalizacao()
         Dim f As Form = Abre(g, "mnuProcedimentoInternoFiscalizacao")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Ctl(f, "txtCodFiscalizacao").Text = oFisc.codAnoSeq
             OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
             d.ColheRelatoriosAbertos()
@@ -136,7 +136,7 @@ Public Class Relatorios
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelResumoGeralFisc")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Clica(Ctl(f, "btnImprimir"))
             Assert.Contains("Tipo de Fiscalização deve ser informada.", c.Texto)
             Ctl(f, "txtAno").Text = CStr(Date.Now.Year)
@@ -157,7 +157,7 @@ Public Class Relatorios
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelTotalFiscTriRegiao")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Preenche(Ctl(f, "prTpFisc"))
             Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
             Clica(Ctl(f, "btnImprimir"))
@@ -182,7 +182,7 @@ Public Class Relatorios
         wsItem.exclui(oItem)
         FiscalizacaoEncerrada(oAberta:=oAberta)
         Dim f As Form = Abre(g, "mnuRelDetFiscCreden")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Ctl(f, "txtAno").Text = CStr(Date.Now.Year)
             Preenche(Ctl(f, "prTpFisc"))
             Escolhe(Combo(Ctl(f, "prTpCreden")), "DESPACHANTE")
@@ -200,7 +200,7 @@ Public Class Relatorios
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelPorItemCriterio")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
             Clica(Ctl(f, "btnLocalizar"))
             Assert.Contains("Período inicial deve ser informado", c.Texto)
@@ -224,7 +224,7 @@ Public Class Relatorios
         Dim sCrit As String = CriterioDeProcesso()
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelPorItemCriterio")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
             Ctl(f, "txtPeriodoInicial").Text = "01/01/" & Date.Now.Year
             Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
@@ -244,7 +244,7 @@ Public Class Relatorios
         Dim g As Geral = Sessao(True)
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuProcessosExaminados")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Ctl(f, "txtPeriodoInicial").Text = "01/01/" & (Date.Now.Year - 1)
             Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
             Clica(Ctl(f, "btnImprimir"))
@@ -274,7 +274,7 @@ Public Class Relatorios
                 ServicoOnline().alteraListaTipoGrauTipoResultadoCoordenador({New OWS.avaliacaoED With {.nroIntAvaliacao = a.nroIntAvaliacao, .nroIntAvaliacaoSpecified = True, .nroIntTipoResultado = 3, .nroIntTipoResultadoSpecified = True}})
             End Sub)
         Dim f As Form = Abre(g, "mnuProcNaoLocalizados")
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Ctl(f, "txtPeriodoInicial").Text = Date.Now.ToString("dd/MM/yyyy")
             Ctl(f, "txtPeriodoFinal").Text = Date.Now.ToString("dd/MM/yyyy")
             Clica(Ctl(f, "btnImprimir"))
@@ -288,7 +288,7 @@ Public Class Relatorios
     <Fact>
     Public Sub AtualizarTiposDestino_ChegaNaBaseLocal()
         Dim g As Geral = Sessao(True)
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Assert.Null(g.MenuClicado("mnuAtualizarTiposDestino"))
             ParouNoOleDb(c)
         End Using
@@ -298,7 +298,7 @@ Public Class Relatorios
     Public Sub Dominios_MostraAsTabelas()
         Dim g As Geral = Sessao(True)
         Dim iDominios As Integer = -1
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     iDominios = CType(Campo(dlg, "lstDominios"), ListBox).Items.Count
                     dlg.Close()

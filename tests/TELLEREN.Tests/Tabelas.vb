@@ -13,7 +13,7 @@ Public Class Tabelas
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuNovaEquipe")
         Dim sNome As String = "EQUIPE TESTE " & Sufixo()
-        Using c As New Console2
+        Using c As New SaidaConsole
             Ctl(f, "txtNome").Text = sNome
             Escolhe(Combo(Ctl(f, "PrSelecionaFiscal")), "Carla")
             Escolhe(Combo(Ctl(f, "PrSelecionaFiscal2")), "Carla")
@@ -42,7 +42,7 @@ Public Class Tabelas
         Dim pr As prLista = CType(Ctl(f, "prLista"), prLista)
         pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).descricao) = sNome))
         Dim sInicio As String = Nothing
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     sInicio = Ctl(dlg, "lblInicioVinculoFiscal1").Text
                     dlg.Close()
@@ -59,7 +59,7 @@ Public Class Tabelas
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuItemCredenciado")
         Dim sDesc As String = "Item teste " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     OK(Botoes(dlg))
                     Ctl(dlg, "txtDescricao").Text = sDesc
@@ -83,7 +83,7 @@ Public Class Tabelas
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoCred")
         Dim sDesc As String = "Criterio credenciado " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     OK(Botoes(dlg))
@@ -113,7 +113,7 @@ Public Class Tabelas
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, sMenu)
         Dim sDesc As String = "Criterio " & sMenu.Substring(22) & " " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     Preenche(dlg)
@@ -134,7 +134,7 @@ Public Class Tabelas
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuSubcriterio")
         Dim sDesc As String = "Subcriterio " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     OK(Botoes(dlg))
                     Ctl(dlg, "txtDescricao").Text = sDesc
@@ -162,7 +162,7 @@ Public Class Tabelas
         Dim f As Form = Abre(g, "mnuSubcriterio")
         Dim pr As prLista = CType(Ctl(f, "prListaSubCrit"), prLista)
         pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Where(Function(n) aDesc.Contains(CStr(pr.ItemED(n).descricao))).ToArray)
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Clica(pr, "btnExcluir")
             Assert.Contains("Registro(s) excluído(s) com sucesso.", c.Texto)
             Assert.False(c.Erros, c.Texto)
@@ -178,7 +178,7 @@ Public Class Tabelas
         Dim pr As prLista = CType(Ctl(f, "prLista"), prLista)
         Assert.True(pr.ContaItens > 0)
         Dim iQtd As Integer = 1 + CInt(Sufixo()) Mod 90
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             pr.Item("quantidade", 0) = -1
             OK(Botoes(f))
             Assert.Contains("Não são permitidos valores negativos.", c.Texto)
@@ -199,7 +199,7 @@ Public Class Tabelas
         Dim ws As New ItemCredenciadoWS.ItemCredenciadoRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ItemCredenciado"))
         ws.inclui(New ItemCredenciadoWS.itemCredenciadoED With {.descricao = sItem, .tpCredenKgid213 = 10, .tpCredenKgid213Specified = True, .indHomologacaoCaf = "S"})
         Dim f As Form = Abre(g, "mnuConGrupoItemCriterio")
-        Using c As New Console2
+        Using c As New SaidaConsole
             Clica(Ctl(f, "btnLocalizar"))
             Assert.Contains("Selecione um tipo de credenciado.", c.Texto)
             Escolhe(Combo(Ctl(f, "prTpCreden")), "CRD")
@@ -225,7 +225,7 @@ Public Class Tabelas
         wsCrit.associaCriterioItem(New CriterioFiscalizacaoCredenciadoWS.itemCredenciadoED With {.nroIntItemCreden = oItem.nroIntItemCreden, .nroIntItemCredenSpecified = True},
             {New CriterioFiscalizacaoCredenciadoWS.criterioFiscalizacaoCredenciadoED With {.nroIntCritFiscCreden = oCrit.nroIntCritFiscCreden, .nroIntCritFiscCredenSpecified = True, .ajuda = sAjuda}})
         Dim f As Form = Abre(g, "mnuConGrupoItemCriterio")
-        Using c As New Console2
+        Using c As New SaidaConsole
             Escolhe(Combo(Ctl(f, "prTpCreden")), "CRVA")
             Clica(Ctl(f, "btnLocalizar"))
             Assert.False(c.Erros, c.Texto)
@@ -241,7 +241,7 @@ Public Class Tabelas
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuMunicipioCompartilhado")
         Dim iCodMunic As Integer = 0
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     OK(Botoes(dlg))
                     Combo(Ctl(dlg, "cmbAno")).SelectedIndex = 0
@@ -271,7 +271,7 @@ Public Class Tabelas
         Dim linha = Function(n As Integer) Enumerable.Range(0, pr.ContaItens).Single(Function(k) CInt(pr.ItemED(k).nroIntMunicipioCompart) = n)
         ' Both rows are selected, this year's row the current one, so delete is enabled.
         pr.SelecionarLinha(linha(oAtual.nroIntMunicipioCompart), linha(oAnterior.nroIntMunicipioCompart))
-        Using c As New Console2, d As New Dialogos()
+        Using c As New SaidaConsole, d As New Dialogos()
             Clica(pr, "btnExcluir")
             Assert.False(c.Erros, c.Texto)
         End Using
@@ -287,7 +287,7 @@ Public Class Tabelas
         Dim f As Form = Abre(g, "mnuRegiao")
         Dim iCodigo As Integer = 100 + CInt(Sufixo()) Mod 800
         Dim sSede As String = Nothing
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Combo(Ctl(dlg, "cmbAno")).SelectedIndex = 1
                     Ctl(dlg, "txtCodigo").Text = CStr(iCodigo)
@@ -331,7 +331,7 @@ Public Class Tabelas
         Dim f As Form = Abre(g, "mnuRegiao")
         Dim pr As prLista = CType(Ctl(f, "PrLista"), prLista)
         pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Single(Function(n) CInt(pr.ItemED(n).nroIntRegiao) = oReg.nroIntRegiao))
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Dim dgv As DataGridView = CType(Ctl(dlg, "dgvMunicipiosAssociados"), DataGridView)
                     ' Each municipality is removed by its own click (the team warning answered Yes;
@@ -361,7 +361,7 @@ Public Class Tabelas
         Dim f As Form = Abre(g, "mnuParametros")
         Dim pr As prLista = CType(Ctl(f, "PrListaParametro"), prLista)
         pr.SelecionarLinha(Enumerable.Range(0, pr.ContaItens).Single(Function(n) CLng(pr.ItemED(n).nroIntParametro) = oPar.nroIntParametro))
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtValor").Text = ""
                     OK(Botoes(dlg, "btnOk"))
@@ -383,7 +383,7 @@ Public Class Tabelas
         Dim g As Geral = Sessao(True)
         Dim f As Form = Abre(g, "mnuObsEncaminhamento")
         Dim sDesc As String = "Observacao " & Sufixo()
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     OK(Botoes(dlg, "btnOk"))
@@ -407,7 +407,7 @@ Public Class Tabelas
         Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoCred")
         Dim sDesc As String = "Criterio natureza " & Sufixo()
         Dim iNatureza As Integer = 0
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     Preenche(dlg)
@@ -434,7 +434,7 @@ Public Class Tabelas
         Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoVeiculo")
         Dim sDesc As String = "Criterio associacao " & Sufixo()
         Dim sTipo As String = Nothing, sTitulo As String = Nothing
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     Ctl(dlg, "txtDescricao").Text = sDesc
                     Preenche(dlg)
@@ -470,7 +470,7 @@ Public Class Tabelas
         tc.associa(tc.lista.Single(Function(x) x.descricao = sCrit).nroIntCritFisc, {New ItemAssociativoED With {.nroInt = 10}})
         Dim f As Form = Abre(g, "mnuCriterioFiscalizacaoVeiculo")
         Dim marcado As Boolean? = Nothing
-        Using c As New Console2, d As New Dialogos(
+        Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
                     ' frmAssociacaoCritFisc: the associated process type, Subcritérios.
                     Dim assoc As DataGridView = CType(Ctl(dlg, "dgvAssociados"), DataGridView)
