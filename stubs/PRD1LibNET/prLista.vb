@@ -1033,7 +1033,7 @@ Public Class prLista
             Return meLargura
         End Get
         Set(ByVal value As enLarguraBotoesLaterais)
-            meLargura = IIf(CInt(value) < 75, enLarguraBotoesLaterais.Padrao, value)
+            meLargura = IIf(value < enLarguraBotoesLaterais.Padrao, enLarguraBotoesLaterais.Padrao, value)
             Arruma()
             RecriaBotoes()
         End Set
