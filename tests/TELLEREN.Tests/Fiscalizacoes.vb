@@ -190,6 +190,8 @@ Public Class Fiscalizacoes
     <Fact>
     Public Sub AbreFiscalizacaoSemItensDoTipo_RecusadaComAviso()
         Dim g As Geral = Sessao(True)
+        ' PesquisaPorMunicipio_AchaFiscalizacaoDeProfissional may have opened one of the professional's already.
+        Dim iAntes As Integer = If(Servico().lista(New FWS.fiscalizacaoED With {.docIdentKgid205 = "7004004"}, New FWS.propriedadesLista), {}).Length
         Dim f As Form = Abre(g, "mnuFiscalizacao")
         Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
@@ -207,7 +209,7 @@ Public Class Fiscalizacoes
             Assert.Empty(d.Inesperados)
             Assert.Contains("A fiscalização de 7004004 não foi aberta: não há itens de fiscalização do tipo DESPACHANTE.", c.Texto)
         End Using
-        Assert.Empty(If(Servico().lista(New FWS.fiscalizacaoED With {.docIdentKgid205 = "7004004"}, New FWS.propriedadesLista), {}))
+        Assert.Equal(iAntes, If(Servico().lista(New FWS.fiscalizacaoED With {.docIdentKgid205 = "7004004"}, New FWS.propriedadesLista), {}).Length)
         f.Close()
     End Sub
 
