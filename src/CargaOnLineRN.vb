@@ -64,7 +64,7 @@ Public Class CargaOnLineRN
         Dim caminhoNotificacao As String
         Dim caminhoEncaminhamento As String
         Dim bOK As Boolean
-        Dim nomeCrenciado As String = ""
+        Dim nomeCredenciado As String = ""
         Dim tipoEtapa As Integer = 0
         Dim tpEncaminhamento As Integer
 
@@ -152,23 +152,23 @@ Public Class CargaOnLineRN
             Else
                 nroIntAuxiliar = ws_FiscalizacaoEDCS.nroIntFiscalAuxiliar
             End If
-            ' nomeCrenciado is used only in the error messages of the outer handler. It stays
+            ' nomeCredenciado is used only in the error messages of the outer handler. It stays
             ' empty when both types are nonzero. Professional type 14 is looked up in the
             ' professional service, and other professional types in the provider service.
             If ws_FiscalizacaoEDCS.tpProfisKgid206 = 0 Then
-                nomeCrenciado = ws_FiscalizacaoEDCS.codClienteKgid200.ToString
+                nomeCredenciado = ws_FiscalizacaoEDCS.codClienteKgid200.ToString
             ElseIf ws_FiscalizacaoEDCS.tpCredenKgid213 = 0 Then
                 If ws_FiscalizacaoEDCS.tpProfisKgid206 = Geral.TPCreden.eDespachante Then
                     gSubSetaDadosSessao(wsCredenciadoProfissional)
                     ws_CredenciadoProfissionaleED.k205UfDocIdent = ws_FiscalizacaoEDCS.ufDocIdentKgid205
                     ws_CredenciadoProfissionaleED.k205DocIdent = ws_FiscalizacaoEDCS.docIdentKgid205
                     ws_CredenciadoProfissionaleED = wsCredenciadoProfissional.consultaSimples(ws_CredenciadoProfissionaleED)
-                    nomeCrenciado = ws_CredenciadoProfissionaleED.k205Nome
+                    nomeCredenciado = ws_CredenciadoProfissionaleED.k205Nome
                 Else
                     gSubSetaDadosSessao(wsCredenciado)
                     ws_CredenciadoED.k200CodCliente = ws_FiscalizacaoEDCS.codClienteKgid200
                     ws_CredenciadoED = wsCredenciado.consultaSimples(ws_CredenciadoED)
-                    nomeCrenciado = ws_CredenciadoED.k200RzSocial
+                    nomeCredenciado = ws_CredenciadoED.k200RzSocial
                 End If
             End If
 
@@ -880,25 +880,25 @@ Public Class CargaOnLineRN
                 ' error instead.
                 Select Case tipoEtapa
                     Case 0
-                        goGeral.FunGen.TrataErro("Ocorreu um erro ao consultar os dados da fiscalização para o credenciado: " & nomeCrenciado, ex)
+                        goGeral.FunGen.TrataErro("Ocorreu um erro ao consultar os dados da fiscalização para o credenciado: " & nomeCredenciado, ex)
                     Case 1
-                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar os arquivos PDF da fiscalização para o credenciado: " & nomeCrenciado, ex)
+                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar os arquivos PDF da fiscalização para o credenciado: " & nomeCredenciado, ex)
                         ExcluiPDFs(wsFiscalizacaoPdf, nroIntFiscalizacao)
                     Case 2
-                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar as mídias da fiscalização para o credenciado: " & nomeCrenciado, ex)
+                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar as mídias da fiscalização para o credenciado: " & nomeCredenciado, ex)
                         ExcluiPDFs(wsFiscalizacaoPdf, nroIntFiscalizacao)
                         ExcluiMidias(wsMidia, nroIntFiscalizacao)
                     Case 3
-                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar On-Line a fiscalização para o credenciado: " & nomeCrenciado, ex)
+                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar On-Line a fiscalização para o credenciado: " & nomeCredenciado, ex)
                         ExcluiPDFs(wsFiscalizacaoPdf, nroIntFiscalizacao)
                         ExcluiMidias(wsMidia, nroIntFiscalizacao)
                     Case Else
-                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar On-Line a fiscalização para o credenciado: " & nomeCrenciado, ex)
+                        goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar On-Line a fiscalização para o credenciado: " & nomeCredenciado, ex)
                         ExcluiPDFs(wsFiscalizacaoPdf, nroIntFiscalizacao)
                         ExcluiMidias(wsMidia, nroIntFiscalizacao)
                 End Select
             Catch ex1 As Exception
-                goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar On-Line a fiscalização para o credenciado: " & nomeCrenciado, ex1)
+                goGeral.FunGen.TrataErro("Ocorreu um erro ao atualizar On-Line a fiscalização para o credenciado: " & nomeCredenciado, ex1)
                 Return False
             End Try
             Return False

@@ -111,7 +111,7 @@ Public Class DadosCredenciadoBD
     ''' </summary>
     Public Function BuscaIdentificacao(ByVal nroIntFiscalizacao As Long) As DadosCredenciadoED
 
-        Dim daodosCredenciaIdentif As New DadosCredenciadoED
+        Dim dadosCredenciadoIdentif As New DadosCredenciadoED
 
         Dim sqlStr As String = " SELECT f.codclientekgid200, dc.nomefantasia, dc.nome, dc.nroIntDadosCreden, " _
                              & " dc.endereco, dc.cep, dc.telefone " _
@@ -135,21 +135,21 @@ Public Class DadosCredenciadoBD
                     ' This is filled only when both parts are present; for example, code 123 and
                     ' nome fantasia "Alfa" give "123 - Alfa". If either is null, the property
                     ' keeps its default.
-                    daodosCredenciaIdentif.codigoCredenciado = rsCredenciadoIdentif.Fields("codclientekgid200").Value & " - " & rsCredenciadoIdentif.Fields("nomefantasia").Value
+                    dadosCredenciadoIdentif.codigoCredenciado = rsCredenciadoIdentif.Fields("codclientekgid200").Value & " - " & rsCredenciadoIdentif.Fields("nomefantasia").Value
                 End If
                 If rsCredenciadoIdentif.Fields("nome").Value IsNot DBNull.Value Then
-                    daodosCredenciaIdentif.Nome = rsCredenciadoIdentif.Fields("nome").Value
+                    dadosCredenciadoIdentif.Nome = rsCredenciadoIdentif.Fields("nome").Value
                 End If
                 If rsCredenciadoIdentif.Fields("endereco").Value IsNot DBNull.Value Then
-                    daodosCredenciaIdentif.Endereco = rsCredenciadoIdentif.Fields("endereco").Value
+                    dadosCredenciadoIdentif.Endereco = rsCredenciadoIdentif.Fields("endereco").Value
                 End If
                 If rsCredenciadoIdentif.Fields("cep").Value IsNot DBNull.Value Then
-                    daodosCredenciaIdentif.Cep = rsCredenciadoIdentif.Fields("cep").Value
+                    dadosCredenciadoIdentif.Cep = rsCredenciadoIdentif.Fields("cep").Value
                 End If
                 If rsCredenciadoIdentif.Fields("telefone").Value IsNot DBNull.Value Then
-                    daodosCredenciaIdentif.Telefone = rsCredenciadoIdentif.Fields("telefone").Value
+                    dadosCredenciadoIdentif.Telefone = rsCredenciadoIdentif.Fields("telefone").Value
                 End If
-                daodosCredenciaIdentif.NroIntDadosCreden = rsCredenciadoIdentif.Fields("nroIntDadosCreden").Value
+                dadosCredenciadoIdentif.NroIntDadosCreden = rsCredenciadoIdentif.Fields("nroIntDadosCreden").Value
 
             Catch ex As Exception
                 Throw ex
@@ -183,21 +183,21 @@ Public Class DadosCredenciadoBD
                     If sqlDR("codclientekgid200") IsNot DBNull.Value And sqlDR("nomefantasia") IsNot DBNull.Value Then
                         ' Same rule as the online path: both parts must be non-null, joined with "
                         ' - ".
-                        daodosCredenciaIdentif.codigoCredenciado = sqlDR("codclientekgid200") & " - " & sqlDR("nomefantasia")
+                        dadosCredenciadoIdentif.codigoCredenciado = sqlDR("codclientekgid200") & " - " & sqlDR("nomefantasia")
                     End If
                     If sqlDR("nome") IsNot DBNull.Value Then
-                        daodosCredenciaIdentif.Nome = sqlDR("nome")
+                        dadosCredenciadoIdentif.Nome = sqlDR("nome")
                     End If
                     If sqlDR("endereco") IsNot DBNull.Value Then
-                        daodosCredenciaIdentif.Endereco = sqlDR("endereco")
+                        dadosCredenciadoIdentif.Endereco = sqlDR("endereco")
                     End If
                     If sqlDR("cep") IsNot DBNull.Value Then
-                        daodosCredenciaIdentif.Cep = sqlDR("cep")
+                        dadosCredenciadoIdentif.Cep = sqlDR("cep")
                     End If
                     If sqlDR("telefone") IsNot DBNull.Value Then
-                        daodosCredenciaIdentif.Telefone = sqlDR("telefone")
+                        dadosCredenciadoIdentif.Telefone = sqlDR("telefone")
                     End If
-                    daodosCredenciaIdentif.NroIntDadosCreden = sqlDR("nroIntDadosCreden")
+                    dadosCredenciadoIdentif.NroIntDadosCreden = sqlDR("nroIntDadosCreden")
 
                 End If
 
@@ -210,7 +210,7 @@ Public Class DadosCredenciadoBD
 
         End If
 
-        Return daodosCredenciaIdentif
+        Return dadosCredenciadoIdentif
 
     End Function
 
@@ -728,7 +728,7 @@ Public Class DadosCredenciadoBD
         Dim conn As New OleDb.OleDbConnection
         Dim sqlCmd As New OleDb.OleDbCommand
         Dim sqlDR As OleDb.OleDbDataReader
-        Dim listMunicicipios As New List(Of DadosCredenciadoED)
+        Dim listMunicipios As New List(Of DadosCredenciadoED)
         Dim municipio As DadosCredenciadoED
 
         ' DISTINCT covers name, region number and code, regional name and description together,
@@ -765,7 +765,7 @@ Public Class DadosCredenciadoBD
                     municipio.NroIntRegiao = CInt(sqlDR("nroIntRegiao"))
                     municipio.DescricaoRegiao = sqlDR("descricao")
                     municipio.NomeMunicipioSede = sqlDR("nomeMunicipioSede")
-                    listMunicicipios.Add(municipio)
+                    listMunicipios.Add(municipio)
                 End If
 
             End While
@@ -776,7 +776,7 @@ Public Class DadosCredenciadoBD
             conn.Close()
         End Try
 
-        Return listMunicicipios
+        Return listMunicipios
 
     End Function
 
@@ -788,7 +788,7 @@ Public Class DadosCredenciadoBD
         Dim conn As New OleDb.OleDbConnection
         Dim sqlCmd As New OleDb.OleDbCommand
         Dim sqlDR As OleDb.OleDbDataReader
-        Dim listMunicicipios As New List(Of DadosCredenciadoED)
+        Dim listMunicipios As New List(Of DadosCredenciadoED)
         Dim municipio As DadosCredenciadoED
 
         ' This reads only the local database. DISTINCT applies to the pair, so one name stored
@@ -816,7 +816,7 @@ Public Class DadosCredenciadoBD
                 If sqlDR("cod_municipio") IsNot DBNull.Value And sqlDR("TxtMunicipio") IsNot DBNull.Value Then
                     municipio.CodMunicipio = CInt(sqlDR("Cod_Municipio"))
                     municipio.TxtMunicipio = sqlDR("TxtMunicipio")
-                    listMunicicipios.Add(municipio)
+                    listMunicipios.Add(municipio)
                 End If
 
             End While
@@ -828,7 +828,7 @@ Public Class DadosCredenciadoBD
             conn.Close()
         End Try
 
-        Return listMunicicipios
+        Return listMunicipios
     End Function
 
     ''' <summary>

@@ -895,19 +895,19 @@ Public Class FiscalizacaoRN
                 Throw New Exception("Erro ao gerar Relatório de Procedimento Interno de Fiscalização")
             End If
 
-            Dim cafFicalizacaoPdfED As New FiscalizacaoPdfED
+            Dim cafFiscalizacaoPdfED As New FiscalizacaoPdfED
             ' Each registered PDF takes a fresh number from ObtemProxNroInt inside the
             ' transaction. The same ED object is reused for every report, with all its fields set
             ' again. Report types are 2 for internal procedure, 3 for detailed and 4 for possible
             ' infractions.
             nroIntFiscalizacaoPdf = cafFiscalizacaoPdfRN.ObtemProxNroInt(conexao, transacao)
-            cafFicalizacaoPdfED.NroIntFiscPdf = nroIntFiscalizacaoPdf
-            cafFicalizacaoPdfED.NroIntFiscalizacao = nroIntFiscalizacao
-            cafFicalizacaoPdfED.TpRelatorio = 2
-            cafFicalizacaoPdfED.CaminhoArquivo = CaminhoPDF("CAFRelProcIntFisc-" & nroIntFiscalizacao & ".pdf", nroIntFiscalizacao)
-            cafFicalizacaoPdfED.NomeArquivo = "CAFRelProcIntFisc-" & nroIntFiscalizacao & ".pdf"
+            cafFiscalizacaoPdfED.NroIntFiscPdf = nroIntFiscalizacaoPdf
+            cafFiscalizacaoPdfED.NroIntFiscalizacao = nroIntFiscalizacao
+            cafFiscalizacaoPdfED.TpRelatorio = 2
+            cafFiscalizacaoPdfED.CaminhoArquivo = CaminhoPDF("CAFRelProcIntFisc-" & nroIntFiscalizacao & ".pdf", nroIntFiscalizacao)
+            cafFiscalizacaoPdfED.NomeArquivo = "CAFRelProcIntFisc-" & nroIntFiscalizacao & ".pdf"
 
-            If Not cafFiscalizacaoPdfRN.IncluirPdf(cafFicalizacaoPdfED, conexao, transacao) Then
+            If Not cafFiscalizacaoPdfRN.IncluirPdf(cafFiscalizacaoPdfED, conexao, transacao) Then
                 Throw New Exception("Erro ao incluir CAFFISCALIZACAOPDF - " & nroIntFiscalizacao.ToString() & " (Relatório de Procedimento Interno de Fiscalização")
             End If
 
@@ -915,15 +915,15 @@ Public Class FiscalizacaoRN
                 Throw New Exception("Erro ao gerar Relatório Detalhado de Fiscalização")
             End If
 
-            cafFicalizacaoPdfED = cafFicalizacaoPdfED
+            cafFiscalizacaoPdfED = cafFiscalizacaoPdfED
             nroIntFiscalizacaoPdf = cafFiscalizacaoPdfRN.ObtemProxNroInt(conexao, transacao)
-            cafFicalizacaoPdfED.NroIntFiscPdf = nroIntFiscalizacaoPdf
-            cafFicalizacaoPdfED.NroIntFiscalizacao = nroIntFiscalizacao
-            cafFicalizacaoPdfED.TpRelatorio = 3
-            cafFicalizacaoPdfED.CaminhoArquivo = CaminhoPDF("CAFRelFiscalizacao-" & nroIntFiscalizacao & ".pdf", nroIntFiscalizacao)
-            cafFicalizacaoPdfED.NomeArquivo = "CAFRelFiscalizacao-" & nroIntFiscalizacao & ".pdf"
+            cafFiscalizacaoPdfED.NroIntFiscPdf = nroIntFiscalizacaoPdf
+            cafFiscalizacaoPdfED.NroIntFiscalizacao = nroIntFiscalizacao
+            cafFiscalizacaoPdfED.TpRelatorio = 3
+            cafFiscalizacaoPdfED.CaminhoArquivo = CaminhoPDF("CAFRelFiscalizacao-" & nroIntFiscalizacao & ".pdf", nroIntFiscalizacao)
+            cafFiscalizacaoPdfED.NomeArquivo = "CAFRelFiscalizacao-" & nroIntFiscalizacao & ".pdf"
 
-            If Not cafFiscalizacaoPdfRN.IncluirPdf(cafFicalizacaoPdfED, conexao, transacao) Then
+            If Not cafFiscalizacaoPdfRN.IncluirPdf(cafFiscalizacaoPdfED, conexao, transacao) Then
                 Throw New Exception("Erro ao incluir CAFFISCALIZACAOPDF - " & nroIntFiscalizacao.ToString() & " (Relatório Detalhado de Fiscalização")
             End If
 
@@ -939,15 +939,15 @@ Public Class FiscalizacaoRN
                     Throw New Exception("Erro ao gerar Relatório de Possíveis Infrações")
                 End If
 
-                cafFicalizacaoPdfED = cafFicalizacaoPdfED
+                cafFiscalizacaoPdfED = cafFiscalizacaoPdfED
                 nroIntFiscalizacaoPdf = cafFiscalizacaoPdfRN.ObtemProxNroInt(conexao, transacao)
-                cafFicalizacaoPdfED.NroIntFiscPdf = nroIntFiscalizacaoPdf
-                cafFicalizacaoPdfED.NroIntFiscalizacao = nroIntFiscalizacao
-                cafFicalizacaoPdfED.TpRelatorio = 4
-                cafFicalizacaoPdfED.CaminhoArquivo = CaminhoPDF("CAFPossiveisInfracoesRel-" & nroIntFiscalizacao & ".pdf", nroIntFiscalizacao)
-                cafFicalizacaoPdfED.NomeArquivo = "CAFPossiveisInfracoesRel-" & nroIntFiscalizacao & ".pdf"
+                cafFiscalizacaoPdfED.NroIntFiscPdf = nroIntFiscalizacaoPdf
+                cafFiscalizacaoPdfED.NroIntFiscalizacao = nroIntFiscalizacao
+                cafFiscalizacaoPdfED.TpRelatorio = 4
+                cafFiscalizacaoPdfED.CaminhoArquivo = CaminhoPDF("CAFPossiveisInfracoesRel-" & nroIntFiscalizacao & ".pdf", nroIntFiscalizacao)
+                cafFiscalizacaoPdfED.NomeArquivo = "CAFPossiveisInfracoesRel-" & nroIntFiscalizacao & ".pdf"
 
-                If Not cafFiscalizacaoPdfRN.IncluirPdf(cafFicalizacaoPdfED, conexao, transacao) Then
+                If Not cafFiscalizacaoPdfRN.IncluirPdf(cafFiscalizacaoPdfED, conexao, transacao) Then
                     Throw New Exception("Erro ao incluir CAFFISCALIZACAOPDF - " & nroIntFiscalizacao.ToString() & " (Relatório Detalhado de Fiscalização")
                 End If
 

@@ -8,13 +8,13 @@ Public Class ItemFiscalizadoRN
 
     Public Function Lista(ByVal nroIntGrupoFiscalizado As Int64) As List(Of ItemFiscalizadoED)
         Dim itemFiscalizaBD As New ItemFiscalizadoBD
-        Dim lstItemFicalizadoED As New List(Of ItemFiscalizadoED)
+        Dim lstItemFiscalizadoED As New List(Of ItemFiscalizadoED)
         Try
-            lstItemFicalizadoED = itemFiscalizaBD.Lista(nroIntGrupoFiscalizado)
+            lstItemFiscalizadoED = itemFiscalizaBD.Lista(nroIntGrupoFiscalizado)
         Catch ex As Exception
             Throw ex
         End Try
-        Return lstItemFicalizadoED
+        Return lstItemFiscalizadoED
     End Function
 
     ''' <summary>
@@ -377,13 +377,13 @@ Public Class ItemFiscalizadoRN
 
     Public Function ListaApresentacaoGuiaOFF(ByVal nroIntGrupoFiscalizado As Int64) As List(Of ItemFiscalizadoED)
         Dim itemFiscalizaBD As New ItemFiscalizadoBD
-        Dim lstItemFicalizadoED As New List(Of ItemFiscalizadoED)
+        Dim lstItemFiscalizadoED As New List(Of ItemFiscalizadoED)
         Try
-            lstItemFicalizadoED = itemFiscalizaBD.ListaApresentacaoGuiaOFF(nroIntGrupoFiscalizado)
+            lstItemFiscalizadoED = itemFiscalizaBD.ListaApresentacaoGuiaOFF(nroIntGrupoFiscalizado)
         Catch ex As Exception
             Throw ex
         End Try
-        Return lstItemFicalizadoED
+        Return lstItemFiscalizadoED
     End Function
 
 

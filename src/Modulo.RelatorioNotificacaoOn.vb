@@ -79,15 +79,15 @@ Partial Module Modulo
                         SetaFormulaRel(rptDocument, "TIPO_CREDENCIADO", "FPT")
                     End If
 
-                    Dim fiscalizacaooRN = New FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(GetBind(), GetEndpointAddress("FiscalizacaoOnline"))
-                    gSubSetaDadosSessao(fiscalizacaooRN)
+                    Dim fiscalizacaoOnlineRN = New FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(GetBind(), GetEndpointAddress("FiscalizacaoOnline"))
+                    gSubSetaDadosSessao(fiscalizacaoOnlineRN)
                     Dim fiscalizacaoOnlineED = New FiscalizacaoOnlineWS.fiscalizacaoED()
                     fiscalizacaoOnlineED.nroIntFiscalizacao = fiscalizacaoEDWS.nroIntFiscalizacao
                     fiscalizacaoOnlineED.nroIntFiscalizacaoSpecified = True
                     fiscalizacaoOnlineED.codClienteKgid200 = fiscalizacaoEDWS.codClienteKgid200
                     fiscalizacaoOnlineED.tpCredenKgid213 = fiscalizacaoEDWS.tpCredenKgid213
                     fiscalizacaoOnlineED.tpCredenKgid213Specified = True
-                    Dim listProfissionaisED As FiscalizacaoOnlineWS.profissionalED() = fiscalizacaooRN.listaProfissionalResponsavel(fiscalizacaoOnlineED)
+                    Dim listProfissionaisED As FiscalizacaoOnlineWS.profissionalED() = fiscalizacaoOnlineRN.listaProfissionalResponsavel(fiscalizacaoOnlineED)
 
                     If listProfissionaisED IsNot Nothing Then
                         For Each profissionalED As FiscalizacaoOnlineWS.profissionalED In listProfissionaisED
@@ -132,15 +132,15 @@ Partial Module Modulo
                 End If
 
                 If fiscalizacaoEDWS.tpCredenKgid213 > 0 Then
-                    Dim fiscalizacaooRN = New FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(GetBind(), GetEndpointAddress("FiscalizacaoOnline"))
-                    gSubSetaDadosSessao(fiscalizacaooRN)
+                    Dim fiscalizacaoOnlineRN = New FiscalizacaoOnlineWS.FiscalizacaoOnlineRNImplClient(GetBind(), GetEndpointAddress("FiscalizacaoOnline"))
+                    gSubSetaDadosSessao(fiscalizacaoOnlineRN)
                     Dim fiscalizacaoOnlineED = New FiscalizacaoOnlineWS.fiscalizacaoED()
                     fiscalizacaoOnlineED.nroIntFiscalizacao = fiscalizacaoEDWS.nroIntFiscalizacao
                     fiscalizacaoOnlineED.nroIntFiscalizacaoSpecified = True
                     fiscalizacaoOnlineED.codClienteKgid200 = fiscalizacaoEDWS.codClienteKgid200
                     fiscalizacaoOnlineED.tpCredenKgid213 = fiscalizacaoEDWS.tpCredenKgid213
                     fiscalizacaoOnlineED.tpCredenKgid213Specified = True
-                    Dim listProfissionaisED As FiscalizacaoOnlineWS.profissionalED() = fiscalizacaooRN.listaProfissionalResponsavel(fiscalizacaoOnlineED)
+                    Dim listProfissionaisED As FiscalizacaoOnlineWS.profissionalED() = fiscalizacaoOnlineRN.listaProfissionalResponsavel(fiscalizacaoOnlineED)
 
                 Else
                     Dim credenciadoProfisRN = New CredenciadoProfissionalWS.CredenciadoProfissionalRNImplClient(GetBind(), GetEndpointAddress("CredenciadoProfissional"))

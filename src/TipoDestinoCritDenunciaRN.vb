@@ -50,8 +50,8 @@ Public Class TipoDestinoCritDenunciaRN
     Public Function AtualizaBaseTipoDestino(ByVal lstTpDestinoEDWS() As PRCAFLIB.CriterioFiscDenunciaWS.tipoDestinoCritDenunciaED, ByVal conexao As OleDbConnection, ByVal transacao As OleDbTransaction) As Boolean
         AtualizaBaseTipoDestino = False
         Try
-            Dim tpDestinoCritDeunBD As New TipoDestinoCritDenunciaBD
-            AtualizaBaseTipoDestino = tpDestinoCritDeunBD.AtualizaBaseTipoDestino(lstTpDestinoEDWS, conexao, transacao)
+            Dim tpDestinoCritDenunBD As New TipoDestinoCritDenunciaBD
+            AtualizaBaseTipoDestino = tpDestinoCritDenunBD.AtualizaBaseTipoDestino(lstTpDestinoEDWS, conexao, transacao)
         Catch excpt As Exception
             ' A failure here leaves no exception for the caller. False is the only signal, and no
             ' rollback happens in this method.

@@ -368,16 +368,16 @@ Public Class frmAlteracaoFiscalizacao
                     End If
 
                     'Verifica se a fiscalizacao possui complementacao ou nao.
-                    Dim wsComplementacapFisc As New TELLEREN.ComplementacaoFiscalizacaoWS.ComplementacaoFiscRNImplClient(GetBind, GetEndpointAddress("ComplementacaoFisc"))
+                    Dim wsComplementacaoFisc As New TELLEREN.ComplementacaoFiscalizacaoWS.ComplementacaoFiscRNImplClient(GetBind, GetEndpointAddress("ComplementacaoFisc"))
                     Dim complementacaoEDWS As New TELLEREN.ComplementacaoFiscalizacaoWS.complementacaoFiscED
                     Dim propListaEDWS As New TELLEREN.ComplementacaoFiscalizacaoWS.propriedadesLista
                     Dim listaComplementacaoEDWS() As ComplementacaoFiscalizacaoWS.complementacaoFiscED
-                    gSubSetaDadosSessao(wsComplementacapFisc)
+                    gSubSetaDadosSessao(wsComplementacaoFisc)
 
                     complementacaoEDWS.nroIntFiscalizacao = fiscalizacaoEDWS.nroIntFiscalizacao
                     complementacaoEDWS.nroIntFiscalizacaoSpecified = True
 
-                    listaComplementacaoEDWS = wsComplementacapFisc.lista(complementacaoEDWS, propListaEDWS)
+                    listaComplementacaoEDWS = wsComplementacaoFisc.lista(complementacaoEDWS, propListaEDWS)
 
                     ' Only a Nothing result gives "Não"; any returned array, even an empty one,
                     ' gives "Sim".

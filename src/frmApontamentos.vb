@@ -46,7 +46,7 @@ Public Class frmApontamentos
         Dim oDestino As TELLEREN.DestinoWS.destinoED
 
         Dim sDescItemFiscalizado As String
-        Dim srtMensagem As String
+        Dim strMensagem As String
         Dim lblItem As Label
         Dim TxtMensagem As TextBox
         Dim TxtItemfiscalizado As TextBox
@@ -75,15 +75,15 @@ Public Class frmApontamentos
                 ' Codes outside 1 to 4 set no text, so the label is added empty.
                 Select Case iCodDestino
                     Case ApontamentoEnum.Pendencia
-                        srtMensagem = "Fiscalização Aberta: não constam informações para Pendências."
+                        strMensagem = "Fiscalização Aberta: não constam informações para Pendências."
                     Case ApontamentoEnum.Apontamento
-                        srtMensagem = "Fiscalização Aberta: não constam informações para Apontamentos."
+                        strMensagem = "Fiscalização Aberta: não constam informações para Apontamentos."
                     Case ApontamentoEnum.Infracao
-                        srtMensagem = "Fiscalização Aberta: não constam informações para Infrações."
+                        strMensagem = "Fiscalização Aberta: não constam informações para Infrações."
                     Case ApontamentoEnum.Relatorio
-                        srtMensagem = "Fiscalização Aberta: não constam informações para Relatórios."
+                        strMensagem = "Fiscalização Aberta: não constam informações para Relatórios."
                 End Select
-                lblItem.Text = srtMensagem
+                lblItem.Text = strMensagem
                 lblItem.Location = New Point(16, iInicioY)
                 lblItem.AutoSize = True
                 Me.Controls.Add(lblItem)
@@ -222,15 +222,15 @@ Public Class frmApontamentos
 
                     Select Case iCodDestino
                         Case ApontamentoEnum.Pendencia
-                            srtMensagem = "Nenhuma Pendência encontrada."
+                            strMensagem = "Nenhuma Pendência encontrada."
                         Case ApontamentoEnum.Apontamento
-                            srtMensagem = "Nenhum Apontamento encontrado."
+                            strMensagem = "Nenhum Apontamento encontrado."
                         Case ApontamentoEnum.Infracao
-                            srtMensagem = "Nenhuma Infração encontrada."
+                            strMensagem = "Nenhuma Infração encontrada."
                         Case ApontamentoEnum.Relatorio
-                            srtMensagem = "Nenhum Relatório encontrado."
+                            strMensagem = "Nenhum Relatório encontrado."
                     End Select
-                    lblItemSemapontamentos.Text = srtMensagem
+                    lblItemSemapontamentos.Text = strMensagem
                     lblItemSemapontamentos.Location = New Point(16, 16)
                     lblItemSemapontamentos.AutoSize = True
                     Me.Controls.Add(lblItemSemapontamentos)

@@ -169,12 +169,12 @@ Public Class frmAssociacaoCritFisc
         Try
 
             'Recupera nroInt e descrição do subcriterio selecionado
-            Dim nrIntSubCriteio As Int32 = dgvAssociados.Item("nroIntAssociado", dgvAssociados.SelectedRows(0).Index).Value
+            Dim nrIntSubCriterio As Int32 = dgvAssociados.Item("nroIntAssociado", dgvAssociados.SelectedRows(0).Index).Value
             Dim descriSubCriterio As String = dgvAssociados.Item("descricaoAssociado", dgvAssociados.SelectedRows(0).Index).Value
             'Se existir SubCriterio disponível para editar/consultar
-            If nrIntSubCriteio > 0 Then
+            If nrIntSubCriterio > 0 Then
                 Dim f As New frmSubCritAssocCritFisc()
-                f.CarregaForm(miTpCreden, nrIntSubCriteio, descriSubCriterio, mCritED, mTpAssociacao)
+                f.CarregaForm(miTpCreden, nrIntSubCriterio, descriSubCriterio, mCritED, mTpAssociacao)
             End If
 
         Catch ex As Exception

@@ -183,7 +183,7 @@ Public Class frmFiscais
                 afastamentoWS = New AfastamentoFiscalWS.AfastamentoFiscalRNImplClient(GetBind(), GetEndpointAddress("AfastamentoFiscal"))
                 gSubSetaDadosSessao(afastamentoWS)
 
-                Dim fiscalAfastmentoED_WS As New AfastamentoFiscalWS.fiscalED
+                Dim fiscalAfastamentoED_WS As New AfastamentoFiscalWS.fiscalED
                 Dim fiscalED_WS As New FiscalWS.fiscalED
                 Dim propriedadesDaLista As New FiscalWS.propriedadesLista
 
@@ -216,9 +216,9 @@ Public Class frmFiscais
                     ' N+1 calls. The Afastamento column has no data property and is filled only
                     ' here, so it stays empty offline.
                     For i = 0 To prLista.ContaItens - 1
-                        fiscalAfastmentoED_WS.nroIntFiscal = prLista.ItemED(i).nroIntFiscal
-                        fiscalAfastmentoED_WS.nroIntFiscalSpecified = True
-                        If afastamentoWS.verificaFiscalAfastado(fiscalAfastmentoED_WS) Is Nothing Then
+                        fiscalAfastamentoED_WS.nroIntFiscal = prLista.ItemED(i).nroIntFiscal
+                        fiscalAfastamentoED_WS.nroIntFiscalSpecified = True
+                        If afastamentoWS.verificaFiscalAfastado(fiscalAfastamentoED_WS) Is Nothing Then
                             prLista.Item("Afastamento", i) = "Sim"
                         Else
                             prLista.Item("Afastamento", i) = "Não"

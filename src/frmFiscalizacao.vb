@@ -272,12 +272,12 @@ Public Class frmFiscalizacao
                                     ' Only the first expediente of the inspection contributes its
                                     ' type to the type column.
                                     s(6, i) = s(6, i) & " - " & goTrataBD.DescrDominio("TIPO_EXPEDIENTE", oExpedientes.Item(0).CodGddTpExpediente)
-                                    Dim nroInttFiscal As Integer = oDist.BuscaNroIntFiscal(oExpedientes.Item(0).NroIntExpediente)
-                                    Dim nroInttEquipe As Integer = oDist.BuscaNroIntEquipe(oExpedientes.Item(0).NroIntExpediente)
+                                    Dim nroIntFiscal As Integer = oDist.BuscaNroIntFiscal(oExpedientes.Item(0).NroIntExpediente)
+                                    Dim nroIntEquipe As Integer = oDist.BuscaNroIntEquipe(oExpedientes.Item(0).NroIntExpediente)
                                     ' Offline the fiscal name, assigned second, overwrites the
                                     ' team name when both are set.
-                                    If nroInttEquipe > 0 Then s(4, i) = oEquipeRN.BuscaNomeEquipe(nroInttEquipe)
-                                    If nroInttFiscal > 0 Then s(4, i) = oFiscalRN.ConsultaNomeFiscal(nroInttFiscal)
+                                    If nroIntEquipe > 0 Then s(4, i) = oEquipeRN.BuscaNomeEquipe(nroIntEquipe)
+                                    If nroIntFiscal > 0 Then s(4, i) = oFiscalRN.ConsultaNomeFiscal(nroIntFiscal)
                                 End If
                             End If
                         End If

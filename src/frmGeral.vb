@@ -231,14 +231,14 @@ Public Class frmGeral
 
 
                                                         If Not avalONED.crdCriterioFiscalizacaoED Is Nothing Then
-                                                            Dim criterioCreddED As New CriterioFiscalizacaoCrdED
+                                                            Dim criterioCredED As New CriterioFiscalizacaoCrdED
 
-                                                            criterioCreddED.CodGddTipoAvaliacao = avalONED.crdCriterioFiscalizacaoED.codGddTipoAvaliacao
-                                                            criterioCreddED.Descricao = avalONED.crdCriterioFiscalizacaoED.descricao
-                                                            criterioCreddED.NroIntCritFiscCrd = avalONED.crdCriterioFiscalizacaoED.nroIntCritFiscCrd
-                                                            criterioCreddED.TpSituacao = avalONED.crdCriterioFiscalizacaoED.tpSituacao
+                                                            criterioCredED.CodGddTipoAvaliacao = avalONED.crdCriterioFiscalizacaoED.codGddTipoAvaliacao
+                                                            criterioCredED.Descricao = avalONED.crdCriterioFiscalizacaoED.descricao
+                                                            criterioCredED.NroIntCritFiscCrd = avalONED.crdCriterioFiscalizacaoED.nroIntCritFiscCrd
+                                                            criterioCredED.TpSituacao = avalONED.crdCriterioFiscalizacaoED.tpSituacao
                                                             avalED.Ajuda = avalONED.crdCriterioFiscalizacaoED.ajuda
-                                                            criterioFiscalizacaoED.CriterioFiscCrd = criterioCreddED
+                                                            criterioFiscalizacaoED.CriterioFiscCrd = criterioCredED
                                                         End If
 
                                                         iavalpo += 1
