@@ -548,17 +548,4 @@ Partial Module Modulo
 
     End Function
 
-    Friend Sub FechaCliente(ByVal cliente As ICommunicationObject)
-        If cliente Is Nothing Then Return
-        Try
-            If cliente.State = CommunicationState.Faulted Then
-                cliente.Abort()
-            Else
-                cliente.Close()
-            End If
-        Catch
-            cliente.Abort()
-        End Try
-    End Sub
-
 End Module

@@ -6,6 +6,7 @@ Imports System.Text
 Imports System.Drawing
 Imports System.Drawing.Imaging
 Imports PRCAFLIB
+Imports System.ServiceModel
 
 Partial Module Modulo
 
@@ -19,6 +20,19 @@ Partial Module Modulo
         Return icones(indice)
     End Function
     
+    Friend Sub FechaCliente(ByVal cliente As ICommunicationObject)
+        If cliente Is Nothing Then Return
+        Try
+            If cliente.State = CommunicationState.Faulted Then
+                cliente.Abort()
+            Else
+                cliente.Close()
+            End If
+        Catch
+            cliente.Abort()
+        End Try
+    End Sub
+
     Public Function ResizeImage(ByVal path As String, ByVal name As String, ByVal nroIntFiscalizacao As Integer, ByVal bGirarImagem As Boolean) As String
         Dim outstr As String
         Dim b As Bitmap = Nothing
