@@ -58,11 +58,11 @@ Public Class CancelamentoFiscalizacaoED
             m_nroIntMotCancFiscal = Value
         End Set
     End Property
-    Public Property NomeUsuarioCancelamento() As Int32
+    Public Property NomeUsuarioCancelamento() As String
         Get
             Return m_nomeUsuarioCancelamento
         End Get
-        Set(ByVal Value As Int32)
+        Set(ByVal Value As String)
             m_nomeUsuarioCancelamento = Value
         End Set
     End Property
