@@ -5,8 +5,8 @@ Imports System.Data.OleDb
 Public Class EquipeFiscalRN
     ''' <summary>
     ''' Builds history entries that each pair two team members as EquipeFiscal1 and EquipeFiscal2. A
-    ''' Nothing or empty result gives an empty list. A non-empty result must hold at least two
-    ''' records, since index 1 is read unconditionally.
+    ''' Nothing or empty result gives an empty list. A team with a single record gives one entry
+    ''' whose EquipeFiscal2 stays Nothing.
     ''' </summary>
     Public Function ListaHistorico(ByVal iNroIntEquipe As Integer) As List(Of EquipeHistoricoED)
         Dim oBD As New EquipeFiscalBD
@@ -26,11 +26,11 @@ Public Class EquipeFiscalRN
                         ' The first two records form the first entry. oEquipeFiscalBuscaED and
                         ' oEquipeFiscalAuxED then track the current holder of each slot.
                         oEquipeHistoricoED.EquipeFiscal1 = oEquipeFiscalED2(0)
-                        oEquipeHistoricoED.EquipeFiscal2 = oEquipeFiscalED2(1)
+                        If oEquipeFiscalED2.Length > 1 Then oEquipeHistoricoED.EquipeFiscal2 = oEquipeFiscalED2(1)
                         oListaEquipeHistoricoED.Add(oEquipeHistoricoED)
 
                         oEquipeFiscalBuscaED = oEquipeFiscalED2(0)
-                        oEquipeFiscalAuxED = oEquipeFiscalED2(1)
+                        If oEquipeFiscalED2.Length > 1 Then oEquipeFiscalAuxED = oEquipeFiscalED2(1)
 
                         oEquipeHistoricoED = New EquipeHistoricoED
 

@@ -62,7 +62,7 @@ Public Class frmEquipeHistorico
                 Me.Controls.Add(group2)
 
                 txtFiscal1 = New Label()
-                ' Each entry must carry both inspectors. A missing one throws, and the handler
+                ' Each entry carries its first inspector. A missing one throws, and the handler
                 ' stops the list there, keeping the groups already added.
                 txtFiscal1.Text = equipeHistoricoED.EquipeFiscal1.NomeFiscal
                 txtFiscal1.Location = New System.Drawing.Point(10, 10)
@@ -89,27 +89,30 @@ Public Class frmEquipeHistorico
 
                 '--------------------------------------------------------------
 
-                txtFiscal2 = New Label()
-                txtFiscal2.Text = equipeHistoricoED.EquipeFiscal2.NomeFiscal
-                txtFiscal2.Location = New System.Drawing.Point(10, 35)
-                txtFiscal2.AutoSize = True
-                group2.Controls.Add(txtFiscal2)
+                ' A team with a single member has no second inspector in its entry.
+                If equipeHistoricoED.EquipeFiscal2 IsNot Nothing Then
+                    txtFiscal2 = New Label()
+                    txtFiscal2.Text = equipeHistoricoED.EquipeFiscal2.NomeFiscal
+                    txtFiscal2.Location = New System.Drawing.Point(10, 35)
+                    txtFiscal2.AutoSize = True
+                    group2.Controls.Add(txtFiscal2)
 
-                txtDataInicio2 = New Label()
-                txtDataInicio2.Text = equipeHistoricoED.EquipeFiscal2.DthInicioVigencia
-                txtDataInicio2.Location = New System.Drawing.Point(300, 35)
-                txtDataInicio2.AutoSize = True
-                group2.Controls.Add(txtDataInicio2)
+                    txtDataInicio2 = New Label()
+                    txtDataInicio2.Text = equipeHistoricoED.EquipeFiscal2.DthInicioVigencia
+                    txtDataInicio2.Location = New System.Drawing.Point(300, 35)
+                    txtDataInicio2.AutoSize = True
+                    group2.Controls.Add(txtDataInicio2)
 
-                txtDataFim2 = New Label()
-                If equipeHistoricoED.EquipeFiscal2.DthFinalVigencia.Year <> 1 Then
-                    txtDataFim2.Text = equipeHistoricoED.EquipeFiscal2.DthFinalVigencia
-                Else
-                    txtDataFim2.Text = "Vigente"
+                    txtDataFim2 = New Label()
+                    If equipeHistoricoED.EquipeFiscal2.DthFinalVigencia.Year <> 1 Then
+                        txtDataFim2.Text = equipeHistoricoED.EquipeFiscal2.DthFinalVigencia
+                    Else
+                        txtDataFim2.Text = "Vigente"
+                    End If
+                    txtDataFim2.Location = New System.Drawing.Point(450, 35)
+                    txtDataFim2.AutoSize = True
+                    group2.Controls.Add(txtDataFim2)
                 End If
-                txtDataFim2.Location = New System.Drawing.Point(450, 35)
-                txtDataFim2.AutoSize = True
-                group2.Controls.Add(txtDataFim2)
 
                 ' The form grows with each added group, up to the MaximumSize set in the designer.
                 Me.AutoSize = True
