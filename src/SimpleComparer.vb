@@ -19,20 +19,20 @@ Public Class SimpleComparer
             ' Vei, Denun, Fpt. Inside each branch, y is tested in the same order. An item with two
             ' fields set is therefore compared only by the earlier one.
             If (CType(y, AvaliacaoCriterioED).CriterioFiscCreden IsNot Nothing) Then
-                ' String < follows the project's Option Compare setting. Binary, the default,
-                ' compares by character code, so "Zeta" sorts before "alfa". A Descricao of
-                ' Nothing is treated as an empty string, so it sorts first rather than throwing.
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao
+                ' StrComp gives -1, 0 or 1 and compares by character code (Binary, its default),
+                ' so "Zeta" sorts before "alfa". A Descricao of Nothing is treated as an empty
+                ' string, so it sorts first rather than throwing.
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscCrd IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscHab IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscVei IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscDenun IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscFpt IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCreden.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao)
             Else
 
             End If
@@ -40,81 +40,81 @@ Public Class SimpleComparer
             ' This branch is reached only when x.CriterioFiscCreden is Nothing. y is still tested
             ' from Creden onward, so a y with Creden set is compared by that description.
             If (CType(y, AvaliacaoCriterioED).CriterioFiscCreden IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscCrd IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscHab IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscVei IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscDenun IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscFpt IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscCrd.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao)
             Else
 
             End If
         ElseIf (CType(x, AvaliacaoCriterioED).CriterioFiscHab IsNot Nothing) Then
             If (CType(y, AvaliacaoCriterioED).CriterioFiscCreden IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscCrd IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscHab IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscVei IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscDenun IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscFpt IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscHab.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao)
             Else
 
             End If
         ElseIf (CType(x, AvaliacaoCriterioED).CriterioFiscVei IsNot Nothing) Then
             If (CType(y, AvaliacaoCriterioED).CriterioFiscCreden IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscCrd IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscHab IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscVei IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscDenun IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscFpt IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscVei.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao)
             Else
             End If
         ElseIf (CType(x, AvaliacaoCriterioED).CriterioFiscDenun IsNot Nothing) Then
             If (CType(y, AvaliacaoCriterioED).CriterioFiscCreden IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscCrd IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscHab IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscVei IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscDenun IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscFpt IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscDenun.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao)
             Else
             End If
         ElseIf (CType(x, AvaliacaoCriterioED).CriterioFiscFpt IsNot Nothing) Then
             If (CType(y, AvaliacaoCriterioED).CriterioFiscCreden IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCreden.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscCrd IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscCrd.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscHab IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscHab.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscVei IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscVei.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscDenun IsNot Nothing) Then
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscDenun.Descricao)
             ElseIf (CType(y, AvaliacaoCriterioED).CriterioFiscFpt IsNot Nothing) Then
                 ' Fpt is the last kind tested. It is used for either side only when the five
                 ' earlier fields are all Nothing.
-                Return CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao < CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao
+                Return StrComp(CType(x, AvaliacaoCriterioED).CriterioFiscFpt.Descricao, CType(y, AvaliacaoCriterioED).CriterioFiscFpt.Descricao)
             Else
             End If
         Else
