@@ -335,12 +335,14 @@ Public Class frmAberturaNaoProgComExpediente
             Dim lContador As Integer
 
             lContador = 0
-            ' ContaItens is read again on each pass, so the bound shrinks as rows are removed.
+            ' ContaItens is read again on each pass, so the bound shrinks as rows are removed. A
+            ' removal moves the next row into the same index, so the counter stays there.
             Do While lContador <= Me.prLista.ContaItens - 1
                 If Me.prLista.Item("selecionado", lContador) Then
                     Me.prLista.RemoveRegistro(lContador)
+                Else
+                    lContador += 1
                 End If
-                lContador += 1
             Loop
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
