@@ -132,7 +132,7 @@ Public Class frmComplementacaoFiscalizacaoLista
 
                 If resposta = Windows.Forms.DialogResult.Yes Then
                     For i As Integer = 0 To PrLista.LinhasSelecionadas.Count - 1
-                        ComplementacaoFiscED.nroIntComplementacaoFisc = PrLista.ItemEDSelecionado.NroIntComplementacaoFisc
+                        ComplementacaoFiscED.nroIntComplementacaoFisc = PrLista.ItemED(PrLista.LinhasSelecionadas(i).Index).NroIntComplementacaoFisc
                         ComplementacaoFiscED.nroIntComplementacaoFiscSpecified = True
 
                         ComplementacaoFiscWS.exclui(ComplementacaoFiscED)
