@@ -75,14 +75,14 @@ Public Class frmConGrupoItemCrit
         For Each grupo As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
 
           If grupo.itensFiscalizados IsNot Nothing Then
-            ' Exit For ends the whole first pass, not just this group, so groups after the first
-            ' one led by a special item are never added as top-level nodes. An empty but non-null
-            ' item list fails on index 0 and is reported with the tree-building message.
+            ' A group led by a special item is left to the second pass below, and the groups after
+            ' it are still added as top-level nodes. An empty but non-null item list fails on
+            ' index 0 and is reported with the tree-building message.
             If grupo.itensFiscalizados(0).descricao.ToUpper = "PROCESSO - CRVA" Or _
                grupo.itensFiscalizados(0).descricao.ToUpper = "PROCESSO - CRD" Or _
                grupo.itensFiscalizados(0).descricao.ToUpper = "AUTORIZAÇÕES - FPT" Or _
                grupo.itensFiscalizados(0).descricao.ToUpper = "RENACH - CFC" Then
-              Exit For
+              Continue For
             End If
 
             Me.treeEstrutura.Nodes.Add(grupo.nomeGrupoFiscalizado, grupo.nomeGrupoFiscalizado)

@@ -82,10 +82,10 @@ Public Class frmSelGrupoItemCrit
                 If fiscalizacao.gruposFiscalizados IsNot Nothing Then
                     For Each grupo As PRCAFLIB.FiscalizacaoWS.grupoFiscalizadoED In fiscalizacao.gruposFiscalizados
                         If Not grupo.itensFiscalizados Is Nothing Then
-                            ' Exit For ends the whole group loop, so this group and every group
-                            ' returned after it are left out of the tree.
+                            ' A group led by a special item is left out of the tree; the groups
+                            ' returned after it are still added.
                             If (grupo.itensFiscalizados(0).descricao.ToUpper = "PROCESSO - CRVA") Or (grupo.itensFiscalizados(0).descricao.ToUpper = "PROCESSO - CRD") Or (grupo.itensFiscalizados(0).descricao.ToUpper = "AUTORIZAÇÕES - FPT") Or (grupo.itensFiscalizados(0).descricao.ToUpper = "RENACH - CFC") Then
-                                Exit For
+                                Continue For
                             End If
 
                             treeEstrutura.Nodes.Add(grupo.nomeGrupoFiscalizado, grupo.nomeGrupoFiscalizado)
