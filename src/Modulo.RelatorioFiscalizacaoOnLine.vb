@@ -323,9 +323,9 @@ Partial Module Modulo
                 'Setando a formula de situação a ser apresentada 
                 SetaFormulaRel(rptRelFiscalizacao, "SITUACAO", goTrataBD.DescrDominio("SITUACAO_FISCALIZ", IIf(iSituacao > 0, iSituacao, oFiscalizacaoED.codGddSituacaoFiscaliz)))
                 'Setando a fórmula de tipo da fiscalização para o relatório.
-                If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.ordinaria Then
-                    ' Ordinária shows only the inspection type. Every other type appends " - " and
-                    ' the expediente type description, which reads oExpediente.
+                If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.ordinaria Or oExpediente Is Nothing Then
+                    ' Ordinária, or an inspection with no expediente, shows only the inspection
+                    ' type. Every other one appends " - " and the expediente type description.
                     SetaFormulaRel(rptRelFiscalizacao, "TIPO_FISC", GetTipoFiscalizacao(oFiscalizacaoED.codGddTipoFiscalizacao))
                 Else
                     ' Example: "<tipo fiscalização> - <tipo expediente>".
@@ -560,7 +560,7 @@ Partial Module Modulo
                     sTextoConclusao3 = " contendo a conclusão sobre os exames realizados."
                 Else
                     'Determinando os primeiros parágrafos para denúncias/aguardando fiscalização
-                    If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And oExpediente.codGddTipoExpediente > 0 Then
+                    If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente) > 0 Then
                         Dim sNumFiscOrigem As String = ""
                         Dim sNumFiscDenuncia As String = ""
 
@@ -648,7 +648,7 @@ Partial Module Modulo
                         End If
                     Else
                         'Específico para denúncias
-                        Select Case oExpediente.codGddTipoExpediente
+                        Select Case If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente)
                             Case enumGddTipoDistribuicao.denuncia
                                 ' A denúncia without records never prints the responsible's
                                 ' signature. respPresente is ByVal, so the caller's value is
@@ -761,13 +761,13 @@ Partial Module Modulo
                     Else
                         ' When records exist, a fiscalização that is neither ordinária,
                         ' acompanhada, nor denúncia gets no conclusion text or title.
-                        If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And oExpediente.codGddTipoExpediente <> enumGddTipoDistribuicao.fiscalizAcompanhada Then
+                        If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente) <> enumGddTipoDistribuicao.fiscalizAcompanhada Then
                             If oFiscalizacaoED.codGddSituacaoFiscaliz = enumGddSituacaoFiscaliz.concParcialPend Then
                                 sTextoConclusao5 = "CONCLUSÃO PARCIAL"
                             Else
                                 sTextoConclusao5 = "CONCLUSÃO"
                             End If
-                            Select Case oExpediente.codGddTipoExpediente
+                            Select Case If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente)
                                 Case enumGddTipoDistribuicao.denuncia
                                     sTextoConclusao4 = "Os exames e as diligências realizadas foram executados no intuito de apurar a verdade sobre" & _
                                            " os fatos denunciados e de acordo com as exigências que o caso requeria, e, ao final, " & _
