@@ -510,9 +510,9 @@ Partial Module Modulo
                                 End If
                                 ' The header is prepended after the extra text was built. That
                                 ' text was appended to an empty string with a leading CrLf, giving
-                                ' "header:" CrLf CrLf text. This line reads criterioFiscDenunciaED
-                                ' without the check above, so a denuncia evaluation must carry it.
-                                descricao = chaveGrupoFisc.nomeGrupoFiscalizado & " / " & itemFiscalizado.descricao & " / " & avaliacao.criterioFiscDenunciaED.descricao & ":" & vbCrLf & descricao
+                                ' "header:" CrLf CrLf text. Without a criterioFiscDenunciaED the
+                                ' header has an empty criterion description.
+                                descricao = chaveGrupoFisc.nomeGrupoFiscalizado & " / " & itemFiscalizado.descricao & " / " & If(avaliacao.criterioFiscDenunciaED Is Nothing, "", avaliacao.criterioFiscDenunciaED.descricao) & ":" & vbCrLf & descricao
                                 'HABILITACAO
                             ElseIf avaliacao.nroIntCritFiscHab <> 0 Then
                                 descricao = "RENACH: " & itemFiscalizado.formRenachKgid161Cfc & " / " & chaveGrupoFisc.nomeGrupoFiscalizado & " / " & avaliacao.habCriterioFiscalizacaoED.descricao & ":" & vbCrLf

@@ -169,7 +169,7 @@ Partial Module Modulo
                                                     ' indRelatorioFiscalizacao is "S". That flag only
                                                     ' gates the ressalva lookup.
                                                     sTextoApontamento = oGrupoFiscalizado.nomeGrupoFiscalizado & " / " & oItemFiscalizado.descricao & " / " &
-                                                         oAvaliacao.criterioFiscDenunciaED.descricao & ":" & vbCrLf
+                                                         If(oAvaliacao.criterioFiscDenunciaED Is Nothing, "", oAvaliacao.criterioFiscDenunciaED.descricao) & ":" & vbCrLf
                                                 ElseIf oAvaliacao.nroIntCritFiscHab <> 0 Then
                                                     sTextoApontamento = "RENACH: " & oItemFiscalizado.formRenachKgid161Cfc & " / " &
                                                      oGrupoFiscalizado.nomeGrupoFiscalizado & " / " &
