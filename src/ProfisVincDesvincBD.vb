@@ -99,6 +99,7 @@ Public Class ProfisVincDesvincBD
                     profisVincDesvinc.TpCateg4R = reader("tpCateg4R").ToString()
                     profisVincDesvinc.DthVenctoGad = reader("dthVenctoGad")
                     profisVincDesvinc.TpProfisKgid206 = reader("tpProfisKgid206")
+                    If (reader("indResponsavel") IsNot DBNull.Value) Then profisVincDesvinc.indResponsavel = reader("indResponsavel")
 
                     profisVincDesvincEDList.Add(profisVincDesvinc)
                 Loop
@@ -286,6 +287,7 @@ Public Class ProfisVincDesvincBD
                     profisVincDesvinc.TpCateg4R = reader("tpCateg4R").ToString()
                     If (reader("dthVenctoGad") IsNot DBNull.Value) Then profisVincDesvinc.DthVenctoGad = reader("dthVenctoGad")
                     If (reader("tpProfisKgid206") IsNot DBNull.Value) Then profisVincDesvinc.TpProfisKgid206 = reader("tpProfisKgid206")
+                    If (reader("indResponsavel") IsNot DBNull.Value) Then profisVincDesvinc.indResponsavel = reader("indResponsavel")
 
                     profisVincDesvincEDList.Add(profisVincDesvinc)
                 Loop
