@@ -258,7 +258,7 @@ Public Class CriterioFiscCredenBD
                     ' A null or zero id means no criterion of this kind is linked. An evaluation
                     ' can carry ids of several kinds, so each kind is checked until one matches.
                     If (dr("nroIntCritFiscCreden") > 0) Then
-                        strSQL = "SELECT * FROM CAFCRITERIOFISCCREDEN crit WHERE crit.nroIntCritFiscCreden = " & dr("nroIntCritFiscCreden") & " AND crit.codGddNaturezaInfr = 1"
+                        strSQL = "SELECT * FROM CAFCRITFISCCREDEN crit WHERE crit.nroIntCritFiscCreden = " & dr("nroIntCritFiscCreden") & " AND crit.codGddNaturezaInfr = 1"
                         conexao2.ConnectionString = Modulo.GetStringConexao()
                         cmd2.CommandText = strSQL
                         conexao2.Open()
