@@ -392,10 +392,10 @@ Partial Module Modulo
 
                 'Setando as fórmulas de Fiscais e Equipes para o relatório
                 If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.ordinaria Then
-                    ' Ordinária assumes the team has at least two fiscais. Only the first two are
-                    ' taken.
+                    ' Ordinária takes the first two fiscais of the team; a one-member team gives
+                    ' only the first.
                     lSfiEquipe.Add(oFiscalizacaoED.equipeED.equipeFiscal(0).fiscalED)
-                    lSfiEquipe.Add(oFiscalizacaoED.equipeED.equipeFiscal(1).fiscalED)
+                    If oFiscalizacaoED.equipeED.equipeFiscal.Length > 1 Then lSfiEquipe.Add(oFiscalizacaoED.equipeED.equipeFiscal(1).fiscalED)
 
                     'Setando a fórmula de Equipe para o relatório
                     sAssinaturas = oFiscalizacaoED.equipeED.descricao

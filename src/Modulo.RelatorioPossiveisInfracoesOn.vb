@@ -248,9 +248,10 @@ Partial Module Modulo
             End If
             ' d. Equipe
             If vFiscalizacaoED.codGddTipoFiscalizacao = 1 Then
-                ' Type 1 inspections read the first two entries of the inspection's own team.
+                ' Type 1 inspections read the first two entries of the inspection's own team; a
+                ' one-member team gives only the first.
                 vListaFiscaisED.Add(vFiscalizacaoED.equipeED.equipeFiscal(0).fiscalED)
-                vListaFiscaisED.Add(vFiscalizacaoED.equipeED.equipeFiscal(1).fiscalED)
+                If vFiscalizacaoED.equipeED.equipeFiscal.Length > 1 Then vListaFiscaisED.Add(vFiscalizacaoED.equipeED.equipeFiscal(1).fiscalED)
                 vTxEquipe = vFiscalizacaoED.equipeED.descricao
             ElseIf vFiscalizacaoED.codGddTipoFiscalizacao = 2 Then
                 If vOrdServED IsNot Nothing Then

@@ -717,11 +717,11 @@ Partial Module Modulo
                     w.WriteEndElement() 'mat_fiscal1
 
                     w.WriteStartElement("fiscal2")
-                    w.WriteValue(fiscalizacaoED.equipeED.equipeFiscal(1).fiscalED.nomeFiscal)
+                    If fiscalizacaoED.equipeED.equipeFiscal.Length > 1 Then w.WriteValue(fiscalizacaoED.equipeED.equipeFiscal(1).fiscalED.nomeFiscal)
                     w.WriteEndElement() 'fiscal2
 
                     w.WriteStartElement("mat_fiscal2")
-                    w.WriteValue(fiscalizacaoED.equipeED.equipeFiscal(1).fiscalED.nroMatriculaId)
+                    If fiscalizacaoED.equipeED.equipeFiscal.Length > 1 Then w.WriteValue(fiscalizacaoED.equipeED.equipeFiscal(1).fiscalED.nroMatriculaId)
                     w.WriteEndElement() 'mat_fiscal2
 
                     w.WriteStartElement("equipe")
