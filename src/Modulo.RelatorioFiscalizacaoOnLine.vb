@@ -409,7 +409,7 @@ Partial Module Modulo
                             If oDistribuicao.equipeED IsNot Nothing Then
                                 sAssinaturas = oDistribuicao.equipeED.descricao
                                 lSfiEquipe.Add(oDistribuicao.equipeED.equipeFiscal(0).fiscalED)
-                                lSfiEquipe.Add(oDistribuicao.equipeED.equipeFiscal(1).fiscalED)
+                                If oDistribuicao.equipeED.equipeFiscal.Length > 1 Then lSfiEquipe.Add(oDistribuicao.equipeED.equipeFiscal(1).fiscalED)
                             Else
 
                                 ' The distribution carries a team id but no team object. The team
@@ -434,10 +434,10 @@ Partial Module Modulo
                                     ' types. The team members must be copied into the type the
                                     ' list holds.
                                     PRD1LibNET.CFunGen.ClonarObjeto(oSup, oEquipeEDRef.equipeFiscal(0).fiscalED)
-                                    PRD1LibNET.CFunGen.ClonarObjeto(oSup2, oEquipeEDRef.equipeFiscal(1).fiscalED)
+                                    If oEquipeEDRef.equipeFiscal.Length > 1 Then PRD1LibNET.CFunGen.ClonarObjeto(oSup2, oEquipeEDRef.equipeFiscal(1).fiscalED)
 
                                     lSfiEquipe.Add(oSup)
-                                    lSfiEquipe.Add(oSup2)
+                                    If oEquipeEDRef.equipeFiscal.Length > 1 Then lSfiEquipe.Add(oSup2)
                                 End If
                             End If
                         End If

@@ -261,7 +261,7 @@ Partial Module Modulo
                         If vOrdServEDAux.equipeED IsNot Nothing Then
                             vTxEquipe = vOrdServEDAux.equipeED.descricao
                             vListaFiscaisED.Add(vOrdServEDAux.equipeED.equipeFiscal(0).fiscalED)
-                            vListaFiscaisED.Add(vOrdServEDAux.equipeED.equipeFiscal(1).fiscalED)
+                            If vOrdServEDAux.equipeED.equipeFiscal.Length > 1 Then vListaFiscaisED.Add(vOrdServEDAux.equipeED.equipeFiscal(1).fiscalED)
                         Else
                             ' The distribution record came without a team, so the team is fetched
                             ' by the nroIntEquipe on the first expediente's
@@ -280,10 +280,10 @@ Partial Module Modulo
                                 ' FiscalizacaoWS.fiscalED instances, which are the type the list
                                 ' holds.
                                 CFunGen.ClonarObjeto(vFiscalAux, vEquipeED.equipeFiscal(0).fiscalED)
-                                CFunGen.ClonarObjeto(vFiscalAux2, vEquipeED.equipeFiscal(1).fiscalED)
+                                If vEquipeED.equipeFiscal.Length > 1 Then CFunGen.ClonarObjeto(vFiscalAux2, vEquipeED.equipeFiscal(1).fiscalED)
 
                                 vListaFiscaisED.Add(vFiscalAux)
-                                vListaFiscaisED.Add(vFiscalAux2)
+                                If vEquipeED.equipeFiscal.Length > 1 Then vListaFiscaisED.Add(vFiscalAux2)
                             End If
                         End If
                     End If

@@ -767,11 +767,11 @@ Partial Module Modulo
 
                                         'fiscal2
                                         w.WriteStartElement("fiscal2")
-                                        w.WriteValue(equipeED.equipeFiscal(1).fiscalED.nomeFiscal)
+                                        If equipeED.equipeFiscal.Length > 1 Then w.WriteValue(equipeED.equipeFiscal(1).fiscalED.nomeFiscal)
                                         w.WriteEndElement()
 
                                         w.WriteStartElement("mat_fiscal2")
-                                        w.WriteValue(equipeED.equipeFiscal(1).fiscalED.nroMatriculaId)
+                                        If equipeED.equipeFiscal.Length > 1 Then w.WriteValue(equipeED.equipeFiscal(1).fiscalED.nroMatriculaId)
                                         w.WriteEndElement()
 
                                     End If

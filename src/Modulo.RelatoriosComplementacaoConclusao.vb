@@ -185,12 +185,12 @@ Partial Module Modulo
 
             Dim fiscED As FiscalizacaoWS.fiscalizacaoED = Binding.consulta(New FiscalizacaoWS.fiscalizacaoED With {.nroIntFiscalizacaoSpecified = True, .nroIntFiscalizacao = iNroIntFisc})
 
-            ' Type 1 reads the first two members of the inspection's team, so that team must have
-            ' at least two. Types other than 1 and 2 leave the list empty.
+            ' Type 1 reads the first two members of the inspection's team; a one-member team gives
+            ' only the first. Types other than 1 and 2 leave the list empty.
             If fiscED.codGddTipoFiscalizacao = 1 Then
                 'Tipo FISCALIZAÇÃO
                 listaFiscais.Add(fiscED.equipeED.equipeFiscal(0).fiscalED)
-                listaFiscais.Add(fiscED.equipeED.equipeFiscal(1).fiscalED)
+                If fiscED.equipeED.equipeFiscal.Length > 1 Then listaFiscais.Add(fiscED.equipeED.equipeFiscal(1).fiscalED)
             ElseIf fiscED.codGddTipoFiscalizacao = 2 Then
                 'TIPO MDF-e...
                 If fiscED.distribuicaoExpedienteEDOrigemFiscalizacao IsNot Nothing Then
@@ -205,7 +205,7 @@ Partial Module Modulo
                         If distExpEDOrig.equipeED IsNot Nothing Then
                             nomeEquipe = distExpEDOrig.equipeED.descricao
                             listaFiscais.Add(distExpEDOrig.equipeED.equipeFiscal(0).fiscalED)
-                            listaFiscais.Add(distExpEDOrig.equipeED.equipeFiscal(1).fiscalED)
+                            If distExpEDOrig.equipeED.equipeFiscal.Length > 1 Then listaFiscais.Add(distExpEDOrig.equipeED.equipeFiscal(1).fiscalED)
                         Else
                             'Consultar Equipe e carregar os 2 fiscais
                             Dim bindingEquipe As EquipeWS.EquipeRNImplClient = New EquipeWS.EquipeRNImplClient(CCafGen.GetBind(), CCafGen.GetEndpointAddress("Equipe"))
@@ -225,9 +225,9 @@ Partial Module Modulo
                                 ' type, so the team's members cannot be added to listaFiscais
                                 ' directly.
                                 CFunGen.ClonarObjeto(fiscalArray1, equipeED.equipeFiscal(0).fiscalED)
-                                CFunGen.ClonarObjeto(fiscalArray2, equipeED.equipeFiscal(1).fiscalED)
+                                If equipeED.equipeFiscal.Length > 1 Then CFunGen.ClonarObjeto(fiscalArray2, equipeED.equipeFiscal(1).fiscalED)
                                 listaFiscais.Add(fiscalArray1)
-                                listaFiscais.Add(fiscalArray2)
+                                If equipeED.equipeFiscal.Length > 1 Then listaFiscais.Add(fiscalArray2)
                             End If
                         End If
                     End If
