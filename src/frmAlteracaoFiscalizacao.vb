@@ -210,9 +210,8 @@ Public Class frmAlteracaoFiscalizacao
                         lblFiscal2.Text = String.Empty
 
                         lblFiscal1.Text = fiscalizacaoEDWS.equipeED.equipeFiscal(0).fiscalED.nomeFiscal
-                        ' Both index 0 and index 1 are read whenever equipeFiscal is not Nothing,
-                        ' so the team must list at least two inspectors here.
-                        lblFiscal2.Text = fiscalizacaoEDWS.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
+                        ' A one-member team leaves the second label empty.
+                        If fiscalizacaoEDWS.equipeED.equipeFiscal.Length > 1 Then lblFiscal2.Text = fiscalizacaoEDWS.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
 
                     End If
 
@@ -240,9 +239,9 @@ Public Class frmAlteracaoFiscalizacao
                                     lblFiscal2.Text = String.Empty
 
                                     lblFiscal1.Text = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal(0).fiscalED.nomeFiscal
-                                    ' Same rule as the team path: at least two entries in
-                                    ' equipeFiscal.
-                                    lblFiscal2.Text = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
+                                    ' Same rule as the team path: a one-member team leaves the
+                                    ' second label empty.
+                                    If fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal.Length > 1 Then lblFiscal2.Text = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
                                 End If
 
                             End If

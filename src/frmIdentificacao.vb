@@ -223,10 +223,10 @@ Public Class frmIdentificacao
 
             If fiscalizacaoEDWS.codGddTipoFiscalizacao = 1 Then
                 lblEquipe.Text = fiscalizacaoEDWS.equipeED.descricao
-                ' The team names come from the first two entries of equipeFiscal. With fewer than
-                ' two entries this line throws, and opening fails with the wrapped error below.
+                ' The team names come from the first two entries of equipeFiscal; a one-member team
+                ' leaves the second name empty.
                 lblNomeFiscal1.Text = fiscalizacaoEDWS.equipeED.equipeFiscal(0).fiscalED.nomeFiscal
-                lblNomeFiscal2.Text = fiscalizacaoEDWS.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
+                If fiscalizacaoEDWS.equipeED.equipeFiscal.Length > 1 Then lblNomeFiscal2.Text = fiscalizacaoEDWS.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
 
             ElseIf fiscalizacaoEDWS.codGddTipoFiscalizacao = 2 Then
 
