@@ -86,13 +86,12 @@ Public Class frmRelPorItemCriterio
                     For Each grupo As FiscalizacaoWS.grupoFiscalizadoED In fisc.gruposFiscalizados
                         If Not grupo.itensFiscalizados Is Nothing Then
 
-                            ' The whole first pass stops at the first group whose first item is
-                            ' one of these four process items. Those groups, and any group after
-                            ' them, are left to the second pass below.
+                            ' A group whose first item is one of these four process items is
+                            ' left to the second pass below; the groups after it are still added.
                             If grupo.itensFiscalizados(0).descricao.ToUpper = "PROCESSO - CRVA" Or _
                                grupo.itensFiscalizados(0).descricao.ToUpper = "PROCESSO - CRD" Or _
                                grupo.itensFiscalizados(0).descricao.ToUpper = "AUTORIZAÇÕES - FPT" Or _
-                               grupo.itensFiscalizados(0).descricao.ToUpper = "RENACH - CFC" Then Exit For
+                               grupo.itensFiscalizados(0).descricao.ToUpper = "RENACH - CFC" Then Continue For
 
                             ' The group name is also the node key, and the lookup just below finds
                             ' the group by that key.
