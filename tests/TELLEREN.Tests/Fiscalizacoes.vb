@@ -113,19 +113,23 @@ Public Module Dados
         Clica(Ctl(ident, "btnEncerrarFiscalizacao"))
     End Sub
 
-    ''' <summary>An unprogrammed inspection opened through the forms from the team's expedient sExp (checked in frmAberturaNaoProgComExpediente, all of the structure, confirmed); the one new inspection of CRVA001 (Nothing when none).</summary>
-    Public Function AbreComExpediente(ByVal g As Geral, ByVal sExp As String) As FWS.fiscalizacaoED
+    ''' <summary>An unprogrammed inspection opened through the forms from the team's expedients sExps (checked in frmAberturaNaoProgComExpediente, all of the structure, confirmed); the one new inspection of CRVA001 (Nothing when none). When it opens, no checked row is left in the list.</summary>
+    Public Function AbreComExpediente(ByVal g As Geral, ByVal ParamArray sExps() As String) As FWS.fiscalizacaoED
         GaranteCatalogo()
         Dim iAntes As Integer = DoCredenciado(CRVA).Length
+        Dim restantes As New List(Of String)
         Dim f As Form = Abre(g, "mnuFiscalizacao")
         Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
-                    ' frmAberturaNaoProgComExpediente: the team's expedients, the new one checked, OK.
+                    ' frmAberturaNaoProgComExpediente: the team's expedients, the new ones checked, OK; the rows left noted.
                     Escolhe(CType(Ctl(dlg, "cmbEquipe"), ComboBox), "EQUIPE METRO")
                     Dim pr As prLista = CType(Ctl(dlg, "prLista"), prLista)
                     Localiza(pr)
-                    pr.Item("selecionado", Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).codAnoSeq) = sExp)) = True
+                    For Each sExp As String In sExps
+                        pr.Item("selecionado", Enumerable.Range(0, pr.ContaItens).Single(Function(n) CStr(pr.ItemED(n).codAnoSeq) = sExp)) = True
+                    Next
                     Clica(pr, "btnOK")
+                    restantes.AddRange(Enumerable.Range(0, pr.ContaItens).Select(Function(n) CStr(pr.ItemED(n).codAnoSeq)))
                     dlg.Close()
                 End Sub,
                 Sub(dlg)
@@ -146,7 +150,9 @@ Public Module Dados
             Assert.False(c.Erros, c.Texto)
         End Using
         f.Close()
-        Return DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Skip(iAntes).SingleOrDefault
+        Dim oNova = DoCredenciado(CRVA).OrderBy(Function(x) x.nroIntFiscalizacao).Skip(iAntes).SingleOrDefault
+        If oNova IsNot Nothing Then Assert.Empty(restantes.Intersect(sExps))
+        Return oNova
     End Function
 End Module
 
@@ -620,6 +626,10 @@ Public Class Fiscalizacoes
         Dim sExp As String = "2026/" & Sufixo()
         NovoExpediente(sExp, 2)
         Assert.Equal(2, AbreComExpediente(Sessao(True), sExp).codGddTipoFiscalizacao)
+        ' Two adjacent expedients checked: one inspection of both, and both rows leave the list.
+        NovoExpediente(sExp & "1", 2)
+        NovoExpediente(sExp & "2", 2)
+        Assert.NotNull(AbreComExpediente(Sessao(True), sExp & "1", sExp & "2"))
     End Sub
 
     <Fact>
