@@ -654,4 +654,27 @@ Public Class Fiscalizacoes
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub Complementos_ExcluiTodosOsSelecionados()
+        Dim g As Geral = Sessao(True)
+        Dim oFisc = FiscalizacaoEncerrada()
+        ' Two complements of the inspection closed today, as an inspector (not a coordinator) includes them.
+        Dim ws As New ComplementacaoFiscalizacaoWS.ComplementacaoFiscRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("ComplementacaoFisc"))
+        Dim oCompl As New ComplementacaoFiscalizacaoWS.complementacaoFiscED With {.nroIntFiscalizacao = oFisc.nroIntFiscalizacao, .nroIntFiscalizacaoSpecified = True, .observacao = "Complemento"}
+        ws.inclui(oCompl)
+        ws.inclui(oCompl)
+        ' Made as frmFiscalizacao's Complementar makes it (shown modeless here); both rows selected, Excluir, confirmed.
+        Using c As New SaidaConsole, d As New Dialogos()
+            Dim f As New frmComplementacaoFiscalizacaoLista(oFisc.nroIntFiscalizacao, oFisc.codAnoSeq)
+            g.ShowForm(f)
+            Dim pr As prLista = CType(Ctl(f, "PrLista"), prLista)
+            pr.SelecionarLinha(0, 1)
+            Clica(pr, "btnExcluir")
+            Assert.Contains("Registros excluídos com sucesso!", c.Texto)
+            Assert.False(c.Erros, c.Texto)
+            Assert.Equal(0, pr.ContaItens)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
