@@ -43,6 +43,9 @@ Public Class Relatorios
     Public Sub RelatorioDeUmaFiscalizacao_PeloCodigo()
         Dim g As Geral = Sessao(True)
         Dim oFisc = NovaFiscalizacao()
+        ' One of its items also holds a denúncia evaluation whose criterion the service does not send.
+        Soap("Fiscalizacao", "incluiAvaliacao", "<arg0><nroIntFiscalizacao>" & oFisc.nroIntFiscalizacao & "</nroIntFiscalizacao><nroIntItemFiscalizado>" &
+            Servico().listaAvaliacoes(oFisc).First.nroIntItemFiscalizado & "</nroIntItemFiscalizado><nroIntCritFiscDenuncia>999999</nroIntCritFiscDenuncia></arg0>")
         Dim f As Form = Abre(g, "mnuRelatorioFiscalizacao")
         Dim botoes = CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda)
         Using c As New SaidaConsole, d As New Dialogos()
