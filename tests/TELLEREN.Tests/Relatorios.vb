@@ -61,6 +61,13 @@ Public Class Relatorios
             Dim sRel As String = Assert.Single(d.Relatorios)
             Assert.Contains(oFisc.codAnoSeq, sRel)
             Assert.Contains("CRVA001 - CRVA CENTRO", sRel)
+            ' A type-2 inspection opened with no expediente: its type alone.
+            Ctl(f, "txtCodFiscalizacao").Text = Consulta(Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
+                .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA}).nroIntFiscalizacao).codAnoSeq
+            OK(botoes)
+            d.ColheRelatoriosAbertos()
+            Assert.False(c.Erros, c.Texto)
+            Assert.Contains("  TIPO_FISC = Não Programada", d.Relatorios(1).Split(ChrW(10)))
         End Using
         f.Close()
     End Sub
