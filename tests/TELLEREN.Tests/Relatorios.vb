@@ -102,18 +102,26 @@ Public Class Relatorios
         Dim r = Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
             .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
             .expedientes = {New PRCAFLIB.FiscalizacaoWS.expedienteED With {.nroIntExpediente = nExp, .nroIntExpedienteSpecified = True}}})
-        ' The detailed report and the possible infractions one name both.
+        ' An ordinary inspection of a one-member team (Carla Dias alone).
+        Dim oEquipe = New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe")).adicionaEquipeFiscal(
+            New EquipeWS.equipeED With {.descricao = "EQUIPE UM FISCAL " & Sufixo()}, {New EquipeWS.fiscalED With {.nroIntFiscal = 3, .nroIntFiscalSpecified = True}})
+        Dim rUm = Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = oEquipe.nroIntEquipe, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
+        ' The detailed report and the possible infractions one name both; of the one-member team, its one.
         For Each t In {Tuple.Create("mnuRelatorioFiscalizacao", "FISCAL"), Tuple.Create("mnuPossiveisInfracoes", "FISCAL_")}
             Dim f As Form = Abre(g, t.Item1)
-            Using c As New SaidaConsole, d As New Dialogos()
-                Ctl(f, "txtCodFiscalizacao").Text = Consulta(r.nroIntFiscalizacao).codAnoSeq
-                OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
-                d.ColheRelatoriosAbertos()
-                Assert.False(c.Erros, c.Texto)
-                Dim sRel As String = Assert.Single(d.Relatorios)
-                Assert.Contains(t.Item2 & "1 = Ana Souza", sRel)
-                Assert.Contains(t.Item2 & "2 = Bruno Lima", sRel)
-            End Using
+            For Each oCaso In {Tuple.Create(r.nroIntFiscalizacao, {"Ana Souza", "Bruno Lima"}), Tuple.Create(rUm.nroIntFiscalizacao, {"Carla Dias"})}
+                Using c As New SaidaConsole, d As New Dialogos()
+                    Ctl(f, "txtCodFiscalizacao").Text = Consulta(oCaso.Item1).codAnoSeq
+                    OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
+                    d.ColheRelatoriosAbertos()
+                    Assert.False(c.Erros, c.Texto)
+                    Dim sRel As String = Assert.Single(d.Relatorios)
+                    For i As Integer = 0 To oCaso.Item2.Length - 1
+                        Assert.Contains(t.Item2 & (i + 1) & " = " & oCaso.Item2(i), sRel)
+                    Next
+                End Using
+            Next
             f.Close()
         Next
     End Sub
