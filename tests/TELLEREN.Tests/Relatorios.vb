@@ -129,6 +129,13 @@ Public Class Relatorios
     <Fact>
     Public Sub ProcedimentoInterno_HistoricoDeCadaFiscalizacaoSoComPendencia()
         Dim g As Geral = Sessao(True)
+        ' Three criteria of process type 20 made out of order: each process lists them by description.
+        Dim sOrdem As String = "Criterio ordenado " & Sufixo() & " "
+        Dim tc As New TrataCriterios(Geral.TPCreden.VEICULO)
+        For Each s As String In {"C", "A", "B"}
+            tc.inclui(New CriterioED With {.descricao = sOrdem & s, .indHomologacaoCaf = "S", .codGddTipoAvaliacao = 1, .tpSituacao = 1, .codGddTipoDestino = {4}})
+            tc.associa(tc.lista.Single(Function(x) x.descricao = sOrdem & s).nroIntCritFisc, {New ItemAssociativoED With {.nroInt = 20}})
+        Next
         ' Two closed inspections with only a pendência: the second one read must keep its history too.
         Dim sPend() As String = {"Pendencia A " & Sufixo(), "Pendencia B " & Sufixo()}
         For Each s As String In sPend
@@ -145,6 +152,8 @@ Public Class Relatorios
             For Each s As String In sPend
                 Assert.Contains(s, sRel)
             Next
+            Dim iPos() As Integer = {"A", "B", "C"}.Select(Function(s) sRel.IndexOf("descricao=" & sOrdem & s & ";")).ToArray
+            Assert.True(iPos(0) >= 0 AndAlso iPos(0) < iPos(1) AndAlso iPos(1) < iPos(2), sRel)
         End Using
         f.Close()
     End Sub
