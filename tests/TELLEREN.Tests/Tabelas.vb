@@ -51,6 +51,14 @@ Public Class Tabelas
             Assert.False(c.Erros, c.Texto)
         End Using
         Assert.False(String.IsNullOrEmpty(sInicio))
+        ' The team's history (btnHistorico, shown modeless) lists its one inspector.
+        Using c As New SaidaConsole
+            Clica(pr, "btnHistorico")
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim h As frmEquipeHistorico = Application.OpenForms.OfType(Of frmEquipeHistorico).Last
+        Assert.Contains("Carla Dias", h.Controls.OfType(Of GroupBox).SelectMany(Function(gb) gb.Controls.OfType(Of Label)).Select(Function(l) l.Text))
+        h.Close()
         f.Close()
     End Sub
 
