@@ -55,9 +55,9 @@ Public Module Especiais
                     res.Add(Fiscalizacao(a0))
                 Else
                     Dim r As XElement = Limpa(a0)
-                    r.Add(Fiscalizacoes.Catalogo(Numero(a0, "tpCredenKgid213"), Numero(a0, "tpProfisKgid206"), Nothing))
-                    ' and after the provider items, the type's process groups (the forms stop their first pass at them)
+                    ' the type's process groups come first, the provider items' groups after them
                     r.Add(Fiscalizacoes.GruposProcessos(Nothing, Numero(a0, "tpCredenKgid213"), Nothing))
+                    r.Add(Fiscalizacoes.Catalogo(Numero(a0, "tpCredenKgid213"), Numero(a0, "tpProfisKgid206"), Nothing))
                     res.Add(r)
                 End If
             Case "listaAvaliacoes"
