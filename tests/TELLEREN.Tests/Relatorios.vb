@@ -225,6 +225,8 @@ Public Class Relatorios
     <Fact>
     Public Sub RelatorioPorItemCriterio_DoCriterioEscolhido()
         Dim g As Geral = Sessao(True)
+        ' The service answers with a process group of the type first: the criterion's ordinary group after it must still be in the tree.
+        CriterioDeProcesso()
         FiscalizacaoEncerrada()
         Dim f As Form = Abre(g, "mnuRelPorItemCriterio")
         Using c As New SaidaConsole, d As New Dialogos()
