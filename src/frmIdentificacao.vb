@@ -241,7 +241,7 @@ Public Class frmIdentificacao
                                 If Not fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED Is Nothing Then
                                     lblEquipe.Text = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.descricao
                                     lblNomeFiscal1.Text = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal(0).fiscalED.nomeFiscal
-                                    lblNomeFiscal2.Text = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
+                                    If fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal.Length > 1 Then lblNomeFiscal2.Text = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.equipeED.equipeFiscal(1).fiscalED.nomeFiscal
                                 End If
                             ElseIf fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.nroIntFiscal <> 0 Then
                                 oFiscalWS.nroIntFiscal = fiscalizacaoEDWS.fiscalizacaoExpedienteED(0).expedienteED.distribuicaoExpedienteDevolNull.nroIntFiscal
