@@ -67,15 +67,21 @@ Public Module Dados
         Clica(Ctl(dlg, "btnOK"))
     End Sub
 
-    ''' <summary>An open inspection of CRVA001 by team 1 (needs a logged-on Geral).</summary>
-    Public Function NovaFiscalizacao() As FWS.fiscalizacaoED
+    ''' <summary>An open inspection of CRVA001 by team 1 unless told (needs a logged-on Geral).</summary>
+    Public Function NovaFiscalizacao(Optional ByVal iEquipe As Integer = 1) As FWS.fiscalizacaoED
         GaranteCatalogo()
         Dim ws = Servico()
         Dim r = ws.incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {
             .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
-            .nroIntEquipe = 1, .nroIntEquipeSpecified = True,
+            .nroIntEquipe = iEquipe, .nroIntEquipeSpecified = True,
             .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
         Return Consulta(r.nroIntFiscalizacao)
+    End Function
+
+    ''' <summary>A new team of one inspector, Carla Dias (inspector 3); its nroInt.</summary>
+    Public Function EquipeDeUmFiscal() As Integer
+        Return New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe")).adicionaEquipeFiscal(
+            New EquipeWS.equipeED With {.descricao = "EQUIPE UM FISCAL " & Sufixo()}, {New EquipeWS.fiscalED With {.nroIntFiscal = 3, .nroIntFiscalSpecified = True}}).nroIntEquipe
     End Function
 
     Public Function Consulta(ByVal nroInt As Long) As FWS.fiscalizacaoED
@@ -393,6 +399,14 @@ Public Class Fiscalizacoes
             Assert.Contains("Fiscalização encerrada com sucesso!", c.Texto)
         End Using
         Assert.Contains(Consulta(oFisc.nroIntFiscalizacao).codGddSituacaoFiscaliz, {3, 6})
+        ' An ordinary inspection of a one-member team opens on Identificação naming its inspector.
+        Using c As New SaidaConsole
+            g.AbrirFormBase(NovaFiscalizacao(EquipeDeUmFiscal()).nroIntFiscalizacao)
+            Assert.False(c.Erros, c.Texto)
+        End Using
+        Dim fb As Form = Application.OpenForms.OfType(Of frmBase).Last
+        Assert.Equal("Carla Dias", Ctl(Ctl(fb, "pnlControl").Controls.OfType(Of frmIdentificacao).Single, "lblNomeFiscal1").Text)
+        fb.Close()
     End Sub
 
     <Fact>
@@ -520,15 +534,11 @@ Public Class Fiscalizacoes
     <Fact>
     Public Sub AlteraEquipeDaFiscalizacao()
         Dim g As Geral = Sessao(True)
-        GaranteCatalogo()
-        Dim wsEq As New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe"))
-        Dim oEquipe = wsEq.inclui(New EquipeWS.equipeED With {.descricao = "EQUIPE ANTERIOR " & Sufixo()})
-        Dim r = Servico().incluiFiscalizacaoCoordenador(New FWS.fiscalizacaoED With {
-            .codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
-            .nroIntEquipe = oEquipe.nroIntEquipe, .nroIntEquipeSpecified = True,
-            .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
+        ' Its team before the change has one inspector, shown alone.
+        Dim r = NovaFiscalizacao(EquipeDeUmFiscal())
         Using c As New SaidaConsole, d As New Dialogos(
                 Sub(dlg)
+                    Assert.Equal("Carla Dias", Ctl(dlg, "lblFiscal1").Text)
                     ' The blank entry is no team: the form warns and saves nothing.
                     Dim cmb As ComboBox = CType(Ctl(dlg, "cmbEquipeFiscais"), ComboBox)
                     cmb.SelectedIndex = cmb.Items.Count - 1
