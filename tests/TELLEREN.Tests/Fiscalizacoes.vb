@@ -92,13 +92,13 @@ Public Module Dados
         Dim r = Servico().lista(New FWS.fiscalizacaoED With {.codClienteKgid200 = sCodCliente}, New FWS.propriedadesLista)
         Return If(r, New FWS.fiscalizacaoED() {})
     End Function
-    ''' <summary>An expedient distributed to team 1 and, when given, to inspector iFiscal (a record another system owns: the module only reads it), put in the service stand-in by a plain SOAP call (over expedient nroInt when given); of CRVA001 unless told, naming oOrigem as its origin inspection when given; its nroInt.</summary>
+    ''' <summary>An expedient distributed to team 1 (or iEquipe) and, when given, to inspector iFiscal (a record another system owns: the module only reads it), put in the service stand-in by a plain SOAP call (over expedient nroInt when given); of CRVA001 unless told, naming oOrigem as its origin inspection when given; its nroInt.</summary>
     Public Function NovoExpediente(ByVal sCodAnoSeq As String, ByVal iTipo As Integer, Optional ByVal oOrigem As FWS.fiscalizacaoED = Nothing,
-                              Optional ByVal sCliente As String = CRVA, Optional ByVal iTpCreden As Integer = 5, Optional ByVal iSituacao As Integer = 2, Optional ByVal nroInt As Integer = 0, Optional ByVal iFiscal As Integer = 0) As Integer
+                              Optional ByVal sCliente As String = CRVA, Optional ByVal iTpCreden As Integer = 5, Optional ByVal iSituacao As Integer = 2, Optional ByVal nroInt As Integer = 0, Optional ByVal iFiscal As Integer = 0, Optional ByVal iEquipe As Integer = 1) As Integer
         Dim sRegistro As String = "<arg0>" & If(nroInt = 0, "", "<nroIntExpediente>" & nroInt & "</nroIntExpediente>") & "<codAnoSeq>" & sCodAnoSeq & "</codAnoSeq><codClienteKgid200>" & sCliente & "</codClienteKgid200><tpCredenKgid213>" & iTpCreden & "</tpCredenKgid213>" &
             "<codGddTipoExpediente>" & iTipo & "</codGddTipoExpediente><codGddSituacaoExpediente>" & iSituacao & "</codGddSituacaoExpediente>" &
             If(oOrigem Is Nothing, "", "<nroIntFiscalizacaoOrigem>" & oOrigem.nroIntFiscalizacao & "</nroIntFiscalizacaoOrigem><codFiscalizacaoFormatado>" & oOrigem.codAnoSeq & "</codFiscalizacaoFormatado>") &
-            "<distribuicaoExpedienteDevolNull><nroIntFiscal>" & iFiscal & "</nroIntFiscal><nroIntEquipe>1</nroIntEquipe></distribuicaoExpedienteDevolNull></arg0>"
+            "<distribuicaoExpedienteDevolNull><nroIntFiscal>" & iFiscal & "</nroIntFiscal><nroIntEquipe>" & iEquipe & "</nroIntEquipe></distribuicaoExpedienteDevolNull></arg0>"
         Return CInt(Soap("Expediente", "salva", sRegistro).Descendants("nroIntExpediente").First)
     End Function
 

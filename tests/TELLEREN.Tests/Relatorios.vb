@@ -97,20 +97,18 @@ Public Class Relatorios
     Public Sub RelatorioDaFiscalizacaoDeExpediente_EquipeEFiscalDistribuido()
         Dim g As Geral = Sessao(True)
         GaranteCatalogo()
-        ' An expedient distributed to team 1 (Ana Souza, Bruno Lima) and to inspector 3 (Carla Dias): the team's two sign first.
-        Dim nExp As Integer = NovoExpediente("2026/" & Sufixo(), 2, iFiscal:=3)
-        Dim r = Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
-            .nroIntEquipe = 1, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
-            .expedientes = {New PRCAFLIB.FiscalizacaoWS.expedienteED With {.nroIntExpediente = nExp, .nroIntExpedienteSpecified = True}}})
-        ' An ordinary inspection of a one-member team (Carla Dias alone).
-        Dim oEquipe = New EquipeWS.EquipeRNImplClient(PRCAFLIB.CCafGen.GetBind, PRCAFLIB.CCafGen.GetEndpointAddress("Equipe")).adicionaEquipeFiscal(
-            New EquipeWS.equipeED With {.descricao = "EQUIPE UM FISCAL " & Sufixo()}, {New EquipeWS.fiscalED With {.nroIntFiscal = 3, .nroIntFiscalSpecified = True}})
-        Dim rUm = Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 1, .codGddTipoFiscalizacaoSpecified = True,
-            .nroIntEquipe = oEquipe.nroIntEquipe, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA})
-        ' The detailed report and the possible infractions one name both; of the one-member team, its one.
+        ' A type-2 inspection of an expedient distributed to team iEquipe and, when given, to inspector iFiscal.
+        Dim Distribuida = Function(iEquipe As Integer, iFiscal As Integer) Servico().incluiFiscalizacaoCoordenador(New PRCAFLIB.FiscalizacaoWS.fiscalizacaoED With {.codGddTipoFiscalizacao = 2, .codGddTipoFiscalizacaoSpecified = True,
+            .nroIntEquipe = iEquipe, .nroIntEquipeSpecified = True, .tpCredenKgid213 = 5, .tpCredenKgid213Specified = True, .codClienteKgid200 = CRVA,
+            .expedientes = {New PRCAFLIB.FiscalizacaoWS.expedienteED With {.nroIntExpediente = NovoExpediente("2026/" & Sufixo(), 2, iFiscal:=iFiscal, iEquipe:=iEquipe), .nroIntExpedienteSpecified = True}}}).nroIntFiscalizacao
+        ' Distributed to team 1 (Ana Souza, Bruno Lima) and to inspector 3 (Carla Dias): the team's two sign first.
+        ' A one-member team (Carla Dias alone), its ordinary inspection and one distributed to it: its one.
+        Dim iEquipeUm As Integer = EquipeDeUmFiscal()
+        Dim casos = {Tuple.Create(Distribuida(1, 3), {"Ana Souza", "Bruno Lima"}), Tuple.Create(NovaFiscalizacao(iEquipeUm).nroIntFiscalizacao, {"Carla Dias"}), Tuple.Create(Distribuida(iEquipeUm, 0), {"Carla Dias"})}
+        ' The detailed report and the possible infractions one name them.
         For Each t In {Tuple.Create("mnuRelatorioFiscalizacao", "FISCAL"), Tuple.Create("mnuPossiveisInfracoes", "FISCAL_")}
             Dim f As Form = Abre(g, t.Item1)
-            For Each oCaso In {Tuple.Create(r.nroIntFiscalizacao, {"Ana Souza", "Bruno Lima"}), Tuple.Create(rUm.nroIntFiscalizacao, {"Carla Dias"})}
+            For Each oCaso In casos
                 Using c As New SaidaConsole, d As New Dialogos()
                     Ctl(f, "txtCodFiscalizacao").Text = Consulta(oCaso.Item1).codAnoSeq
                     OK(CType(Ctl(f, "PrOkCancelarAjuda1"), prOkCancelarAjuda))
