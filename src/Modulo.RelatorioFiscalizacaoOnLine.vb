@@ -85,6 +85,8 @@ Partial Module Modulo
                     oExpediente = oDistribuicao.expedienteAux
                 End If
             End If
+            ' With no expediente, its type reads as 0, which no expediente type matches.
+            Dim iTipoExpediente As Integer = If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente)
 
             Dim stream As MemoryStream
             Dim settings As XmlWriterSettings
@@ -560,7 +562,7 @@ Partial Module Modulo
                     sTextoConclusao3 = " contendo a conclusão sobre os exames realizados."
                 Else
                     'Determinando os primeiros parágrafos para denúncias/aguardando fiscalização
-                    If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente) > 0 Then
+                    If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And iTipoExpediente > 0 Then
                         Dim sNumFiscOrigem As String = ""
                         Dim sNumFiscDenuncia As String = ""
 
@@ -648,7 +650,7 @@ Partial Module Modulo
                         End If
                     Else
                         'Específico para denúncias
-                        Select Case If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente)
+                        Select Case iTipoExpediente
                             Case enumGddTipoDistribuicao.denuncia
                                 ' A denúncia without records never prints the responsible's
                                 ' signature. respPresente is ByVal, so the caller's value is
@@ -761,13 +763,13 @@ Partial Module Modulo
                     Else
                         ' When records exist, a fiscalização that is neither ordinária,
                         ' acompanhada, nor denúncia gets no conclusion text or title.
-                        If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente) <> enumGddTipoDistribuicao.fiscalizAcompanhada Then
+                        If oFiscalizacaoED.codGddTipoFiscalizacao = enumGddTipoFiscalizacao.denuncia And iTipoExpediente <> enumGddTipoDistribuicao.fiscalizAcompanhada Then
                             If oFiscalizacaoED.codGddSituacaoFiscaliz = enumGddSituacaoFiscaliz.concParcialPend Then
                                 sTextoConclusao5 = "CONCLUSÃO PARCIAL"
                             Else
                                 sTextoConclusao5 = "CONCLUSÃO"
                             End If
-                            Select Case If(oExpediente Is Nothing, 0, oExpediente.codGddTipoExpediente)
+                            Select Case iTipoExpediente
                                 Case enumGddTipoDistribuicao.denuncia
                                     sTextoConclusao4 = "Os exames e as diligências realizadas foram executados no intuito de apurar a verdade sobre" & _
                                            " os fatos denunciados e de acordo com as exigências que o caso requeria, e, ao final, " & _
